@@ -1,0 +1,4 @@
+Partial Public Class NormalForm
+    Inherits ProcItemForm.ProcItemForm
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Declares no members beyond those of IOCommonConfig.
+''' </summary>
+Public Class IntegerConfig
+    Inherits IOCommonConfig
+End Class

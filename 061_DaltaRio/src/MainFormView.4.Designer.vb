@@ -1,0 +1,77 @@
+Imports FZ_CustomControlXP.ComboBoxXP
+Imports FZ_CustomControlXP.DataGridViewXP
+Imports FZ_CustomControlXP.ListViewXP
+Partial Class MainFormView
+    Inherits AppFrameLib.PanDAView
+    Friend WithEvents menuScDelete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuShowLink1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuSystemVariable As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmenuSystemVar As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmenuSysAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmenuSysCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmenuSysDelete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmenuShowLink1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmenuShowLink2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuSysAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuSysCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuSysDelete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuShowLink2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnScOpen As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnScSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuScOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuScSave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmenuScOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmenuScSave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnScFilter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents txtScFilter As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents txtSysFilter As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents btnSysFilter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnSysOpen As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnSysSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmenuSysOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmenuSysSave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuSysOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuSysSave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuScFilter As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmenuScFilter As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmenuSysFilter As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuSysFilter As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem26 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tmenuCleanup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem28 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuCleanup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem29 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem30 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmenuCleanup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem31 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DataGridViewButtonColumn1 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DataGridViewButtonColumn2 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DataGridViewButtonColumn3 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DataGridViewButtonColumn4 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DataGridViewDisableButtonColumn1 As Global.DaltaRio.DataGridViewDisableButtonColumn
+    Friend WithEvents DataGridViewButtonColumn5 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DataGridViewButtonColumn6 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DataGridViewButtonColumn7 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DataGridViewButtonColumn8 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DataGridViewDisableButtonColumn2 As Global.DaltaRio.DataGridViewDisableButtonColumn
+End Class

@@ -1,0 +1,23 @@
+Imports System.Windows.Forms
+Imports System.IO
+
+Public Class PictureForm
+    Public Sub New(ByVal filePath As String, ByVal title As String)
+        ' この呼び出しは、Windows フォーム デザイナで必要です。
+        InitializeComponent()
+
+        ' InitializeComponent() 呼び出しの後で初期化を追加します。
+        Me.Text = title
+
+        If File.Exists(filePath) = True Then
+            Dim fs As IO.FileStream
+            Dim bmp As Bitmap
+            fs = New IO.FileStream(filePath, IO.FileMode.Open)
+            bmp = New System.Drawing.Bitmap(fs)
+            picMain.Image = bmp
+            Me.ClientSize = bmp.Size
+            fs.Dispose()
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,728 @@
+Partial Public Class NormalForm
+    Inherits ProcItemForm.ProcItemForm
+
+    '注意: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+
+        Me.lblStageXorY.TransparentBackground = True
+        Me.lblStageXorY.UnitNo = -1
+
+        '
+        'grpDataXT
+        '
+        Me.grpDataXT.Controls.Add(Me.lblXthCoordinate)
+        Me.grpDataXT.Controls.Add(Me.lblXthCoordinateValue)
+        Me.grpDataXT.Controls.Add(Me.lblMoveAxis8)
+        Me.grpDataXT.Controls.Add(Me.lblMoveXT)
+        Me.grpDataXT.Controls.Add(Me.lblCamMoveXT)
+        Me.grpDataXT.Controls.Add(Me.lblMoveAxisXT)
+        Me.grpDataXT.Controls.Add(Me.lblThetaTypeXT)
+        Me.grpDataXT.Controls.Add(Me.lblThetaKindXT)
+        Me.grpDataXT.Controls.Add(Me.lblStageType8)
+        Me.grpDataXT.Controls.Add(Me.lblRotPolarVal8)
+        Me.grpDataXT.Controls.Add(Me.lblStageXT)
+        Me.grpDataXT.Controls.Add(Me.lblRotXT)
+        Me.grpDataXT.FrameColor = System.Drawing.Color.RoyalBlue
+        Me.grpDataXT.FrameWidth = 2
+        Me.grpDataXT.Location = New System.Drawing.Point(13, 136)
+        Me.grpDataXT.Name = "grpDataXT"
+        Me.grpDataXT.Size = New System.Drawing.Size(365, 194)
+        Me.grpDataXT.TextIdent = "grpRefData"
+        Me.grpDataXT.TitleColor = System.Drawing.SystemColors.WindowText
+        Me.grpDataXT.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.grpDataXT.TitleText = "参照データ表示"
+        Me.grpDataXT.TransparentBackground = False
+        Me.grpDataXT.Visible = False
+        '
+        'lblXthCoordinate
+        '
+        Me.lblXthCoordinate.DataIdent = ""
+        Me.lblXthCoordinate.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblXthCoordinate.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblXthCoordinate.Location = New System.Drawing.Point(15, 100)
+        Me.lblXthCoordinate.Name = "lblXthCoordinate"
+        Me.lblXthCoordinate.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblXthCoordinate.RefreshWindow = Nothing
+        Me.lblXthCoordinate.Size = New System.Drawing.Size(121, 19)
+        Me.lblXthCoordinate.StopChangeEvent = True
+        Me.lblXthCoordinate.TabIndex = 106
+        Me.lblXthCoordinate.Text = "座標系 :"
+        Me.lblXthCoordinate.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblXthCoordinate.TextIdent = "lblCoordinate"
+        Me.lblXthCoordinate.TransparentBackground = True
+        Me.lblXthCoordinate.UnitNo = -1
+        '
+        'lblXthCoordinateValue
+        '
+        Me.lblXthCoordinateValue.DataIdent = ""
+        Me.lblXthCoordinateValue.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblXthCoordinateValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblXthCoordinateValue.Location = New System.Drawing.Point(184, 100)
+        Me.lblXthCoordinateValue.Name = "lblXthCoordinateValue"
+        Me.lblXthCoordinateValue.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblXthCoordinateValue.RefreshWindow = Nothing
+        Me.lblXthCoordinateValue.Size = New System.Drawing.Size(162, 19)
+        Me.lblXthCoordinateValue.StopChangeEvent = True
+        Me.lblXthCoordinateValue.TabIndex = 105
+        Me.lblXthCoordinateValue.Text = "左手系/右手系"
+        Me.lblXthCoordinateValue.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblXthCoordinateValue.TextIdent = ""
+        Me.lblXthCoordinateValue.TransparentBackground = True
+        Me.lblXthCoordinateValue.UnitNo = -1
+        '
+        'lblMoveAxis8
+        '
+        Me.lblMoveAxis8.DataIdent = ""
+        Me.lblMoveAxis8.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblMoveAxis8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblMoveAxis8.Location = New System.Drawing.Point(186, 47)
+        Me.lblMoveAxis8.Name = "lblMoveAxis8"
+        Me.lblMoveAxis8.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblMoveAxis8.RefreshWindow = Nothing
+        Me.lblMoveAxis8.Size = New System.Drawing.Size(164, 19)
+        Me.lblMoveAxis8.StopChangeEvent = True
+        Me.lblMoveAxis8.TabIndex = 100
+        Me.lblMoveAxis8.Text = "X軸"
+        Me.lblMoveAxis8.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblMoveAxis8.TextIdent = ""
+        Me.lblMoveAxis8.TransparentBackground = True
+        Me.lblMoveAxis8.UnitNo = -1
+        '
+        'lblMoveXT
+        '
+        Me.lblMoveXT.DataIdent = ""
+        Me.lblMoveXT.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblMoveXT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblMoveXT.Location = New System.Drawing.Point(15, 47)
+        Me.lblMoveXT.Name = "lblMoveXT"
+        Me.lblMoveXT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblMoveXT.RefreshWindow = Nothing
+        Me.lblMoveXT.Size = New System.Drawing.Size(130, 19)
+        Me.lblMoveXT.StopChangeEvent = True
+        Me.lblMoveXT.TabIndex = 98
+        Me.lblMoveXT.Text = "移動軸："
+        Me.lblMoveXT.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblMoveXT.TextIdent = "lblMoveAxis"
+        Me.lblMoveXT.TransparentBackground = True
+        Me.lblMoveXT.UnitNo = -1
+        '
+        'lblCamMoveXT
+        '
+        Me.lblCamMoveXT.DataIdent = ""
+        Me.lblCamMoveXT.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblCamMoveXT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblCamMoveXT.Location = New System.Drawing.Point(13, 128)
+        Me.lblCamMoveXT.Name = "lblCamMoveXT"
+        Me.lblCamMoveXT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblCamMoveXT.RefreshWindow = Nothing
+        Me.lblCamMoveXT.Size = New System.Drawing.Size(166, 19)
+        Me.lblCamMoveXT.StopChangeEvent = True
+        Me.lblCamMoveXT.TabIndex = 95
+        Me.lblCamMoveXT.Text = "カメラ移動軸 ："
+        Me.lblCamMoveXT.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblCamMoveXT.TextIdent = "lblCameraMove"
+        Me.lblCamMoveXT.TransparentBackground = True
+        Me.lblCamMoveXT.UnitNo = -1
+        '
+        'lblMoveAxisXT
+        '
+        Me.lblMoveAxisXT.DataIdent = ""
+        Me.lblMoveAxisXT.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblMoveAxisXT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblMoveAxisXT.Location = New System.Drawing.Point(185, 128)
+        Me.lblMoveAxisXT.Name = "lblMoveAxisXT"
+        Me.lblMoveAxisXT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblMoveAxisXT.RefreshWindow = Nothing
+        Me.lblMoveAxisXT.Size = New System.Drawing.Size(164, 19)
+        Me.lblMoveAxisXT.StopChangeEvent = True
+        Me.lblMoveAxisXT.TabIndex = 96
+        Me.lblMoveAxisXT.Text = "X軸 + Y軸"
+        Me.lblMoveAxisXT.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblMoveAxisXT.TextIdent = ""
+        Me.lblMoveAxisXT.TransparentBackground = True
+        Me.lblMoveAxisXT.UnitNo = -1
+        '
+        'lblThetaTypeXT
+        '
+        Me.lblThetaTypeXT.DataIdent = ""
+        Me.lblThetaTypeXT.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblThetaTypeXT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblThetaTypeXT.Location = New System.Drawing.Point(185, 153)
+        Me.lblThetaTypeXT.Name = "lblThetaTypeXT"
+        Me.lblThetaTypeXT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblThetaTypeXT.RefreshWindow = Nothing
+        Me.lblThetaTypeXT.Size = New System.Drawing.Size(164, 19)
+        Me.lblThetaTypeXT.StopChangeEvent = True
+        Me.lblThetaTypeXT.TabIndex = 85
+        Me.lblThetaTypeXT.Text = "回転駆動"
+        Me.lblThetaTypeXT.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblThetaTypeXT.TextIdent = ""
+        Me.lblThetaTypeXT.TransparentBackground = True
+        Me.lblThetaTypeXT.UnitNo = -1
+        '
+        'lblThetaKindXT
+        '
+        Me.lblThetaKindXT.DataIdent = ""
+        Me.lblThetaKindXT.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblThetaKindXT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblThetaKindXT.Location = New System.Drawing.Point(13, 153)
+        Me.lblThetaKindXT.Name = "lblThetaKindXT"
+        Me.lblThetaKindXT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblThetaKindXT.RefreshWindow = Nothing
+        Me.lblThetaKindXT.Size = New System.Drawing.Size(99, 19)
+        Me.lblThetaKindXT.StopChangeEvent = True
+        Me.lblThetaKindXT.TabIndex = 84
+        Me.lblThetaKindXT.Text = "θ軸種類 :"
+        Me.lblThetaKindXT.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblThetaKindXT.TextIdent = "lblThetaKind"
+        Me.lblThetaKindXT.TransparentBackground = True
+        Me.lblThetaKindXT.UnitNo = -1
+        '
+        'lblStageType8
+        '
+        Me.lblStageType8.DataIdent = ""
+        Me.lblStageType8.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblStageType8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblStageType8.Location = New System.Drawing.Point(15, 25)
+        Me.lblStageType8.Name = "lblStageType8"
+        Me.lblStageType8.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblStageType8.RefreshWindow = Nothing
+        Me.lblStageType8.Size = New System.Drawing.Size(104, 19)
+        Me.lblStageType8.StopChangeEvent = True
+        Me.lblStageType8.TabIndex = 50
+        Me.lblStageType8.Text = "ステージ種類 ："
+        Me.lblStageType8.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblStageType8.TextIdent = "lblStageType"
+        Me.lblStageType8.TransparentBackground = True
+        Me.lblStageType8.UnitNo = -1
+        '
+        'lblRotPolarVal8
+        '
+        Me.lblRotPolarVal8.DataIdent = ""
+        Me.lblRotPolarVal8.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblRotPolarVal8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblRotPolarVal8.Location = New System.Drawing.Point(15, HEIGHT_XORY)
+        Me.lblRotPolarVal8.Name = "lblRotPolarVal8"
+        Me.lblRotPolarVal8.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblRotPolarVal8.RefreshWindow = Nothing
+        Me.lblRotPolarVal8.Size = New System.Drawing.Size(130, 19)
+        Me.lblRotPolarVal8.StopChangeEvent = True
+        Me.lblRotPolarVal8.TabIndex = 51
+        Me.lblRotPolarVal8.Text = "回転極性 ："
+        Me.lblRotPolarVal8.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblRotPolarVal8.TextIdent = "lblRotPolarVal"
+        Me.lblRotPolarVal8.TransparentBackground = True
+        Me.lblRotPolarVal8.UnitNo = -1
+        '
+        'lblStageXT
+        '
+        Me.lblStageXT.DataIdent = ""
+        Me.lblStageXT.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblStageXT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblStageXT.Location = New System.Drawing.Point(186, 25)
+        Me.lblStageXT.Name = "lblStageXT"
+        Me.lblStageXT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblStageXT.RefreshWindow = Nothing
+        Me.lblStageXT.Size = New System.Drawing.Size(164, 19)
+        Me.lblStageXT.StopChangeEvent = True
+        Me.lblStageXT.TabIndex = 52
+        Me.lblStageXT.Text = "Xθ(Yθ)ステージ"
+        Me.lblStageXT.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblStageXT.TextIdent = ""
+        Me.lblStageXT.TransparentBackground = True
+        Me.lblStageXT.UnitNo = -1
+        '
+        'lblRotXT
+        '
+        Me.lblRotXT.DataIdent = ""
+        Me.lblRotXT.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblRotXT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblRotXT.Location = New System.Drawing.Point(186, HEIGHT_XORY)
+        Me.lblRotXT.Name = "lblRotXT"
+        Me.lblRotXT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblRotXT.RefreshWindow = Nothing
+        Me.lblRotXT.Size = New System.Drawing.Size(164, 19)
+        Me.lblRotXT.StopChangeEvent = True
+        Me.lblRotXT.TabIndex = 53
+        Me.lblRotXT.Text = "正極性"
+        Me.lblRotXT.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblRotXT.TextIdent = ""
+        Me.lblRotXT.TransparentBackground = True
+        Me.lblRotXT.UnitNo = -1
+        '
+        'grpDataXYL
+        '
+        Me.grpDataXYL.Controls.Add(Me.lblCamMoveXYL)
+        Me.grpDataXYL.Controls.Add(Me.lblMoveAxisXYL)
+        Me.grpDataXYL.Controls.Add(Me.lblThetaTypeXYL)
+        Me.grpDataXYL.Controls.Add(Me.lblThetaKindXYL)
+        Me.grpDataXYL.Controls.Add(Me.grpParam1)
+        Me.grpDataXYL.Controls.Add(Me.lblStageType3)
+        Me.grpDataXYL.Controls.Add(Me.lblRotPolarVal3)
+        Me.grpDataXYL.Controls.Add(Me.lblStageXYL)
+        Me.grpDataXYL.Controls.Add(Me.lblRotXYL)
+        Me.grpDataXYL.FrameColor = System.Drawing.Color.RoyalBlue
+        Me.grpDataXYL.FrameWidth = 2
+        Me.grpDataXYL.Location = New System.Drawing.Point(13, 136)
+        Me.grpDataXYL.Name = "grpDataXYL"
+        Me.grpDataXYL.Size = New System.Drawing.Size(541, 197)
+        Me.grpDataXYL.TextIdent = "grpRefData"
+        Me.grpDataXYL.TitleColor = System.Drawing.SystemColors.WindowText
+        Me.grpDataXYL.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.grpDataXYL.TitleText = "参照データ表示"
+        Me.grpDataXYL.TransparentBackground = False
+        Me.grpDataXYL.Visible = False
+        '
+        'lblCamMoveXYL
+        '
+        Me.lblCamMoveXYL.DataIdent = ""
+        Me.lblCamMoveXYL.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblCamMoveXYL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblCamMoveXYL.Location = New System.Drawing.Point(15, 75)
+        Me.lblCamMoveXYL.Name = "lblCamMoveXYL"
+        Me.lblCamMoveXYL.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblCamMoveXYL.RefreshWindow = Nothing
+        Me.lblCamMoveXYL.Size = New System.Drawing.Size(200, 19)
+        Me.lblCamMoveXYL.StopChangeEvent = True
+        Me.lblCamMoveXYL.TabIndex = 95
+        Me.lblCamMoveXYL.Text = "カメラ移動軸 ："
+        Me.lblCamMoveXYL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblCamMoveXYL.TextIdent = "lblCameraMove"
+        Me.lblCamMoveXYL.TransparentBackground = True
+        Me.lblCamMoveXYL.UnitNo = -1
+        '
+        'lblMoveAxisXYL
+        '
+        Me.lblMoveAxisXYL.DataIdent = ""
+        Me.lblMoveAxisXYL.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblMoveAxisXYL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblMoveAxisXYL.Location = New System.Drawing.Point(221, 75)
+        Me.lblMoveAxisXYL.Name = "lblMoveAxisXYL"
+        Me.lblMoveAxisXYL.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblMoveAxisXYL.RefreshWindow = Nothing
+        Me.lblMoveAxisXYL.Size = New System.Drawing.Size(200, 19)
+        Me.lblMoveAxisXYL.StopChangeEvent = True
+        Me.lblMoveAxisXYL.TabIndex = 96
+        Me.lblMoveAxisXYL.Text = "X軸 + Y軸"
+        Me.lblMoveAxisXYL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblMoveAxisXYL.TextIdent = ""
+        Me.lblMoveAxisXYL.TransparentBackground = True
+        Me.lblMoveAxisXYL.UnitNo = -1
+        '
+        'lblThetaTypeXYL
+        '
+        Me.lblThetaTypeXYL.DataIdent = ""
+        Me.lblThetaTypeXYL.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblThetaTypeXYL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblThetaTypeXYL.Location = New System.Drawing.Point(221, 100)
+        Me.lblThetaTypeXYL.Name = "lblThetaTypeXYL"
+        Me.lblThetaTypeXYL.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblThetaTypeXYL.RefreshWindow = Nothing
+        Me.lblThetaTypeXYL.Size = New System.Drawing.Size(192, 19)
+        Me.lblThetaTypeXYL.StopChangeEvent = True
+        Me.lblThetaTypeXYL.TabIndex = 85
+        Me.lblThetaTypeXYL.Text = "直線駆動"
+        Me.lblThetaTypeXYL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblThetaTypeXYL.TextIdent = "lblLinearDrive"
+        Me.lblThetaTypeXYL.TransparentBackground = True
+        Me.lblThetaTypeXYL.UnitNo = -1
+        '
+        'lblThetaKindXYL
+        '
+        Me.lblThetaKindXYL.DataIdent = ""
+        Me.lblThetaKindXYL.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblThetaKindXYL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblThetaKindXYL.Location = New System.Drawing.Point(15, 100)
+        Me.lblThetaKindXYL.Name = "lblThetaKindXYL"
+        Me.lblThetaKindXYL.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblThetaKindXYL.RefreshWindow = Nothing
+        Me.lblThetaKindXYL.Size = New System.Drawing.Size(99, 19)
+        Me.lblThetaKindXYL.StopChangeEvent = True
+        Me.lblThetaKindXYL.TabIndex = 84
+        Me.lblThetaKindXYL.Text = "θ軸種類 :"
+        Me.lblThetaKindXYL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblThetaKindXYL.TextIdent = "lblThetaKind"
+        Me.lblThetaKindXYL.TransparentBackground = True
+        Me.lblThetaKindXYL.UnitNo = -1
+        '
+        'grpParam1
+        '
+        Me.grpParam1.Controls.Add(Me.lblCenterPosDist)
+        Me.grpParam1.Controls.Add(Me.lblDist)
+        Me.grpParam1.FrameColor = System.Drawing.Color.RoyalBlue
+        Me.grpParam1.FrameWidth = 2
+        Me.grpParam1.Location = New System.Drawing.Point(13, 130)
+        Me.grpParam1.Name = "grpParam1"
+        Me.grpParam1.Size = New System.Drawing.Size(507, 57)
+        Me.grpParam1.TextIdent = "grpParam"
+        Me.grpParam1.TitleColor = System.Drawing.SystemColors.WindowText
+        Me.grpParam1.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.grpParam1.TitleText = "固有パラメータ"
+        Me.grpParam1.TransparentBackground = False
+        '
+        'lblCenterPosDist
+        '
+        Me.lblCenterPosDist.DataIdent = ""
+        Me.lblCenterPosDist.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblCenterPosDist.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblCenterPosDist.Location = New System.Drawing.Point(15, 25)
+        Me.lblCenterPosDist.Name = "lblCenterPosDist"
+        Me.lblCenterPosDist.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblCenterPosDist.RefreshWindow = Nothing
+        Me.lblCenterPosDist.Size = New System.Drawing.Size(320, 19)
+        Me.lblCenterPosDist.StopChangeEvent = True
+        Me.lblCenterPosDist.TabIndex = 51
+        Me.lblCenterPosDist.Text = "回転中心から直線軸までの距離 ："
+        Me.lblCenterPosDist.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblCenterPosDist.TextIdent = "lblCenterPosDist"
+        Me.lblCenterPosDist.TransparentBackground = True
+        Me.lblCenterPosDist.UnitNo = -1
+        '
+        'lblDist
+        '
+        Me.lblDist.DataIdent = ""
+        Me.lblDist.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblDist.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblDist.Location = New System.Drawing.Point(351, 25)
+        Me.lblDist.Name = "lblDist"
+        Me.lblDist.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblDist.RefreshWindow = Nothing
+        Me.lblDist.Size = New System.Drawing.Size(125, 19)
+        Me.lblDist.StopChangeEvent = True
+        Me.lblDist.TabIndex = LOCATION_LMTX
+        Me.lblDist.Text = "0.000000"
+        Me.lblDist.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblDist.TextIdent = ""
+        Me.lblDist.TransparentBackground = True
+        Me.lblDist.UnitNo = -1
+        '
+        'lblStageType3
+        '
+        Me.lblStageType3.DataIdent = ""
+        Me.lblStageType3.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblStageType3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblStageType3.Location = New System.Drawing.Point(15, 25)
+        Me.lblStageType3.Name = "lblStageType3"
+        Me.lblStageType3.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblStageType3.RefreshWindow = Nothing
+        Me.lblStageType3.Size = New System.Drawing.Size(104, 19)
+        Me.lblStageType3.StopChangeEvent = True
+        Me.lblStageType3.TabIndex = 50
+        Me.lblStageType3.Text = "ステージ種類 ："
+        Me.lblStageType3.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblStageType3.TextIdent = "lblStageType"
+        Me.lblStageType3.TransparentBackground = True
+        Me.lblStageType3.UnitNo = -1
+        '
+        'lblRotPolarVal3
+        '
+        Me.lblRotPolarVal3.DataIdent = ""
+        Me.lblRotPolarVal3.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblRotPolarVal3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblRotPolarVal3.Location = New System.Drawing.Point(15, 50)
+        Me.lblRotPolarVal3.Name = "lblRotPolarVal3"
+        Me.lblRotPolarVal3.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblRotPolarVal3.RefreshWindow = Nothing
+        Me.lblRotPolarVal3.Size = New System.Drawing.Size(100, 19)
+        Me.lblRotPolarVal3.StopChangeEvent = True
+        Me.lblRotPolarVal3.TabIndex = 51
+        Me.lblRotPolarVal3.Text = "回転極性 ："
+        Me.lblRotPolarVal3.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblRotPolarVal3.TextIdent = "lblRotPolarVal"
+        Me.lblRotPolarVal3.TransparentBackground = True
+        Me.lblRotPolarVal3.UnitNo = -1
+        '
+        'lblStageXYL
+        '
+        Me.lblStageXYL.DataIdent = ""
+        Me.lblStageXYL.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblStageXYL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblStageXYL.Location = New System.Drawing.Point(221, 25)
+        Me.lblStageXYL.Name = "lblStageXYL"
+        Me.lblStageXYL.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblStageXYL.RefreshWindow = Nothing
+        Me.lblStageXYL.Size = New System.Drawing.Size(298, 19)
+        Me.lblStageXYL.StopChangeEvent = True
+        Me.lblStageXYL.TabIndex = 52
+        Me.lblStageXYL.Text = "XYθステージ"
+        Me.lblStageXYL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblStageXYL.TextIdent = ""
+        Me.lblStageXYL.TransparentBackground = True
+        Me.lblStageXYL.UnitNo = -1
+        '
+        'lblRotXYL
+        '
+        Me.lblRotXYL.DataIdent = ""
+        Me.lblRotXYL.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblRotXYL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblRotXYL.Location = New System.Drawing.Point(221, 50)
+        Me.lblRotXYL.Name = "lblRotXYL"
+        Me.lblRotXYL.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblRotXYL.RefreshWindow = Nothing
+        Me.lblRotXYL.Size = New System.Drawing.Size(296, 19)
+        Me.lblRotXYL.StopChangeEvent = True
+        Me.lblRotXYL.TabIndex = 53
+        Me.lblRotXYL.Text = "正極性"
+        Me.lblRotXYL.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblRotXYL.TextIdent = ""
+        Me.lblRotXYL.TransparentBackground = True
+        Me.lblRotXYL.UnitNo = -1
+        '
+        'grpDataXYT
+        '
+        Me.grpDataXYT.Controls.Add(Me.lblCamMoveXYT)
+        Me.grpDataXYT.Controls.Add(Me.lblMoveAxisXYT)
+        Me.grpDataXYT.Controls.Add(Me.lblThetaTypeXYT)
+        Me.grpDataXYT.Controls.Add(Me.lblThetaKindXYT)
+        Me.grpDataXYT.Controls.Add(Me.lblStageType2)
+        Me.grpDataXYT.Controls.Add(Me.lblRotPolarVal2)
+        Me.grpDataXYT.Controls.Add(Me.lblStageXYT)
+        Me.grpDataXYT.Controls.Add(Me.lblRotXYT)
+        Me.grpDataXYT.FrameColor = System.Drawing.Color.RoyalBlue
+        Me.grpDataXYT.FrameWidth = 2
+        Me.grpDataXYT.Location = New System.Drawing.Point(13, 136)
+        Me.grpDataXYT.Name = "grpDataXYT"
+        Me.grpDataXYT.Size = New System.Drawing.Size(376, 129)
+        Me.grpDataXYT.TextIdent = "grpRefData"
+        Me.grpDataXYT.TitleColor = System.Drawing.SystemColors.WindowText
+        Me.grpDataXYT.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.grpDataXYT.TitleText = "参照データ表示"
+        Me.grpDataXYT.TransparentBackground = False
+        Me.grpDataXYT.Visible = False
+        '
+        'lblCamMoveXYT
+        '
+        Me.lblCamMoveXYT.DataIdent = ""
+        Me.lblCamMoveXYT.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblCamMoveXYT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblCamMoveXYT.Location = New System.Drawing.Point(15, 75)
+        Me.lblCamMoveXYT.Name = "lblCamMoveXYT"
+        Me.lblCamMoveXYT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblCamMoveXYT.RefreshWindow = Nothing
+        Me.lblCamMoveXYT.Size = New System.Drawing.Size(167, 19)
+        Me.lblCamMoveXYT.StopChangeEvent = True
+        Me.lblCamMoveXYT.TabIndex = 86
+        Me.lblCamMoveXYT.Text = "カメラ移動軸 ："
+        Me.lblCamMoveXYT.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblCamMoveXYT.TextIdent = "lblCameraMove"
+        Me.lblCamMoveXYT.TransparentBackground = True
+        Me.lblCamMoveXYT.UnitNo = -1
+        '
+        'lblMoveAxisXYT
+        '
+        Me.lblMoveAxisXYT.DataIdent = ""
+        Me.lblMoveAxisXYT.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblMoveAxisXYT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblMoveAxisXYT.Location = New System.Drawing.Point(188, 75)
+        Me.lblMoveAxisXYT.Name = "lblMoveAxisXYT"
+        Me.lblMoveAxisXYT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblMoveAxisXYT.RefreshWindow = Nothing
+        Me.lblMoveAxisXYT.Size = New System.Drawing.Size(150, 19)
+        Me.lblMoveAxisXYT.StopChangeEvent = True
+        Me.lblMoveAxisXYT.TabIndex = LOCATION_LMTY
+        Me.lblMoveAxisXYT.Text = "X軸 + Y軸"
+        Me.lblMoveAxisXYT.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblMoveAxisXYT.TextIdent = ""
+        Me.lblMoveAxisXYT.TransparentBackground = True
+        Me.lblMoveAxisXYT.UnitNo = -1
+        '
+        'lblThetaTypeXYT
+        '
+        Me.lblThetaTypeXYT.DataIdent = ""
+        Me.lblThetaTypeXYT.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblThetaTypeXYT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblThetaTypeXYT.Location = New System.Drawing.Point(188, 100)
+        Me.lblThetaTypeXYT.Name = "lblThetaTypeXYT"
+        Me.lblThetaTypeXYT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblThetaTypeXYT.RefreshWindow = Nothing
+        Me.lblThetaTypeXYT.Size = New System.Drawing.Size(178, 19)
+        Me.lblThetaTypeXYT.StopChangeEvent = True
+        Me.lblThetaTypeXYT.TabIndex = 83
+        Me.lblThetaTypeXYT.Text = "回転駆動"
+        Me.lblThetaTypeXYT.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblThetaTypeXYT.TextIdent = "lblRotationDrive"
+        Me.lblThetaTypeXYT.TransparentBackground = True
+        Me.lblThetaTypeXYT.UnitNo = -1
+        '
+        'lblThetaKindXYT
+        '
+        Me.lblThetaKindXYT.DataIdent = ""
+        Me.lblThetaKindXYT.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblThetaKindXYT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblThetaKindXYT.Location = New System.Drawing.Point(13, 100)
+        Me.lblThetaKindXYT.Name = "lblThetaKindXYT"
+        Me.lblThetaKindXYT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblThetaKindXYT.RefreshWindow = Nothing
+        Me.lblThetaKindXYT.Size = New System.Drawing.Size(99, 19)
+        Me.lblThetaKindXYT.StopChangeEvent = True
+        Me.lblThetaKindXYT.TabIndex = 82
+        Me.lblThetaKindXYT.Text = "θ軸種類 :"
+        Me.lblThetaKindXYT.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblThetaKindXYT.TextIdent = "lblThetaKind"
+        Me.lblThetaKindXYT.TransparentBackground = True
+        Me.lblThetaKindXYT.UnitNo = -1
+        '
+        'lblStageType2
+        '
+        Me.lblStageType2.DataIdent = ""
+        Me.lblStageType2.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblStageType2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblStageType2.Location = New System.Drawing.Point(15, 25)
+        Me.lblStageType2.Name = "lblStageType2"
+        Me.lblStageType2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblStageType2.RefreshWindow = Nothing
+        Me.lblStageType2.Size = New System.Drawing.Size(104, 19)
+        Me.lblStageType2.StopChangeEvent = True
+        Me.lblStageType2.TabIndex = 38
+        Me.lblStageType2.Text = "ステージ種類 ："
+        Me.lblStageType2.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblStageType2.TextIdent = "lblStageType"
+        Me.lblStageType2.TransparentBackground = True
+        Me.lblStageType2.UnitNo = -1
+        '
+        'lblRotPolarVal2
+        '
+        Me.lblRotPolarVal2.DataIdent = ""
+        Me.lblRotPolarVal2.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblRotPolarVal2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblRotPolarVal2.Location = New System.Drawing.Point(15, 50)
+        Me.lblRotPolarVal2.Name = "lblRotPolarVal2"
+        Me.lblRotPolarVal2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblRotPolarVal2.RefreshWindow = Nothing
+        Me.lblRotPolarVal2.Size = New System.Drawing.Size(100, 19)
+        Me.lblRotPolarVal2.StopChangeEvent = True
+        Me.lblRotPolarVal2.TabIndex = 41
+        Me.lblRotPolarVal2.Text = "回転極性 ："
+        Me.lblRotPolarVal2.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblRotPolarVal2.TextIdent = "lblRotPolarVal"
+        Me.lblRotPolarVal2.TransparentBackground = True
+        Me.lblRotPolarVal2.UnitNo = -1
+        '
+        'lblStageXYT
+        '
+        Me.lblStageXYT.DataIdent = ""
+        Me.lblStageXYT.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblStageXYT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblStageXYT.Location = New System.Drawing.Point(188, 25)
+        Me.lblStageXYT.Name = "lblStageXYT"
+        Me.lblStageXYT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblStageXYT.RefreshWindow = Nothing
+        Me.lblStageXYT.Size = New System.Drawing.Size(178, 19)
+        Me.lblStageXYT.StopChangeEvent = True
+        Me.lblStageXYT.TabIndex = LOCATION_LMTX
+        Me.lblStageXYT.Text = "XYθステージ"
+        Me.lblStageXYT.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblStageXYT.TextIdent = ""
+        Me.lblStageXYT.TransparentBackground = True
+        Me.lblStageXYT.UnitNo = -1
+        '
+        'lblRotXYT
+        '
+        Me.lblRotXYT.DataIdent = ""
+        Me.lblRotXYT.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblRotXYT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblRotXYT.Location = New System.Drawing.Point(188, 50)
+        Me.lblRotXYT.Name = "lblRotXYT"
+        Me.lblRotXYT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblRotXYT.RefreshWindow = Nothing
+        Me.lblRotXYT.Size = New System.Drawing.Size(178, 19)
+        Me.lblRotXYT.StopChangeEvent = True
+        Me.lblRotXYT.TabIndex = 47
+        Me.lblRotXYT.Text = "正極性"
+        Me.lblRotXYT.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblRotXYT.TextIdent = ""
+        Me.lblRotXYT.TransparentBackground = True
+        Me.lblRotXYT.UnitNo = -1
+        '
+        'grpMachineSetting
+        '
+        Me.grpMachineSetting.Controls.Add(Me.cmbSceneNo)
+        Me.grpMachineSetting.Controls.Add(Me.cmbUnitNo)
+        Me.grpMachineSetting.Controls.Add(Me.lblUnitNo)
+        Me.grpMachineSetting.Controls.Add(Me.lblSceneNo)
+        Me.grpMachineSetting.FrameColor = System.Drawing.Color.RoyalBlue
+        Me.grpMachineSetting.FrameWidth = 2
+        Me.grpMachineSetting.Location = New System.Drawing.Point(13, 15)
+        Me.grpMachineSetting.Name = "grpMachineSetting"
+        Me.grpMachineSetting.Size = New System.Drawing.Size(341, 103)
+        Me.grpMachineSetting.TextIdent = "grpMachineSetting"
+        Me.grpMachineSetting.TitleColor = System.Drawing.Color.Black
+        Me.grpMachineSetting.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.grpMachineSetting.TitleText = "外部機器データ参照"
+        Me.grpMachineSetting.TransparentBackground = False
+        '
+        'cmbSceneNo
+        '
+        Me.cmbSceneNo.DataIdent = "sceneNo"
+        Me.cmbSceneNo.DataType = FZ_CustomControl.DATATYPE.dtInteger
+        Me.cmbSceneNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.cmbSceneNo.Location = New System.Drawing.Point(166, 29)
+        Me.cmbSceneNo.Name = "cmbSceneNo"
+        Me.cmbSceneNo.RefreshWindow = Nothing
+        Me.cmbSceneNo.Size = New System.Drawing.Size(162, 20)
+        Me.cmbSceneNo.TabIndex = 78
+        Me.cmbSceneNo.UnitNo = -1
+        '
+        'cmbUnitNo
+        '
+        Me.cmbUnitNo.DataIdent = "unitNo"
+        Me.cmbUnitNo.DataType = FZ_CustomControl.DATATYPE.dtInteger
+        Me.cmbUnitNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.cmbUnitNo.Location = New System.Drawing.Point(166, 64)
+        Me.cmbUnitNo.Name = "cmbUnitNo"
+        Me.cmbUnitNo.RefreshWindow = Nothing
+        Me.cmbUnitNo.Size = New System.Drawing.Size(162, 20)
+        Me.cmbUnitNo.TabIndex = 5
+        Me.cmbUnitNo.UnitNo = -1
+        '
+        'lblUnitNo
+        '
+        Me.lblUnitNo.DataIdent = ""
+        Me.lblUnitNo.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblUnitNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblUnitNo.Location = New System.Drawing.Point(13, 64)
+        Me.lblUnitNo.Name = "lblUnitNo"
+        Me.lblUnitNo.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblUnitNo.RefreshWindow = Nothing
+        Me.lblUnitNo.Size = New System.Drawing.Size(147, 19)
+        Me.lblUnitNo.StopChangeEvent = True
+        Me.lblUnitNo.TabIndex = 51
+        Me.lblUnitNo.Text = "参照ユニット番号 ："
+        Me.lblUnitNo.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblUnitNo.TextIdent = "lblUnitNo"
+        Me.lblUnitNo.TransparentBackground = True
+        Me.lblUnitNo.UnitNo = -1
+        '
+        'lblSceneNo
+        '
+        Me.lblSceneNo.DataIdent = ""
+        Me.lblSceneNo.DataType = FZ_CustomControl.DATATYPE.dtString
+        Me.lblSceneNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblSceneNo.Location = New System.Drawing.Point(13, 29)
+        Me.lblSceneNo.Name = "lblSceneNo"
+        Me.lblSceneNo.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblSceneNo.RefreshWindow = Nothing
+        Me.lblSceneNo.Size = New System.Drawing.Size(147, 19)
+        Me.lblSceneNo.StopChangeEvent = True
+        Me.lblSceneNo.TabIndex = 50
+        Me.lblSceneNo.Text = "参照シーン番号 ："
+        Me.lblSceneNo.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblSceneNo.TextIdent = "lblSceneNo"
+        Me.lblSceneNo.TransparentBackground = True
+        Me.lblSceneNo.UnitNo = -1
+        '
+        'grpDataXYZR
+        '
+        Me.grpDataXYZR.Controls.Add(Me.grpPickPlaceParamXYZR)
+        Me.grpDataXYZR.Controls.Add(Me.lblRobotType2)
+        Me.grpDataXYZR.Controls.Add(Me.lblRotPolarVal6)
+        Me.grpDataXYZR.Controls.Add(Me.lblRobotXYZR)
+        Me.grpDataXYZR.Controls.Add(Me.lblRotXYZR)
+        Me.grpDataXYZR.Controls.Add(Me.grpGripCorrectParamXYZR)
+        Me.grpDataXYZR.FrameColor = System.Drawing.Color.RoyalBlue
+
+    End Sub
+End Class

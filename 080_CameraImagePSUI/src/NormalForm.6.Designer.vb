@@ -1,0 +1,60 @@
+Partial Class NormalForm
+    Inherits ProcItemForm.ProcItemForm
+
+    Friend WithEvents btnModel As FZ_CustomControl.ImageButton
+    Friend WithEvents lstPointSet As System.Windows.Forms.ListView
+    Friend WithEvents cmbOriginPoint As FZ_CustomControl.ComboBoxEx
+    Friend WithEvents cmbPoint As FZ_CustomControl.ComboBoxEx
+    Friend WithEvents btnEdit As FZ_CustomControl.ImageButton
+    Friend WithEvents btnMakeCalib As FZ_CustomControl.ImageButton
+    Friend WithEvents btnDelete As FZ_CustomControl.ImageButton
+    Friend WithEvents numBai As FZ_CustomControl.NumericBox
+    Friend WithEvents lblBai As FZ_CustomControl.LabelEx
+    Friend WithEvents lblOriginPoint As FZ_CustomControl.LabelEx
+    Friend WithEvents lblPintMemo As FZ_CustomControl.LabelEx
+    Friend WithEvents lblPoint As FZ_CustomControl.LabelEx
+    Friend WithEvents GroupPanel6 As FZ_CustomControl.GroupPanel
+    Friend WithEvents rdoVal As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents rdoPoint As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents rdoSampling As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents tabSetShape1 As System.Windows.Forms.TabPage
+    Friend WithEvents tabSetShape2 As System.Windows.Forms.TabPage
+    Friend WithEvents tabSetShape3 As System.Windows.Forms.TabPage
+    Friend WithEvents tabSetTexture As System.Windows.Forms.TabPage
+    Friend WithEvents tabSetFullLight As System.Windows.Forms.TabPage
+    Friend WithEvents tsbSetFilter As FZ_CustomControl.TabSwitchButtons
+    Friend WithEvents grpSelectView As FZ_CustomControl.GroupPanel
+    Friend WithEvents rdoIndividualView As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents rdoViewInputList As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents cmbViewImage As FZ_CustomControl.ComboBoxEx
+    Friend WithEvents lblViewImage As FZ_CustomControl.LabelEx
+    Friend WithEvents rdoViewOutputList As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents grpShape1Param As FZ_CustomControl.GroupPanel
+    Friend WithEvents ckbEnableShape1 As FZ_CustomControl.CheckBoxEx
+    Friend WithEvents sldShapeSize1 As FZ_CustomControl.SliderSet
+    Friend WithEvents lblShapeSize1 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblShapeNoise1 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblShapeContrast1 As FZ_CustomControl.LabelEx
+    Friend WithEvents sldShapeNoise1 As FZ_CustomControl.SliderSet
+    Friend WithEvents sldShapeContrast1 As FZ_CustomControl.SliderSet
+    Friend WithEvents btnShape1Detail As FZ_CustomControl.ImageButton
+    Friend WithEvents grpTextureParam As FZ_CustomControl.GroupPanel
+    Friend WithEvents lblTextureHalationCutLev As FZ_CustomControl.LabelEx
+    Friend WithEvents sldTextureHalationCutLev As FZ_CustomControl.SliderSet
+    Friend WithEvents lblTextureContrast As FZ_CustomControl.LabelEx
+    Friend WithEvents sldTextureContrast As FZ_CustomControl.SliderSet
+    Friend WithEvents ckbEnableTexture As FZ_CustomControl.CheckBoxEx
+    Friend WithEvents grpFullLightParam As FZ_CustomControl.GroupPanel
+    Friend WithEvents ckbEnableFullLight As FZ_CustomControl.CheckBoxEx
+    Friend WithEvents grpSetOutImage As FZ_CustomControl.GroupPanel
+    Friend WithEvents grpEnableList As FZ_CustomControl.GroupPanel
+    Friend WithEvents cmbOutImage As FZ_CustomControl.ComboBoxEx
+    Friend WithEvents lblOutImage As FZ_CustomControl.LabelEx
+
+    Friend WithEvents img1 As FZ_CustomControl.SetupImageWindow
+    Friend WithEvents img2 As FZ_CustomControl.SetupImageWindow
+    Friend WithEvents img3 As FZ_CustomControl.SetupImageWindow
+    Friend WithEvents img4 As FZ_CustomControl.SetupImageWindow
+    Friend WithEvents img5 As FZ_CustomControl.SetupImageWindow
+    Friend WithEvents img6 As FZ_CustomControl.SetupImageWindow
+End Class

@@ -1,0 +1,59 @@
+Partial Class NormalForm
+    Inherits ProcItemForm.ProcItemForm
+
+    Friend WithEvents sldShapeSizeMargin3 As FZ_CustomControl.SliderSet
+    Friend WithEvents lblShapeRateY3 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblShapeRateX3 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblShapeRateXY3 As FZ_CustomControl.LabelEx
+    Friend WithEvents btnShape3Return As FZ_CustomControl.ImageButton
+    Friend WithEvents lblShapeNoise3 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblShapeContrast3 As FZ_CustomControl.LabelEx
+    Friend WithEvents sldShapeNoise3 As FZ_CustomControl.SliderSet
+    Friend WithEvents sldShapeContrast3 As FZ_CustomControl.SliderSet
+    Friend WithEvents lblShapeSize3 As FZ_CustomControl.LabelEx
+    Friend WithEvents sldShapeSize3 As FZ_CustomControl.SliderSet
+    Friend WithEvents ckbEnableShape3 As FZ_CustomControl.CheckBoxEx
+    Friend WithEvents ctlCameraModelSelect0 As CameraImageSupport.CameraModelSelectBox
+    Friend WithEvents clmAngle As System.Windows.Forms.ColumnHeader
+    Friend WithEvents clmMeas As System.Windows.Forms.ColumnHeader
+    Friend WithEvents grpViewSetting As FZ_CustomControl.GroupPanel
+    Friend WithEvents ckbViewGrad As FZ_CustomControl.CheckBoxEx
+    Friend WithEvents rdoViewGradX As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents rdoViewGradY As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents sldChannelOffset As FZ_CustomControl.SliderSet
+    Friend WithEvents lblChannelOffsetValue As FZ_CustomControl.LabelEx
+    Friend WithEvents lblOutImageTexture As FZ_CustomControl.LabelEx
+    Friend WithEvents lblOutImageShape3 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblOutImageShape2 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblOutImageShape1 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblOutImageTitleTexture As FZ_CustomControl.LabelEx
+    Friend WithEvents lblOutImageTitleShape3 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblOutImageTitleShape2 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblOutImageTitleShape1 As FZ_CustomControl.LabelEx
+    Friend WithEvents grpPartial As FZ_CustomControl.GroupPanel
+    Friend WithEvents lblPartialEnd As FZ_CustomControl.LabelEx
+    Friend WithEvents lblPartialStart As FZ_CustomControl.LabelEx
+    Friend WithEvents limsldPartial As FZ_CustomControl.LimitSlider
+    Friend WithEvents grpStrobeSetting As FZ_CustomControl.GroupPanel
+    Friend WithEvents lblSTGOUTCameraNoWarning As FZ_CustomControl.LabelEx
+    Friend WithEvents cmbSTGOUTCameraNo As FZ_CustomControl.ComboBoxEx
+    Friend WithEvents lblSTGOUTCameraNo As FZ_CustomControl.LabelEx
+    Friend WithEvents rdoPulseMinus As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents rdoPulsePlus As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents lblPulseWidthUnit As FZ_CustomControl.LabelEx
+    Friend WithEvents lblPulseWidthValue As FZ_CustomControl.LabelEx
+    Friend WithEvents lblStepDelayUnit As FZ_CustomControl.LabelEx
+    Friend WithEvents lblStepDelayValue As FZ_CustomControl.LabelEx
+    Friend WithEvents lblPulseWidth As FZ_CustomControl.LabelEx
+    Friend WithEvents numPulseWidth As FZ_CustomControl.NumericBox
+    Friend WithEvents lblStepDelay As FZ_CustomControl.LabelEx
+    Friend WithEvents numStepDelay As FZ_CustomControl.NumericBox
+    Friend WithEvents lblPulsePolarity As FZ_CustomControl.LabelEx
+    Friend WithEvents grpLineBright As FZ_CustomControl.GroupPanel
+    Friend WithEvents chkLineBright As FZ_CustomControl.CheckBoxEx
+    Friend WithEvents stdPosition As FZ_CustomControl.StandardSet
+    Friend WithEvents sldClipping1 As FZ_CustomControl.LimitSlider
+    Friend WithEvents sldClipping2 As FZ_CustomControl.LimitSlider
+    Friend WithEvents sldClipping3 As FZ_CustomControl.LimitSlider
+
+End Class

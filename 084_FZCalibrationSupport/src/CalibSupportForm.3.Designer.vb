@@ -1,0 +1,7 @@
+Imports FZ_CustomControl
+
+
+Partial Class CalibSupportForm
+    Inherits FZ_PanDAForm.FZ_PanDAForm
+
+End Class

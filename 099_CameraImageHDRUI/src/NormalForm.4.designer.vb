@@ -1,0 +1,65 @@
+Partial Class NormalForm
+    Inherits ProcItemForm.ProcItemForm
+
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents ImageButton1 As FZ_CustomControl.ImageButton
+    Friend WithEvents ImageButton2 As FZ_CustomControl.ImageButton
+    Friend WithEvents ImageButton3 As FZ_CustomControl.ImageButton
+    Friend WithEvents tmrWhiteBalance As System.Windows.Forms.Timer
+    Friend WithEvents TimerCamParaCheck As System.Windows.Forms.Timer
+    Friend WithEvents tsbNormal2 As FZ_CustomControl.TabSwitchButtons
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents grpDispImage As FZ_CustomControl.GroupPanel
+    Friend WithEvents RadioButton1 As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents rdoSru As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents FileDialog1 As FZ_CustomControl.FileDialog
+    Friend WithEvents grpCalib As FZ_CustomControl.GroupPanel
+    Friend WithEvents lblSiya As FZ_CustomControl.LabelEx
+    Friend WithEvents lblCalibFVal As FZ_CustomControl.LabelEx
+    Friend WithEvents lblCalibEVal As FZ_CustomControl.LabelEx
+    Friend WithEvents lblCalibDVal As FZ_CustomControl.LabelEx
+    Friend WithEvents lblCalibCVal As FZ_CustomControl.LabelEx
+    Friend WithEvents lblCalibBVal As FZ_CustomControl.LabelEx
+    Friend WithEvents lblCalibAVal As FZ_CustomControl.LabelEx
+    Friend WithEvents cmbUnitSelect As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEx1 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblF As FZ_CustomControl.LabelEx
+    Friend WithEvents lblE As FZ_CustomControl.LabelEx
+    Friend WithEvents lblD As FZ_CustomControl.LabelEx
+    Friend WithEvents lblC As FZ_CustomControl.LabelEx
+    Friend WithEvents lblB As FZ_CustomControl.LabelEx
+    Friend WithEvents lblA As FZ_CustomControl.LabelEx
+    Friend WithEvents grpPointSet As FZ_CustomControl.GroupPanel
+    Friend WithEvents btnRegion As FZ_CustomControl.ImageButton
+    Friend WithEvents btnSampling As FZ_CustomControl.ImageButton
+    Friend WithEvents btnModel As FZ_CustomControl.ImageButton
+    Friend WithEvents lstPointSet As System.Windows.Forms.ListView
+    Friend WithEvents cmbOriginPoint As FZ_CustomControl.ComboBoxEx
+    Friend WithEvents cmbPoint As FZ_CustomControl.ComboBoxEx
+    Friend WithEvents btnEdit As FZ_CustomControl.ImageButton
+    Friend WithEvents btnMakeCalib As FZ_CustomControl.ImageButton
+    Friend WithEvents btnDelete As FZ_CustomControl.ImageButton
+    Friend WithEvents numBai As FZ_CustomControl.NumericBox
+    Friend WithEvents lblBai As FZ_CustomControl.LabelEx
+    Friend WithEvents lblOriginPoint As FZ_CustomControl.LabelEx
+    Friend WithEvents lblPintMemo As FZ_CustomControl.LabelEx
+    Friend WithEvents lblPoint As FZ_CustomControl.LabelEx
+    Friend WithEvents GroupPanel6 As FZ_CustomControl.GroupPanel
+    Friend WithEvents rdoVal As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents rdoPoint As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents rdoSampling As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents grppnlImageSetI As FZ_CustomControl.GroupPanel
+    Friend WithEvents GroupPanel9 As FZ_CustomControl.GroupPanel
+    Friend WithEvents btnWhiteAutoSet As FZ_CustomControl.ImageButton
+    Friend WithEvents sldBlue As FZ_CustomControl.SliderSet
+    Friend WithEvents sldGreen As FZ_CustomControl.SliderSet
+    Friend WithEvents sldRed As FZ_CustomControl.SliderSet
+    Friend WithEvents lblAutoSetting As FZ_CustomControl.LabelEx
+    Friend WithEvents grppnlFigureSetI As FZ_CustomControl.GroupPanel
+    Friend WithEvents figSetArea As FZ_CustomControl.FigureSetControl
+    Friend WithEvents imgMain As FZ_CustomControl.SetupImageWindow
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+
+End Class

@@ -1,0 +1,65 @@
+Partial Class NormalForm
+    Inherits ProcItemForm.ProcItemForm
+
+
+    Friend WithEvents grpLenSet3 As FZ_CustomControl.GroupPanel
+    Friend WithEvents lblDensityComment2 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblDensityComment1 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblIrisDensity As FZ_CustomControl.LabelEx
+    Friend WithEvents sldDensity As FZ_CustomControl.SliderSet
+    Friend WithEvents lblAdjustArea As FZ_CustomControl.LabelEx
+    Friend WithEvents lblAreaComment2 As FZ_CustomControl.LabelEx
+    Friend WithEvents lblAreaComment1 As FZ_CustomControl.LabelEx
+    Friend WithEvents btnAreaSet As FZ_CustomControl.ImageButton
+    Friend WithEvents grppnlImageSetC As FZ_CustomControl.GroupPanel
+    Friend WithEvents lbcLineBright As CameraImageSupport.LineBrightControl
+    Friend WithEvents ctrlLightSetting As CameraImageSupport.LightSettingControlFH
+    Friend WithEvents grpLenSet2 As FZ_CustomControl.GroupPanel
+    Friend WithEvents btnAutoSetFocusC As FZ_CustomControl.ImageButton
+    Friend WithEvents sldFocus As FZ_CustomControl.SliderSet
+    Friend WithEvents btnAutoSetAilisC As FZ_CustomControl.ImageButton
+    Friend WithEvents sldAilis As FZ_CustomControl.SliderSet
+    Friend WithEvents sldZoom As FZ_CustomControl.SliderSet
+    Friend WithEvents grppnlFigureSetC As FZ_CustomControl.GroupPanel
+    Friend WithEvents TabBright As System.Windows.Forms.TabPage
+    Friend WithEvents grppnlAdjustBright As FZ_CustomControl.GroupPanel
+    Friend WithEvents grpPnlAdjustBright2 As FZ_CustomControl.GroupPanel
+    Friend WithEvents btnAdjustArea As FZ_CustomControl.ImageButton
+    Friend WithEvents chkViewAdjustImage As FZ_CustomControl.CheckBoxEx
+    Friend WithEvents numBrightAverage As FZ_CustomControl.NumericBox
+    Friend WithEvents lblBrightAverage As FZ_CustomControl.LabelEx
+    Friend WithEvents btnAutoAdjust As FZ_CustomControl.ImageButton
+    Friend WithEvents lmtAdjustBright As FZ_CustomControl.LimitSlider
+    Friend WithEvents chkBrightAdjust As FZ_CustomControl.CheckBoxEx
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents grppnlCombineState As FZ_CustomControl.GroupPanel
+    Friend WithEvents lblCombineTime As FZ_CustomControl.LabelEx
+    Friend WithEvents lblCombineNum As FZ_CustomControl.LabelEx
+    Friend WithEvents lblCombineTimeIdent As FZ_CustomControl.LabelEx
+    Friend WithEvents lblCombineNumIdent As FZ_CustomControl.LabelEx
+    Friend WithEvents grppnlCombineSetting As FZ_CustomControl.GroupPanel
+    Friend WithEvents LabelEx2 As FZ_CustomControl.LabelEx
+    Friend WithEvents sldGamma As FZ_CustomControl.SliderSet
+    Friend WithEvents radCombineGamma As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents radCombineLog As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents radCombineColor As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents grppnlBrightRange As FZ_CustomControl.GroupPanel
+    Friend WithEvents imgHistgram As FZ_CustomControl.SetupImageWindow
+    Friend WithEvents btnAutoBright As FZ_CustomControl.ImageButton
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents btnHelp As FZ_CustomControl.ImageButton
+    Friend WithEvents btnCancel As FZ_CustomControl.ImageButton
+    Friend WithEvents btnOK As FZ_CustomControl.ImageButton
+    Friend WithEvents tcNormal2 As System.Windows.Forms.TabControl
+    Friend WithEvents grpSelectSet As FZ_CustomControl.GroupPanel
+    Friend WithEvents cmbCameraNo As FZ_CustomControl.ComboBoxEx
+    Friend WithEvents lblCameraNo As FZ_CustomControl.LabelEx
+    Friend WithEvents valShutterNum As FZ_CustomControl.ValueSetControl
+    Friend WithEvents chkShutterNum As FZ_CustomControl.CheckBoxEx
+    Friend WithEvents colSet As FZ_CustomControl.ColorSetControl
+    Friend WithEvents GroupPanel1 As FZ_CustomControl.GroupPanel
+    Friend WithEvents SliderSet1 As FZ_CustomControl.SliderSet
+    Friend WithEvents rdoHDRMode As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents rdoHCMode As FZ_CustomControl.RadioButtonEx
+    Friend WithEvents pnlHDRMode As FZ_CustomControl.ImagePanel
+End Class
