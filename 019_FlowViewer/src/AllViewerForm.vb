@@ -320,6 +320,16 @@ Public Class AllViewerForm
                                         -pnlContainer.AutoScrollPosition.Y)
         movFlg = True
     End Sub
+
+    Private Sub picFlow_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles picFlow.DoubleClick
+        ' select the double-clicked unit on the flow viewer and return to it
+        Dim bmpPoint As New Point(start_pt.X * 100 \ magnification, start_pt.Y * 100 \ magnification - posMoveY)
+        Dim unitNo As Integer = m_ParentForm.PointToUnitNoForBmp(bmpPoint, m_ParentForm.m_AllUnitList)
+        If unitNo < 0 Then Exit Sub
+        m_ParentForm.PanelScrollForSelectedUnitFromBmp(unitNo)
+        m_ParentForm.doubleClickFlg = True
+        Me.Close()
+    End Sub
 #End Region 'Moving flow (cursor move)
 
 #Region "Draw a picture"

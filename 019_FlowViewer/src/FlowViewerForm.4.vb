@@ -692,7 +692,7 @@ Partial Public Class FlowViewerForm
                 Exit Sub
             End If
 
-            Using spd As New SaveProgressForm(AddressOf SaveProcess, Nothing, 1, 0)
+            Using spd As New SaveProgressForm(AddressOf FileSaveProcess, Nothing, 1, 0)
 
                 ' Cancelling the progress dialog leaves without further steps.
                 If spd.ShowDialog() = DialogResult.Cancel Then

@@ -13,8 +13,8 @@ Partial Public Class FlowViewerForm
     ''' Indexed by unit number, so m_AllUnitList(n).UnitNo is n. SetAllUnitList reloads it after
     ''' changes to the flow.
     ''' </summary>
-    Private m_AllUnitList As New List(Of Unit_Base)
-    Private m_isSplitMode As Boolean = False
+    Friend m_AllUnitList As New List(Of Unit_Base)
+    Friend m_isSplitMode As Boolean = False
     ''' <summary>
     ''' A tree node with this image index counts as no selection. Search, add and insert then warn
     ''' instead of acting.
@@ -74,7 +74,7 @@ Partial Public Class FlowViewerForm
     Private scrollBarFlag As Boolean = False
     Private resizeFlg As Boolean = True
 
-    Private doubleClickFlg As Boolean = False
+    Friend doubleClickFlg As Boolean = False
 
 #End Region
 
@@ -122,7 +122,7 @@ Partial Public Class FlowViewerForm
             End If
             ' ReadFlow runs under the progress form. Cancel resets saveUnitNo's status with False
             ' and leaves the selection as it was.
-            Using myForm2 As New SaveProgressForm(AddressOf ReadFlow, Nothing, 1, 2)
+            Using myForm2 As New SaveProgressForm(AddressOf FileLoadProcess, Nothing, 1, 2)
 
                 If myForm2.ShowDialog() = Windows.Forms.DialogResult.Cancel Then 'Cancel時は選択ユニットは更新しない
                     SetFlowStatus(saveUnitNo, False)

@@ -200,7 +200,7 @@ Partial Public Class FlowViewerForm
                 End If
 
                 'キャプチャ中にキャンセル
-                Dim ProgressForm As New SaveProgressForm(AddressOf CallCapturePic, Nothing, 1, 0)
+                Dim ProgressForm As New SaveProgressForm(AddressOf ImageSaveProcess, Nothing, 1, 0)
                 ' The capture result is not inspected. The chart is redrawn afterwards either way.
                 Using ProgressForm
                     If (ProgressForm.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then

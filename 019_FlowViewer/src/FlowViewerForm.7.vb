@@ -646,6 +646,61 @@ Partial Public Class FlowViewerForm
         Next
         Return True
     End Function
+    Private Sub Panel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbFlowView.MouseDown
+        '押下位置（クリック判定・範囲選択・手のひらスクロールの基準）
+        startPoint = New System.Drawing.Point(e.X, e.Y)
+        If movMode = True OrElse e.Button <> System.Windows.Forms.MouseButtons.Left Then
+            Exit Sub
+        End If
+
+        dragUnitNo = PointToUnitNo(startPoint)
+        If dragUnitNo <> -1 Then
+            'ユニット上ならドラッグ開始
+            dragFlg = True
+            mousePic = MakeFlowViewMouseMoveControl(m_AllUnitList(dragUnitNo), startPoint)
+            Dim bmp As New System.Drawing.Bitmap(mousePic.UnitWidth, mousePic.UnitHeight)
+            Dim g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(bmp)
+            mousePic.DrawUnit(g, New Point(0, 0), 0, 0)
+            g.Dispose()
+            displayPic = New PictureBox()
+            displayPic.Size = bmp.Size
+            displayPic.Image = bmp
+            displayPic.Visible = False
+            DispPanel.Controls.Add(displayPic)
+            displayPic.BringToFront()
+        Else
+            '空き領域なら範囲選択開始
+            movFlg = True
+            Common.MakeFrame(DispPanel)
+        End If
+    End Sub
+
+    Private Sub Panel_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbFlowView.MouseMove
+        If e.Button <> System.Windows.Forms.MouseButtons.Left Then
+            Exit Sub
+        End If
+
+        If movMode Then
+            '手のひらスクロール
+            posMoveX += e.X - startPoint.X
+            posMoveY += e.Y - startPoint.Y
+            startPoint = New System.Drawing.Point(e.X, e.Y)
+            RefreshPanel()
+        ElseIf dragFlg Then
+            displayPic.Location = New System.Drawing.Point(e.X + offSize.Width, e.Y + offSize.Height)
+            displayPic.Visible = True
+            If TimerScroll.Enabled = False AndAlso isPanelScrollForUnitDrag(displayPic) Then
+                TimerScroll.Enabled = True
+            End If
+        ElseIf movFlg Then
+            scrollPos = New System.Drawing.Point(e.X, e.Y)
+            Common.ResizeFrame(startPoint, scrollPos)
+            If TimerScroll.Enabled = False AndAlso isPanelScrollForFrameDrag(scrollPos) Then
+                TimerScroll.Enabled = True
+            End If
+        End If
+    End Sub
+
     Private Sub Panel_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbFlowView.MouseUp
         Dim CursorPoint As Point
         Dim MethodListNo As Integer

@@ -99,12 +99,8 @@ Partial Public Class FlowViewerForm         ' 2016.08.18
 
     Private startPoint As Point         ' マウスの位置
     Private parentFolder As Unit_Base   ' 選択されているユニットのフォルダ 2016.08.18
-    ''' <summary>
-    ''' Both public lists are Nothing until created, and touching them earlier throws
-    ''' NullReferenceException.
-    ''' </summary>
-    Public connecterList As List(Of Connecter)          ' コネクタ表示用リスト
-    Public absUnitParaList As List(Of AbsUnitPara)      ' サブルーチンの開始ライン表示用リスト
+    Public connecterList As New List(Of Connecter)        ' コネクタ表示用リスト
+    Public absUnitParaList As New List(Of AbsUnitPara)    ' サブルーチンの開始ライン表示用リスト
     Private mousePic As NormalUnit                      ' コピーユニット表示用
     Private displayPic As PictureBox                    ' ビューエリア
     Private offSize As Size                             ' ダイアログ呼び出し時のXYスケール

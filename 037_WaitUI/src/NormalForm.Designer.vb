@@ -22,6 +22,8 @@ Partial Class NormalForm
         Me.lblWaitTimeUnit = New FZ_CustomControl.LabelEx()
         Me.lblWaitTime = New FZ_CustomControl.LabelEx()
         Me.numWaitTime = New FZ_CustomControl.NumericBox()
+        Me.btnOK = New FZ_CustomControl.ImageButton()
+        Me.btnCancel = New FZ_CustomControl.ImageButton()
         Me.SuspendLayout()
         '
         'lblWaitTimeUnit
@@ -82,12 +84,30 @@ Partial Class NormalForm
         Me.numWaitTime.UnitNo = -1
         Me.numWaitTime.Value = 0R
         '
+        'btnOK
+        '
+        Me.btnOK.Location = New System.Drawing.Point(162, 70)
+        Me.btnOK.Name = "btnOK"
+        Me.btnOK.Size = New System.Drawing.Size(80, 40)
+        Me.btnOK.TabIndex = 4
+        Me.btnOK.Text = "OK"
+        '
+        'btnCancel
+        '
+        Me.btnCancel.Location = New System.Drawing.Point(248, 70)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(80, 40)
+        Me.btnCancel.TabIndex = 5
+        Me.btnCancel.Text = "キャンセル"
+        '
         'NormalForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.ClientSize = New System.Drawing.Size(341, 88)
+        Me.ClientSize = New System.Drawing.Size(341, 124)
         Me.ControlBox = False
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnOK)
         Me.Controls.Add(Me.numWaitTime)
         Me.Controls.Add(Me.lblWaitTimeUnit)
         Me.Controls.Add(Me.lblWaitTime)
@@ -98,4 +118,6 @@ Partial Class NormalForm
     Friend WithEvents lblWaitTimeUnit As FZ_CustomControl.LabelEx
     Friend WithEvents lblWaitTime As FZ_CustomControl.LabelEx
     Friend WithEvents numWaitTime As FZ_CustomControl.NumericBox
+    Friend WithEvents btnOK As FZ_CustomControl.ImageButton
+    Friend WithEvents btnCancel As FZ_CustomControl.ImageButton
 End Class

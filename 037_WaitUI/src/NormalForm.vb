@@ -12,7 +12,7 @@ Public Class NormalForm
         Call InitControl()
     End Sub
 
-    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         'データの保存
         Call DataSave()
         'ダイアログをOKで返す
@@ -21,7 +21,7 @@ Public Class NormalForm
         Me.Close()
     End Sub
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         'ダイアログをCANCELで返す
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()

@@ -58,6 +58,14 @@ Public Class ProcItemForm
         End If
     End Sub
 
+    Protected Overrides Sub OnShown(ByVal e As System.EventArgs)
+        ' The first activation comes before Shown: the controls take their unit data here, and on
+        ' every activation from now on.
+        shownFlag = True
+        _UpdateTargetData(Me, UTD_Mode.NotStopAtProcItemForm)
+        MyBase.OnShown(e)
+    End Sub
+
     Protected Overrides Sub OnActivated(ByVal e As System.EventArgs)
         MyBase.OnActivated(e)
 
@@ -173,6 +181,7 @@ Public Class ProcItemForm
     ''' </summary>
     Public unitNo As Integer = 1
     Public itemIdent As String = ""
+    Public textHandle As IntPtr = IntPtr.Zero
 
     '
     ' Get/Set unit data

@@ -326,8 +326,8 @@ Public Class AddNewSceneForm
 
     Private Sub cmbSceneTemplate_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSceneTemplate.SelectedIndexChanged
         If m_isSuspend Then Return
-        If TypeOf (cmbSceneTemplate.SelectedItem) Is IO.FileInfo Then
-            m_sceneTemplate = DirectCast(cmbSceneTemplate.SelectedItem, IO.FileInfo)
+        If TypeOf (cmbSceneTemplate.SelectedItem) Is FileInfo Then
+            m_sceneTemplate = DirectCast(cmbSceneTemplate.SelectedItem, FileInfo)
         Else
             m_sceneTemplate = Nothing
         End If

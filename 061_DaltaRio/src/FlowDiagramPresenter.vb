@@ -22,6 +22,13 @@ Public Class FlowDiagramPresenter
 
     Private m_toolStripIconSize As Size
 
+    Public Sub New(ByVal model As Model, ByVal parent As MainFormPresenter)
+        m_model = model
+        m_parent = parent
+        m_noteVisible = True
+        SetView(New FlowDiagramView())
+    End Sub
+
     ''' <summary>
     ''' Shows the window and then requests a full refresh, because the Update methods skip refreshes
     ''' while the window is hidden and it may be out of date.

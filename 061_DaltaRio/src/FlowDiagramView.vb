@@ -146,16 +146,16 @@ Public Class FlowDiagramView
         End If
         ' The type is a bit mask, so one call can carry several flags. The flow is rebuilt before
         ' the selection is applied, so the selection lands on the rebuilt diagram.
-        If type And UpdateType.UnitFlow Then
+        If type And FlowDiagramPresenter.UPDATE_TYPE.UnitFlow Then
             Call OnUpdate_UnitFlow()
         End If
-        If type And UpdateType.UnitSelect Then
+        If type And FlowDiagramPresenter.UPDATE_TYPE.UnitSelect Then
             Call OnUpdate_UnitSelect()
         End If
-        If type And UpdateType.ToolMenu Then
+        If type And FlowDiagramPresenter.UPDATE_TYPE.ToolMenu Then
             Call OnUpdate_ToolMenu()
         End If
-        If type And UpdateType.UnitMeasureTime Then
+        If type And FlowDiagramPresenter.UPDATE_TYPE.UnitTimeJudge Then
             Call OnUpdate_UnitMeasureTime()
         End If
     End Sub

@@ -22,6 +22,12 @@ Public Class LinkUnitPresenter
     ''' <summary>ツールストリップのイメージリストサイズ</summary>
     Private m_toolStripIconSize As System.Drawing.Size
 
+    Public Sub New(ByVal model As Model, ByVal parent As MainFormPresenter)
+        m_model = model
+        m_parent = parent
+        SetView(New LinkUnitView())
+    End Sub
+
     ''' --------------------------------------------------------------------------------
     ''' <summary>
     '''     割り当て情報を取得</summary>

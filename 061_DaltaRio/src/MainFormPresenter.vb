@@ -227,6 +227,45 @@ Partial Public Class MainFormPresenter
     Private m_dragImage As ImageList
 
     ''' <summary>
+    ''' filePath is the template (Template mode) or base system variable file (BaseSystemVar
+    ''' mode) that SaveTemplate and SaveBaseSystemVariables write back to.
+    ''' </summary>
+    Public Sub New(ByVal model As Model, ByVal mode As Program.Mode, ByVal filePath As String)
+        m_model = model
+        m_viewMode = mode
+        If mode = Program.Mode.Template Then m_template = filePath
+        If mode = Program.Mode.BaseSystemVar Then m_baseSystemVar = filePath
+        m_filterHistory = New List(Of String)
+        m_editUnitList = New List(Of Integer)
+        m_dragImage = New ImageList
+        m_leftWindowCanOpen = True
+        m_unitSaveWorker = New System.ComponentModel.BackgroundWorker
+        m_unitLoadWorker = New System.ComponentModel.BackgroundWorker
+        m_varSaveWorker = New System.ComponentModel.BackgroundWorker
+        m_varLoadWorker = New System.ComponentModel.BackgroundWorker
+        m_saveDataWorker = New System.ComponentModel.BackgroundWorker
+        m_reloadAllWorker = New System.ComponentModel.BackgroundWorker
+        Initialize()
+    End Sub
+
+    ''' <summary>
+    ''' Reads the view settings that SaveUISetting stores; the designer's values are the defaults.
+    ''' </summary>
+    Private Sub LoadSetting()
+        m_model.Load()
+        m_toolStripIconStyle = CType(CInt(m_model.GetSerializeParameter("MainForm", "IconStyle", "0")), IconStyle)
+        m_toolStripIconSize = GetIconSize(m_toolStripIconStyle)
+        m_linkUnitPresenter.ToolStripImageSize = m_toolStripIconSize
+        m_procItemPresenter.ToolStripImageSize = m_toolStripIconSize
+        m_flowDiagramPresenter.ToolStripImageSize = m_toolStripIconSize
+        m_testMeasurePresenter.ToolStripImageSize = m_toolStripIconSize
+        m_itemHight = CInt(m_model.GetSerializeParameter("MainForm", "ItemHight", "45"))
+        m_regionSize = New Size(CInt(m_model.GetSerializeParameter("MainForm", "Width", View.Width.ToString())), _
+                                CInt(m_model.GetSerializeParameter("MainForm", "Height", View.Height.ToString())))
+        m_testMeasurePresenter.LoadSetting()
+    End Sub
+
+    ''' <summary>
     ''' フォームのロード時に発生します
     ''' </summary>
     ''' <remarks>

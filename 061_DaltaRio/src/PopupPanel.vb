@@ -125,7 +125,7 @@ Public Class PopupPanel
     End Function
 
     '鼠标点击时改变大小
-    Private Sub PopupPanel_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub PopupPanel_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseClick
         If m_panelState = PanelState.Open Then
             PanelClose()
         Else
@@ -134,7 +134,7 @@ Public Class PopupPanel
     End Sub
 
     '防止TabAppearance被修改
-    Private Sub PopupPanel_StyleChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PopupPanel_StyleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.StyleChanged
         MyBase.Appearance = TabAppearance.Normal
     End Sub
 

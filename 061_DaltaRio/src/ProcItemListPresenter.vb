@@ -18,6 +18,27 @@ Public Class ProcItemListPresenter
 		ALL = -1
 	End Enum
 
+	''' <summary>
+	''' The item palette holds the controller's seven item kinds, 0 to 6, in the order of the view's
+	''' category nodes.
+	''' </summary>
+	Public Sub New(ByVal model As Model, ByVal parent As MainFormPresenter)
+		m_model = model
+		m_parent = parent
+		m_procItemIdentManager = New ProcItemIdentManager()
+		For kind As Integer = 0 To 6
+			Dim idents As New ArrayList
+			Dim titles As New ArrayList
+			FZ_FormBase.FZ_FormBase.GetItemList(kind, idents, titles)
+			m_procItemIdentManager.SetItemList(kind, idents, titles)
+		Next
+		m_iconImage = CreateIconImageList()
+		m_treeIconImage = m_iconImage
+		m_dragImage = New ImageList
+		SetView(New ProcItemListView())
+		Initialize()
+	End Sub
+
 	Public Sub ShowForm(ByVal owner As Form)
 		' The first call shows the form with its owner. Later calls only make it visible
 		' again, because HideForm hides the form without closing it.

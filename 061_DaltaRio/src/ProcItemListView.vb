@@ -116,23 +116,23 @@ Public Class ProcItemListView
 
         ' type is a set of flags; several may be set at once and are handled in this order,
         ' Initialize first.
-        If (type And UpdateType.Initialize) <> 0 Then
+        If (type And ProcItemListPresenter.UPDATE_TYPE.Initialize) <> 0 Then
             Me.Initialize()
         End If
 
-        If (type And UpdateType.ToolBar) <> 0 Then
+        If (type And ProcItemListPresenter.UPDATE_TYPE.ToolBar) <> 0 Then
             Me.OnUpdate_ToolBar()
         End If
 
-        If (type And UpdateType.ProcItemList) <> 0 Then
+        If (type And ProcItemListPresenter.UPDATE_TYPE.ProcItemList) <> 0 Then
             Me.OnUpdate_ProcItemList()
         End If
 
-        If (type And UpdateType.SceneList) <> 0 Then
+        If (type And ProcItemListPresenter.UPDATE_TYPE.SceneList) <> 0 Then
             Me.OnUpdate_SceneList()
         End If
 
-        If (type And UpdateType.SceneUnitList) <> 0 Then
+        If (type And ProcItemListPresenter.UPDATE_TYPE.SceneUnitList) <> 0 Then
             Me.OnUpdate_SceneUnitList()
         End If
 

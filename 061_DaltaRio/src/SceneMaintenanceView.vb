@@ -98,10 +98,10 @@ Public Class SceneMaintenanceView
     Public Overrides Sub OnUpdate(ByVal sender As Object, ByVal type As Integer)
         ' The type is a bit mask, so one call can refresh both the list and the buttons; each flag
         ' is tested on its own.
-        If type And UpdateViewType.SceneList Then
+        If type And MainFormPresenter.UPDATE_TYPE.SceneList Then
             OnUpdate_SceneList()
         End If
-        If type And UpdateViewType.SceneWindow Then
+        If type And MainFormPresenter.UPDATE_TYPE.SceneListWindow Then
             Onupdate_SceneWindow()
         End If
     End Sub

@@ -67,6 +67,27 @@ Public Class UnitPropertyPresenter
 #End Region
 
     ''' <summary>
+    ''' Updates this presenter raises through the main presenter. They are the main window's bits for
+    ''' the unit property area, so the main window and the property form both follow them.
+    ''' </summary>
+    Public Enum UpdateType As Integer
+        SelectedUnitParam = MainFormPresenter.UPDATE_TYPE.ParamSelect
+        VariableVisible = MainFormPresenter.UPDATE_TYPE.UnitPropertyTable
+        Variable = MainFormPresenter.UPDATE_TYPE.UnitPropertyTable
+        Flush = MainFormPresenter.UPDATE_TYPE.UnitPropertyValue
+        UnitInfo = MainFormPresenter.UPDATE_TYPE.UnitPropertyInit
+        Invalidate = MainFormPresenter.UPDATE_TYPE.ParamArea
+    End Enum
+
+    Public Sub New(ByVal model As Model, ByVal parent As MainFormPresenter)
+        m_model = model
+        m_parent = parent
+        m_unitNo = -1
+        m_showVariable = True
+        SetView(New UnitPropertyView())
+    End Sub
+
+    ''' <summary>
     ''' フォームオープン処理
     ''' </summary>
     ''' <param name="unitNo"></param>

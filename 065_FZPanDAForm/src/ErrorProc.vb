@@ -53,7 +53,7 @@ Public Class ErrorProc
             Dim inst As ErrorProc = instance(0)
             ' The first instance decides whether this is design mode.
             If inst.Site Is Nothing OrElse Not inst.Site.DesignMode Then
-                SharedData.AddEventWindow(SharedData.MessageDestinationKind.ErrorProc, _userFormHandle)     'メッセージの受取ウィンドウを登録
+                SharedData.AddEventWindow(SharedData.EVENT_ERRORPROC, _userFormHandle)     'メッセージの受取ウィンドウを登録
             End If
         End If
         loadFlag = True
@@ -74,7 +74,7 @@ Public Class ErrorProc
                 ' will not run again.
                 If loadFlag Then
                     _userFormHandle = _userForm.Handle          'フォームの画面表示前にハンドル生成
-                    SharedData.AddEventWindow(SharedData.MessageDestinationKind.ErrorProc, _userFormHandle)     'メッセージの受取ウィンドウを登録
+                    SharedData.AddEventWindow(SharedData.EVENT_ERRORPROC, _userFormHandle)     'メッセージの受取ウィンドウを登録
                 End If
             End If
         End Set

@@ -72,6 +72,12 @@ Partial Public Class FZ_PanDAForm
     ''' Same name as the line above; the extra source-scene argument selects the CopyUnit2 export.
     ''' </summary>
     Public Declare Unicode Function CopyUnit Lib "FZ-VBSupport.dll" Alias "CopyUnit2" (ByVal srcSceneNo As Integer, ByVal srcUnitNo As Integer, ByVal destUnitNo As Integer, ByVal mode As Integer) As Integer
+    ''' <summary>
+    ''' The mode of CopyUnit: 1 inserts the copy at the destination.
+    ''' </summary>
+    Public Enum CopyUnitMode
+        CopyUnitModeInsert = 1
+    End Enum
     Public Declare Unicode Function MoveUnit Lib "FZ-VBSupport.dll" (ByVal srcUnitNo As Integer, ByVal destUnitNo As Integer) As Integer
     Public Declare Unicode Function DisableUnit Lib "FZ-VBSupport.dll" (ByVal unitNo As Integer, ByVal disabled As Integer) As Integer
 
@@ -148,6 +154,9 @@ Partial Public Class FZ_PanDAForm
     Public Enum LoadUnitDataMode
         OverWrite
         Insert
+        ' The callers' other names for Insert (the flow editors insert the loaded units).
+        LoadUnitDataModeInsert = Insert
+        Flow = Insert
     End Enum
     Public Declare Unicode Function LoadUnitData Lib "FZ-VBSupport.dll" (ByVal sceneNo As Integer, ByVal unitNo As Integer, ByVal unitCount As Integer, ByVal mode As LoadUnitDataMode, ByVal fileName As String) As Integer
     Public Declare Unicode Function SaveBackupData Lib "FZ-VBSupport.dll" (ByVal fileName As String) As Integer
@@ -504,9 +513,9 @@ Partial Public Class FZ_PanDAForm
                 Dim tempSceneTitle As String = PtrToStringUni(titlePtr)
                 ' Empty titles are kept as "" here, unlike the list versions, which skip them.
                 If tempSceneTitle.Length > 0 Then
-                    sceneTitle(i) = tempSceneTitle
+                    sceneTitle(sceneNo + i) = tempSceneTitle
                 Else
-                    sceneTitle(i) = ""
+                    sceneTitle(sceneNo + i) = ""
                 End If
                 titlePtr = New IntPtr(titlePtr.ToInt64 + (tempSceneTitle.Length + 1) * 2)
             Next

@@ -11,6 +11,16 @@ Public Class OptionEvent
 
 	Public Delegate Sub OptionEventEventHandler(ByVal eventNo As Integer,ByVal parameter As Integer)
 
+	''' <summary>
+	''' Event numbers the controller raises itself. On a task (line) change, parameter is the line number.
+	''' </summary>
+	Public Enum EventNo
+		ChangeTask = &H80000001
+		ChangeTaskManage = &H80000002
+		ChangeTaskWatch = &H80000003
+		BubbleCheckResult = &H80000005
+	End Enum
+
 	Private Shared instance As ArrayList = New ArrayList()
 	Public Sub New()
 		instance.Add(Me)

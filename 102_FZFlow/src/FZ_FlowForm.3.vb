@@ -490,8 +490,8 @@ Partial Public Class FZ_FlowForm
                     Exit Sub
                 End If
 
-                ' The save itself runs inside the progress dialog through SaveUnitProcess.
-                Using dlg As New SaveProgressForm(AddressOf SaveUnitProcess, Nothing, 1, 0)
+                ' The save itself runs inside the progress dialog through FileSaveProcess2.
+                Using dlg As New SaveProgressForm(AddressOf FileSaveProcess2, Nothing, 1, 0)
                     If dlg.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         Exit Sub
                     End If

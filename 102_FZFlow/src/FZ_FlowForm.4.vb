@@ -48,9 +48,9 @@ Partial Public Class FZ_FlowForm
                         Exit Sub
                     End If
                 End If
-                ' LoadunitMain runs under the progress form. On cancel, the flow is rebuilt from
+                ' FileLoadProcess2 runs under the progress form. On cancel, the flow is rebuilt from
                 ' current data before leaving, because the loaded result is not shown.
-                Using saveProcessFrm As New SaveProgressForm(AddressOf LoadunitMain, Nothing, i, 2)
+                Using saveProcessFrm As New SaveProgressForm(AddressOf FileLoadProcess2, Nothing, i, 2)
                     If (saveProcessFrm.ShowDialog() = DialogResult.Cancel) Then
                         UnitFlow1.MakeUnitFlow()
                         Exit Sub

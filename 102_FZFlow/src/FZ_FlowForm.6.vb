@@ -360,9 +360,9 @@ Partial Public Class FZ_FlowForm
     ''' <returns>DialogResult</returns>
     Friend Function CheckFile(ByVal fileName As String) As FZ_PanDASupport.FileSaveForm.CONFIRM_RETURN
 
-        ' A result of 0 triggers the overwrite prompt. Any other result returns Yes without
-        ' asking.
-        If 0 = IsExistFile(fileName) Then
+        ' An existing file (a nonzero result) triggers the overwrite prompt. A new file returns Yes
+        ' without asking.
+        If 0 <> IsExistFile(fileName) Then
             OpenTextData("FZ-PanDASupport")
             Dim sName As String = GetText("SaveOverwriteTitle")
             Dim mes As String = FZ_PanDASupport.FZ_SharedClass.IDENT_QUOTE & fileName & FZ_PanDASupport.FZ_SharedClass.IDENT_QUOTE & GetText("SaveOverwriteConfirm1") & vbCrLf & GetText("SaveOverwriteConfirm2")
@@ -400,10 +400,10 @@ Partial Public Class FZ_FlowForm
     End Function
 
     Private Function FileLoadProcess2() As Integer
-        ' Loading runs only when checkRet is No. The same 0 / -1 / 1 return codes apply, and the
-        ' LoadUnitData result stays in loadRet.
+        ' Loading runs only when checkRet is the file explorer's OK. The same 0 / -1 / 1 return codes
+        ' apply, and the LoadUnitData result stays in loadRet.
         Select Case checkRet
-            Case FZ_PanDASupport.FileSaveForm.CONFIRM_RETURN.No
+            Case DialogResult.OK
                 loadRet = FZ_PanDAForm.FZ_PanDAForm.LoadUnitData(-1, unitNo, -1, FZ_PanDAForm.FZ_PanDAForm.LoadUnitDataMode.Flow, LoadFileName)
                 If loadRet <> 0 Then
                     Return -1

@@ -136,7 +136,7 @@ Public Class ParamDataRow
 
         ' Child make
         For i As Integer = 0 To m_node.ChildCount - 1
-            Dim row As New ParamDataRow(m_table, Me, m_node.Node(i), m_level + 1)
+            Dim row As New ParamDataRow(m_table, Me, m_node.Child(i), m_level + 1)
             m_childs.Add(row)
             ' Must run after Add. ItemAdded appends this child's array copies to m_childs, right
             ' after the child itself. The loop counts node children, not m_childs, so the appended

@@ -280,7 +280,7 @@ Public Class FigureAssignForm
         ' Index 0 is OR/NOT in every figure class, so it gets the OR/NOT dialog. Every other index
         ' is a coordinate expression edited with CalcDialog.
         If e.RowIndex = 0 Then
-            Using dialog As New VariableManager.Control.OrNotSettingForm()
+            Using dialog As New OrNotSettingForm()
                 dialog.Value = current
                 If dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                     ' The value is stored only on OK; Cancel leaves the figure unchanged.

@@ -36,8 +36,8 @@ Namespace Control
 
             ' The dialog starts from the current variable and the scope filter, which defaults to
             ' "*". Any result other than OK leaves the value unchanged.
-            Using variableSelectForm As New VariableManager.VariableAssignForm(m_variable, m_scopeFilter)
-                Dim result As DialogResult = variableSelectForm.ShowDialog
+            Using variableSelectForm As New VariableAssignForm(m_variable, m_scopeFilter)
+                Dim result As DialogResult = variableSelectForm.ShowDialog(Me)
 
                 If (result = Windows.Forms.DialogResult.OK) Then
                     Me.txtVariable.Text = variableSelectForm.AssignedVariable

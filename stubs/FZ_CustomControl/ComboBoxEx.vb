@@ -1,0 +1,53 @@
+' Stand-in for the controller SDK's control library (FZ_CustomControl): a combo box; with a DataIdent it selects the item that unit data numbers (or, for a string type, shows its text) and writes it when the user picks an item.
+Partial Public Class ComboBoxEx
+    Inherits ComboBox
+
+    ''' <summary>Ident of the unit data this control shows and edits ("" for none).</summary>
+    Public Property DataIdent As String = ""
+    Public Property DataType As DATATYPE
+    ''' <summary>Unit of the data; -1 for the unit of the form the control sits on.</summary>
+    Public Property UnitNo As Integer = -1
+    ''' <summary>Ident of the form text that becomes the caption ("" for none).</summary>
+    Public Property TextIdent As String = ""
+    ''' <summary>Image window redrawn after the user changes the value.</summary>
+    Public Property RefreshWindow As Control
+    ''' <summary>True: reading the unit data in UpdateTargetData raises no change event.</summary>
+    Public Property StopChangeEvent As Boolean = True
+    Public Property TransparentBackground As Boolean
+
+    ''' <summary>Selects the item from the unit data named by DataIdent.</summary>
+    Public Function UpdateTargetData() As Integer
+        If DataIdent = "" Then Return 0
+        If StopChangeEvent Then Updating += 1
+        Try
+            If IsStringType(DataType) Then
+                Dim s As String = Nothing
+                If ReadString(Me, UnitNo, DataIdent, s) Then Me.Text = s
+            Else
+                Dim d As Double
+                If ReadNumber(Me, UnitNo, DataIdent, d) AndAlso d >= -1 AndAlso d < Me.Items.Count Then Me.SelectedIndex = CInt(d)
+            End If
+        Finally
+            If StopChangeEvent Then Updating -= 1
+        End Try
+        Return 0
+    End Function
+
+    Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
+        If Updating > 0 Then Return
+        If DataIdent <> "" AndAlso (Me.Focused OrElse Me.DroppedDown) Then
+            If IsStringType(DataType) Then
+                WriteString(Me, UnitNo, DataIdent, Me.Text)
+            Else
+                WriteNumber(Me, UnitNo, DataIdent, Me.SelectedIndex)
+            End If
+            RefreshAfterChange(RefreshWindow)
+        End If
+        MyBase.OnSelectedIndexChanged(e)
+    End Sub
+
+    Protected Overrides Sub OnSelectedValueChanged(ByVal e As EventArgs)
+        If Updating > 0 Then Return
+        MyBase.OnSelectedValueChanged(e)
+    End Sub
+End Class

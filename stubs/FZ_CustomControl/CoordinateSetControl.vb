@@ -1,0 +1,93 @@
+' Stand-in for the controller SDK's control library (FZ_CustomControl): the choice of calibration and coordinate (position) mode, each bound to its own unit data (DataIdentCalibrationMode/DataIdentPositionMode).
+Partial Public Class CoordinateSetControl
+    Inherits CoordinateSetControlBase
+
+    ''' <summary>Ident of the unit data this control shows and edits ("" for none).</summary>
+    Public Property DataIdent As String = ""
+    Public Property DataType As DATATYPE
+    ''' <summary>Unit of the data; -1 for the unit of the form the control sits on.</summary>
+    Public Property UnitNo As Integer = -1
+    ''' <summary>Ident of the form text that becomes the caption ("" for none).</summary>
+    Public Property TextIdent As String = ""
+    ''' <summary>Image window redrawn after the user changes the value.</summary>
+    Public Property RefreshWindow As Control
+    ''' <summary>True: reading the unit data in UpdateTargetData raises no change event.</summary>
+    Public Property StopChangeEvent As Boolean = True
+    Public Property TransparentBackground As Boolean
+    Public Property DataIdentCalibrationMode As String = ""
+    Public Property DataIdentPositionMode As String = ""
+    Public Property CalibrationModeSupport As Boolean
+    Public Property ScrollModeSupport As Boolean
+    Public Property CoordinateData As Integer
+
+    Public Enum SCROLLS
+        IP_UP
+    End Enum
+
+    Public Enum CALIBRATIONS
+        表示用
+    End Enum
+
+    ''' <summary>Raised after the user changed one of the numbers.</summary>
+    Public Event ValueChanged As EventHandler
+
+    Private ReadOnly _values As New Dictionary(Of String, Double)
+
+    Public Property CalibrationMode As Integer
+        Get
+            Return CType(GetNumber("CalibrationMode"), Integer)
+        End Get
+        Set(ByVal value As Integer)
+            SetNumber("CalibrationMode", value, False)
+        End Set
+    End Property
+
+    Public Property ScrollMode As Integer
+        Get
+            Return CType(GetNumber("ScrollMode"), Integer)
+        End Get
+        Set(ByVal value As Integer)
+            SetNumber("ScrollMode", value, False)
+        End Set
+    End Property
+
+    Private Function IdentOf(ByVal field As String) As String
+        Select Case field
+            Case "CalibrationMode" : Return DataIdentCalibrationMode
+            Case "ScrollMode" : Return DataIdentPositionMode
+        End Select
+        Return ""
+    End Function
+
+    Private Function GetNumber(ByVal field As String) As Double
+        Dim d As Double
+        _values.TryGetValue(field, d)
+        Return d
+    End Function
+
+    ''' <summary>Holds a number; a user's change is written to its unit data and raises ValueChanged.</summary>
+    Private Sub SetNumber(ByVal field As String, ByVal value As Double, ByVal byUser As Boolean)
+        Dim changed As Boolean = (GetNumber(field) <> value)
+        _values(field) = value
+        If Not changed OrElse Updating > 0 Then Return
+        If byUser AndAlso IdentOf(field) <> "" Then
+            WriteNumber(Me, UnitNo, IdentOf(field), value)
+            RefreshAfterChange(RefreshWindow)
+        End If
+        RaiseEvent ValueChanged(Me, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Takes each number from its unit data.</summary>
+    Public Function UpdateTargetData() As Integer
+        If StopChangeEvent Then Updating += 1
+        Try
+            For Each field As String In New String() {"CalibrationMode", "ScrollMode"}
+                Dim d As Double
+                If ReadNumber(Me, UnitNo, IdentOf(field), d) Then SetNumber(field, d, False)
+            Next
+        Finally
+            If StopChangeEvent Then Updating -= 1
+        End Try
+        Return 0
+    End Function
+End Class

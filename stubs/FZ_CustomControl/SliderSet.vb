@@ -1,0 +1,127 @@
+' Stand-in for the controller SDK's control library (FZ_CustomControl): a slider with a number box; Measurement is its number, bounded by MinValue/MaxValue/DecimalDigits; with a DataIdent it reads that unit data in UpdateTargetData and writes it when the user moves the slider or types a number.
+Partial Public Class SliderSet
+    Inherits UserControl
+
+    ''' <summary>Ident of the unit data this control shows and edits ("" for none).</summary>
+    Public Property DataIdent As String = ""
+    Public Property DataType As DATATYPE
+    ''' <summary>Unit of the data; -1 for the unit of the form the control sits on.</summary>
+    Public Property UnitNo As Integer = -1
+    ''' <summary>Ident of the form text that becomes the caption ("" for none).</summary>
+    Public Property TextIdent As String = ""
+    ''' <summary>Image window redrawn after the user changes the value.</summary>
+    Public Property RefreshWindow As Control
+    ''' <summary>True: reading the unit data in UpdateTargetData raises no change event.</summary>
+    Public Property StopChangeEvent As Boolean = True
+    Public Property TransparentBackground As Boolean
+    Public Property ZeroPaddingIgnored As Boolean
+    Public Property MinValue As Double = 0
+    Public Property MaxValue As Double = 100
+    Public Property DecimalDigits As Integer = 0
+    Public Property SmallChange As Double = 1
+    Public Property LargeChange As Double = 10
+    Public Property TickFrequency As Double = 10
+    Public Property TickStyle As TickStyle = TickStyle.BottomRight
+    Public Property Interval As Integer = 100
+    Public Property PushMargin As Integer = 500
+    Public Property SliderStyle As ARRAYSTYLE
+    Public Property TrackBarOnly As Boolean
+
+    Public Event ValueChanged As EventHandler
+
+    Private _value As Double
+    Private _title As String = ""
+    Private WithEvents lblTitle As New Label()
+    Private WithEvents txtValue As New NumberEdit()
+    Private WithEvents trkValue As New TrackBar()
+    Private _showing As Boolean
+
+    ''' <summary>Track bar positions per unit of the number.</summary>
+    Private Const Steps As Integer = 1000
+
+    Public Sub New()
+        lblTitle.AutoSize = True
+        lblTitle.Dock = DockStyle.Left
+        txtValue.Dock = DockStyle.Right
+        txtValue.Width = 70
+        txtValue.TextAlign = HorizontalAlignment.Right
+        trkValue.Dock = DockStyle.Fill
+        trkValue.Minimum = 0
+        trkValue.Maximum = Steps
+        trkValue.TickStyle = TickStyle.None
+        Me.Controls.Add(trkValue)
+        Me.Controls.Add(txtValue)
+        Me.Controls.Add(lblTitle)
+        ShowValue()
+    End Sub
+
+    Public Property Title As String
+        Get
+            Return _title
+        End Get
+        Set(ByVal value As String)
+            _title = value
+            lblTitle.Text = value
+        End Set
+    End Property
+
+    ''' <summary>The number, bounded by MinValue/MaxValue and rounded to DecimalDigits.</summary>
+    Public Property Measurement As Double
+        Get
+            Return _value
+        End Get
+        Set(ByVal value As Double)
+            SetValue(value, False)
+        End Set
+    End Property
+
+    Private Sub ShowValue()
+        _showing = True
+        Try
+            txtValue.ShowNumber(_value, DecimalDigits)
+            If MaxValue > MinValue Then
+                trkValue.Value = CInt(Math.Max(0, Math.Min(Steps, (_value - MinValue) / (MaxValue - MinValue) * Steps)))
+            End If
+        Finally
+            _showing = False
+        End Try
+    End Sub
+
+    Private Sub SetValue(ByVal v As Double, ByVal byUser As Boolean)
+        v = Bound(v, MinValue, MaxValue, DecimalDigits)
+        Dim changed As Boolean = (v <> _value)
+        _value = v
+        ShowValue()
+        If Not changed OrElse Updating > 0 Then Return
+        If byUser AndAlso DataIdent <> "" Then
+            WriteNumber(Me, UnitNo, DataIdent, _value)
+            RefreshAfterChange(RefreshWindow)
+        End If
+        RaiseEvent ValueChanged(Me, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Takes the caption from the form text and the number from the unit data.</summary>
+    Public Function UpdateTargetData() As Integer
+        Dim s As String = FormText(Me, TextIdent)
+        If s IsNot Nothing Then Title = s
+        Dim d As Double
+        If ReadNumber(Me, UnitNo, DataIdent, d) Then
+            If StopChangeEvent Then Updating += 1
+            Try
+                SetValue(d, False)
+            Finally
+                If StopChangeEvent Then Updating -= 1
+            End Try
+        End If
+        Return 0
+    End Function
+
+    Private Sub txtValue_Committed(ByVal v As Double) Handles txtValue.Committed
+        SetValue(v, True)
+    End Sub
+
+    Private Sub trkValue_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles trkValue.Scroll
+        If _showing Then Return
+        SetValue(MinValue + (MaxValue - MinValue) * trkValue.Value / Steps, True)
+    End Sub
+End Class

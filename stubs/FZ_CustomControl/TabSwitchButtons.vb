@@ -1,0 +1,65 @@
+' Stand-in for the controller SDK's control library (FZ_CustomControl): a row of buttons, one per page of the TabControl it switches.
+Partial Public Class TabSwitchButtons
+    Inherits UserControl
+
+    Public Property ButtonImageON As Image
+    Public Property ButtonImageOFF As Image
+    Public Property ButtonImageDisabled As Image
+
+    Private _tab As TabControl
+    Private _buttonWidth As Integer = 120
+
+    Public Property ButtonWidth As Integer
+        Get
+            Return _buttonWidth
+        End Get
+        Set(ByVal value As Integer)
+            _buttonWidth = value
+            MakeButtons()
+        End Set
+    End Property
+
+    ''' <summary>The tab control whose pages the buttons select.</summary>
+    Public Property TabControl As TabControl
+        Get
+            Return _tab
+        End Get
+        Set(ByVal value As TabControl)
+            If _tab IsNot Nothing Then RemoveHandler _tab.SelectedIndexChanged, AddressOf Tab_SelectedIndexChanged
+            _tab = value
+            If _tab IsNot Nothing Then AddHandler _tab.SelectedIndexChanged, AddressOf Tab_SelectedIndexChanged
+            MakeButtons()
+        End Set
+    End Property
+
+    ''' <summary>One button per tab page, captioned with the page text.</summary>
+    Private Sub MakeButtons()
+        Me.Controls.Clear()
+        If _tab Is Nothing Then Return
+        For i As Integer = 0 To _tab.TabPages.Count - 1
+            Dim b As New Button()
+            b.Text = _tab.TabPages(i).Text
+            b.Tag = i
+            b.Width = _buttonWidth
+            b.Height = Me.Height
+            b.Left = i * _buttonWidth
+            AddHandler b.Click, AddressOf Button_Click
+            Me.Controls.Add(b)
+        Next
+        ShowSelected()
+    End Sub
+
+    Private Sub ShowSelected()
+        For Each b As Control In Me.Controls
+            b.Font = New Font(Me.Font, If(_tab IsNot Nothing AndAlso CInt(b.Tag) = _tab.SelectedIndex, FontStyle.Bold, FontStyle.Regular))
+        Next
+    End Sub
+
+    Private Sub Button_Click(ByVal sender As Object, ByVal e As EventArgs)
+        If _tab IsNot Nothing Then _tab.SelectedIndex = CInt(CType(sender, Control).Tag)
+    End Sub
+
+    Private Sub Tab_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+        ShowSelected()
+    End Sub
+End Class

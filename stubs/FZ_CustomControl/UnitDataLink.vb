@@ -1,0 +1,118 @@
+' Stand-in for the controller SDK's control library (FZ_CustomControl): how a control finds and reaches its unit data.
+' A control's unit is its UnitNo, or, when that is -1, the unitNo field of the nearest ancestor form that has one
+' (the ProcItemForm it sits on). Unit data goes through FZ_FormBase; texts through the form's own GetText(ident).
+Friend Module UnitDataLink
+
+    ''' <summary>Above 0 while a control takes its value from the unit data with StopChangeEvent set: change events and
+    ''' write-backs of every control stay quiet meanwhile.</summary>
+    Friend Updating As Integer
+
+    ''' <summary>Redraws the control's image window after a change.</summary>
+    Friend Sub RefreshAfterChange(ByVal window As Control)
+        If window IsNot Nothing Then window.Invalidate()
+    End Sub
+
+    ''' <summary>The unit a control addresses: its own UnitNo, else the nearest ancestor's public unitNo field.</summary>
+    Friend Function ResolveUnitNo(ByVal ctrl As Control, ByVal unitNo As Integer) As Integer
+        If unitNo >= 0 Then Return unitNo
+        Dim c As Control = ctrl
+        While c IsNot Nothing
+            ' Only a form (the ProcItemForm, also when nested in another) holds the unit of its controls.
+            Dim f As Reflection.FieldInfo = c.GetType().GetField("unitNo", Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase)
+            If f IsNot Nothing AndAlso TypeOf c Is Form Then
+                Return CInt(f.GetValue(c))
+            End If
+            c = c.Parent
+        End While
+        Return -1
+    End Function
+
+    ''' <summary>True where the data type names a string item.</summary>
+    Friend Function IsStringType(ByVal dataType As DATATYPE) As Boolean
+        Dim n As String = [Enum].GetName(GetType(DATATYPE), dataType)
+        If n Is Nothing Then Return False
+        n = n.ToUpperInvariant()
+        Return n.Contains("STR") OrElse n.Contains("TEXT") OrElse n.Contains("ASCII") OrElse n.Contains("CHAR") OrElse n.EndsWith("NAME")
+    End Function
+
+    Friend Function ReadNumber(ByVal ctrl As Control, ByVal unitNo As Integer, ByVal ident As String, ByRef value As Double) As Boolean
+        If String.IsNullOrEmpty(ident) Then Return False
+        Dim u As Integer = ResolveUnitNo(ctrl, unitNo)
+        If u < 0 Then Return False
+        Dim d As Double
+        If FZ_FormBase.FZ_FormBase.GetUnitData(u, ident, d) <> 0 Then Return False
+        value = d
+        Return True
+    End Function
+
+    Friend Function ReadString(ByVal ctrl As Control, ByVal unitNo As Integer, ByVal ident As String, ByRef value As String) As Boolean
+        If String.IsNullOrEmpty(ident) Then Return False
+        Dim u As Integer = ResolveUnitNo(ctrl, unitNo)
+        If u < 0 Then Return False
+        Dim s As String = ""
+        If FZ_FormBase.FZ_FormBase.GetUnitData(u, ident, s) <> 0 Then Return False
+        value = s
+        Return True
+    End Function
+
+    Friend Function WriteNumber(ByVal ctrl As Control, ByVal unitNo As Integer, ByVal ident As String, ByVal value As Double) As Integer
+        If String.IsNullOrEmpty(ident) Then Return -1
+        Dim u As Integer = ResolveUnitNo(ctrl, unitNo)
+        If u < 0 Then Return -1
+        Return FZ_FormBase.FZ_FormBase.SetUnitData(u, ident, value)
+    End Function
+
+    Friend Function WriteString(ByVal ctrl As Control, ByVal unitNo As Integer, ByVal ident As String, ByVal value As String) As Integer
+        If String.IsNullOrEmpty(ident) Then Return -1
+        Dim u As Integer = ResolveUnitNo(ctrl, unitNo)
+        If u < 0 Then Return -1
+        Return FZ_FormBase.FZ_FormBase.SetUnitData(u, ident, value)
+    End Function
+
+    ''' <summary>The text the ancestor form's public GetText(ident) gives, or Nothing where none does.</summary>
+    Friend Function FormText(ByVal ctrl As Control, ByVal textIdent As String) As String
+        If String.IsNullOrEmpty(textIdent) Then Return Nothing
+        Dim c As Control = ctrl.Parent
+        While c IsNot Nothing
+            Dim m As Reflection.MethodInfo = c.GetType().GetMethod("GetText", Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance, Nothing, New Type() {GetType(String)}, Nothing)
+            If m IsNot Nothing AndAlso m.ReturnType Is GetType(String) Then
+                Try
+                    Dim s As String = CStr(m.Invoke(c, New Object() {textIdent}))
+                    If Not String.IsNullOrEmpty(s) Then Return s
+                Catch
+                End Try
+                Return Nothing
+            End If
+            c = c.Parent
+        End While
+        Return Nothing
+    End Function
+
+    ''' <summary>Sets the control's caption from its TextIdent where the form has that text.</summary>
+    Friend Sub ApplyTextIdent(ByVal ctrl As Control, ByVal textIdent As String)
+        Dim s As String = FormText(ctrl, textIdent)
+        If s IsNot Nothing Then ctrl.Text = s
+    End Sub
+
+    ''' <summary>Formats a number with the given decimal digits.</summary>
+    Friend Function FormatNumber(ByVal value As Double, ByVal digits As Integer) As String
+        If digits < 0 Then digits = 0
+        Return value.ToString("F" & digits.ToString(), Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>Bounds a value to min..max (where max is below min the bound is left out) and rounds it to the digits.</summary>
+    Friend Function Bound(ByVal value As Double, ByVal min As Double, ByVal max As Double, ByVal digits As Integer) As Double
+        If max >= min Then
+            If value < min Then value = min
+            If value > max Then value = max
+        End If
+        If digits >= 0 AndAlso digits <= 15 Then value = Math.Round(value, digits, MidpointRounding.AwayFromZero)
+        Return value
+    End Function
+
+    ''' <summary>Parses a number typed in a box; False where it is no number.</summary>
+    Friend Function TryParseNumber(ByVal text As String, ByRef value As Double) As Boolean
+        Return Double.TryParse(text, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, value) OrElse
+               Double.TryParse(text, value)
+    End Function
+End Module

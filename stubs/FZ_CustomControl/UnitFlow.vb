@@ -1,0 +1,169 @@
+' Stand-in for the controller SDK's control library (FZ_CustomControl): the flow (list) of the units of the scene, from the host data; the selected unit is SelectUnitNo.
+Partial Public Class UnitFlow
+    Inherits TreeView
+
+    ''' <summary>Ident of the unit data this control shows and edits ("" for none).</summary>
+    Public Property DataIdent As String = ""
+    Public Property DataType As DATATYPE
+    ''' <summary>Unit of the data; -1 for the unit of the form the control sits on.</summary>
+    Public Property UnitNo As Integer = -1
+    ''' <summary>Ident of the form text that becomes the caption ("" for none).</summary>
+    Public Property TextIdent As String = ""
+    ''' <summary>Image window redrawn after the user changes the value.</summary>
+    Public Property RefreshWindow As Control
+    ''' <summary>True: reading the unit data in UpdateTargetData raises no change event.</summary>
+    Public Property StopChangeEvent As Boolean = True
+    Public Property TransparentBackground As Boolean
+    Public Property Mode As UnitFlowMode
+    Public Property MultiSelect As Boolean
+    Public Property ItemDragEnabled As Boolean
+    Public Property CanDragDrop As Boolean
+    Public Property ItemContextMenuStrip As ContextMenuStrip
+
+    Public Event SelectedItemChange(ByVal item As UnitFlowItem)
+    Public Event ItemButtonClick(ByVal item As UnitFlowItem)
+    Public Event ItemDragDrop(ByVal fromNode As UnitFlowItem, ByVal toNode As UnitFlowItem)
+    Public Event ItemStartDragDrop(ByVal unitNo As Integer, ByVal effect As DragDropEffects)
+    Public Event ItemEndDragDrop(ByVal unitNo As Integer, ByVal effect As DragDropEffects)
+
+    Private ReadOnly _items As New List(Of UnitFlowItem)
+    Private _refresh As Boolean = True
+    Private _making As Boolean
+
+    Public Sub New()
+        Me.HideSelection = False
+        Me.FullRowSelect = True
+    End Sub
+
+    ''' <summary>False holds redrawing until it is set True again.</summary>
+    Public Property RefreshEnabled As Boolean
+        Get
+            Return _refresh
+        End Get
+        Set(ByVal value As Boolean)
+            If value = _refresh Then Return
+            _refresh = value
+            If value Then Me.EndUpdate() Else Me.BeginUpdate()
+        End Set
+    End Property
+
+    ''' <summary>Lists the units of the current scene again.</summary>
+    Public Sub MakeUnitFlow()
+        Dim keep As Integer = SelectUnitNo
+        _making = True
+        Try
+            Me.Nodes.Clear()
+            _items.Clear()
+            For u As Integer = 0 To FZ_FormBase.FZ_FormBase.GetUnitCount() - 1
+                Dim item As New UnitFlowItem(u, FZ_FormBase.FZ_FormBase.GetUnitItemIdent(u), FZ_FormBase.FZ_FormBase.GetUnitTitle(u))
+                _items.Add(item)
+                Me.Nodes.Add(item)
+            Next
+            UnitSelect(keep)
+        Finally
+            _making = False
+        End Try
+    End Sub
+
+    ''' <summary>Lists the units again; reset also selects the first.</summary>
+    Public Sub MakeUnitFlow(ByVal reset As Boolean)
+        MakeUnitFlow()
+        If reset Then UnitSelect(0)
+    End Sub
+
+    ''' <summary>Lists the units of the scene (the host's current scene).</summary>
+    Public Sub MakeUnitFlow(ByVal sceneNo As Integer)
+        MakeUnitFlow()
+    End Sub
+
+    Public ReadOnly Property UnitCount As Integer
+        Get
+            Return _items.Count
+        End Get
+    End Property
+
+    Public Function GetUnitFlowItem(ByVal unitNo As Integer) As UnitFlowItem
+        If unitNo < 0 OrElse unitNo >= _items.Count Then Return Nothing
+        Return _items(unitNo)
+    End Function
+
+    ''' <summary>The selected entry.</summary>
+    Public ReadOnly Property SelectItem As UnitFlowItem
+        Get
+            Return TryCast(Me.SelectedNode, UnitFlowItem)
+        End Get
+    End Property
+
+    ''' <summary>The selected entries.</summary>
+    Public ReadOnly Property SelectedItemArray As ArrayList
+        Get
+            Dim a As New ArrayList()
+            If SelectItem IsNot Nothing Then a.Add(SelectItem)
+            Return a
+        End Get
+    End Property
+
+    ''' <summary>Number of the selected unit (-1: none).</summary>
+    Public ReadOnly Property SelectUnitNo As Integer
+        Get
+            If SelectItem Is Nothing Then Return -1
+            Return SelectItem.UnitNo
+        End Get
+    End Property
+
+    Public Sub UnitSelect(ByVal unitNo As Integer)
+        Me.SelectedNode = GetUnitFlowItem(unitNo)
+    End Sub
+
+    Public Sub SelectUnit(ByVal unitNo As Integer)
+        UnitSelect(unitNo)
+    End Sub
+
+    Public Overloads Sub EnsureVisible(ByVal unitNo As Integer)
+        Dim item As UnitFlowItem = GetUnitFlowItem(unitNo)
+        If item IsNot Nothing Then item.EnsureVisible()
+    End Sub
+
+    ''' <summary>Number of the unit under a point of the control (-1: none).</summary>
+    Public Function MousePositionToUnitNo(ByVal pt As Point) As Integer
+        Dim item As UnitFlowItem = TryCast(Me.GetNodeAt(pt), UnitFlowItem)
+        If item Is Nothing Then Return -1
+        Return item.UnitNo
+    End Function
+
+    Public Sub SetSubText(ByVal unitNo As Integer, ByVal text As String)
+        Dim item As UnitFlowItem = GetUnitFlowItem(unitNo)
+        If item IsNot Nothing Then item.SubText = text
+    End Sub
+
+    Public Sub SetSubTextColor(ByVal unitNo As Integer, ByVal color As Color)
+        Dim item As UnitFlowItem = GetUnitFlowItem(unitNo)
+        If item IsNot Nothing Then item.SubtextColor = color
+    End Sub
+
+    Public Sub SetUnitJudge(ByVal unitNo As Integer, ByVal judge As Integer)
+        Dim item As UnitFlowItem = GetUnitFlowItem(unitNo)
+        If item IsNot Nothing Then item.Judge = judge
+    End Sub
+
+    ''' <summary>A picture of the flow as shown.</summary>
+    Public Function CreateCaptureImage() As Bitmap
+        Dim bmp As New Bitmap(Math.Max(1, Me.Width), Math.Max(1, Me.Height))
+        Me.DrawToBitmap(bmp, New Rectangle(0, 0, bmp.Width, bmp.Height))
+        Return bmp
+    End Function
+
+    Protected Overrides Sub OnAfterSelect(ByVal e As TreeViewEventArgs)
+        MyBase.OnAfterSelect(e)
+        If Not _making Then RaiseEvent SelectedItemChange(TryCast(e.Node, UnitFlowItem))
+    End Sub
+
+    Protected Overrides Sub OnNodeMouseDoubleClick(ByVal e As TreeNodeMouseClickEventArgs)
+        MyBase.OnNodeMouseDoubleClick(e)
+        RaiseEvent ItemButtonClick(TryCast(e.Node, UnitFlowItem))
+    End Sub
+
+    Public Function UpdateTargetData() As Integer
+        Return 0
+    End Function
+End Class

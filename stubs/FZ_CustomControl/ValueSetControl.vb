@@ -1,0 +1,99 @@
+' Stand-in for the controller SDK's control library (FZ_CustomControl): a number box with down/up buttons; MinValue/MaxValue/DecimalDigits bound the number; with a DataIdent it reads that unit data in UpdateTargetData and writes it when the user changes the number.
+Partial Public Class ValueSetControl
+    Inherits UserControl
+
+    ''' <summary>Ident of the unit data this control shows and edits ("" for none).</summary>
+    Public Property DataIdent As String = ""
+    Public Property DataType As DATATYPE
+    ''' <summary>Unit of the data; -1 for the unit of the form the control sits on.</summary>
+    Public Property UnitNo As Integer = -1
+    ''' <summary>Ident of the form text that becomes the caption ("" for none).</summary>
+    Public Property TextIdent As String = ""
+    ''' <summary>Image window redrawn after the user changes the value.</summary>
+    Public Property RefreshWindow As Control
+    ''' <summary>True: reading the unit data in UpdateTargetData raises no change event.</summary>
+    Public Property StopChangeEvent As Boolean = True
+    Public Property TransparentBackground As Boolean
+    Public Property ZeroPaddingIgnored As Boolean
+    Public Property AdjustMode As ARRAYSTYLE
+    ''' <summary>Step of one press of a button.</summary>
+    Public Property PushChange As Double = 1
+    ''' <summary>Repeat interval (ms) while a button is held.</summary>
+    Public Property Interval As Integer = 100
+    ''' <summary>Delay (ms) before a held button repeats.</summary>
+    Public Property PushMargin As Integer = 500
+    Public Property MinValue As Double = 0
+    Public Property MaxValue As Double = 100
+    Public Property DecimalDigits As Integer = 0
+
+    Public Event ValueChanged As EventHandler
+
+    Private _value As Double
+    Private WithEvents txtValue As New NumberEdit()
+    Private WithEvents btnDown As New Button()
+    Private WithEvents btnUp As New Button()
+
+    Public Sub New()
+        btnDown.Text = "<"
+        btnUp.Text = ">"
+        btnDown.Dock = DockStyle.Left
+        btnUp.Dock = DockStyle.Right
+        btnDown.Width = 24
+        btnUp.Width = 24
+        txtValue.Dock = DockStyle.Fill
+        txtValue.TextAlign = HorizontalAlignment.Right
+        Me.Controls.Add(txtValue)
+        Me.Controls.Add(btnDown)
+        Me.Controls.Add(btnUp)
+        txtValue.ShowNumber(_value, DecimalDigits)
+    End Sub
+
+    ''' <summary>The number, bounded by MinValue/MaxValue and rounded to DecimalDigits.</summary>
+    Public Property Value As Double
+        Get
+            Return _value
+        End Get
+        Set(ByVal value As Double)
+            SetValue(value, False)
+        End Set
+    End Property
+
+    Private Sub SetValue(ByVal v As Double, ByVal byUser As Boolean)
+        v = Bound(v, MinValue, MaxValue, DecimalDigits)
+        Dim changed As Boolean = (v <> _value)
+        _value = v
+        txtValue.ShowNumber(_value, DecimalDigits)
+        If Not changed OrElse Updating > 0 Then Return
+        If byUser AndAlso DataIdent <> "" Then
+            WriteNumber(Me, UnitNo, DataIdent, _value)
+            RefreshAfterChange(RefreshWindow)
+        End If
+        RaiseEvent ValueChanged(Me, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Takes the number from the unit data named by DataIdent.</summary>
+    Public Function UpdateTargetData() As Integer
+        Dim d As Double
+        If ReadNumber(Me, UnitNo, DataIdent, d) Then
+            If StopChangeEvent Then Updating += 1
+            Try
+                SetValue(d, False)
+            Finally
+                If StopChangeEvent Then Updating -= 1
+            End Try
+        End If
+        Return 0
+    End Function
+
+    Private Sub txtValue_Committed(ByVal v As Double) Handles txtValue.Committed
+        SetValue(v, True)
+    End Sub
+
+    Private Sub btnDown_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDown.Click
+        SetValue(_value - PushChange, True)
+    End Sub
+
+    Private Sub btnUp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUp.Click
+        SetValue(_value + PushChange, True)
+    End Sub
+End Class

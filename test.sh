@@ -1,0 +1,8 @@
+#!/usr/bin/env bash
+# Builds every project of the solution into bin/ and runs the tests under Xvfb with Mono.
+set -euo pipefail
+cd "$(dirname "$0")"
+dotnet build FrontEnd.sln -nologo -v q -clp:ErrorsOnly
+export MONO_IOMAP=all
+export FZ_HOST_DATA="${FZ_HOST_DATA:-$(mktemp -d)}"
+xvfb-run -a mono bin/xunit/xunit.console.exe bin/Tests.dll -parallel none -noshadow

@@ -1,0 +1,39 @@
+Imports System.IO
+
+''' <summary>
+''' Prepares and reads the controller stand-in's data folder (layout: stubs/host/host.c) for a test.
+''' </summary>
+Public Module HostData
+    ''' <summary>A new empty data folder, made the host's (FZ_HOST_DATA) for this process.</summary>
+    Public Function Fresh() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "fzhost-test-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Environment.SetEnvironmentVariable("FZ_HOST_DATA", dir)
+        Return dir
+    End Function
+
+    ''' <summary>Writes unit unitNo of the current scene (0): its item ident, title and unit data ("ident=value").</summary>
+    Public Sub Unit(ByVal unitNo As Integer, ByVal itemIdent As String, ByVal title As String, ByVal ParamArray data() As String)
+        Dim dir As String = Path.Combine(Folder(), "scenes", "0")
+        Directory.CreateDirectory(dir)
+        Dim lines As New List(Of String) From {"itemIdent=" & itemIdent, "title=" & title}
+        For Each d As String In data
+            lines.Add("d:" & d)
+        Next
+        File.WriteAllLines(Path.Combine(dir, "unit" & unitNo & ".txt"), lines)
+    End Sub
+
+    ''' <summary>The value of key in a file of the data folder, or Nothing.</summary>
+    Public Function Value(ByVal relativePath As String, ByVal key As String) As String
+        Dim file As String = Path.Combine(Folder(), relativePath)
+        If Not IO.File.Exists(file) Then Return Nothing
+        For Each line As String In IO.File.ReadAllLines(file)
+            If line.StartsWith(key & "=") Then Return line.Substring(key.Length + 1)
+        Next
+        Return Nothing
+    End Function
+
+    Public Function Folder() As String
+        Return Environment.GetEnvironmentVariable("FZ_HOST_DATA")
+    End Function
+End Module
