@@ -32,11 +32,14 @@ Public Class T065_FZPanDAForm
     End Sub
 
     <Fact>
-    Public Sub SceneTitlesByModeLandAtTheirSceneNumbers()
+    Public Sub SceneTitlesOfAModeLandAtTheirSceneNumbers()
         ThreeScenes()
+        HostData.Unit(0, "Scene", "Scene switch")
+        File.WriteAllLines(Path.Combine(HostData.Folder(), "scenes", "2", "unit0.txt"), {"itemIdent=Scene"})
         Dim titles() As String = Nothing
-        Assert.Equal(0, FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(0, titles))
-        Assert.Equal(New String() {"0.Alpha", "1.Beta", "2.Gamma"}, titles)
+        ' Mode 1: the scenes that hold units.
+        Assert.Equal(0, FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(1, titles))
+        Assert.Equal(New String() {"0.Alpha", "", "2.Gamma"}, titles)
     End Sub
 
     <Fact>

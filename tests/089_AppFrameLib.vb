@@ -36,7 +36,7 @@ Public Class T089_AppFrameLib
         Assert.True(loaded.GetValue("Window.Size", "width", GetType(Integer), width))
         Assert.True(loaded.GetValue("Window", "title", GetType(String), title))
         Assert.True(loaded.GetValue("Window", "visible", GetType(Boolean), visible))
-        Assert.False(loaded.GetValue("Window", "height", GetType(Integer), missing))
+        Assert.False(loaded.GetValue("Window.Position", "x", GetType(Integer), missing))
         Assert.Equal(New Object() {640, "Main", True}, New Object() {width, title, visible})
         Assert.Equal(New String() {"Size"}, loaded.GetChildName("Window"))
         System.IO.File.Delete(file)

@@ -91,6 +91,7 @@ Partial Class NormalForm
         Me.btnOK.Size = New System.Drawing.Size(80, 40)
         Me.btnOK.TabIndex = 4
         Me.btnOK.Text = "OK"
+        Me.btnOK.TextIdent = "OK"
         '
         'btnCancel
         '
@@ -99,6 +100,7 @@ Partial Class NormalForm
         Me.btnCancel.Size = New System.Drawing.Size(80, 40)
         Me.btnCancel.TabIndex = 5
         Me.btnCancel.Text = "キャンセル"
+        Me.btnCancel.TextIdent = "Cancel"
         '
         'NormalForm
         '

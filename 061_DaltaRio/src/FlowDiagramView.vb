@@ -324,7 +324,7 @@ Public Class FlowDiagramView
         End If
 
         ' With Ctrl held, the index passed on is one past the drop target.
-        If Control.ModifierKeys And Keys.Control Then
+        If System.Windows.Forms.Control.ModifierKeys And Keys.Control Then
             toUnitNo = toUnitNo + 1
         End If
 
@@ -350,7 +350,7 @@ Public Class FlowDiagramView
             Exit Sub
         End If
 
-        If Control.ModifierKeys And Keys.Control Then
+        If System.Windows.Forms.Control.ModifierKeys And Keys.Control Then
             unitNo = unitNo + 1
         End If
 

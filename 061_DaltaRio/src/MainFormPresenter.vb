@@ -4301,7 +4301,7 @@ Partial Public Class MainFormPresenter
     ''' <param name="unitNo"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Public Sub UnitFlowDragEffectStart(ByVal parent As Control, ByVal unitNo As Integer, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Public Sub UnitFlowDragEffectStart(ByVal parent As System.Windows.Forms.Control, ByVal unitNo As Integer, ByVal e As System.Windows.Forms.MouseEventArgs)
         If IsUnitEditing Then Exit Sub
         ' Only one drag runs at a time.
         If m_unitFlowDrag Then Exit Sub

@@ -409,7 +409,7 @@ Partial Public Class MainFormView
 			If m.Msg = PopupPanelCloseFilter.WM_LBUTTONDOWN Then
 				' Windows that do not belong to a Windows Forms control give Nothing and are
 				' ignored.
-				Dim win As Control = Control.FromHandle(m.HWnd)
+				Dim win As System.Windows.Forms.Control = System.Windows.Forms.Control.FromHandle(m.HWnd)
 				If win Is Nothing Then
 					Return False
 				End If

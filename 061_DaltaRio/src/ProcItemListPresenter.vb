@@ -193,8 +193,8 @@ Public Class ProcItemListPresenter
 	Private Function CreateIconImageList() As ImageList
 		Dim retImages As New ImageList
 		retImages.ImageSize = New Size(24, 24)
-		Dim folder As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath, "ICON\OK")
-		Dim dummy As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath, "ICON\dummy.bmp")
+		Dim folder As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath, "Icon\OK")
+		Dim dummy As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath, "Icon\dummy.bmp")
 		For index As Integer = 0 To m_procItemIdentManager.Count - 1
 			Dim item As ProcItemIdent = m_procItemIdentManager.GetItem(index)
 			Dim itemBitmap As String = Path.Combine(folder, item.ItemImage)
@@ -226,7 +226,7 @@ Public Class ProcItemListPresenter
 		End Set
 	End Property
 
-	Public Sub ProcItemDragStart(ByVal parent As Control, ByVal offset As Point)
+	Public Sub ProcItemDragStart(ByVal parent As System.Windows.Forms.Control, ByVal offset As Point)
 		' No drag starts while a unit is being edited.
 		If m_parent.IsUnitEditing Then
 			Exit Sub
@@ -325,7 +325,7 @@ Public Class ProcItemListPresenter
 		End Set
 	End Property
 
-	Public Sub SceneUnitDragStart(ByVal parent As Control, ByVal offset As Point)
+	Public Sub SceneUnitDragStart(ByVal parent As System.Windows.Forms.Control, ByVal offset As Point)
 		If m_parent.IsUnitEditing Then
 			Exit Sub
 		End If

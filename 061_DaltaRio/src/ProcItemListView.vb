@@ -139,7 +139,17 @@ Public Class ProcItemListView
     End Sub
 
     Public Sub OnUpdate_ProcItemList()
-
+        ' Selects the node of the presenter's item; with no item the tree keeps its selection.
+        Dim item As ProcItemIdent = Presenter.SelectedItem
+        If item Is Nothing Then Exit Sub
+        For Each kindNode As TreeNode In Me.treeItemList.Nodes
+            For Each node As TreeNode In kindNode.Nodes
+                If node.Tag Is item Then
+                    Me.treeItemList.SelectedNode = node
+                    Exit Sub
+                End If
+            Next
+        Next
     End Sub
 
     Private Sub treeItemList_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles treeItemList.AfterSelect

@@ -1,12 +1,10 @@
-Imports AppFrameLib
-
 ''' <summary>
 ''' Test measurement pane of the main window: measures on a new image or steps through the
 ''' logging images, hands each result to the main presenter and keeps the controller's image
 ''' window on the pane.
 ''' </summary>
 Public Class TestMeasurePresenter
-    Inherits PanDAPresenter
+    Inherits AppFrameLib.PanDAPresenter
 
     <Flags()> _
     Public Enum UPDATE_TYPE

@@ -1,11 +1,9 @@
-Imports AppFrameLib
-
 ''' <summary>
 ''' Test measurement pane: measure, previous and next image and through mode on a tool bar, the
 ''' controller's image window below it and the last result at the bottom.
 ''' </summary>
 Public Class TestMeasureView
-    Inherits PanDAView
+    Inherits AppFrameLib.PanDAView
 
     Private WithEvents toolMeasure As New ToolStripEx
     Private WithEvents btnMeasure As New ToolStripButton

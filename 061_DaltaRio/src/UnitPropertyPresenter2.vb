@@ -52,7 +52,7 @@ Public Class UnitPropertyPresenter2
         CreateForm()
         If View IsNot Nothing Then
             DirectCast(View, Form).Show(owner)
-            DirectCast(View, Control).BringToFront()
+            DirectCast(View, System.Windows.Forms.Control).BringToFront()
         End If
     End Sub
 
@@ -61,8 +61,8 @@ Public Class UnitPropertyPresenter2
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub BringToFront()
-        If View IsNot Nothing AndAlso DirectCast(View, Control).Visible Then
-            DirectCast(View, Control).BringToFront()
+        If View IsNot Nothing AndAlso DirectCast(View, System.Windows.Forms.Control).Visible Then
+            DirectCast(View, System.Windows.Forms.Control).BringToFront()
         End If
     End Sub
 
@@ -109,7 +109,7 @@ Public Class UnitPropertyPresenter2
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub HideForm()
-        If View IsNot Nothing AndAlso DirectCast(View, Control).IsHandleCreated Then
+        If View IsNot Nothing AndAlso DirectCast(View, System.Windows.Forms.Control).IsHandleCreated Then
             ' The view is kept in a local so it can still be disposed after SetView(Nothing);
             ' exceptions from Dispose are ignored.
             Dim old As ProcItemView = View
@@ -131,7 +131,7 @@ Public Class UnitPropertyPresenter2
         ' Only the page-rebuild notification (&H1000, sent by InitializeSettingForm) gets
         ' through while the view is missing, has no handle or is hidden; every other update
         ' type is dropped until the form is visible.
-        If View Is Nothing OrElse Not DirectCast(View, Control).IsHandleCreated OrElse Not DirectCast(View, Control).Visible Then
+        If View Is Nothing OrElse Not DirectCast(View, System.Windows.Forms.Control).IsHandleCreated OrElse Not DirectCast(View, System.Windows.Forms.Control).Visible Then
             If type <> &H1000 Then Exit Sub
         End If
 

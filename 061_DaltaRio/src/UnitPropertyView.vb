@@ -1,12 +1,10 @@
-Imports AppFrameLib
-
 ''' <summary>
 ''' Parameter form of a unit whose setting screen is its own program: the unit's input and output
 ''' parameters with their values and assigned variables. A double click assigns a variable (or,
 ''' for an input with a setting dialog, sets the value); OK and Cancel end the unit's editing.
 ''' </summary>
 Public Class UnitPropertyView
-    Inherits PanDAView
+    Inherits AppFrameLib.PanDAView
 
     Private WithEvents dgvInput As New DataGridView
     Private WithEvents dgvOutput As New DataGridView

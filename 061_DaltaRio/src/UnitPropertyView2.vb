@@ -1,12 +1,10 @@
-Imports AppFrameLib
-
 ''' <summary>
 ''' Setting form built from a unit's UI description: one tab per setting page of the presenter,
 ''' with OK and Cancel. Update &amp;H1000 rebuilds the pages; &amp;H400000 refreshes the selected
 ''' tab, the title and the buttons.
 ''' </summary>
 Public Class UnitPropertyView2
-    Inherits ProcItemView
+    Inherits AppFrameLib.ProcItemView
 
     Private Const UPDATE_PAGES As Integer = &H1000
     Private Const UPDATE_FRAME As Integer = &H400000

@@ -34,7 +34,7 @@ Public Class StringSetForm
         Me.btnCancel.SetBounds(312, 124, 80, 36)
         Me.btnCancel.Text = MessageManager.GetText(MSGFILE, "MenuCancel")
         Me.btnCancel.DialogResult = Windows.Forms.DialogResult.Cancel
-        Me.Controls.AddRange(New Control() {Me.lblLabel, Me.txtString, Me.lblDescription, Me.btnOk, Me.btnCancel})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblLabel, Me.txtString, Me.lblDescription, Me.btnOk, Me.btnCancel})
         Me.AcceptButton = Me.btnOk
         Me.CancelButton = Me.btnCancel
         Me.m_textString = text

@@ -1,4 +1,4 @@
-' Stand-in for the controller SDK's control library (FZ_CustomControl): a combo box; with a DataIdent it selects the item that unit data numbers (or, for a string type, shows its text) and writes it when the user picks an item.
+' Stand-in for the controller SDK's control library (FZ_CustomControl): a combo box; with a DataIdent it selects the item that unit data numbers (or shows it where it is a text) and writes it when the user picks an item.
 Partial Public Class ComboBoxEx
     Inherits ComboBox
 
@@ -15,17 +15,21 @@ Partial Public Class ComboBoxEx
     Public Property StopChangeEvent As Boolean = True
     Public Property TransparentBackground As Boolean
 
-    ''' <summary>Selects the item from the unit data named by DataIdent.</summary>
+    ''' <summary>True where the unit data read was a text, not an item number: the text is written back.</summary>
+    Private _textData As Boolean
+
+    ''' <summary>Selects the item the unit data named by DataIdent numbers, or shows its text where it is no number.</summary>
     Public Function UpdateTargetData() As Integer
-        If DataIdent = "" Then Return 0
+        Dim s As String = Nothing
+        If Not ReadString(Me, UnitNo, DataIdent, s) Then Return 0
         If StopChangeEvent Then Updating += 1
         Try
-            If IsStringType(DataType) Then
-                Dim s As String = Nothing
-                If ReadString(Me, UnitNo, DataIdent, s) Then Me.Text = s
-            Else
-                Dim d As Double
-                If ReadNumber(Me, UnitNo, DataIdent, d) AndAlso d >= -1 AndAlso d < Me.Items.Count Then Me.SelectedIndex = CInt(d)
+            Dim d As Double
+            _textData = Not TryParseNumber(s, d)
+            If _textData Then
+                Me.Text = s
+            ElseIf d >= -1 AndAlso d < Me.Items.Count Then
+                Me.SelectedIndex = CInt(d)
             End If
         Finally
             If StopChangeEvent Then Updating -= 1
@@ -36,7 +40,7 @@ Partial Public Class ComboBoxEx
     Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
         If Updating > 0 Then Return
         If DataIdent <> "" AndAlso (Me.Focused OrElse Me.DroppedDown) Then
-            If IsStringType(DataType) Then
+            If _textData Then
                 WriteString(Me, UnitNo, DataIdent, Me.Text)
             Else
                 WriteNumber(Me, UnitNo, DataIdent, Me.SelectedIndex)

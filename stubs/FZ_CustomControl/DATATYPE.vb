@@ -1,6 +1,6 @@
 ' Stand-in for the controller SDK's control library (FZ_CustomControl): enum DATATYPE, with every member spelling the parts use.
-' The kind of unit data a control's DataIdent names. Every spelling the parts use is a member; a name that
-' holds STR, TEXT, ASCII, CHAR or NAME (see IsStringType) is read and written as a string, any other as a number.
+' The kind of unit data a control's DataIdent names. The controls hold it; what a control shows (a number, an item, a
+' text) decides how it reads and writes its data.
 Public Enum DATATYPE
     ACCUMULATION = 0
     ALPHANUMERIC = 1

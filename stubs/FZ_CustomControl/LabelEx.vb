@@ -20,17 +20,8 @@ Partial Public Class LabelEx
     ''' <summary>Takes the caption from the form text and the unit data named by DataIdent.</summary>
     Public Function UpdateTargetData() As Integer
         ApplyTextIdent(Me, TextIdent)
-        If DataIdent <> "" Then
-            Dim s As String = Nothing
-            Dim d As Double
-            If IsStringType(DataType) Then
-                If ReadString(Me, UnitNo, DataIdent, s) Then Me.Text = s
-            ElseIf ReadNumber(Me, UnitNo, DataIdent, d) Then
-                Me.Text = d.ToString(Globalization.CultureInfo.InvariantCulture)
-            ElseIf ReadString(Me, UnitNo, DataIdent, s) Then
-                Me.Text = s
-            End If
-        End If
+        Dim s As String = Nothing
+        If ReadString(Me, UnitNo, DataIdent, s) Then Me.Text = s
         Return 0
     End Function
 

@@ -25,9 +25,17 @@ Partial Public Class TabSwitchButtons
             Return _tab
         End Get
         Set(ByVal value As TabControl)
-            If _tab IsNot Nothing Then RemoveHandler _tab.SelectedIndexChanged, AddressOf Tab_SelectedIndexChanged
+            If _tab IsNot Nothing Then
+                RemoveHandler _tab.SelectedIndexChanged, AddressOf Tab_SelectedIndexChanged
+                RemoveHandler _tab.ControlAdded, AddressOf Tab_PagesChanged
+                RemoveHandler _tab.ControlRemoved, AddressOf Tab_PagesChanged
+            End If
             _tab = value
-            If _tab IsNot Nothing Then AddHandler _tab.SelectedIndexChanged, AddressOf Tab_SelectedIndexChanged
+            If _tab IsNot Nothing Then
+                AddHandler _tab.SelectedIndexChanged, AddressOf Tab_SelectedIndexChanged
+                AddHandler _tab.ControlAdded, AddressOf Tab_PagesChanged
+                AddHandler _tab.ControlRemoved, AddressOf Tab_PagesChanged
+            End If
             MakeButtons()
         End Set
     End Property
@@ -57,6 +65,16 @@ Partial Public Class TabSwitchButtons
 
     Private Sub Button_Click(ByVal sender As Object, ByVal e As EventArgs)
         If _tab IsNot Nothing Then _tab.SelectedIndex = CInt(CType(sender, Control).Tag)
+    End Sub
+
+    Private Sub Tab_PagesChanged(ByVal sender As Object, ByVal e As ControlEventArgs)
+        MakeButtons()
+    End Sub
+
+    ''' <summary>Takes the page texts as they stand when shown.</summary>
+    Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+        MyBase.OnHandleCreated(e)
+        MakeButtons()
     End Sub
 
     Private Sub Tab_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)

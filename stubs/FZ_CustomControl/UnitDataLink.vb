@@ -27,14 +27,6 @@ Friend Module UnitDataLink
         Return -1
     End Function
 
-    ''' <summary>True where the data type names a string item.</summary>
-    Friend Function IsStringType(ByVal dataType As DATATYPE) As Boolean
-        Dim n As String = [Enum].GetName(GetType(DATATYPE), dataType)
-        If n Is Nothing Then Return False
-        n = n.ToUpperInvariant()
-        Return n.Contains("STR") OrElse n.Contains("TEXT") OrElse n.Contains("ASCII") OrElse n.Contains("CHAR") OrElse n.EndsWith("NAME")
-    End Function
-
     Friend Function ReadNumber(ByVal ctrl As Control, ByVal unitNo As Integer, ByVal ident As String, ByRef value As Double) As Boolean
         If String.IsNullOrEmpty(ident) Then Return False
         Dim u As Integer = ResolveUnitNo(ctrl, unitNo)

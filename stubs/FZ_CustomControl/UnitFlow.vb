@@ -162,8 +162,4 @@ Partial Public Class UnitFlow
         MyBase.OnNodeMouseDoubleClick(e)
         RaiseEvent ItemButtonClick(TryCast(e.Node, UnitFlowItem))
     End Sub
-
-    Public Function UpdateTargetData() As Integer
-        Return 0
-    End Function
 End Class

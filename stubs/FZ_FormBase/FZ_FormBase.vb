@@ -773,16 +773,16 @@ Public Class FZ_FormBase
         Return Host_GetItemIdent(itemNo, itemIdent)
     End Function
     ''' <summary>
-    ''' The items of one group: icons gets each item's icon file (Icon\OK\&lt;ident&gt;.png in the
-    ''' program folder) and texts its item ident, in the same order.
+    ''' The processing items of a group (-1: of all groups): numbers gets each item's number and
+    ''' idents its item ident, in the same order.
     ''' </summary>
-    Public Shared Function GetItemList(ByVal groupNo As Integer, ByVal icons As ArrayList, ByVal texts As ArrayList) As Integer
+    Public Shared Function GetItemList(ByVal groupNo As Integer, ByVal numbers As ArrayList, ByVal idents As ArrayList) As Integer
         For i As Integer = 0 To Host_GetItemCount() - 1
-            If Host_GetItemGroup(i) <> groupNo Then Continue For
+            If groupNo >= 0 AndAlso Host_GetItemGroup(i) <> groupNo Then Continue For
             Dim ident As New StringBuilder(256)
             Host_GetItemIdent(i, ident)
-            icons.Add(Path.Combine(Path.Combine(GetCoreRAPath(), "Icon" & Path.DirectorySeparatorChar & "OK"), ident.ToString() & ".png"))
-            texts.Add(ident.ToString())
+            numbers.Add(i)
+            idents.Add(ident.ToString())
         Next
         Return 0
     End Function

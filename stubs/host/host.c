@@ -15,25 +15,35 @@
  * are written as \\, \r and \n; a '=' inside a key is written as \=):
  *   state.txt            sceneNo, sceneGroupNo, sceneCount (default 128), sceneGroupCount
  *                        (default 32), setupUnitStatus, setupUnitNo (unit in BeginSetupUnit,
- *                        -1 when none), setupExitMode (last EndSetupUnit exit mode: 1 OK,
- *                        0 cancel), measureOut, displayUnitNo, operatingMode, loginUser,
+ *                        -1 when none), setupExitMode (last EndSetupUnit exit mode: 1 OK, else
+ *                        cancel), measureOut, measureStopped, displayUnitNo, loginUser,
  *                        loginLevel, lastOptionEvent ("eventNo,parameter"), imageWindow<N>,
- *                        textWindow, measureStopped, port:<ident>/<no> (parallel I/O)
- *   system.txt           system data, key "<section>/<ident>"
+ *                        textWindow, lcdBacklight, applicationVersion<kind>,
+ *                        port:<ident>/<no> (parallel I/O)
+ *   system.txt           system data, key "<section>/<ident>". FZ_FormBase also reads its
+ *                        system information here (numbers; 0 when unset):
+ *                        SystemInfo/<SystemInfoKind name>, SystemInfo/OperatingMode,
+ *                        CameraInfo/<cameraNo>.SIZE, CameraInfo/<cameraNo>.Type (text),
+ *                        ImageLogInfo/LoggingCount, ImageInfo/sizeX, ImageInfo/sizeY (camera
+ *                        image size, 640 x 480 when unset), ImageInfo/format (0 mono, 1 color)
  *   global.txt           global data, key "<ident>"
  *   scenes/<S>/scene.txt scene data of scene S, key "<ident>"; the scene's title, maker and
  *                        description are the idents sceneTitle, sceneMaker, sceneDescription
  *   scenes/<S>/unit<N>.txt  unit N of scene S (units are numbered 0.. without gaps):
  *                        itemIdent=<processing item ident>
  *                        title=<unit title>          (also unit data "unitTitle")
- *                        d:<dataIdent>=<value>       unit data by ident (uiIdent is one)
+ *                        d:<dataIdent>=<value>       unit data by ident (uiIdent is one;
+ *                                                    judge: 1 OK, -1 NG, 0 none, GetUnitJudge)
  *                        n:<dataNo>=<value>          unit data by number
  *                        f<figureNo>=<type>,<v0>,<v1>,...   figure (Integer array)
  *                        i:<kind>=<value>            unit information by FZ_FormBase.UnitInfoKind
  *                                                    number: i:0 is the disable flag (DisableUnit),
  *                                                    i:8 the last unit of its folder / block
  *   scenegroups/<G>.txt  scene group G: title=, and scene group data "<ident>=value"
- *   text/<ident>.txt     text data of a program / item: "<textIdent>=<text>"
+ *   setup/unit<N>.txt    copy of a unit taken by BeginSetupUnit2; EndSetupUnit2 puts it back
+ *                        unless the exit mode is 1 (OK)
+ *   text/<ident>.txt     text data of a program / item: "<textIdent>=<text>" (text/Language.txt
+ *                        serves GetLanguageString)
  *   accounts.txt         user accounts and access control:
  *                        user:<name>=<level>,<password>   (level 0 Administrator, 1 Supervisor,
  *                                                          2 Operator)
@@ -59,6 +69,11 @@
  * entries that only it calls through DllImport with CharSet.Unicode. A StringBuilder without a
  * size argument is filled with at most 1023 characters (the callers allocate 1024), or 255
  * where the caller allocates 256.
+ *
+ * Library names: Mono looks for lib<name>.so (".dll" dropped) in the folder of the assembly that
+ * declares the call, so bin/ holds one copy per name. kernel32.dll is the exception: Mono's own
+ * config maps it to the running process; stubs/host/dllmap.targets writes "<assembly>.config"
+ * files that point it at bin/libkernel32.so.
  */
 #define _GNU_SOURCE
 #include <stdio.h>
@@ -236,9 +251,11 @@ static void unlock(void)
     pthread_mutex_unlock(&g_mutex);
 }
 
-/* Windows-style path from a caller to a local one: backslashes become slashes. */
+/* Windows-style path from a caller to a local one, as MONO_IOMAP=all treats it in the programs:
+ * a drive letter is dropped and backslashes become slashes. */
 static char *local_path(const char *p)
 {
+    if (p && isalpha((unsigned char)p[0]) && p[1] == ':') p += 2;
     char *s = xstrdup(p);
     for (char *q = s; *q; q++) if (*q == '\\') *q = '/';
     return s;
@@ -515,7 +532,6 @@ static int unit_set(int scene, int unit, const char *key, const char *value)
 /* ---------------------------------------------------------------- unit data (FZ-VBSupport) */
 
 EXPORT int GetUnitCount(void) { return unit_count_in(-1); }
-EXPORT int GetUnitCount2(int sceneNo) { return unit_count_in(sceneNo); }
 
 EXPORT int GetUnitDataS(int unitNo, const wch *dataIdent, wch *data, int size)
 {
@@ -1214,8 +1230,19 @@ static wch *pack_titles(int first, int total, int *count, int group)
     for (int i = first; i < total; i++, n++) {
         wch t[BUFCAP + 1];
         char p[PATHMAX];
-        if (group) get_file_str(group_file(p, i), "title", t, BUFCAP + 1);
-        else get_file_str(scene_file(p, i), "sceneTitle", t, BUFCAP + 1);
+        if (group == 1) get_file_str(group_file(p, i), "title", t, BUFCAP + 1);
+        else {
+            /* A scene reads "<sceneNo>.<title>"; a scene left out by the mode (2: only scenes with
+             * units, 3: only scenes without) is an empty entry. */
+            int units = unit_exists(i, 0);
+            char no[16];
+            t[0] = 0;
+            snprintf(no, sizeof no, "%d.", i);
+            if (group == 0 || (group == 2 && units) || (group == 3 && !units)) {
+                int k = u2w(no, t, BUFCAP);
+                get_file_str(scene_file(p, i), "sceneTitle", t + k, BUFCAP + 1 - k);
+            }
+        }
         size_t len = 0;
         while (t[len]) len++;
         if (used + len + 1 > cap) { cap = (used + len + 1) * 2 + 256; buf = realloc(buf, cap * sizeof(wch)); }
@@ -1230,7 +1257,7 @@ static wch *pack_titles(int first, int total, int *count, int group)
 /* The block from the first call is kept for the follow-up calls, which take it by value. */
 static int titles0(int first, int *total, int *count, wch **data, int group)
 {
-    int all = group ? group_count() : scene_count();
+    int all = group == 1 ? group_count() : scene_count();
     if (first < 0) first = 0;
     wch *b = pack_titles(first, all, count, group);
     *total = all - first;
@@ -1262,7 +1289,8 @@ static int titles2(wch *data)
 EXPORT int GetSceneTitleAll0(int sceneNo, int *totalSceneCount, int *sceneCount, wch **data) { return titles0(sceneNo, totalSceneCount, sceneCount, data, 0); }
 EXPORT int GetSceneTitleAll1(int sceneNo, int *sceneCount, wch *data) { return titles1(sceneNo, sceneCount, data, 0); }
 EXPORT int GetSceneTitleAll2(wch *data) { return titles2(data); }
-EXPORT int GetSceneTitleAllEx0(int mode, int sceneNo, int *totalSceneCount, int *sceneCount, wch **data) { (void)mode; return titles0(sceneNo, totalSceneCount, sceneCount, data, 0); }
+/* mode 1: the scenes that hold units; mode 2: the empty scenes; else all. */
+EXPORT int GetSceneTitleAllEx0(int mode, int sceneNo, int *totalSceneCount, int *sceneCount, wch **data) { return titles0(sceneNo, totalSceneCount, sceneCount, data, mode == 1 ? 2 : mode == 2 ? 3 : 0); }
 EXPORT int GetSceneTitleAllEx1(int mode, int sceneNo, int *sceneCount, wch *data) { (void)mode; return titles1(sceneNo, sceneCount, data, 0); }
 EXPORT int GetSceneTitleAllEx2(wch *data) { return titles2(data); }
 EXPORT int GetSceneGroupTitleAll0(int groupNo, int *total, int *count, wch **data) { return titles0(groupNo, total, count, data, 1); }
@@ -2481,7 +2509,9 @@ EXPORT int Calculate(char *expression, int option, double *result)
 /* ---------------------------------------------------------------- Macro_UI, FH-Driver */
 
 /* The macro engine is the controller's and is not rebuilt: of a command line only the command
- * SetGlobalData "<ident>" "<value>" is carried out (1); any other gives 0. */
+ * SetGlobalData "<ident>" "<value>" is carried out (1); any other gives 0. The command line is
+ * read as UTF-8, as 023 passes it (Declare Unicode); 050 declares it with CharSet.Unicode but
+ * never calls it. */
 EXPORT void *Macro_CreateMacro_UI(int coreRANo) { (void)coreRANo; static int h; return &h; }
 EXPORT int Macro_DirectExecute(void *hMacro, char *commandLine)
 {
