@@ -106,8 +106,8 @@ Partial Public Class FlowViewerForm         ' 2016.08.18
     Private offSize As Size                             ' ダイアログ呼び出し時のXYスケール
     Private keyControlShift As Boolean                  ' キー押下
     Public flowBmp As Bitmap                            ' スナップ用
-    Private Split_Width As Integer                      ' ウィンドウ分割時の表示エリアの幅
-    Private Split_Height As Integer                     ' ウィンドウ分割時の表示エリアの高さ
+    Private Split_Width As Integer = -1                 ' ウィンドウ分割時の表示エリアの幅
+    Private Split_Height As Integer = -1                ' ウィンドウ分割時の表示エリアの高さ
     Private scrollPos As Point                          ' スクロール位置
     Private presentSize As Size                         ' 現在のサイズ
     ''' <summary>

@@ -120,12 +120,12 @@ Public Class NormalForm
         cmbSceneNoWork.Items.Add(GetText("cmbCurrentScene"))
 
         Dim i As Integer
-        For i = 0 To FZ_PanDAForm.GetSceneCount - 1
-            cmbSceneNoWork.Items.Add(i.ToString & "." & FZ_PanDAForm.GetSceneTitle(i))
+        For i = 0 To FZ_PanDAForm.FZ_PanDAForm.GetSceneCount - 1
+            cmbSceneNoWork.Items.Add(i.ToString & "." & FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(i))
         Next
         ' A stored scene number past the last scene falls back to -1 (current scene). With 3
         ' scenes, a stored 5 becomes -1 and selects item 0.
-        If get_UnitDataN(keyIdent) > FZ_PanDAForm.GetSceneCount - 1 Then
+        If get_UnitDataN(keyIdent) > FZ_PanDAForm.FZ_PanDAForm.GetSceneCount - 1 Then
             set_UnitDataN(keyIdent, -1)
         End If
         cmbSceneNoWork.SelectedIndex = CInt(get_UnitDataN(keyIdent)) + 1

@@ -215,49 +215,49 @@ Public Class ProcItemForm
     ''' <summary>
     ''' All overloads address this form's unitNo. Items are named either by number or by ident.
     ''' </summary>
-    Public Function SetUnitData(ByVal dataNo As Integer, ByVal data As Double) As Integer
+    Public Overloads Function SetUnitData(ByVal dataNo As Integer, ByVal data As Double) As Integer
         Return FZ_FormBase.FZ_FormBase.SetUnitData(unitNo, dataNo, data)
     End Function
-    Public Function SetUnitData(ByVal dataIdent As String, ByVal data As Double) As Integer
+    Public Overloads Function SetUnitData(ByVal dataIdent As String, ByVal data As Double) As Integer
         Return FZ_FormBase.FZ_FormBase.SetUnitData(unitNo, dataIdent, data)
     End Function
-    Public Function SetUnitData(ByVal dataNo As Integer, ByVal data As String) As Integer
+    Public Overloads Function SetUnitData(ByVal dataNo As Integer, ByVal data As String) As Integer
         Return FZ_FormBase.FZ_FormBase.SetUnitData(unitNo, dataNo, data)
     End Function
-    Public Function SetUnitData(ByVal dataIdent As String, ByVal data As String) As Integer
+    Public Overloads Function SetUnitData(ByVal dataIdent As String, ByVal data As String) As Integer
         Return FZ_FormBase.FZ_FormBase.SetUnitData(unitNo, dataIdent, data)
     End Function
 
-    Public Function GetUnitData(ByVal dataNo As Integer, ByRef data As Double) As Integer
+    Public Overloads Function GetUnitData(ByVal dataNo As Integer, ByRef data As Double) As Integer
         Return FZ_FormBase.FZ_FormBase.GetUnitData(unitNo, dataNo, data)
     End Function
-    Public Function GetUnitData(ByVal dataIdent As String, ByRef data As Double) As Integer
+    Public Overloads Function GetUnitData(ByVal dataIdent As String, ByRef data As Double) As Integer
         Return FZ_FormBase.FZ_FormBase.GetUnitData(unitNo, dataIdent, data)
     End Function
-    Public Function GetUnitData(ByVal dataNo As Integer, ByRef data As String) As Integer
+    Public Overloads Function GetUnitData(ByVal dataNo As Integer, ByRef data As String) As Integer
         Return FZ_FormBase.FZ_FormBase.GetUnitData(unitNo, dataNo, data)
     End Function
-    Public Function GetUnitData(ByVal dataIdent As String, ByRef data As String) As Integer
+    Public Overloads Function GetUnitData(ByVal dataIdent As String, ByRef data As String) As Integer
         Return FZ_FormBase.FZ_FormBase.GetUnitData(unitNo, dataIdent, data)
     End Function
 
-    Public Function SetUnitFigure(ByVal figureNo As Integer, ByRef figure() As Integer) As Integer
+    Public Overloads Function SetUnitFigure(ByVal figureNo As Integer, ByRef figure() As Integer) As Integer
         Return FZ_FormBase.FZ_FormBase.SetUnitFigure(unitNo, figureNo, figure)
     End Function
 
-    Public Function GetUnitFigure(ByVal figureNo As Integer, ByRef type As Integer, ByRef figure() As Integer) As Integer
+    Public Overloads Function GetUnitFigure(ByVal figureNo As Integer, ByRef type As Integer, ByRef figure() As Integer) As Integer
         Return FZ_FormBase.FZ_FormBase.GetUnitFigure(unitNo, figureNo, type, figure)
     End Function
 
-    Public Function GetImageFormat(ByVal measureImageNo As Integer) As Integer
+    Public Overloads Function GetImageFormat(ByVal measureImageNo As Integer) As Integer
         Return FZ_FormBase.FZ_FormBase.GetImageFormat(unitNo, measureImageNo)
     End Function
 
-    Public Function GetImageSize(ByVal measureImageNo As Integer, ByRef sizeX As Integer, ByRef sizeY As Integer) As Integer
+    Public Overloads Function GetImageSize(ByVal measureImageNo As Integer, ByRef sizeX As Integer, ByRef sizeY As Integer) As Integer
         Return FZ_FormBase.FZ_FormBase.GetImageSize(unitNo, measureImageNo, sizeX, sizeY)
     End Function
 
-    Public Function GetText(ByVal textIdent As String) As String
+    Public Overloads Function GetText(ByVal textIdent As String) As String
         ' textHandle comes from OpenTextData in BeginSetupUnit.
         Return FZ_FormBase.FZ_FormBase.GetText(textHandle, textIdent)
     End Function

@@ -33,6 +33,16 @@ Partial Public Class UnitComboBox
 
     ''' <summary>Lists the units of the scene within MinUnitNo..MaxUnitNo and the item filter.</summary>
     Private Sub MakeList()
+        ' Building the list is no change of the user's: it raises no change event.
+        Updating += 1
+        Try
+            MakeListItems()
+        Finally
+            Updating -= 1
+        End Try
+    End Sub
+
+    Private Sub MakeListItems()
         Dim keep As Integer = ItemNo
         Me.Items.Clear()
         _unitNos.Clear()

@@ -713,11 +713,11 @@ EXPORT int DisableUnit(int unitNo, int disabled)
     return unit_set(-1, unitNo, "i:0", disabled ? "1" : "0");
 }
 
-/* Moves unit files of the current scene: units from..count-1 shift by delta (+1 or -1). */
-static void shift_units(int scene, int from, int delta)
+/* Renames the unit files from..n-1 of a scene by delta (+1 or -1); n is the unit count taken
+ * before any file of the change was moved. */
+static void shift_units(int scene, int from, int n, int delta)
 {
     char a[PATHMAX], b[PATHMAX];
-    int n = unit_count_in(scene);
     if (delta > 0)
         for (int i = n - 1; i >= from; i--) rename(unit_file(a, scene, i), unit_file(b, scene, i + 1));
     else
@@ -746,7 +746,7 @@ EXPORT int InsertUnit(int unitNo, char *itemIdent)
     lock();
     int n = unit_count_in(-1);
     if (unitNo < 0 || unitNo > n) unitNo = n;
-    shift_units(-1, unitNo, +1);
+    shift_units(-1, unitNo, n, +1);
     int r = write_new_unit(-1, unitNo, ident ? ident : "");
     unlock();
     free(ident);
@@ -769,10 +769,10 @@ EXPORT int DeleteUnit(int unitNo)
 {
     char p[PATHMAX];
     lock();
-    int r = -1;
+    int r = -1, n = unit_count_in(-1);
     if (unit_exists(-1, unitNo)) {
         unlink(unit_file(p, -1, unitNo));
-        shift_units(-1, unitNo + 1, -1);
+        shift_units(-1, unitNo + 1, n, -1);
         r = 0;
     }
     unlock();
@@ -789,7 +789,7 @@ static int copy_unit(int srcScene, int srcUnitNo, int destUnitNo, int mode)
     if (unit_exists(srcScene, srcUnitNo) && destUnitNo >= 0 && destUnitNo <= n) {
         dpath(tmp, "scenes/copy%d.tmp", (int)getpid());
         copy_file(unit_file(a, srcScene, srcUnitNo), tmp);
-        if (mode == 0) shift_units(-1, destUnitNo, +1);
+        if (mode == 0) shift_units(-1, destUnitNo, n, +1);
         r = rename(tmp, unit_file(b, -1, destUnitNo));
     }
     unlock();
@@ -808,8 +808,8 @@ EXPORT int MoveUnit(int srcUnitNo, int destUnitNo)
     if (unit_exists(-1, srcUnitNo) && destUnitNo >= 0 && destUnitNo < n) {
         dpath(tmp, "scenes/move%d.tmp", (int)getpid());
         rename(unit_file(a, -1, srcUnitNo), tmp);
-        shift_units(-1, srcUnitNo + 1, -1);
-        shift_units(-1, destUnitNo, +1);
+        shift_units(-1, srcUnitNo + 1, n, -1);
+        shift_units(-1, destUnitNo, n - 1, +1);
         r = rename(tmp, unit_file(b, -1, destUnitNo));
     }
     unlock();
@@ -1899,7 +1899,7 @@ EXPORT int LoadUnitData(int sceneNo, int unitNo, int unitCount, int mode, char *
             if (k >= unitCount) break;
             int n = unit_count_in(sceneNo), dest = unitNo + k;
             if (dest > n) dest = n;
-            if (mode == 0) shift_units(sceneNo, dest, +1);
+            if (mode == 0) shift_units(sceneNo, dest, n, +1);
             char p[PATHMAX];
             out = fopen(unit_file(p, sceneNo, dest), "w");
         } else if (out) fputs(line, out);
