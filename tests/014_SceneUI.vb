@@ -25,3 +25,21 @@ Public Class T014_SceneUI
         End Using
     End Sub
 End Class
+
+Public Class T014_BoundControls
+    <Fact>
+    Public Sub BoundControlsFollowTheUnitDataWhenTheFormIsShown()
+        HostData.Fresh()
+        HostData.Unit(2, "Test", "Bound", "width=150", "flag=1")
+        ProcItemForm.Initialize.unitNo = 2
+        Dim val As New FZ_CustomControl.ValueSetControl With {.DataIdent = "width", .MinValue = 0, .MaxValue = 100}
+        Dim chk As New FZ_CustomControl.CheckBoxEx With {.DataIdent = "flag"}
+        Using f As New ProcItemForm.ProcItemForm()
+            f.Controls.Add(val)
+            f.Controls.Add(chk)
+            f.Show()
+            Assert.Equal(100.0, val.Value)
+            Assert.True(chk.Checked)
+        End Using
+    End Sub
+End Class

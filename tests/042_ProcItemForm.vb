@@ -36,3 +36,4 @@ Public Class T042_ProcItemForm
         End Using
     End Sub
 End Class
+

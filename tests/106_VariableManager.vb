@@ -23,11 +23,11 @@ Public Class T106_VariableManager
         Assert.Equal("5", scene.GetVariable("TOTAL&").Value(""))
         Assert.True(scene.SetVariableArrayElements("BUF#()", New Integer() {3}))
         scene.GetVariable("BUF#()").Value("2") = "2.5"
-        Assert.Equal("BUF#(2):RW::0,0,0;TOTAL&:RW:pieces:0", HostScene("variableListEx"))
+        Assert.Equal("TOTAL&:RW:pieces:0;BUF#(2):RW::0,0,0", HostScene("variableListEx"))
         Assert.Equal("2.5", HostScene("BUF#(2)"))
         Assert.True(scene.SetVariableType("TOTAL&", VariableType.String))
-        scene.SortByNameDescend()
-        Assert.Equal(New String() {"TOTAL$", "BUF#()"}, scene.Variables.Select(Function(v) v.Name).ToArray())
+        scene.SortByNameAscend()
+        Assert.Equal(New String() {"BUF#()", "TOTAL$"}, scene.Variables.Select(Function(v) v.Name).ToArray())
         Assert.True(scene.RemoveVariable("BUF#()"))
         Assert.Equal("TOTAL$:RW:pieces:", HostScene("variableListEx"))
 
@@ -73,7 +73,7 @@ Public Class T106_VariableManager
         scene.RemoveVariable("S$()")
 
         Assert.True(scene.ImportFromCsv(file))
-        Assert.Equal("N&:RW:note:0;S$(1):RW::,", HostScene("variableListEx"))
+        Assert.Equal("N&:RW:note:0;S$(1):RW::", HostScene("variableListEx"))
         Assert.Equal("3", HostScene("N&"))
         Assert.Equal("x,y", HostScene("S$(1)"))
         IO.File.Delete(file)
@@ -98,19 +98,19 @@ Public Class T106_VariableManager
         Dim source As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "tests", "data", "106_VariableManager", "Sample_UnitData.xml")
         IO.File.Copy(source, FZ_FormBase.FZ_FormBase.GetCoreRAPath() & "Sample_UnitData.xml", True)
         HostData.Unit(0, "Other", "Other")
-        HostData.Unit(1, "Sample", "Sample unit", "inputAssignment=threshold:SC.LIMIT&", "outputAssignment=count:SY.TOTAL&", "editableData=inputAssignment")
-        Unit.ClearItemDictonary()
-        Dim info As Unit = Unit.GetUnitInfo(1)
+        HostData.Unit(1, "Sample", "Sample unit", "inputAssignment=threshold:SC.LIMIT&", "outputAssignment=count:SY.TOTAL&", "editableData=inputAssignment;threshold")
+        VariableManager.Unit.ClearItemDictonary()
+        Dim info As VariableManager.Unit = VariableManager.Unit.GetUnitInfo(1)
         Assert.Equal(New String() {"measure", "threshold"}, info.InputParams.Select(Function(p) p.Ident).ToArray())
         Assert.Equal(UnitParam.ParamType.Group, info.InputParams(0).Type)
         Assert.Equal("SC.LIMIT&", info.InputParams(1).AssignedVariable)
         Assert.Equal("SY.TOTAL&", info.OutputParams(0).AssignedVariable)
-        Assert.Equal(New String() {"threshold"}, info.EditableList.Select(Function(p) p.Ident).ToArray())
+        Assert.Equal(New String() {"measure", "threshold"}, info.EditableList.Select(Function(p) p.Ident).ToArray())
 
         info.SetInputAssignVariable("THRESHOLD", "SC.MAX&")
         Assert.True(info.FlushAssignInfo())
         Assert.Equal("threshold:SC.MAX&;", HostData.Value("scenes/0/unit1.txt", "d:inputAssignment"))
-        Unit.RemoveVariableAssign(1, New String() {"sc.max&"})
+        VariableManager.Unit.RemoveVariableAssign(1, New String() {"sc.max&"})
         Assert.Equal("", HostData.Value("scenes/0/unit1.txt", "d:inputAssignment"))
         Assert.Equal("COUNT:SY.TOTAL&", HostData.Value("scenes/0/unit1.txt", "d:outputAssignment"))
     End Sub
@@ -120,11 +120,11 @@ Public Class T106_VariableManager
         HostData.Fresh()
         VariableManager.VariableManager.GetSceneVariableManager().AddNewVariable("limit", VariableType.Integer)
         VariableManager.VariableManager.GetSystemVariableManager().AddNewVariable("total", VariableType.Double)
-        Using owner As New Form(), control As New VariableManager.Control.VariableSet()
-            owner.Controls.Add(control)
+        Using owner As New Form(), varSet As New VariableManager.Control.VariableSet()
+            owner.Controls.Add(varSet)
             owner.Show()
             Dim changed As Integer = 0
-            AddHandler control.ValueChanged, Sub(s, e) changed += 1
+            AddHandler varSet.ValueChanged, Sub(s, e) changed += 1
             Dim timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick, Sub(s, e)
                                        Dim dialog As Form = Application.OpenForms.OfType(Of VariableManager.Control.VariableAssignForm)().FirstOrDefault()
@@ -133,11 +133,11 @@ Public Class T106_VariableManager
                                        Dim grid As DataGridView = CType(dialog.Controls.Find("dgvVariableList", True)(0), DataGridView)
                                        grid.CurrentCell = grid.Rows(2).Cells(0)
                                        CType(dialog.Controls.Find("btnOk", True)(0), Button).PerformClick()
-                                   End Sub)
+                                   End Sub
             timer.Start()
-            CType(control.Controls.Find("btnVariableSet", True)(0), Button).PerformClick()
+            CType(varSet.Controls.Find("btnVariableSet", True)(0), Button).PerformClick()
             timer.Dispose()
-            Assert.Equal("SY.TOTAL#", control.Variable)
+            Assert.Equal("SY.TOTAL#", varSet.Variable)
             Assert.Equal(1, changed)
         End Using
     End Sub

@@ -819,9 +819,9 @@ Public Class FZ_FormBase
         userName = sb.ToString()
         Return 0
     End Function
-    ''' <summary>0 when the user logged in may use the function.</summary>
+    ''' <summary>1 when the user logged in may use the function, 0 when a login is needed first.</summary>
     Public Shared Function CheckAccessControl(ByVal functionName As String) As Integer
-        Return Host_CheckAccessControl(functionName)
+        Return If(Host_CheckAccessControl(functionName) = 0, 1, 0)
     End Function
     Public Shared Function SetAccessControl(ByVal userName As String, ByVal password As String, ByVal functionName As String, ByVal groupMask As Integer) As Integer
         Return Host_SetAccessControl(userName, password, functionName, groupMask)

@@ -37,12 +37,9 @@ Partial Public Class ConfirmForm
         Me.StartPosition = FormStartPosition.CenterScreen
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.AutoSize = True
-        Me.AutoSizeMode = AutoSizeMode.GrowAndShrink
-        Me.Padding = New Padding(12)
         lblMessage.AutoSize = True
         lblMessage.MaximumSize = New Size(600, 0)
-        lblMessage.Dock = DockStyle.Top
+        lblMessage.Location = New Point(12, 12)
         pnlButtons.AutoSize = True
         pnlButtons.FlowDirection = FlowDirection.RightToLeft
         pnlButtons.Dock = DockStyle.Bottom
@@ -80,6 +77,12 @@ Partial Public Class ConfirmForm
             lblMessage.Text = value
         End Set
     End Property
+
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        MyBase.OnLoad(e)
+        Me.ClientSize = New Size(Math.Max(lblMessage.PreferredSize.Width, pnlButtons.PreferredSize.Width) + 24, _
+                                 lblMessage.PreferredSize.Height + pnlButtons.PreferredSize.Height + 30)
+    End Sub
 
     ''' <summary>Adds the buttons given as caption/result pairs, the first on the left; the last one also answers Esc.</summary>
     Private Sub AddButtons(ByVal handle As IntPtr, ByVal ParamArray captionsAndResults() As Object)
