@@ -32,11 +32,11 @@ Public Class DataGridViewDisableButtonCell
             PaintBorder(graphics, clipBounds, cellBounds, cellStyle, advancedBorderStyle)
         End If
         Dim buttonArea As Rectangle = cellBounds
-        Dim borderWidths As Rectangle = BorderWidths(advancedBorderStyle)
-        buttonArea.X += borderWidths.X
-        buttonArea.Y += borderWidths.Y
-        buttonArea.Width -= borderWidths.Width
-        buttonArea.Height -= borderWidths.Height
+        Dim border As Rectangle = BorderWidths(advancedBorderStyle)
+        buttonArea.X += border.X
+        buttonArea.Y += border.Y
+        buttonArea.Width -= border.Width
+        buttonArea.Height -= border.Height
         ButtonRenderer.DrawButton(graphics, buttonArea, CStr(formattedValue), cellStyle.Font, False, _
                                   VisualStyles.PushButtonState.Disabled)
     End Sub

@@ -86,7 +86,7 @@ Public Class ImageFile
 
     Public Function Rename(ByVal newName As String) As Boolean
         Dim newPath As String = Path.Combine(Path.GetDirectoryName(m_path), newName & Path.GetExtension(m_path))
-        If FZ_FormBase.FZ_FormBase.MoveFile(m_path, newPath) <> 0 Then Return False
+        If FZ_FormBase.FZ_FormBase.RenameFile(m_path, newPath) <> 0 Then Return False
         m_path = newPath
         Return True
     End Function

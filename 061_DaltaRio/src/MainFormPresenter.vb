@@ -609,7 +609,7 @@ Partial Public Class MainFormPresenter
             Exit Sub
         End If
         Using prgForm As New ProgressForm(m_saveDataWorker, Nothing)
-            prgForm.Text = GetText("ProgresTitle")
+            prgForm.Text = MessageMgr.GetText("ProgresTitle")
             If prgForm.ShowDialog(View) = DialogResult.Cancel Then
                 ShowErrorDialog(View, "errorSaveData", "MessageErrorTitle")
             End If
@@ -741,7 +741,7 @@ Partial Public Class MainFormPresenter
         ' The worker reloads the scene group and then the system variables. On Cancel,
         ' presenter state is left untouched and False is returned.
         Using prgForm As New ProgressForm(m_reloadAllWorker, Nothing)
-            prgForm.Text = GetText("ProgresTitle")
+            prgForm.Text = MessageMgr.GetText("ProgresTitle")
             If prgForm.ShowDialog(View) = DialogResult.Cancel Then Return False
         End Using
 
@@ -1030,7 +1030,7 @@ Partial Public Class MainFormPresenter
             Dim missmatchInfo As Model.VariableMissmatchInfo
             missmatchInfo = m_model.GetDeletedVariables()
             If missmatchInfo.Exist Then
-                newDlg = CleanupForm.ShowYesNoDialog(View, missmatchInfo, GetText("MessageWarnningUseNotExistVar"))
+                newDlg = CleanupForm.ShowYesNoDialog(View, missmatchInfo, MessageMgr.GetText("MessageWarnningUseNotExistVar"))
                 If newDlg = DialogResult.Yes Then
                     m_model.RemoveVariableAssign(missmatchInfo)
                     m_unitProperty.UpdateUnitInfo()
@@ -1058,7 +1058,7 @@ Partial Public Class MainFormPresenter
         ' Yes removes them first.
         If missmatchInfo.Exist Then
 
-            Dim newDlg As DialogResult = CleanupForm.ShowYesNoCancelDialog(View, missmatchInfo, GetText("MessageWarnningUseNotExistVarClose"))
+            Dim newDlg As DialogResult = CleanupForm.ShowYesNoCancelDialog(View, missmatchInfo, MessageMgr.GetText("MessageWarnningUseNotExistVarClose"))
             If newDlg = DialogResult.Cancel Then
                 ' 処理をキャンセルする
                 Return False
@@ -1097,7 +1097,7 @@ Partial Public Class MainFormPresenter
             ' Set before asking, so a No answer leaves the check pending for
             ' CleanupDeletedVariable.
             m_requiredVariableCheck = True
-            newDlg = CleanupForm.ShowYesNoDialog(View, missInfo, GetText(("MessageWarnningUseNotExistVar")))
+            newDlg = CleanupForm.ShowYesNoDialog(View, missInfo, MessageMgr.GetText(("MessageWarnningUseNotExistVar")))
             If newDlg = DialogResult.Yes Then
                 m_model.RemoveVariableAssign(missInfo)
                 m_unitProperty.UpdateUnitInfo()
@@ -1377,7 +1377,7 @@ Partial Public Class MainFormPresenter
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub AddSysVariable()
-        Using varNameSet As New VariableAddForm(GetText("VarAdd"), "", VariableType.Integer)
+        Using varNameSet As New VariableAddForm(MessageMgr.GetText("VarAdd"), "", VariableType.Integer)
             varNameSet.MaxLength = PASTE_COUNT_MAX
             AddHandler varNameSet.TextValidating, AddressOf CheckAddSysVarName
 
@@ -1405,8 +1405,8 @@ Partial Public Class MainFormPresenter
     Public Sub CopySysVariable()
         If m_sysVarSelectedIndex < 0 Then Exit Sub
         Dim oldVar = m_model.GetSystemVariable(m_sysVarSelectedIndex)
-        Dim title = GetText("MenuCopy")
-        Using varNameSet As New StringSetForm(title, GetText("VarName"), GetText("VariableNameDescription"), oldVar.SymbolName)
+        Dim title = MessageMgr.GetText("MenuCopy")
+        Using varNameSet As New StringSetForm(title, MessageMgr.GetText("VarName"), MessageMgr.GetText("VariableNameDescription"), oldVar.SymbolName)
             varNameSet.MaxLength = PASTE_COUNT_MAX
             ' Stored before the dialog opens. CheckCopySysVarName derives the type from it.
             m_beforeName = oldVar.Name
@@ -1468,7 +1468,7 @@ Partial Public Class MainFormPresenter
         ' The variable is read from the current selection. index only guards against -1 and
         ' names the row to redraw.
         Dim var = m_model.GetSystemVariable(m_sysVarSelectedIndex)
-        Using varNameSet As New VariableAddForm(GetText("RenameTitle"), var.SymbolName, var.Type)
+        Using varNameSet As New VariableAddForm(MessageMgr.GetText("RenameTitle"), var.SymbolName, var.Type)
             varNameSet.MaxLength = PASTE_COUNT_MAX
             m_beforeName = var.Name
             AddHandler varNameSet.TextValidating, AddressOf CheckChangeSysVarName
@@ -1504,8 +1504,8 @@ Partial Public Class MainFormPresenter
         Dim var = m_model.GetSystemVariable(m_sysVarSelectedIndex)
         beforeName = var.Name
         beforeComment = var.Comment
-        Using varNameSet As New StringSetForm(GetText("VarComment"), GetText("VarComment"), _
-                                              GetText("VariableCommentDescription"), beforeComment)
+        Using varNameSet As New StringSetForm(MessageMgr.GetText("VarComment"), MessageMgr.GetText("VarComment"), _
+                                              MessageMgr.GetText("VariableCommentDescription"), beforeComment)
             ' Comments are limited to 200 characters here. CheckChangeComment asks the model
             ' whether the content is acceptable.
             varNameSet.MaxLength = 200
@@ -1873,7 +1873,7 @@ Partial Public Class MainFormPresenter
         Using explorer As New FileExplorer
             ' There are two filter entries, but the worker chooses the format from the chosen
             ' file's extension, not from the selected filter.
-            explorer.Filter = GetText("FileTypeCSV") & "|*.csv|" & GetText("FileTypeSYM") & "|*.sym"
+            explorer.Filter = MessageMgr.GetText("FileTypeCSV") & "|*.csv|" & MessageMgr.GetText("FileTypeSYM") & "|*.sym"
             explorer.FilterIndex = 0
             explorer.IsImage = False
             explorer.IsLocalPC = True
@@ -1900,7 +1900,7 @@ Partial Public Class MainFormPresenter
 
         ' A Cancel result from the progress dialog is reported as a failed save.
         Using prgForm As New ProgressForm(m_varSaveWorker, New VariableSaveArgs(VariableKind.System, fileName))
-            prgForm.Text = GetText("ProgresTitle")
+            prgForm.Text = MessageMgr.GetText("ProgresTitle")
             If prgForm.ShowDialog(View) = DialogResult.Cancel Then
                 ShowErrorDialog(View, "MessageErrorSaveVariable", "MessageErrorTitle")
             End If
@@ -1916,7 +1916,7 @@ Partial Public Class MainFormPresenter
 
         Using explorer As New FileExplorer
             ' A single entry matches both .csv and .sym files.
-            explorer.Filter = GetText("FileTypeSYM") & "|*.csv;*.sym"
+            explorer.Filter = MessageMgr.GetText("FileTypeSYM") & "|*.csv;*.sym"
             explorer.FilterIndex = 0
             explorer.IsImage = False
             explorer.IsLocalPC = True
@@ -1940,7 +1940,7 @@ Partial Public Class MainFormPresenter
 
         ' Loading also uses VariableSaveArgs. The worker reads only its kind and path.
         Using prgForm As New ProgressForm(m_varLoadWorker, New VariableSaveArgs(VariableKind.System, fileName))
-            prgForm.Text = GetText("ProgresTitle")
+            prgForm.Text = MessageMgr.GetText("ProgresTitle")
             If prgForm.ShowDialog(View) = DialogResult.Cancel Then
                 ShowErrorDialog(View, "MessageErrorLoadVariable", "MessageErrorTitle")
             End If
@@ -1972,7 +1972,7 @@ Partial Public Class MainFormPresenter
         End Using
 
         Using prgForm As New ProgressForm(m_varLoadWorker, New VariableSaveArgs(VariableKind.System, fileName))
-            prgForm.Text = GetText("ProgresTitle")
+            prgForm.Text = MessageMgr.GetText("ProgresTitle")
             If prgForm.ShowDialog(View) = DialogResult.Cancel Then
                 ShowErrorDialog(View, "MessageErrorLoadVariable", "MessageErrorTitle")
             End If
@@ -1991,9 +1991,9 @@ Partial Public Class MainFormPresenter
     Public Sub SetSystemVariableFilter()
         Dim description As String
 
-        description = GetText("VariableFilterDescription1") & vbCrLf & GetText("VariableFilterDescription2") & vbCrLf & GetText("VariableFilterDescription3")
+        description = MessageMgr.GetText("VariableFilterDescription1") & vbCrLf & MessageMgr.GetText("VariableFilterDescription2") & vbCrLf & MessageMgr.GetText("VariableFilterDescription3")
 
-        Using dlg As New StringSetForm(GetText("VariableFilterTitle"), GetText("VariableFilterLabel"), description, m_sysFilter)
+        Using dlg As New StringSetForm(MessageMgr.GetText("VariableFilterTitle"), MessageMgr.GetText("VariableFilterLabel"), description, m_sysFilter)
             dlg.SetAutoComplate(m_filterHistory.ToArray)
 
             AddHandler dlg.TextValidating, AddressOf Filter_TextValidating
@@ -2203,7 +2203,7 @@ Partial Public Class MainFormPresenter
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub AddScVariable()
-        Using varNameSet As New VariableAddForm(GetText("VarAdd"), "", VariableType.Integer)
+        Using varNameSet As New VariableAddForm(MessageMgr.GetText("VarAdd"), "", VariableType.Integer)
             varNameSet.MaxLength = PASTE_COUNT_MAX
             AddHandler varNameSet.TextValidating, AddressOf CheckAddScVarName
 
@@ -2252,8 +2252,8 @@ Partial Public Class MainFormPresenter
     Public Sub CopyScVariable()
         If m_scVarSelectedIndex < 0 Then Exit Sub
         Dim oldVar = m_model.GetSceneVariable(m_scVarSelectedIndex)
-        Dim title = GetText("MenuCopy")
-        Using varNameSet As New StringSetForm(title, GetText("VarName"), GetText("VariableNameDescription"), oldVar.SymbolName)
+        Dim title = MessageMgr.GetText("MenuCopy")
+        Using varNameSet As New StringSetForm(title, MessageMgr.GetText("VarName"), MessageMgr.GetText("VariableNameDescription"), oldVar.SymbolName)
             varNameSet.MaxLength = PASTE_COUNT_MAX
             m_beforeName = oldVar.Name
             AddHandler varNameSet.TextValidating, AddressOf CheckCopyScVarName
@@ -2313,7 +2313,7 @@ Partial Public Class MainFormPresenter
         ' The variable is read from the current selection. index only guards against -1 and
         ' names the row to redraw.
         Dim var = m_model.GetSceneVariable(m_scVarSelectedIndex)
-        Using varNameSet As New VariableAddForm(GetText("RenameTitle"), var.SymbolName, var.Type)
+        Using varNameSet As New VariableAddForm(MessageMgr.GetText("RenameTitle"), var.SymbolName, var.Type)
             varNameSet.MaxLength = PASTE_COUNT_MAX
             m_beforeName = var.Name
             AddHandler varNameSet.TextValidating, AddressOf CheckChangeScVarName
@@ -2344,8 +2344,8 @@ Partial Public Class MainFormPresenter
         ' the row to redraw.
         Dim beforeName = m_model.GetSceneVariableName(m_scVarSelectedIndex)
         Dim beforeComment = m_model.GetSceneVarComment(beforeName)
-        Using varNameSet As New StringSetForm(GetText("VarComment"), GetText("VarComment"), _
-                                              GetText("VariableCommentDescription"), beforeComment)
+        Using varNameSet As New StringSetForm(MessageMgr.GetText("VarComment"), MessageMgr.GetText("VarComment"), _
+                                              MessageMgr.GetText("VariableCommentDescription"), beforeComment)
             varNameSet.MaxLength = 200
             AddHandler varNameSet.TextValidating, AddressOf CheckChangeComment
 
@@ -2715,7 +2715,7 @@ Partial Public Class MainFormPresenter
         Dim fileName As String = ""
 
         Using explorer As New FileExplorer
-            explorer.Filter = GetText("FileTypeCSV") & "|*.csv"
+            explorer.Filter = MessageMgr.GetText("FileTypeCSV") & "|*.csv"
             explorer.FilterIndex = 0
             explorer.IsImage = False
             explorer.IsLocalPC = True
@@ -2740,7 +2740,7 @@ Partial Public Class MainFormPresenter
         If Not CheckFileOverWrite(fileName) Then Exit Sub
 
         Using prgForm As New ProgressForm(m_varSaveWorker, New VariableSaveArgs(VariableKind.Scene, fileName))
-            prgForm.Text = GetText("ProgresTitle")
+            prgForm.Text = MessageMgr.GetText("ProgresTitle")
             If prgForm.ShowDialog(View) = DialogResult.Cancel Then
                 ShowErrorDialog(View, "MessageErrorSaveVariable", "MessageErrorTitle")
             End If
@@ -2755,7 +2755,7 @@ Partial Public Class MainFormPresenter
         Dim fileName As String = ""
 
         Using explorer As New FileExplorer
-            explorer.Filter = GetText("FileTypeCSV") & "|*.csv"
+            explorer.Filter = MessageMgr.GetText("FileTypeCSV") & "|*.csv"
             explorer.FilterIndex = 0
             explorer.IsImage = False
             explorer.IsLocalPC = True
@@ -2778,7 +2778,7 @@ Partial Public Class MainFormPresenter
         End Using
 
         Using prgForm As New ProgressForm(m_varLoadWorker, New VariableSaveArgs(VariableKind.Scene, fileName))
-            prgForm.Text = GetText("ProgresTitle")
+            prgForm.Text = MessageMgr.GetText("ProgresTitle")
             If prgForm.ShowDialog(View) = DialogResult.Cancel Then
                 ShowErrorDialog(View, "MessageErrorLoadVariable", "MessageErrorTitle")
             End If
@@ -2795,9 +2795,9 @@ Partial Public Class MainFormPresenter
     Public Sub SetSceneVariableFilter()
         Dim description As String
 
-        description = GetText("VariableFilterDescription1") & vbCrLf & GetText("VariableFilterDescription2") & vbCrLf & GetText("VariableFilterDescription3")
+        description = MessageMgr.GetText("VariableFilterDescription1") & vbCrLf & MessageMgr.GetText("VariableFilterDescription2") & vbCrLf & MessageMgr.GetText("VariableFilterDescription3")
 
-        Using dlg As New StringSetForm(GetText("VariableFilterTitle"), GetText("VariableFilterLabel"), description, m_scFilter)
+        Using dlg As New StringSetForm(MessageMgr.GetText("VariableFilterTitle"), MessageMgr.GetText("VariableFilterLabel"), description, m_scFilter)
             dlg.SetAutoComplate(m_filterHistory.ToArray)
 
             AddHandler dlg.TextValidating, AddressOf Filter_TextValidating
@@ -3003,7 +3003,7 @@ Partial Public Class MainFormPresenter
             ' Shape of the message: the path in quotes, the first text right after it, a line
             ' break, then the second text.
             Dim msg As String = """{0}""{1}" & vbCrLf & "{2}"
-            msg = String.Format(msg, fileName, GetText("SaveOverwriteConfirm1"), GetText("SaveOverwriteConfirm2"))
+            msg = String.Format(msg, fileName, MessageMgr.GetText("SaveOverwriteConfirm1"), MessageMgr.GetText("SaveOverwriteConfirm2"))
             ' The message is already formatted, so no arguments are passed. A file that does
             ' not exist returns True without asking.
             If ShowConfirmDialog(View, msg, New String() {}, "SaveOverwriteTitle") = DialogResult.Yes Then
@@ -3531,7 +3531,7 @@ Partial Public Class MainFormPresenter
         ' Scene 2, unit 5 gives "S2_U5_" followed by the item identifier and ".unt".
         Dim defaultFileName As String = "S" & sceneNo.ToString() & "_U" & unitNo.ToString() & "_" & unitIdent & ".unt"
         Using explorer As New FileExplorer()
-            explorer.Filter = GetText("UnitFile")
+            explorer.Filter = MessageMgr.GetText("UnitFile")
             explorer.FilterIndex = 0
             explorer.RootFolder = GetFzPath(FzPathKind.myDocuments)
             explorer.SelectedFolder = GetFzPath(FzPathKind.Scene)
@@ -3549,7 +3549,7 @@ Partial Public Class MainFormPresenter
 
         'ProgressDialogを表示して保存
         Using prgForm As New ProgressForm(m_unitSaveWorker, New UnitSaveArgs(unitNo, filename))
-            prgForm.Text = GetText("ProgresTitle")
+            prgForm.Text = MessageMgr.GetText("ProgresTitle")
             If prgForm.ShowDialog(View) = DialogResult.Cancel Then
                 ShowErrorDialog(View, "MessageErrorSaveUnit", "MessageErrorTitle")
             End If
@@ -3580,7 +3580,7 @@ Partial Public Class MainFormPresenter
 
         Using explorer As New FileExplorer()
             explorer.ModeOpen = True
-            explorer.Filter = GetText("UnitFile")
+            explorer.Filter = MessageMgr.GetText("UnitFile")
             explorer.FilterIndex = 0
             explorer.RootFolder = GetFzPath(FzPathKind.myDocuments)
             explorer.SelectedFolder = GetFzPath(FzPathKind.Scene)
@@ -3599,7 +3599,7 @@ Partial Public Class MainFormPresenter
         ShowInfomationDialog(View, "FlowWarnMsg10", "FlowWarnTitle")
 
         Using prgForm As New ProgressForm(m_unitLoadWorker, New UnitLoadArgs(unitNo, filename))
-            prgForm.Text = GetText("ProgresTitle")
+            prgForm.Text = MessageMgr.GetText("ProgresTitle")
             If prgForm.ShowDialog(View) = DialogResult.Cancel Then
                 ShowErrorDialog(View, "MessageErrorLoadUnit", "MessageErrorTitle")
             End If

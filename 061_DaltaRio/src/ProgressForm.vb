@@ -7,6 +7,36 @@ Public Class ProgressForm
     Public Class Result
         Public h As Boolean = False
         Public ResultData As Object = Nothing
+
+        ''' <summary>
+        ''' The workers set h under the names Result, Success and bRet.
+        ''' </summary>
+        Public Property Result() As Boolean
+            Get
+                Return h
+            End Get
+            Set(ByVal value As Boolean)
+                h = value
+            End Set
+        End Property
+
+        Public Property Success() As Boolean
+            Get
+                Return h
+            End Get
+            Set(ByVal value As Boolean)
+                h = value
+            End Set
+        End Property
+
+        Public Property bRet() As Boolean
+            Get
+                Return h
+            End Get
+            Set(ByVal value As Boolean)
+                h = value
+            End Set
+        End Property
     End Class
 
     Private m_args As Object

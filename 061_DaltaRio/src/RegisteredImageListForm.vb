@@ -449,7 +449,7 @@ Public Class RegisteredImageListForm
     End Sub
     Private m_tmpMeasureType As IMeasure
     Private Sub TextValidating(sender As Object, e As ValueChangeEventArgs)
-        If Not IsValidFileName(e.NewValue) Then
+        If Not FileControl.IsValidFileName(e.NewValue) Then
             MessageMgr.ShowWarnningDialog(Me, "MessageWarnningCheckVarComment", "ErrorTitle")
             e.Cancel = True
             Exit Sub
@@ -861,7 +861,7 @@ Public Class RegisteredImageListForm
     ''' after the dialog closes.
     ''' </summary>
     Private Sub Rename_TextValidating(sender As Object, e As ValueChangeEventArgs)
-        If Not IsValidFileName(e.NewValue) Then
+        If Not FileControl.IsValidFileName(e.NewValue) Then
             e.Cancel = True
             MessageMgr.ShowWarnningDialog(Me, "MessageWarnningCheckVarComment", "ErrorTitle")
             Exit Sub

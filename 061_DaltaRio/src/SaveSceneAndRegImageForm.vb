@@ -17,7 +17,7 @@ Public Class SaveSceneAndRegImageForm
 		folderSaveDir.ExSupportFolder = New String() {"RAMDisk"}
 
 		folderSaveDir.RootFolder = FZ_FormBase.FZ_FormBase.GetFzPath(RootPath)
-		folderSaveDir.FolderName = FZ_FormBase.FZ_FormBase.GetFzPath(Folder)
+		folderSaveDir.FolderName = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.Folder)
 
 	End Sub
 

@@ -4,6 +4,10 @@
 Public Class ToolStripEx
     Inherits ToolStrip
 
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
     Public Sub SetIconImageSize(ByVal size As Size)
         Me.ImageScalingSize = size
         For Each item As ToolStripItem In Me.Items

@@ -265,7 +265,7 @@ Public Class UnitPropertyPresenter
             If m_inputColumnCollapse0 <> value Then
                 m_inputColumnCollapse0 = value
                 For Each param As VariableManager.UnitParam In m_unit.InputParams
-                    If param.Type = UnitParam.ParamType.Param1 Then
+                    If param.Type = UnitParam.ParamType.Group Then
                         param.IsExpand = Not value
                     End If
                 Next
@@ -289,7 +289,7 @@ Public Class UnitPropertyPresenter
             If m_inputColumnCollapse1 <> value Then
                 m_inputColumnCollapse1 = value
                 For Each param As VariableManager.UnitParam In m_unit.InputParams
-                    If param.Type = UnitParam.ParamType.Param2 Then
+                    If param.Type = UnitParam.ParamType.SubGroup Then
                         param.IsExpand = Not value
                     End If
                 Next
@@ -312,7 +312,7 @@ Public Class UnitPropertyPresenter
             If m_outputColumnCollapse0 <> value Then
                 m_outputColumnCollapse0 = value
                 For Each param As VariableManager.UnitParam In m_unit.OutputParams
-                    If param.Type = UnitParam.ParamType.Param1 Then
+                    If param.Type = UnitParam.ParamType.Group Then
                         param.IsExpand = Not value
                     End If
                 Next
@@ -335,7 +335,7 @@ Public Class UnitPropertyPresenter
             If m_outputColumnCollapse1 <> value Then
                 m_outputColumnCollapse1 = value
                 For Each param As VariableManager.UnitParam In m_unit.OutputParams
-                    If param.Type = UnitParam.ParamType.Param2 Then
+                    If param.Type = UnitParam.ParamType.SubGroup Then
                         param.IsExpand = Not value
                     End If
                 Next
@@ -362,7 +362,7 @@ Public Class UnitPropertyPresenter
         Dim param As VariableManager.UnitParam = GetInputParam(index)
         If param Is Nothing Then Return False
 
-        Return (param.Type = UnitParam.ParamType.Param1)
+        Return (param.Type = UnitParam.ParamType.Group)
     End Function
     ''' <summary>
     ''' 入力パラメータがサブグループ(パラメータ群)かのチェック
@@ -373,7 +373,7 @@ Public Class UnitPropertyPresenter
         Dim param As VariableManager.UnitParam = GetInputParam(index)
         If param Is Nothing Then Return False
 
-        Return (param.Type = UnitParam.ParamType.Param2)
+        Return (param.Type = UnitParam.ParamType.SubGroup)
     End Function
     ''' <summary>
     ''' 入力パラメータ値を設定
@@ -386,8 +386,8 @@ Public Class UnitPropertyPresenter
 
         ' Group and sub-group header rows have no value of their own and are ignored.
         Select Case param.Type
-            Case UnitParam.ParamType.Param1
-            Case UnitParam.ParamType.Param2
+            Case UnitParam.ParamType.Group
+            Case UnitParam.ParamType.SubGroup
             Case Else
                 If Not Me.IsUnitEditing Then
                     ' ユニット編集中でない場合は設定できない
@@ -424,8 +424,8 @@ Public Class UnitPropertyPresenter
         If param Is Nothing Then Return
 
         Select Case param.Type
-            Case UnitParam.ParamType.Param1
-            Case UnitParam.ParamType.Param2
+            Case UnitParam.ParamType.Group
+            Case UnitParam.ParamType.SubGroup
             Case Else
                 If Not Me.IsUnitEditing Then
                     ' ユニット編集中でない場合は設定できない
@@ -454,8 +454,8 @@ Public Class UnitPropertyPresenter
         If param Is Nothing Then Return
 
         Select Case param.Type
-            Case UnitParam.ParamType.Param1
-            Case UnitParam.ParamType.Param2
+            Case UnitParam.ParamType.Group
+            Case UnitParam.ParamType.SubGroup
             Case Else
                 If Not Me.IsUnitEditing Then
                     ' ユニット編集中でない場合は設定できない
@@ -489,7 +489,7 @@ Public Class UnitPropertyPresenter
         Dim param As VariableManager.UnitParam = GetOutputParam(index)
         If param Is Nothing Then Return False
 
-        Return (param.Type = UnitParam.ParamType.Param1)
+        Return (param.Type = UnitParam.ParamType.Group)
     End Function
     ''' <summary>
     ''' 出力ラメータがサブグループ(パラメータ群)かのチェック
@@ -500,7 +500,7 @@ Public Class UnitPropertyPresenter
         Dim param As VariableManager.UnitParam = GetOutputParam(index)
         If param Is Nothing Then Return False
 
-        Return (param.Type = UnitParam.ParamType.Param2)
+        Return (param.Type = UnitParam.ParamType.SubGroup)
     End Function
     ''' <summary>
     ''' コピーバッファに値がコピーされているかのチェック
@@ -1245,7 +1245,7 @@ Public Class UnitPropertyPresenter
             '▽処理行の情報を記録.
             Dim param As UnitParam = params(i)
 
-            If param.Type = UnitParam.ParamType.Param1 Then
+            If param.Type = UnitParam.ParamType.Group Then
                 '◎グループの場合
                 If GetChildParamCount(params, i, showReadOnly) > 0 Then
                     curRow += 1
@@ -1256,7 +1256,7 @@ Public Class UnitPropertyPresenter
                 visible = param.IsExpand
 
             ElseIf beforeVisible AndAlso _
-                   param.Type = UnitParam.ParamType.Param2 Then
+                   param.Type = UnitParam.ParamType.SubGroup Then
                 '◎サブグループの場合
                 If GetChildParamCount(params, i, showReadOnly) > 0 Then
                     curRow += 1
@@ -1305,7 +1305,7 @@ Public Class UnitPropertyPresenter
             '▽処理行の情報を記録.
             Dim param As UnitParam = params(i)
 
-            If param.Type = UnitParam.ParamType.Param1 Then
+            If param.Type = UnitParam.ParamType.Group Then
                 '◎グループの場合
                 If GetChildParamCount(params, i, showReadOnly) > 0 Then
                     rowNo += 1
@@ -1314,7 +1314,7 @@ Public Class UnitPropertyPresenter
                 visible = param.IsExpand
 
             ElseIf beforeVisible AndAlso _
-                   param.Type = UnitParam.ParamType.Param2 Then
+                   param.Type = UnitParam.ParamType.SubGroup Then
                 '◎サブグループの場合
                 If GetChildParamCount(params, i, showReadOnly) > 0 Then
                     rowNo += 1
@@ -1355,7 +1355,7 @@ Public Class UnitPropertyPresenter
             '▽処理行の情報を記録.
             Dim param As UnitParam = params(i)
 
-            If param.Type = UnitParam.ParamType.Param1 Then
+            If param.Type = UnitParam.ParamType.Group Then
                 '◎グループの場合
                 If index = param.Index Then
                     '該当パラメータが見つかった場合
@@ -1377,7 +1377,7 @@ Public Class UnitPropertyPresenter
                 End If
 
             ElseIf beforeVisible AndAlso _
-                   param.Type = UnitParam.ParamType.Param2 Then
+                   param.Type = UnitParam.ParamType.SubGroup Then
                 '◎サブグループの場合
                 If index = param.Index Then
                     '該当パラメータが見つかった場合
@@ -1439,8 +1439,8 @@ Public Class UnitPropertyPresenter
         Dim num As Integer = 0
         '現在のパラメータの後続パラメータをチェックする.
         For i As Integer = parentIndex + 1 To params.Count - 1
-            If params.Item(i).Type = UnitParam.ParamType.Param1 OrElse _
-               params.Item(i).Type = UnitParam.ParamType.Param2 Then
+            If params.Item(i).Type = UnitParam.ParamType.Group OrElse _
+               params.Item(i).Type = UnitParam.ParamType.SubGroup Then
                 '次のグループが発見された場合処理終了.
                 Return num
             Else
@@ -1500,7 +1500,7 @@ Public Class UnitPropertyPresenter
     Public Sub ChangeInputGroupVisible(ByVal index As Integer)
         If Not IsInputParamGroup(index) Then Return
         Dim param As VariableManager.UnitParam = GetInputParam(index)
-        If param.Type = UnitParam.ParamType.Param1 Then
+        If param.Type = UnitParam.ParamType.Group Then
             param.IsExpand = Not param.IsExpand
         End If
 
@@ -1515,7 +1515,7 @@ Public Class UnitPropertyPresenter
     Public Sub ChangeInputSubGroupVisible(ByVal index As Integer)
         If Not IsInputParamSubGroup(index) Then Return
         Dim param As VariableManager.UnitParam = GetInputParam(index)
-        If param.Type = UnitParam.ParamType.Param2 Then
+        If param.Type = UnitParam.ParamType.SubGroup Then
             param.IsExpand = Not param.IsExpand
         End If
 
@@ -1594,7 +1594,7 @@ Public Class UnitPropertyPresenter
     Public Sub ChangeOutputGroupVisible(ByVal index As Integer)
         If Not IsOutputParamGroup(index) Then Return
         Dim param As VariableManager.UnitParam = GetOutputParam(index)
-        If param.Type = UnitParam.ParamType.Param1 Then
+        If param.Type = UnitParam.ParamType.Group Then
             param.IsExpand = Not param.IsExpand
         End If
 
@@ -1608,7 +1608,7 @@ Public Class UnitPropertyPresenter
     Public Sub ChangeOutputSubGroupVisible(ByVal index As Integer)
         If Not IsOutputParamSubGroup(index) Then Return
         Dim param As VariableManager.UnitParam = GetOutputParam(index)
-        If param.Type = UnitParam.ParamType.Param2 Then
+        If param.Type = UnitParam.ParamType.SubGroup Then
             param.IsExpand = Not param.IsExpand
         End If
 

@@ -24,7 +24,7 @@ Public Class ValueSetForm
         Me.skbValue.TextString = m_variable.Value("")
         Me.btnOk.SetBounds(192, 64, 80, 40)
         Me.btnCancel.SetBounds(280, 64, 80, 40)
-        Me.Controls.AddRange(New Control() {lblValue, skbValue, btnOk, btnCancel})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {lblValue, skbValue, btnOk, btnCancel})
         Me.AcceptButton = btnOk
         Me.CancelButton = btnCancel
         SetMessageText()

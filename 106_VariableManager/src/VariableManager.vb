@@ -265,7 +265,7 @@ Public Class VariableManager
     ''' <param name="type">å¤æ°ã?®ã??ã?¤ã?</param>
     ''' <returns>æå?å ´åã?True</returns>
     Public Function AddNewVariable(ByVal symbolName As String, ByVal type As VariableType) As Boolean
-        If Me.IsExistName(symbolName) Then Return False
+        If Me.IsExistName(type.SymbolNameToVariableName(symbolName)) Then Return False
         Dim var As New Variable(m_varAPI, symbolName, type)
         Dim rtn As Boolean = AddVariable(var)
         If rtn Then m_varList.Add(var)

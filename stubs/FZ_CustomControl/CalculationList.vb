@@ -57,12 +57,20 @@ Partial Public Class CalculationList
         For Each b As ImageButton In New ImageButton() {btnCopy, btnPaste, btnClear}
             b.Size = New Size(80, 40)
             b.Location = New Point(x, 340)
-            b.Anchor = AnchorStyles.Left Or AnchorStyles.Bottom
             Me.Controls.Add(b)
             x += 86
         Next
         Me.Controls.Add(lstCalc)
         lstCalc.SetBounds(0, 0, 940, 200)
+    End Sub
+
+    ''' <summary>The buttons stay at the bottom edge.</summary>
+    Protected Overrides Sub OnSizeChanged(ByVal e As EventArgs)
+        MyBase.OnSizeChanged(e)
+        If btnClear Is Nothing Then Return ' the base constructor sizes the control before the fields are set
+        For Each b As ImageButton In New ImageButton() {btnCopy, btnPaste, btnClear}
+            b.Top = Me.Height - 45
+        Next
     End Sub
 
     Public Property MaxLengthCalculate As Integer

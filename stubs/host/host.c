@@ -779,7 +779,7 @@ EXPORT int DeleteUnit(int unitNo)
     return r;
 }
 
-/* Copies unit srcUnitNo of scene srcScene to destUnitNo of the current scene: mode 0 inserts the
+/* Copies unit srcUnitNo of scene srcScene to destUnitNo of the current scene: mode 1 inserts the
  * copy before destUnitNo, any other mode overwrites destUnitNo. */
 static int copy_unit(int srcScene, int srcUnitNo, int destUnitNo, int mode)
 {
@@ -789,7 +789,7 @@ static int copy_unit(int srcScene, int srcUnitNo, int destUnitNo, int mode)
     if (unit_exists(srcScene, srcUnitNo) && destUnitNo >= 0 && destUnitNo <= n) {
         dpath(tmp, "scenes/copy%d.tmp", (int)getpid());
         copy_file(unit_file(a, srcScene, srcUnitNo), tmp);
-        if (mode == 0) shift_units(-1, destUnitNo, n, +1);
+        if (mode == 1) shift_units(-1, destUnitNo, n, +1);
         r = rename(tmp, unit_file(b, -1, destUnitNo));
     }
     unlock();
@@ -1876,8 +1876,8 @@ EXPORT int SaveUnitData(int sceneNo, int unitNo, int unitCount, char *fileName)
     return 0;
 }
 
-/* Loads up to unitCount units of a unit pack to unitNo..: mode 0 inserts them, any other mode
- * overwrites the units there. */
+/* Loads up to unitCount units (all when unitCount < 0) of a unit pack to unitNo..: mode 1
+ * (LoadUnitDataMode.Insert) inserts them, any other mode overwrites the units there. */
 EXPORT int LoadUnitData(int sceneNo, int unitNo, int unitCount, int mode, char *fileName)
 {
     char *fn = vbstr(fileName), *lp = local_path(fn ? fn : "");
@@ -1896,10 +1896,10 @@ EXPORT int LoadUnitData(int sceneNo, int unitNo, int unitCount, int mode, char *
             if (out) fclose(out);
             out = NULL;
             k++;
-            if (k >= unitCount) break;
+            if (unitCount >= 0 && k >= unitCount) break;
             int n = unit_count_in(sceneNo), dest = unitNo + k;
             if (dest > n) dest = n;
-            if (mode == 0) shift_units(sceneNo, dest, n, +1);
+            if (mode == 1) shift_units(sceneNo, dest, n, +1);
             char p[PATHMAX];
             out = fopen(unit_file(p, sceneNo, dest), "w");
         } else if (out) fputs(line, out);

@@ -23,6 +23,9 @@ Namespace Control
             End Set
         End Property
 
+        ''' <summary>Scene or system variables only: the picker lists that scope and Variable holds the name without it.</summary>
+        Public Property Context() As IVariableAPI
+
         Public Property ScopeFilter() As String
             Get
                 Return m_scopeFilter
@@ -36,12 +39,12 @@ Namespace Control
 
             ' The dialog starts from the current variable and the scope filter, which defaults to
             ' "*". Any result other than OK leaves the value unchanged.
-            Using variableSelectForm As New VariableAssignForm(m_variable, m_scopeFilter)
+            Using variableSelectForm As New VariableAssignForm(m_variable, If(Context Is Nothing, m_scopeFilter, Context.ScopeIdent & "*"))
                 Dim result As DialogResult = variableSelectForm.ShowDialog(Me)
 
                 If (result = Windows.Forms.DialogResult.OK) Then
                     Me.txtVariable.Text = variableSelectForm.AssignedVariable
-                    m_variable = variableSelectForm.AssignedVariable
+                    m_variable = If(Context Is Nothing, variableSelectForm.AssignedVariable, VariableManager.Variable.RemoveScopeIdent(variableSelectForm.AssignedVariable))
 
                     RaiseEvent ValueChanged(Me, New EventArgs)
                 End If
