@@ -1,3 +1,4 @@
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 Imports System.IO
 
 ''' <summary>

@@ -816,7 +816,7 @@ Public Class RegisteredImageListForm
                 Dim tName As String = ""
 
                 Select Case dlg.SelectedFileKind
-                    Case FzFileType.Registered
+                    Case FileExplorer.FileKind.Registered
                         ' 登録済み画像（ロギング画像と同じフォーマットのファイルを登録する）
                         Dim regImagePath As String = IO.Path.Combine(dlg.SelectedFolder, dlg.SelectedFile)
 
@@ -825,7 +825,7 @@ Public Class RegisteredImageListForm
                         ' the same entry.
                         tName = DirectCast(measureInfo, ImageFile).FileNameWithoutExtension
                         Exit Select
-                    Case FzFileType.LoggingImage
+                    Case FileExplorer.FileKind.LoggingImage
                         ' 記録画像
                         '"A01.Ch1.bmp"選択時にはこのファイルを参照するが
                         '同バージョン内の"A01.bmp"も同時に選択されて同じ画像として扱われる

@@ -352,6 +352,22 @@ Public Class FHV_LightSettingControlLTM_MultiColor
         UpdatePatternDiagramAll()
     End Sub
 
+    '親フォームの設定 (DataLoadの前に呼ぶ)
+    Public Sub InitControl(ByVal form As ProcItemForm.ProcItemForm)
+        parentForm = form
+        ' The list order is the preset number and the image index in imglstOnOff (tab order).
+        listPatternColorButton.Clear()
+        listPatternColorButton.AddRange(New ImageButton() {btnTurnOnWhite, btnTurnOnRed, btnTurnOnGreen, btnTurnOnBlue, _
+            btnTurnOnCyan, btnTurnOnMagenta, btnTurnOnYellow, btnTurnOnIR, btnTurnOff})
+        ' One part: a closed square ring around the centre square.
+        Dim x0 As Integer = SQUARECOORDINATA + SQUARESIZE \ 2 - DIAGRAMLONGSIDE \ 2
+        Dim pts() As Point = {New Point(x0, x0), New Point(x0 + DIAGRAMLONGSIDE, x0), _
+            New Point(x0 + DIAGRAMLONGSIDE, x0 + DIAGRAMLONGSIDE), New Point(x0, x0 + DIAGRAMLONGSIDE), New Point(x0, x0)}
+        For j As Integer = 0 To DIAGRAMNUMBEROFPOINT
+            arrayLightingDiagramPoint(0, j) = pts(j)
+        Next
+    End Sub
+
     'データを画面にアップロード
     Public Sub DataLoad(ByVal cameraNo As Integer, Optional hdrFlg As Boolean = False)
         ' This stays True for the whole load so that setting sliders and list rows does not save.

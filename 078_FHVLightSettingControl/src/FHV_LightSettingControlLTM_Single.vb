@@ -91,6 +91,27 @@ Public Class FHV_LightSettingControlLTM_Single
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Sets the parent form (before DataLoad) and the outline of the four parts: trapezoids on the
+    ''' top, right, bottom and left sides of a square, DIAGRAMINTERVAL apart.
+    ''' </summary>
+    Public Sub InitControl(ByVal form As ProcItemForm.ProcItemForm)
+        parentForm = form
+        Dim w As Integer = DIAGRAMLONGSIDE + 2 * (DIAGRAMSHORTSIDE + DIAGRAMINTERVAL)
+        Dim i As Integer = DIAGRAMINTERVAL, s As Integer = DIAGRAMSHORTSIDE
+        Dim top() As Point = {New Point(i, 0), New Point(w - i, 0), New Point(w - i - s, s), New Point(i + s, s)}
+        For p As Integer = 0 To NUMBEROFPART - 1
+            For j As Integer = 0 To DIAGRAMNUMBEROFPOINT
+                Dim pt As Point = top(j Mod DIAGRAMNUMBEROFPOINT)
+                ' Each part is the top one turned by a quarter turn more about the square's centre.
+                For r As Integer = 1 To p
+                    pt = New Point(w - pt.Y, pt.X)
+                Next
+                arrayLightingDiagramPoint(p, j) = New Point(DIAGRAMX + pt.X, DIAGRAMY + pt.Y)
+            Next
+        Next
+    End Sub
+
     Public Sub DataLoad(ByVal cameraNo As Integer, Optional ByVal hdrFlg As Boolean = False)
         'コントロールのデータをカメラNoに設定する
         If hdrFlg Then

@@ -42,6 +42,8 @@ Public Class FZ_FormBase
         VP_PATH
         ePathKindFz
         myDocuments
+        RootPath
+        Folder
     End Enum
 
     ''' <summary>

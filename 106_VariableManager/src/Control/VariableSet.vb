@@ -40,11 +40,11 @@ Namespace Control
             ' The dialog starts from the current variable and the scope filter, which defaults to
             ' "*". Any result other than OK leaves the value unchanged.
             Using variableSelectForm As New VariableAssignForm(m_variable, If(Context Is Nothing, m_scopeFilter, Context.ScopeIdent & "*"))
-                Dim result As DialogResult = variableSelectForm.ShowDialog(Me)
+                Dim result As DialogResult = variableSelectForm.ShowDialog(Nothing)
 
                 If (result = Windows.Forms.DialogResult.OK) Then
                     Me.txtVariable.Text = variableSelectForm.AssignedVariable
-                    m_variable = If(Context Is Nothing, variableSelectForm.AssignedVariable, VariableManager.Variable.RemoveScopeIdent(variableSelectForm.AssignedVariable))
+                    m_variable = If(Context Is Nothing, variableSelectForm.AssignedVariable, Global.VariableManager.Variable.RemoveScopeIdent(variableSelectForm.AssignedVariable))
 
                     RaiseEvent ValueChanged(Me, New EventArgs)
                 End If

@@ -1,0 +1,19 @@
+''' <summary>
+''' Constants shared by the editor's forms.
+''' </summary>
+Public Class ComConst
+
+    Private Sub New()
+    End Sub
+
+    ''' <summary>
+    ''' Which scenes FZ_PanDAForm.GetSceneTitle(mode, titles) lists: all, those with content or the
+    ''' empty ones (Model.GetExistSceneTitles and GetEmptySceneTitles pass 1 and 2).
+    ''' </summary>
+    Public Enum enumSceneSelect
+        All = 0
+        Ground = 1
+        EmptyOnly = 2
+    End Enum
+
+End Class
