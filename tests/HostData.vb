@@ -1,5 +1,6 @@
-<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 Imports System.IO
+
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Prepares and reads the controller stand-in's data folder (layout: stubs/host/host.c) for a test.
