@@ -96,8 +96,12 @@ Public Class T106_VariableManager
     <Fact>
     Public Sub UnitInfoReadsItsUnitDataFileWithTheAssignedVariables()
         HostData.Fresh()
-        Dim source As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "tests", "data", "106_VariableManager", "Sample_UnitData.xml")
-        IO.File.Copy(source, FZ_FormBase.FZ_FormBase.GetCoreRAPath() & "Sample_UnitData.xml", True)
+        Dim root As String = AppDomain.CurrentDomain.BaseDirectory
+        While Not Directory.Exists(Path.Combine(root, "tests", "data"))
+            root = Path.GetDirectoryName(root.TrimEnd(Path.DirectorySeparatorChar))
+        End While
+        Dim unitDataFile As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath() & "Sample_UnitData.xml"
+        IO.File.Copy(Path.Combine(root, "tests", "data", "106_VariableManager", "Sample_UnitData.xml"), unitDataFile, True)
         HostData.Unit(0, "Other", "Other")
         HostData.Unit(1, "Sample", "Sample unit", "inputAssignment=threshold:SC.LIMIT&", "outputAssignment=count:SY.TOTAL&", "editableData=inputAssignment;threshold")
         VariableManager.Unit.ClearItemDictonary()
@@ -114,6 +118,7 @@ Public Class T106_VariableManager
         VariableManager.Unit.RemoveVariableAssign(1, New String() {"sc.max&"})
         Assert.Equal("", HostData.Value("scenes/0/unit1.txt", "d:inputAssignment"))
         Assert.Equal("COUNT:SY.TOTAL&", HostData.Value("scenes/0/unit1.txt", "d:outputAssignment"))
+        IO.File.Delete(unitDataFile)
     End Sub
 
     <Fact>

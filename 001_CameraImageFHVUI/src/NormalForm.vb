@@ -110,9 +110,7 @@ Partial Public Class NormalForm
 
 
   Private zoom_tmp As Double
-  Private zoom_set As Double
   Private focus_tmp As Double
   Private ailis_tmp As Double
-  Private ailis_set As Double
 
 End Class

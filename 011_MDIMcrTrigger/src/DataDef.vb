@@ -7,6 +7,13 @@ Partial Public Class McrTrigger
     Private Declare Function WritePrivateProfileString Lib "KERNEL32.DLL" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
     Private Const INI_FILENAME As String = "MDI_McrTrigger.INI"
 
+    ''' <summary>The value of key in section of the INI file, or defaultValue when there is none.</summary>
+    Private Shared Function Get_INI(ByVal section As String, ByVal key As String, ByVal defaultValue As String, ByVal fileName As String) As String
+        Dim buffer As String = Space(256)
+        Dim length As Integer = GetPrivateProfileString(section, key, defaultValue, buffer, buffer.Length, fileName)
+        Return buffer.Substring(0, length)
+    End Function
+
     Private Class SECTION
         Public Const MAIN As String = "Main"
     End Class
@@ -18,36 +25,7 @@ Partial Public Class McrTrigger
     Private Const CHECK_VERSION_NO As String = "1.00"
 
 #Region "データ構造定義"
-
-    ''' <summary>
-    ''' 設定情報
-    ''' </summary>
-    <Serializable()> _
-    Friend Structure DataDef
-        ''' <summary>
-        ''' Holds the combo box index cast to MacroType, so the enum values must follow the order in
-        ''' which the dialog adds its items: scene first, then system.
-        ''' </summary>
-        Public Macro As MacroType
-        Public MeasureInitFunc As String
-        Public ChangeSceneFunc As String
-    End Structure
-
-    ''' <summary>
-    ''' Save Setting Data As String
-    ''' </summary>
-    Friend Shared Function ObjToString(ByVal obj As DataDef) As String
-        Return FZ_PanDA.FZ_PanDA_PortingBase.ObjToString(obj)
-    End Function
-
-    ''' <summary>
-    ''' Load Setting Data From String
-    ''' </summary>
-    ''' <param name="pInfo">String of Setting Data</param>
-    Friend Shared Function StringToObj(ByVal pInfo As String) As DataDef
-        Return CType(FZ_PanDA.FZ_PanDA_PortingBase.StringToObj(pInfo, GetType(DataDef), New DataDef), DataDef)
-    End Function
-
+    ' DataDef, ObjToString and StringToObj: McrTrigger.vb (built once).
 #End Region
 
 #Region "設定画面オープン"

@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Text
 
-Public Class McrTrigger
+Partial Public Class McrTrigger
     Inherits FZ_PanDA.FZ_PanDA_MDIBase
     '---------------------------------------------------------------------------
     ' Shared Functions
@@ -30,7 +30,8 @@ Public Class McrTrigger
      Public Class DataDef
         ''' <summary>
         ''' Member names become the JSON keys, so renaming a member stops saved settings from
-        ''' loading into it.
+        ''' loading into it. Macro holds the combo box index cast to MacroType, so the enum values
+        ''' must follow the order in which the dialog adds its items: scene first, then system.
         ''' </summary>
         <System.Runtime.Serialization.DataMember()> Public Macro As MacroType
         <System.Runtime.Serialization.DataMember()> Public MeasureInitFunc As String

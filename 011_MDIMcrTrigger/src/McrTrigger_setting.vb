@@ -16,7 +16,7 @@ Partial Public Class McrTrigger_setting
     ''' 設定データ保存
     ''' </summary>
     Protected Overrides Function SaveSettingData() As Boolean
-        Dim data As McrTrigger.DataDef
+        Dim data As New McrTrigger.DataDef
 
         ' With nothing selected, -1 is stored.
         data.Macro = CType(cbMacroType.SelectedIndex, McrTrigger.MacroType)
@@ -85,7 +85,7 @@ Partial Public Class McrTrigger_setting
 
     Private Sub cbMacroType_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbMacroType.SelectedIndexChanged
         ' Only the system type shows the scene-change field.
-        If cbMacroType.SelectedIndex = McrTrigger.MacroType.SceneData Then
+        If cbMacroType.SelectedIndex = McrTrigger.MacroType.SceneMacro Then
             skbMeasureInitFunc.Visible = True
             lblMeasureInit.Visible = True
             lblSceneChange.Visible = False

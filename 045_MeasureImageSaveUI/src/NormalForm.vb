@@ -46,9 +46,7 @@ Public Class NormalForm
     Private Sub rdoImgHowToSave_CheckedChanged(ByVal sender As System.Object, _
     ByVal e As System.EventArgs) Handles rdoImgSaveAll0.CheckedChanged, rdoImgCaseNG0.CheckedChanged, rdoImgNotSave0.CheckedChanged
         'ラジオボタンがチェックされた時にUnitDataにラジオボタンのValue値をセットする。
-        ' The designer checks rdoImgNotSave0 while the form is built; that must not overwrite the
-        ' stored mode before UpdateTargetData has shown it.
-        If CType(sender, System.Windows.Forms.RadioButton).Checked AndAlso Me.IsHandleCreated Then
+        If CType(sender, System.Windows.Forms.RadioButton).Checked Then
             Dim data As Integer = CType(sender, FZ_CustomControl.RadioButtonEx).Value
             ' Values 0, 1 and 2 pass through unchanged; any other Value folds into that range,
             ' e.g. 4 gives 1.

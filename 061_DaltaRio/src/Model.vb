@@ -190,9 +190,9 @@ Public Class Model
         For i As Integer = 0 To FZ_FormBase.FZ_FormBase.GetItemCount() - 1
             Dim ident As New StringBuilder(256)
             FZ_FormBase.FZ_FormBase.GetItemIdent(i, ident)
-            Dim path As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath() & "Icon\OK\" & ident.ToString() & ".png"
+            Dim path As String = System.IO.Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath(), "Icon", "OK", ident.ToString() & ".png")
             If Not File.Exists(path) Then
-                path = FZ_FormBase.FZ_FormBase.GetCoreRAPath() & "Icon\dummy.bmp"
+                path = System.IO.Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath(), "Icon", "dummy.bmp")
             End If
             m_iconImages.Add(ident.ToString(), New Bitmap(path))
         Next
@@ -747,7 +747,7 @@ Public Class Model
     ''' </summary>
     Public Function GetIconImage(ByVal itemIdent As String) As Image
         If Not m_iconImages.ContainsKey(itemIdent) Then
-            m_iconImages.Add(itemIdent, New Bitmap(FZ_FormBase.FZ_FormBase.GetCoreRAPath() & "Icon\dummy.bmp"))
+            m_iconImages.Add(itemIdent, New Bitmap(System.IO.Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath(), "Icon", "dummy.bmp")))
         End If
         Return m_iconImages(itemIdent)
     End Function

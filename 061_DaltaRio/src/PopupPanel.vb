@@ -276,6 +276,7 @@ Public Class PopupPanel
         If m_panelState = PanelState.Close AndAlso m_panelCanOpen Then
             m_panelState = PanelState.Open
             Size = m_panelNormalSize
+            If SelectedTab IsNot Nothing Then SelectedTab.Show()
             RaiseEvent PanelOpenStateChanged(Me, New EventArgs())
         End If
     End Sub
@@ -284,6 +285,9 @@ Public Class PopupPanel
     Private Sub PanelClose()
         '保持当前的大小，然后改变大小
         m_panelNormalSize = Me.Size
+        ' The page is hidden while folded: under Mono a form shown on it that shrinks to no size
+        ' loops without end once it grows again.
+        If SelectedTab IsNot Nothing Then SelectedTab.Hide()
         Select Case MyBase.Alignment
             Case TabAlignment.Top, TabAlignment.Bottom
                 ' The collapsed size is tab rows times tab height plus 2, using ItemSize.Height

@@ -193,8 +193,8 @@ Public Class ProcItemListPresenter
 	Private Function CreateIconImageList() As ImageList
 		Dim retImages As New ImageList
 		retImages.ImageSize = New Size(24, 24)
-		Dim folder As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath, "Icon\OK")
-		Dim dummy As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath, "Icon\dummy.bmp")
+		Dim folder As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath, "Icon", "OK")
+		Dim dummy As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath, "Icon", "dummy.bmp")
 		For index As Integer = 0 To m_procItemIdentManager.Count - 1
 			Dim item As ProcItemIdent = m_procItemIdentManager.GetItem(index)
 			Dim itemBitmap As String = Path.Combine(folder, item.ItemImage)

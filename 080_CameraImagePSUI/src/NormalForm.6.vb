@@ -234,7 +234,7 @@ Partial Public Class NormalForm
             DataLoadLineBright()
 
             ' カメラカラー
-            Dim iColor As Integer = BW
+            Dim iColor As Integer = CommonDefine.BW
             Dim strColor As String = UnitDataS("_whiteBalance")
             ' An empty _whiteBalance keeps black and white. Only the part before the first "/" is
             ' read.
@@ -246,10 +246,10 @@ Partial Public Class NormalForm
                 ' comparison, so "0" also counts as colour. With fewer than three values, val(3)
                 ' throws, and the catch then skips every step below.
                 If UBound(val) = 2 Then
-                    iColor = COLOR
+                    iColor = CommonDefine.COLOR
                 Else
                     If val(3) <> "0.000" Then
-                        iColor = COLOR
+                        iColor = CommonDefine.COLOR
                     End If
                 End If
             End If
@@ -358,7 +358,7 @@ Partial Public Class NormalForm
         DataLoadLineBright()
 
         ' カメラカラー
-        Dim iColor As Integer = BW
+        Dim iColor As Integer = CommonDefine.BW
         Dim strColor As String = UnitDataS("_whiteBalance")
         If strColor <> "" Then
             Dim colorStrArr() As String = strColor.Split("/".ToCharArray)
@@ -366,10 +366,10 @@ Partial Public Class NormalForm
             ' Here there is no Try. A first segment with fewer than three values throws out of
             ' UpdateTargetData.
             If UBound(val) = 2 Then
-                iColor = COLOR
+                iColor = CommonDefine.COLOR
             Else
                 If val(3) <> "0.000" Then
-                    iColor = COLOR
+                    iColor = CommonDefine.COLOR
                 End If
             End If
 
@@ -412,7 +412,7 @@ Partial Public Class NormalForm
         Me.tcNormal.TabPages(0).Tag = ""
         Me.tcNormal.TabPages(4).Tag = ""
         Me.tcNormal.TabPages(5).Tag = ""
-        If iCameraColor = BW Then
+        If iCameraColor = CommonDefine.BW Then
             Me.tcNormal.TabPages(4).Tag = "NODISP"
         End If
         tsbNormal.TabControl = tcNormal
@@ -502,7 +502,7 @@ Partial Public Class NormalForm
 
     Private Sub imgMain_DisplayUpdate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgMain.DisplayUpdate
         ''Calib
-        If tcNormal.SelectedIndex = TAB_INDEX.CALIB And rdoPoint.Checked = True Then
+        If tcNormal.SelectedIndex = CommonDefine.TAB_INDEX.CALIB And rdoPoint.Checked = True Then
             DrawCalibCursor()
         End If
         ''Int-T
@@ -542,10 +542,10 @@ Partial Public Class NormalForm
             Dim SelectedTabIndex As Integer = tcNormal.SelectedIndex
 
             figSetArea.Visible = False
-            If SelectedTabIndex = TAB_INDEX.LINE_BRIGHT Then
+            If SelectedTabIndex = CommonDefine.TAB_INDEX.LINE_BRIGHT Then
                 grppnlFigureSetI.Visible = False
                 grppnlImageSetI.Visible = True
-            ElseIf SelectedTabIndex = TAB_INDEX.CALIB Then
+            ElseIf SelectedTabIndex = CommonDefine.TAB_INDEX.CALIB Then
                 GroupPanel6.Visible = True
                 btn1Shot.Visible = True
                 btnViewChange.Visible = True
@@ -558,7 +558,7 @@ Partial Public Class NormalForm
                 End If
                 ' The sampling number is reset each time editing ends on the calibration tab.
                 Me.UnitDataN("operateSamplingNo") = 0
-            ElseIf SelectedTabIndex = TAB_INDEX.AREA_SETTING Then
+            ElseIf SelectedTabIndex = CommonDefine.TAB_INDEX.AREA_SETTING Then
                 grppnlFigureSetF.Visible = False
                 grppnlImageSetF.Visible = True
                 btn1Shot.Visible = True
@@ -636,13 +636,13 @@ Partial Public Class NormalForm
         If bInit Then
             Dim SelectedTabIndex As Integer = tcNormal.SelectedIndex
             Select Case SelectedTabIndex
-                Case TAB_INDEX.LINE_BRIGHT '4
+                Case CommonDefine.TAB_INDEX.LINE_BRIGHT '4
                     ' Controls.Add moves the single figSetArea into the current tab's panel and
                     ' takes it out of its previous parent.
                     grppnlFigureSetI.Controls.Add(figSetArea)
                     grppnlFigureSetI.Visible = True
                     grppnlImageSetI.Visible = False
-                Case TAB_INDEX.AREA_SETTING
+                Case CommonDefine.TAB_INDEX.AREA_SETTING
                     btn1Shot.Visible = False
                     btnViewChange.Visible = False
 
@@ -671,7 +671,7 @@ Partial Public Class NormalForm
         Dim selectedTabIndex As Integer = tcNormal.SelectedIndex
 
         Select Case selectedTabIndex
-            Case TAB_INDEX.LINE_BRIGHT '4
+            Case CommonDefine.TAB_INDEX.LINE_BRIGHT '4
                 ' トグル状態の更新
                 UpdateWhiteBalanceState()
 

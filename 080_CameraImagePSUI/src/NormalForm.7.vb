@@ -169,7 +169,7 @@ Partial Public Class NormalForm
         Call ChangeThroughDisp(bThFreDiv)
 
         ' Every visit to a filter page switches the acquire mode to filter setup.
-        UnitDataN("setupFilterFlag") = eAcquireModeKind.eAcquireFilterSetup
+        UnitDataN("setupFilterFlag") = CommonDefine.eAcquireModeKind.eAcquireFilterSetup
 
         Select Case tabIndex
             Case 0, 1, 2 '移動平均(輪郭強調), 低域通過フィルタ(ガウシアン), メディアンフィルタ
@@ -584,7 +584,7 @@ Partial Public Class NormalForm
                 numExposureTimeDirect.MaxValue = Double.Parse(strInfo(2), ci)
                 AddHandler numExposureTimeDirect.ValueChanged, AddressOf numExposureTimeDirect_ValueChanged
                 ' This step is the divisor used when snapping the exposure.
-                shtSpdSmallChg = Integer.Parse(strInfo(3), ci)
+                shtSpdSmallChg = Short.Parse(strInfo(3), ci)
                 numExposureTimeDirect.Enabled = True
             Else
                 numExposureTimeDirect.Enabled = False

@@ -149,10 +149,10 @@ Partial Public Class NormalForm
     Dim strOutImageOffText As String = ""
     '2010.12.02 Add End
 
-    Private gpointX As Double = 0.0             '追加 2011.06.21
-    Private gpointY As Double = 0.0
-    Private gActualX As Double = 0.0
-    Private gActualY As Double = 0.0
+    Friend gpointX As Double = 0.0             '追加 2011.06.21
+    Friend gpointY As Double = 0.0
+    Friend gActualX As Double = 0.0
+    Friend gActualY As Double = 0.0
     Private bInit As Boolean = False
 
     Private iCameraColor As Integer = 0             'カラーカメラのタイプNo 0:モノクロ以外

@@ -32,8 +32,9 @@ Public Class NormalForm
     ''' </summary>
     Private Sub rdoImgHowToSave_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoImgNotSave0.CheckedChanged, rdoImgSaveAll0.CheckedChanged, rdoImgCaseNG0.CheckedChanged
         ' CheckedChanged also fires for the button losing its check; only the newly checked one is
-        ' stored.
-        If CType(sender, FZ_CustomControl.RadioButtonEx).Checked Then
+        ' stored. The designer checks rdoImgNotSave0 while the form is built; that must not overwrite
+        ' the stored mode before UpdateTargetData has shown it.
+        If CType(sender, FZ_CustomControl.RadioButtonEx).Checked AndAlso Me.IsHandleCreated Then
             Dim num As Integer = CType(sender, FZ_CustomControl.RadioButtonEx).Value
             ' The buttons carry 0, 1 and 2, which Mod 3 leaves unchanged, e.g. 2 Mod 3 = 2.
             Dim oddNumber As Integer = num Mod 3

@@ -46,6 +46,12 @@ Partial Public Class NormalForm
     Private Const FIGURE_ADJUST As Integer = 2           'キャリブ・Black・White図形
     Private Const FIGURE_FOCUSWHITE As Integer = 3       'カメラピント図形
     Private Const FIGURE_BRIGHT As Integer = 4       '輝度図形
+    ''' <summary>
+    ''' Figure 0 of an image input unit holds the standard figure kind (4, as the FHV camera item
+    ''' sets it); the colour picked for the brightness range goes to the brightness figure.
+    ''' </summary>
+    Private Const UNIT_NUM_LINE As Integer = 4
+    Private Const UNIT_NUM_COLORSET As Integer = FIGURE_BRIGHT
     '画像処理用変数
 
     '==============================================

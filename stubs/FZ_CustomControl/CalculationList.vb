@@ -62,6 +62,8 @@ Partial Public Class CalculationList
         Next
         Me.Controls.Add(lstCalc)
         lstCalc.SetBounds(0, 0, 940, 200)
+        ' Mono counts a list's selection only once it has a window; the screens read it before their tab is shown.
+        Dim h As IntPtr = lstCalc.Handle
     End Sub
 
     ''' <summary>The buttons stay at the bottom edge.</summary>

@@ -56,7 +56,8 @@ Partial Public Class CheckBoxEx
     End Sub
 
     Protected Overrides Sub OnCheckedChanged(ByVal e As EventArgs)
-        If Updating > 0 Then Return
+        ' No event while the designer builds the form (no window yet): 024 checks a box in InitializeComponent.
+        If Updating > 0 OrElse Not IsHandleCreated Then Return
         If _userClick AndAlso DataIdent <> "" Then
             WriteNumber(Me, UnitNo, DataIdent, Me.Value)
             RefreshAfterChange(RefreshWindow)
@@ -65,7 +66,7 @@ Partial Public Class CheckBoxEx
     End Sub
 
     Protected Overrides Sub OnCheckStateChanged(ByVal e As EventArgs)
-        If Updating > 0 Then Return
+        If Updating > 0 OrElse Not IsHandleCreated Then Return
         MyBase.OnCheckStateChanged(e)
     End Sub
 

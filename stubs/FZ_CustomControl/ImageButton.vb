@@ -18,7 +18,7 @@ Partial Public Class ImageButton
     Public Property BorderColor As Color
     Public Property ButtonStyle As ButtonStyle
     ''' <summary>Menu shown under the button when it is clicked.</summary>
-    Public Property DropDownMenu As ContextMenuStrip
+    Public Property DropDownMenu As ContextMenu
     Public Property DisplayStyle As ToolStripItemDisplayStyle
     Public Property ImageTransparentColor As Color
     Public Property ToolTipText As String = ""

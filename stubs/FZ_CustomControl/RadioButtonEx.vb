@@ -44,7 +44,8 @@ Partial Public Class RadioButtonEx
     End Sub
 
     Protected Overrides Sub OnCheckedChanged(ByVal e As EventArgs)
-        If Updating > 0 Then Return
+        ' No event while the designer builds the form (no window yet): 032 checks a radio in InitializeComponent.
+        If Updating > 0 OrElse Not IsHandleCreated Then Return
         If _userClick AndAlso Me.Checked AndAlso DataIdent <> "" Then
             WriteNumber(Me, UnitNo, DataIdent, Value)
             RefreshAfterChange(RefreshWindow)

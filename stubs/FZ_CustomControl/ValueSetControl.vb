@@ -63,7 +63,8 @@ Partial Public Class ValueSetControl
         Dim changed As Boolean = (v <> _value)
         _value = v
         txtValue.ShowNumber(_value, DecimalDigits)
-        If Not changed OrElse Updating > 0 Then Return
+        ' No event while the designer builds the form (no window yet): 034 sets a value in InitializeComponent.
+        If Not changed OrElse Updating > 0 OrElse Not IsHandleCreated Then Return
         If byUser AndAlso DataIdent <> "" Then
             WriteNumber(Me, UnitNo, DataIdent, _value)
             RefreshAfterChange(RefreshWindow)

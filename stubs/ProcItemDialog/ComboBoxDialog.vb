@@ -1,5 +1,5 @@
 ' Stand-in for the SDK's ProcItemDialog.ComboBoxDialog: picks a unit data value from a list; each value shows a text of the unit's item text data.
-Public Class ComboBoxDialog
+Partial Public Class ComboBoxDialog
     Inherits Form
     Implements IProcItemDialog
 

@@ -1,6 +1,6 @@
 ' Stand-in for the SDK's ProcItemDialog.DialogFactory: builds a unit parameter's setting dialog from the Setting node of its item's
 ' <ident>_UnitData.xml (attribute Type names the dialog: ComboBoxDialog, Nodialog, or any other for a value dialog).
-Public Class DialogFactory
+Partial Public Class DialogFactory
 
     ''' <param name="xmlPath">The item's _UnitData.xml.</param>
     ''' <param name="nodePath">Path of the Setting node below the root, names joined with ".".</param>

@@ -1,5 +1,5 @@
 ' Stand-in for the SDK's ProcItemDialog.Nodialog: a parameter that has no setting dialog.
-Public Class Nodialog
+Partial Public Class Nodialog
     Implements IProcItemDialog
 
     Private m_title As String = ""

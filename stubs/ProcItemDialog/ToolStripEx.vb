@@ -1,5 +1,5 @@
 ' Stand-in for the SDK's ProcItemDialog.ToolStripEx: the tool strip of the setting dialogs (a plain ToolStrip here).
-Public Class ToolStripEx
+Partial Public Class ToolStripEx
     Inherits ToolStrip
 
     Public Sub New()

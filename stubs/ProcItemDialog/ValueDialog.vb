@@ -1,5 +1,5 @@
 ' Stand-in for the SDK's value setting dialogs of ProcItemDialog: edits one unit data value of a unit as text.
-Public Class ValueDialog
+Partial Public Class ValueDialog
     Inherits Form
     Implements IProcItemDialog
 

@@ -1,5 +1,5 @@
 ' Stand-in for the SDK's UnitDataControl.Serializer: reads an XML definition file; an element path is its names below the root joined with ".".
-Public Class Serializer
+Partial Public Class Serializer
     Private m_xml As New XmlDocument
     Private m_root As XmlElement = Nothing
 

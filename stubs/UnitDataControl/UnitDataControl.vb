@@ -1,5 +1,5 @@
 ' Stand-in for the SDK's UnitDataControl.UnitDataControl: lists the data items of a processing item from its <ident>_UnitData.xml in the core RA path.
-Public Class UnitDataControl
+Partial Public Class UnitDataControl
 
     ''' <summary>Fills the view with the items of its p_unitIdent; an item without a definition file has none.</summary>
     Public Sub unitChanged(ByVal view As UnitData)

@@ -2,7 +2,7 @@
 ' The element name is the item's ident; its attributes carry the properties of the same name (InputParam, OutputParam, EditableList
 ' "1"/"0", MessageIdent, Precondition, EditableData ":"-separated, MultiNum, MultiOffset, LoopCount, Kind = Group | SubGroup | Action |
 ' LoopStart | LoopEnd); a child element Setting describes its setting dialog (attribute Type names the ProcItemDialog class).
-Public Class UnitDataInfo
+Partial Public Class UnitDataInfo
     Private m_elem As XmlElement
     Private m_path As String
 

@@ -19,7 +19,8 @@
  *                        cancel), measureOut, measureStopped, displayUnitNo, loginUser,
  *                        loginLevel, lastOptionEvent ("eventNo,parameter"), imageWindow<N>,
  *                        textWindow, lcdBacklight, applicationVersion<kind>,
- *                        port:<ident>/<no> (parallel I/O)
+ *                        port:<ident>/<no> (parallel I/O), coreRACount (lines of the
+ *                        controller, default 1)
  *   system.txt           system data, key "<section>/<ident>". FZ_FormBase also reads its
  *                        system information here (numbers; 0 when unset):
  *                        SystemInfo/<SystemInfoKind name>, SystemInfo/OperatingMode,
@@ -1385,6 +1386,17 @@ EXPORT int GetSystemDataS(const wch *section, const wch *dataIdent, wch *data, i
 EXPORT int SetSystemDataS(const wch *section, const wch *dataIdent, const wch *data)
 {
     char p[PATHMAX], *k = sys_key(section, dataIdent);
+    if (strcmp(k, "Macro_IO/save") == 0 || strcmp(k, "Macro_IO/load") == 0) {
+        /* The scene's macro code is scenes/<S>/macro.mcr: "save" copies it to the file named by
+         * the value (an empty file when the scene has none), "load" copies that file in. */
+        char *f = w2u(data), *lp = local_path(f);
+        int save = k[9] == 's';
+        dpath(p, "scenes/%d/macro.mcr", cur_scene());
+        if (save && !file_exists(p)) { FILE *e = fopen(p, "ab"); if (e) fclose(e); }
+        int r = save ? copy_file(p, lp) : copy_file(lp, p);
+        free(f); free(lp); free(k);
+        return r == 0 ? 0 : -1;
+    }
     if (strncmp(k, "Macro_SY/", 9) == 0) {
         int vr = var_set(dpath(p, "system.txt"), "Macro_SY/", dataIdent, data);
         if (vr != VAR_PASS) { free(k); return vr; }
@@ -1967,7 +1979,7 @@ EXPORT int GetApplicationVersion(int kind, wch *versionInfo)
 EXPORT int SetLcdBacklight(int state) { return state_set_int("lcdBacklight", state); }
 EXPORT int ExitFzProcess(void) { return 0; }
 EXPORT int SystemReset(void) { return 0; }
-EXPORT int GetCoreRACount2(void) { return 1; }
+EXPORT int GetCoreRACount2(void) { return state_int("coreRACount", 1); }
 EXPORT int GetCoreRANo2(void) { return 0; }
 EXPORT int SetCurrentCoreRA(int coreRANo) { (void)coreRANo; return 0; }
 EXPORT int IsRemoteOperation(void) { return 0; }
@@ -2509,7 +2521,8 @@ EXPORT int Calculate(char *expression, int option, double *result)
 /* ---------------------------------------------------------------- Macro_UI, FH-Driver */
 
 /* The macro engine is the controller's and is not rebuilt: of a command line only the command
- * SetGlobalData "<ident>" "<value>" is carried out (1); any other gives 0. The command line is
+ * SetGlobalData "<ident>" "<value>" is carried out (-1, VB's True: 023 tests the result with Not);
+ * any other gives 0. The command line is
  * read as UTF-8, as 023 passes it (Declare Unicode); 050 declares it with CharSet.Unicode but
  * never calls it. */
 EXPORT void *Macro_CreateMacro_UI(int coreRANo) { (void)coreRANo; static int h; return &h; }
@@ -2519,7 +2532,7 @@ EXPORT int Macro_DirectExecute(void *hMacro, char *commandLine)
     int r = 0;
     (void)hMacro;
     if (c && sscanf(c, " SetGlobalData \"%1023[^\"]\" \"%4095[^\"]\"", ident, value) == 2)
-        r = kv_set(dpath(p, "global.txt"), ident, value) == 0;
+        r = kv_set(dpath(p, "global.txt"), ident, value) == 0 ? -1 : 0;
     free(c);
     return r;
 }
