@@ -35,7 +35,7 @@ Public Class VariableSet
                 txtVariable.Text, _
                 m_api.ScopeIdent & "*")
 
-            If frm.ShowDialog() = DialogResult.OK Then
+            If frm.ShowDialog(Nothing) = DialogResult.OK Then
 
                 txtVariable.Text = frm.AssignedVariable
                 ' The label keeps the dialog's full name, while Variable holds it without the

@@ -573,13 +573,13 @@ Public Class ExecuteBtn
                 ' シーン変数
                 FZ_FormBase.FZ_FormBase.GetSceneData(textIdent, stringValue)
                 If Not String.IsNullOrEmpty(stringValue) Then
-                    Button.Text = MessageManager.ConvertToLocalizedText(stringValue)
+                    Button.Text = AppFrameLib.MessageManager.ConvertToLocalizedText(stringValue)
                 Else
                     Button.Text = "#ERROR"
                 End If
             Else
                 ' キャプションをディクショナリから取得
-                Button.Text = MessageManager.ConvertToLocalizedText(textIdent)
+                Button.Text = AppFrameLib.MessageManager.ConvertToLocalizedText(textIdent)
             End If
         ElseIf dataType = TextDataType.Variable Then
             If String.IsNullOrEmpty(variableName) Then
@@ -588,7 +588,7 @@ Public Class ExecuteBtn
             Else
                 ret = Variable.GetValue(variableName, stringValue)
                 If ret = 0 Then
-                    Button.Text = MessageManager.ConvertToLocalizedText(stringValue)
+                    Button.Text = AppFrameLib.MessageManager.ConvertToLocalizedText(stringValue)
                 Else
                     Button.Text = "#ERROR"
                 End If

@@ -24,7 +24,6 @@ Public Module Program
 
     Public Sub Main(ByVal cmdArgs() As String)
         Application.EnableVisualStyles()
-        Application.SetCompatibleTextRenderingDefault(False)
 
         Dim viewMode As Mode = Mode.Normal
         Dim filePath As String = Nothing

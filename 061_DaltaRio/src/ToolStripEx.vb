@@ -6,7 +6,6 @@ Public Class ToolStripEx
 
     Public Sub New()
         MyBase.New()
-        Me.CanOverflow = False
     End Sub
 
     Public Sub SetIconImageSize(ByVal size As Size)

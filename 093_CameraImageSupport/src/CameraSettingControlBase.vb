@@ -34,8 +34,9 @@ Public Class CameraSettingControlBase
     Private Sub LoadSlider(ByVal slider As FZ_CustomControl.SliderSet, ByVal ident As String)
         Dim info() As String = parentForm.UnitDataS("_" & ident).Split(","c)
         slider.DataIdent = ident
-        slider.Enabled = info.Length > 3 AndAlso info(3) <> "" AndAlso info(3) <> "0"
-        If slider.Enabled Then
+        Dim adjustable As Boolean = info.Length > 3 AndAlso info(3) <> "" AndAlso info(3) <> "0"
+        slider.Enabled = adjustable
+        If adjustable Then
             slider.MinValue = Double.Parse(info(1), Globalization.CultureInfo.InvariantCulture)
             slider.MaxValue = Double.Parse(info(2), Globalization.CultureInfo.InvariantCulture)
             slider.SmallChange = Double.Parse(info(3), Globalization.CultureInfo.InvariantCulture)

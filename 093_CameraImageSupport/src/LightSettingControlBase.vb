@@ -10,6 +10,7 @@ Public Class LightSettingControlBase
     Private Const MAX_CHANNEL As Integer = 8
     Protected parentForm As ProcItemForm.ProcItemForm
     Private gainIdent As String = ""
+    Private channelCount As Integer
     Private loading As Boolean
     Private sliders As New List(Of FZ_CustomControl.SliderSet)
     Private lblNotConnected As New FZ_CustomControl.LabelEx
@@ -40,11 +41,12 @@ Public Class LightSettingControlBase
         Dim gains As String = If(connected, parentForm.UnitDataS(gainIdent), "")
         Dim info() As String = parentForm.UnitDataS("internalLightGainInfo" & suffix).Split(","c)
         lblNotConnected.Visible = Not connected
+        channelCount = Math.Min(MAX_CHANNEL, gains.Length \ 2)
         loading = True
         For ch As Integer = 0 To MAX_CHANNEL - 1
             Dim sld As FZ_CustomControl.SliderSet = sliders(ch)
-            sld.Visible = (ch + 1) * 2 <= gains.Length
-            If Not sld.Visible Then Continue For
+            sld.Visible = ch < channelCount
+            If ch >= channelCount Then Continue For
             sld.Title = "CH" & ch.ToString
             If info.Length > 3 Then
                 sld.MinValue = CDbl(Val(info(1)))
@@ -60,14 +62,14 @@ Public Class LightSettingControlBase
     Private Sub sldChannel_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
         If loading OrElse parentForm Is Nothing Then Return
         Dim gains As New System.Text.StringBuilder
-        For Each sld As FZ_CustomControl.SliderSet In sliders
-            If sld.Visible Then gains.Append(CInt(sld.Measurement).ToString("X2"))
+        For ch As Integer = 0 To channelCount - 1
+            gains.Append(CInt(sliders(ch).Measurement).ToString("X2"))
         Next
         If parentForm.SetUnitData(gainIdent, gains.ToString) <> 0 Then
             loading = True
             Dim stored As String = parentForm.UnitDataS(gainIdent)
-            For ch As Integer = 0 To stored.Length \ 2 - 1
-                If ch < MAX_CHANNEL Then sliders(ch).Measurement = Convert.ToInt32(stored.Substring(ch * 2, 2), 16)
+            For ch As Integer = 0 To Math.Min(channelCount, stored.Length \ 2) - 1
+                sliders(ch).Measurement = Convert.ToInt32(stored.Substring(ch * 2, 2), 16)
             Next
             loading = False
         End If

@@ -17,7 +17,7 @@ Partial Public Class FileExplorer
     Public Property IsLocalPC As Boolean
     Public Property IsMem As Boolean
     Public Property IsUSBMemory As Boolean
-    Public Property ModeOpen As Boolean = True
+    Public Property ModeOpen As Boolean = False
     Public Property PreviewEnabled As Boolean
     Public Property ShowLoggingImage As Boolean
     Public Property ShowRegisteredImage As Boolean

@@ -41,13 +41,14 @@ Partial Public Class FolderBrowser
         Me.Controls.Add(btnBrowse)
     End Sub
 
-    ''' <summary>The folder name; setting it shows it and raises ValueChanged where it differs.</summary>
+    ''' <summary>The folder name; setting it from code only shows it (the callers set it in the designer, before their settings are
+    ''' read, and store it in their ValueChanged handlers): ValueChanged follows the user's choice and UpdateTargetData.</summary>
     Public Property FolderName As String
         Get
             Return txtPath.Text
         End Get
         Set(ByVal value As String)
-            SetPath(If(value, ""), False)
+            txtPath.Text = If(value, "")
         End Set
     End Property
 

@@ -79,12 +79,13 @@ Partial Public Class LimitSlider
         End Set
     End Property
 
+    ' No event while the designer builds the form (no window yet): 024 sets the limits from its designer's radio events.
     Private Sub SetLow(ByVal v As Double, ByVal byUser As Boolean)
         v = Bound(v, MinValue, MaxValue, DecimalDigits)
         Dim changed As Boolean = (v <> _low)
         _low = v
         txtLow.ShowNumber(_low, DecimalDigits)
-        If Not changed OrElse Updating > 0 Then Return
+        If Not changed OrElse Updating > 0 OrElse Not IsHandleCreated Then Return
         If byUser AndAlso DataIdentLow <> "" Then
             WriteNumber(Me, UnitNo, DataIdentLow, _low)
             RefreshAfterChange(RefreshWindow)
@@ -98,7 +99,7 @@ Partial Public Class LimitSlider
         Dim changed As Boolean = (v <> _upp)
         _upp = v
         txtUpp.ShowNumber(_upp, DecimalDigits)
-        If Not changed OrElse Updating > 0 Then Return
+        If Not changed OrElse Updating > 0 OrElse Not IsHandleCreated Then Return
         If byUser AndAlso DataIdentUpp <> "" Then
             WriteNumber(Me, UnitNo, DataIdentUpp, _upp)
             RefreshAfterChange(RefreshWindow)

@@ -391,7 +391,8 @@ Public Class FZ_FormBase
             Case UnitInfoKind.Enable
                 If GetUnitItemIdent(sceneNo, unitNo) = "" Then Return 0
                 Return If(Host_GetUnitInfo(sceneNo, unitNo, UnitInfoKind.unitMask, 0) = 0, 1, 0)
-            Case UnitInfoKind.FolderEndNo, UnitInfoKind.cooperatedNo
+            Case UnitInfoKind.FolderEndNo, UnitInfoKind.cooperatedNo, 100
+                ' 100: the last unit of the block a unit was inserted with (035), -1 for a single unit.
                 Return Host_GetUnitInfo(sceneNo, unitNo, kind, -1)
             Case Else
                 Return Host_GetUnitInfo(sceneNo, unitNo, kind, 0)

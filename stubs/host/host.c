@@ -2008,9 +2008,10 @@ EXPORT int GetMemoryInfo2(int kind) { (void)kind; return mem_available_kb(); }
 EXPORT int GetMemoryInfo(int coreRANo, int kind) { (void)coreRANo; (void)kind; return mem_available_kb(); }
 
 /* The controller's folders: fz/ for kind 0 (the root), fz/<name>/ for the others. The names
- * follow FZ_FormBase.FzPathKind, in its order. */
+ * follow FZ_FormBase.FzPathKind, in its order. DataStoragePath, the main memory's data folder,
+ * is the TSDataDirect folder (063 writes main memory as the one and recognises it as the other). */
 static const char *fzpath_names[] = {
-    "", "System", "Global", "User", "UserData", "SceneFolder", "SCENE", "DataStoragePath",
+    "", "System", "Global", "User", "UserData", "SceneFolder", "SCENE", "fzPath_TSDataDirect_",
     "CustomBlock", "FzRoot", "PdFunz", "FZPATH_TFOL", "RELATIVE", "FzPathKind_Lang", "JPnDA",
     "FZ_DATA", "SaveFolder_PROJECT", "fzPath_DirectLock_", "fzPath_TSDataDirect_", "App", "CONF",
     "Common", "FzLocal", "FznPackage", "VP_PATH", "ePathKindFz", "myDocuments"
