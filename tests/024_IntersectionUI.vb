@@ -7,8 +7,9 @@ Public Class T024_IntersectionUI
         Return CType(f.Controls.Find(name, True)(0), T)
     End Function
 
+    ''' <summary>A menu of the form (its WithEvents fields stand behind properties).</summary>
     Private Shared Function Field(Of T)(ByVal f As Form, ByVal name As String) As T
-        Return CType(f.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), T)
+        Return CType(f.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f, Nothing), T)
     End Function
 
     ''' <summary>Unit 8 of a monochrome camera with the given figures registered ("f0=..." lines) and unit data.</summary>
@@ -41,6 +42,13 @@ Public Class T024_IntersectionUI
 
             Dim img As FZ_CustomControl.SetupImageWindow = Find(Of FZ_CustomControl.SetupImageWindow)(f, "imgMain")
             Assert.Equal(10256, img.subNo)
+            ' The area menu opens modally: it is closed again from another thread once shown.
+            Dim menu As ContextMenu = Field(Of ContextMenu)(f, "ContextAreaEnabled")
+            Dim closer As New Threading.Thread(Sub()
+                                                   Threading.Thread.Sleep(300)
+                                                   f.BeginInvoke(New MethodInvoker(Sub() GetType(ContextMenu).GetMethod("Hide", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(menu, Nothing)))
+                                               End Sub)
+            closer.Start()
             GetType(Control).GetMethod("OnMouseUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(img, {New MouseEventArgs(MouseButtons.Right, 1, 120, 45, 0)})
             Dim clicked As Point = img.GetLawPoint(120, 45)
             Assert.Equal(CStr(clicked.X * 65536 + clicked.Y), HostData.Value("scenes/0/unit8.txt", "d:tmpPointData0"))

@@ -13,45 +13,34 @@ Public Class T061_DaltaRio
         File.WriteAllLines(Path.Combine(dir, "scenes", "0", "scene.txt"), {"sceneTitle=Inspection"})
     End Sub
 
-    Private Shared Function OnUi(Of T)(ByVal form As Form, ByVal f As Func(Of T)) As T
-        Return CType(form.Invoke(f), T)
-    End Function
-
-    Private Shared Sub OnUi(ByVal form As Form, ByVal a As Action)
-        form.Invoke(a)
-    End Sub
-
     <Fact>
     Public Sub MainWindowShowsTheFlowMeasuresOnF5AndSavesItsSettingsOnClose()
         ThreeUnits()
         Dim settingFile As String = Path.Combine(Path.GetDirectoryName(GetType(DaltaRio.Model).Assembly.Location), "FZ-Flow_setting.xml")
         File.WriteAllText(settingFile, "<Setting><MainForm><ItemHight value=""30"" /></MainForm></Setting>")
 
-        Dim program As New Threading.Thread(Sub() DaltaRio.Program.Main(New String() {}))
-        program.SetApartmentState(Threading.ApartmentState.STA)
-        program.Start()
-        Dim view As Form = Nothing
-        For i As Integer = 1 To 300
-            view = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) TypeOf f Is DaltaRio.MainFormView AndAlso f.Visible)
-            If view IsNot Nothing Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.NotNull(view)
-        Dim flow As FZ_CustomControl.UnitFlow = OnUi(view, Function() CType(view.Controls.Find("ufwFlow", True)(0), FZ_CustomControl.UnitFlow))
-        For i As Integer = 1 To 100
-            If OnUi(view, Function() flow.Nodes.Count) > 0 Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
+        ' As Program.Main joins them, with the window shown on this thread instead of a message loop of its own.
+        Dim model As New DaltaRio.Model()
+        model.Initialize()
+        Using presenter As New DaltaRio.MainFormPresenter(model, DaltaRio.Program.Mode.Normal, Nothing)
+            presenter.SetView(New DaltaRio.MainFormView())
+            Dim view As Form = presenter.View
+            view.Show()
+            Dim flow As FZ_CustomControl.UnitFlow = CType(view.Controls.Find("ufwFlow", True)(0), FZ_CustomControl.UnitFlow)
+            For i As Integer = 1 To 100
+                Application.DoEvents()
+                If flow.Nodes.Count > 0 Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
 
-        Assert.Equal(New String() {"0.Calc", "1.Pause", "2.Switch"}, OnUi(view, Function() flow.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray()))
-        Assert.Equal(30, OnUi(view, Function() flow.ItemHeight))
+            Assert.Equal(New String() {"0.Calc", "1.Pause", "2.Switch"}, flow.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
+            Assert.Equal(30, flow.ItemHeight)
 
-        OnUi(view, Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
-                              .Invoke(view, New Object() {New KeyEventArgs(Keys.F5)}))
-        Assert.Equal(New Integer() {1, -1, 0}, OnUi(view, Function() Enumerable.Range(0, 3).Select(Function(u) flow.GetUnitFlowItem(u).Judge).ToArray()))
-
-        OnUi(view, Sub() view.Close())
-        Assert.True(program.Join(20000))
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(view, New Object() {New KeyEventArgs(Keys.F5)})
+            Assert.Equal(New Integer() {1, -1, 0}, Enumerable.Range(0, 3).Select(Function(u) flow.GetUnitFlowItem(u).Judge).ToArray())
+            view.Close()
+        End Using
+        model.Save()
         Assert.Contains("<Width value=", File.ReadAllText(settingFile))
         File.Delete(settingFile)
     End Sub

@@ -11,6 +11,7 @@ Public Module HostData
         Dim dir As String = Path.Combine(Path.GetTempPath(), "fzhost-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Environment.SetEnvironmentVariable("FZ_HOST_DATA", dir)
+        ReleaseEventForms()
         Return dir
     End Function
 
@@ -34,6 +35,18 @@ Public Module HostData
         Next
         Return Nothing
     End Function
+
+    ''' <summary>065's event components keep the last form that took them in shared fields; a form of an earlier test must not stay there.</summary>
+    Private Sub ReleaseEventForms()
+        For Each name As String In {"ErrorProc", "MeasureDisp", "MeasureInit", "MeasureOut", "MeasureProc", "OptionEvent", "ParallelCommand", "SceneChange", "SerialCommand"}
+            Dim t As Type = Type.GetType("FZ_PanDAForm." & name & ", FZ_PanDAForm", False)
+            If t Is Nothing Then Continue For
+            For Each field As String In {"_userForm", "_userFormHandle"}
+                Dim fi As Reflection.FieldInfo = t.GetField(field, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+                If fi IsNot Nothing Then fi.SetValue(Nothing, If(fi.FieldType Is GetType(IntPtr), CObj(IntPtr.Zero), Nothing))
+            Next
+        Next
+    End Sub
 
     Public Function Folder() As String
         Return Environment.GetEnvironmentVariable("FZ_HOST_DATA")

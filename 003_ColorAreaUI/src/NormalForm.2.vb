@@ -647,7 +647,7 @@ Partial Public Class NormalForm
         End Try
     End Sub
 
-    Private Sub limTwoValLevel_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub limTwoValLevel_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles limTwoValLevel.ValueChanged
         If bInit = False Then Exit Sub
 
         imgMain.Refresh()      'メインイメージウィンドウのRefreshメソッドを呼び出す（＊要素でSetSubNoメソッドを実行済み）

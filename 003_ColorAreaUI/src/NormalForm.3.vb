@@ -198,7 +198,7 @@ Partial Public Class NormalForm
         Me.colextColorArea.Refresh()
     End Sub
 
-    Private Sub grpColorSelectHSV_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grpColorSelectHSV_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles grpColorSelectHSV.GotFocus
     End Sub
 
     '登録カラーエリアの色に感じが許容ゾーンならば黒、拒否ならば赤枠で表示

@@ -226,7 +226,7 @@ Partial Public Class NormalForm
         End If
 
     End Sub
-    Private Sub limTwoValLevel_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub limTwoValLevel_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles limTwoValLevel.ValueChanged
         If bInit = False Then Exit Sub
         imgMain.Refresh()
     End Sub
@@ -445,7 +445,7 @@ Partial Public Class NormalForm
         ColorUpdate()
         colextColorArea.Refresh()
     End Sub
-    Private Sub grpColorSelectHSV_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grpColorSelectHSV_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles grpColorSelectHSV.GotFocus
 
     End Sub
 

@@ -90,7 +90,7 @@ Public Class SceneSwitchForm
     Private Sub btnSwitch_Click(ByVal sender As System.Object, _
                                 ByVal e As System.EventArgs) _
                                 Handles btnSwitch.Click
-        Dim SceneGroupSwitchForm As New FZ_PanDA.SceneGroupSwitchForm
+        Dim SceneGroupSwitchForm As New DaltaRio.SceneGroupSwitchForm
         If FZ_PanDA.MainWindow.FJ_ShowDialog(SceneGroupSwitchForm) = Windows.Forms.DialogResult.OK Then
             'シーン情報リスト更新
             MakeSceneList()

@@ -262,9 +262,9 @@ Partial Public Class NormalForm
 
                 ' ValueMember "No" makes SelectedValue the camera number. Assigning it fires
                 ' SelectedIndexChanged, which writes cameraNo back to unit data.
-                .DataSource = l
                 .ValueMember = "No"
                 .DisplayMember = "Name"
+                .DataSource = l
                 .SelectedValue = iSelectCanmeraNo
             End With
 

@@ -60,6 +60,18 @@ Public Class OldStyleFormContainer
 	End Sub
 
 	''' <summary>
+	''' True when the unit's "&lt;ident&gt;_UI" assembly can be loaded and holds a NormalForm.
+	''' </summary>
+	Public Shared Function HasNormalForm(ByVal unitNo As Integer) As Boolean
+		Dim itemIdent As String = FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitNo)
+		Try
+			Return Reflection.Assembly.Load(itemIdent + "_UI").GetType(itemIdent + "_UI.NormalForm") IsNot Nothing
+		Catch ex As Exception
+			Return False
+		End Try
+	End Function
+
+	''' <summary>
 	''' Case-insensitive, because the ident is upper-cased first. Only these three idents count
 	''' as old style.
 	''' </summary>

@@ -71,12 +71,12 @@ Public Class UnitPropertyPresenter2
     ''' </summary>
     ''' <remarks></remarks>
     Public Function CreateForm() As Form
-        Dim info As XmlNodeInfo = m_model.GetUiSetting(m_unitNo)
-        ' A unit without a UI description shows the NormalForm of its "<ident>_UI" assembly.
-        If info Is Nothing Then
+        ' A unit whose "<ident>_UI" assembly holds a NormalForm shows that form.
+        If OldStyleFormContainer.HasNormalForm(m_unitNo) Then
             SetView(New OldStyleFormContainer(m_unitNo))
             Return View
         End If
+        Dim info As XmlNodeInfo = m_model.GetUiSetting(m_unitNo)
         If info IsNot Nothing Then
             ' Attributes are optional: a missing or empty one keeps the default (-1 for size,
             ' Bottom for tabs). CInt throws on non-numeric text.

@@ -92,11 +92,15 @@ Public Class FHV_LightSettingControlLTM_Single
     End Sub
 
     ''' <summary>
-    ''' Sets the parent form (before DataLoad) and the outline of the four parts: trapezoids on the
-    ''' top, right, bottom and left sides of a square, DIAGRAMINTERVAL apart.
+    ''' Sets the parent form (before DataLoad), the list columns and the outline of the four parts:
+    ''' trapezoids on the top, right, bottom and left sides of a square, DIAGRAMINTERVAL apart.
     ''' </summary>
     Public Sub InitControl(ByVal form As ProcItemForm.ProcItemForm)
         parentForm = form
+        ' List columns: channel, part number, gain (UpdateList fills them in this order).
+        lstLightSetting.Columns.Add("CH", 40)
+        lstLightSetting.Columns.Add("No", 40)
+        lstLightSetting.Columns.Add("Gain", 80)
         Dim w As Integer = DIAGRAMLONGSIDE + 2 * (DIAGRAMSHORTSIDE + DIAGRAMINTERVAL)
         Dim i As Integer = DIAGRAMINTERVAL, s As Integer = DIAGRAMSHORTSIDE
         Dim top() As Point = {New Point(i, 0), New Point(w - i, 0), New Point(w - i - s, s), New Point(i + s, s)}

@@ -3,12 +3,6 @@ Imports FZ_CustomControl
 
 Partial Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
-    ''' <summary>
-    ''' The two line flags sit beside the literal overlays 256 (inspection area) and 512 (mask) and
-    ''' the +1 +2 view offset.
-    ''' </summary>
-    Private Const SUBNO_ORIGINAL_EDIT_STARTLINE As Integer = 1024    '開始線
-    Private Const SUBNO_ORIGINAL_EDIT_ENDLINE As Integer = 2048      '終了線
 
 
     ''' <summary>
@@ -32,7 +26,7 @@ Partial Public Class NormalForm
 
     End Sub
 
-    Private Sub limTwoValLevel_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub limTwoValLevel_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles limTwoValLevel.ValueChanged
         If Not bInit Then Exit Sub
         imgMain.Refresh()
     End Sub

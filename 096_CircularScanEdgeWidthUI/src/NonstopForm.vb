@@ -54,8 +54,8 @@ Public Class NonstopForm
         Me.limMinWidth.LowValue = get_UnitDataN("lower_min_width")
         Me.limMinWidth.UppValue = get_UnitDataN("upper_min_width")
 
-        Me.limAveWidth.LowValue = get_UnitDataN("lower_Ave_width")
-        Me.limAveWidth.UppValue = get_UnitDataN("upper_Ave_width")
+        Me.limAveWidth.LowValue = get_UnitDataN("lower_ave_width")
+        Me.limAveWidth.UppValue = get_UnitDataN("upper_ave_width")
 
         Me.limLostPoint.LowValue = get_UnitDataN("lowerLostPoint")
         Me.limLostPoint.UppValue = get_UnitDataN("upperLostPoint")
@@ -71,8 +71,8 @@ Public Class NonstopForm
         Call set_UnitDataN("lower_min_width", Me.limMinWidth.LowValue)
         Call set_UnitDataN("upper_min_width", Me.limMinWidth.UppValue)
 
-        Call set_UnitDataN("lower_Ave_width", Me.limAveWidth.LowValue)
-        Call set_UnitDataN("upper_Ave_width", Me.limAveWidth.UppValue)
+        Call set_UnitDataN("lower_ave_width", Me.limAveWidth.LowValue)
+        Call set_UnitDataN("upper_ave_width", Me.limAveWidth.UppValue)
 
         Call set_UnitDataN("lowerLostPoint", Me.limLostPoint.LowValue)
         Call set_UnitDataN("upperLostPoint", Me.limLostPoint.UppValue)

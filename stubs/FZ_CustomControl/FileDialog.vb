@@ -45,13 +45,14 @@ Partial Public Class FileDialog
         Me.Controls.Add(btnBrowse)
     End Sub
 
-    ''' <summary>The file name; setting it shows it and raises ValueChanged where it differs.</summary>
+    ''' <summary>The file name; setting it from code only shows it (the callers clear it and set it in their own ValueChanged
+    ''' handlers): ValueChanged follows the user's choice and UpdateTargetData.</summary>
     Public Property FileName As String
         Get
             Return txtPath.Text
         End Get
         Set(ByVal value As String)
-            SetPath(If(value, ""), False)
+            txtPath.Text = If(value, "")
         End Set
     End Property
 

@@ -5,14 +5,14 @@ Partial Public Class MessageDialog
     Private ReadOnly lblMessage As New Label()
     Private ReadOnly pnlButtons As New FlowLayoutPanel()
 
-    ''' <summary>Result of the extra "all" button (Yes to all).</summary>
-    Public Const ResultAll As DialogResult = DialogResult.Ignore
+    ''' <summary>The "apply to all" check box that the overload with applyToAll offers.</summary>
+    Private ReadOnly chkAll As New CheckBox() With {.Text = "Apply to all", .AutoSize = True}
 
     Public Sub New()
         Me.New("", "", MessageBoxButtons.OK, False)
     End Sub
 
-    Public Sub New(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal allButton As Boolean)
+    Public Sub New(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal withApplyToAll As Boolean)
         Me.Text = If(caption, "")
         Me.FormBorderStyle = FormBorderStyle.FixedDialog
         Me.StartPosition = FormStartPosition.CenterParent
@@ -40,34 +40,39 @@ Partial Public Class MessageDialog
             Case MessageBoxButtons.AbortRetryIgnore : results.AddRange({DialogResult.Abort, DialogResult.Retry, DialogResult.Ignore})
             Case Else : results.Add(DialogResult.OK)
         End Select
-        If allButton Then results.Insert(1, ResultAll)
         results.Reverse()
         For Each r As DialogResult In results
             Dim b As New Button()
-            b.Text = If(r = ResultAll AndAlso allButton, "Yes to all", r.ToString())
+            b.Text = r.ToString()
             b.DialogResult = r
             pnlButtons.Controls.Add(b)
             If r = DialogResult.Cancel OrElse r = DialogResult.No Then Me.CancelButton = b
         Next
         Me.AcceptButton = CType(pnlButtons.Controls(pnlButtons.Controls.Count - 1), IButtonControl)
+        If withApplyToAll Then pnlButtons.Controls.Add(chkAll)
     End Sub
 
     Public Overloads Shared Function Show(ByVal text As String) As DialogResult
-        Return Show(text, "", MessageBoxButtons.OK, False)
+        Return Show(text, "", MessageBoxButtons.OK)
     End Function
 
     Public Overloads Shared Function Show(ByVal text As String, ByVal caption As String) As DialogResult
-        Return Show(text, caption, MessageBoxButtons.OK, False)
+        Return Show(text, caption, MessageBoxButtons.OK)
     End Function
 
     Public Overloads Shared Function Show(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons) As DialogResult
-        Return Show(text, caption, buttons, False)
+        Using dlg As New MessageDialog(text, caption, buttons, False)
+            Return dlg.ShowDialog()
+        End Using
     End Function
 
-    ''' <summary>With allButton an extra "Yes to all" button returns ResultAll.</summary>
-    Public Overloads Shared Function Show(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal allButton As Boolean) As DialogResult
-        Using dlg As New MessageDialog(text, caption, buttons, allButton)
-            Return dlg.ShowDialog()
+    ''' <summary>Also offers an "apply to all" check box: applyToAll comes back checked or not, beside the button chosen.</summary>
+    Public Overloads Shared Function Show(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByRef applyToAll As Boolean) As DialogResult
+        Using dlg As New MessageDialog(text, caption, buttons, True)
+            dlg.chkAll.Checked = applyToAll
+            Dim result As DialogResult = dlg.ShowDialog()
+            applyToAll = dlg.chkAll.Checked
+            Return result
         End Using
     End Function
 

@@ -435,7 +435,8 @@ Public Class FZ_FormBase
     Public Shared Function GetSystemData(ByVal section As String, ByVal dataIdent As String, ByRef data As String) As Integer
         Dim sb As New StringBuilder(BufferSize)
         Dim result As Integer = Host_GetSystemDataS(section, dataIdent, sb, BufferSize)
-        If result = 0 Then data = sb.ToString()
+        ' A missing key gives "": callers reuse one variable for a run of keys and stop at the first empty one (071).
+        data = sb.ToString()
         Return result
     End Function
     Public Shared Function SetSystemData(ByVal section As String, ByVal dataIdent As String, ByVal data As String) As Integer
@@ -507,7 +508,7 @@ Public Class FZ_FormBase
 
     ''' <summary>Pages of an image file: 1 for a file that exists, else 0.</summary>
     Public Shared Function GetImageCount(ByVal fileName As String) As Integer
-        Return If(File.Exists(fileName), 1, 0)
+        Return If(File.Exists(LocalPath(fileName)), 1, 0)
     End Function
 
     ''' <summary>
@@ -519,7 +520,7 @@ Public Class FZ_FormBase
         Using g As Graphics = Graphics.FromImage(result)
             g.Clear(Color.Black)
             Try
-                Using source As Image = Image.FromFile(fileName)
+                Using source As Image = Image.FromFile(LocalPath(fileName))
                     g.DrawImage(source, 0, 0, result.Width, result.Height)
                 End Using
             Catch ex As Exception
@@ -642,13 +643,33 @@ Public Class FZ_FormBase
         Return sb.ToString()
     End Function
 
+    ''' <summary>
+    ''' The path of this machine for a path of the controller, whose file system ignores case: where the path is not found as
+    ''' written, each of its parts is matched to an entry of its folder in any case (069 upper-cases whole paths).
+    ''' </summary>
+    Private Shared Function LocalPath(ByVal name As String) As String
+        If String.IsNullOrEmpty(name) OrElse File.Exists(name) OrElse Directory.Exists(name) Then Return name
+        Dim folder As String = If(name.StartsWith("/") OrElse name.StartsWith("\"), "/", "")
+        For Each part As String In name.Split({"\"c, "/"c}, StringSplitOptions.RemoveEmptyEntries)
+            Dim exact As String = Path.Combine(folder, part)
+            Dim parent As String = If(folder = "", ".", folder)
+            If Not File.Exists(exact) AndAlso Not Directory.Exists(exact) AndAlso Directory.Exists(parent) Then
+                For Each entry As String In Directory.GetFileSystemEntries(parent)
+                    If String.Equals(Path.GetFileName(entry), part, StringComparison.OrdinalIgnoreCase) Then exact = Path.Combine(folder, Path.GetFileName(entry))
+                Next
+            End If
+            folder = exact
+        Next
+        Return folder
+    End Function
+
     ''' <summary>1 when the file exists, else 0.</summary>
     Public Shared Function IsExistFile(ByVal fileName As String) As Integer
-        Return If(File.Exists(fileName), 1, 0)
+        Return If(File.Exists(LocalPath(fileName)), 1, 0)
     End Function
     ''' <summary>1 when the folder exists, else 0.</summary>
     Public Shared Function IsExistDirectory(ByVal directoryName As String) As Integer
-        Return If(Directory.Exists(directoryName), 1, 0)
+        Return If(Directory.Exists(LocalPath(directoryName)), 1, 0)
     End Function
 
     Public Shared Function CreateDirectory(ByVal directoryName As String) As Integer
@@ -662,7 +683,7 @@ Public Class FZ_FormBase
 
     Public Shared Function CopyFile(ByVal srcFileName As String, ByVal destFileName As String) As Integer
         Try
-            File.Copy(srcFileName, destFileName, True)
+            File.Copy(LocalPath(srcFileName), LocalPath(destFileName), True)
             Return 0
         Catch ex As Exception
             Return -1
@@ -672,6 +693,17 @@ Public Class FZ_FormBase
     ''' <summary>Removes a file, or a folder with all it holds.</summary>
     Public Shared Function RemoveFile(ByVal fileName As String) As Integer
         Try
+            If fileName.IndexOfAny({"*"c, "?"c}) >= 0 Then
+                ' A pattern ("007.*", 069) removes every file and folder it matches; -1 where none matches or one stays.
+                Dim cut As Integer = fileName.LastIndexOfAny({"\"c, "/"c})
+                Dim entries() As String = Directory.GetFileSystemEntries(LocalPath(fileName.Substring(0, cut + 1)), fileName.Substring(cut + 1))
+                Dim result As Integer = If(entries.Length = 0, -1, 0)
+                For Each entry As String In entries
+                    If RemoveFile(entry) <> 0 Then result = -1
+                Next
+                Return result
+            End If
+            fileName = LocalPath(fileName)
             If Directory.Exists(fileName) Then
                 Directory.Delete(fileName, True)
             ElseIf File.Exists(fileName) Then

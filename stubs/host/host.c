@@ -457,7 +457,13 @@ static int state_set_str(const char *key, const char *v)
 }
 
 static int cur_scene(void) { return state_int("sceneNo", 0); }
-static int scene_count(void) { return state_int("sceneCount", 128); }
+/* The number of scenes: system data Configuration/sceneCount where set (056 sets it to change the
+ * count in effect), else state.txt sceneCount. */
+static int scene_count(void)
+{
+    char p[PATHMAX];
+    return kv_get_int(dpath(p, "system.txt"), "Configuration/sceneCount", state_int("sceneCount", 128));
+}
 static int group_count(void) { return state_int("sceneGroupCount", 32); }
 
 static char *scene_dir(char *p, int scene) { return dpath(p, "scenes/%d/x", scene < 0 ? cur_scene() : scene); }
@@ -1308,11 +1314,15 @@ EXPORT int ChangeSceneGroup(int sceneGroupNo, int sceneNo)
     return state_set_int("sceneNo", sceneNo) == 0 ? 0 : -1;
 }
 
+/* scenes/ holds the scenes of the current group: clearing that group clears them too. */
 EXPORT int ClearSceneGroup(int sceneGroupNo)
 {
     char p[PATHMAX];
     if (sceneGroupNo < 0 || sceneGroupNo >= group_count()) return -1;
+    lock();
     unlink(group_file(p, sceneGroupNo));
+    if (sceneGroupNo == GetSceneGroupNo()) remove_tree(dpath(p, "scenes"));
+    unlock();
     return 0;
 }
 
@@ -1822,7 +1832,12 @@ EXPORT int LoadSceneGroup(int sceneGroupNo, char *fileName)
         if (strncmp(line, "@@file scenegroups/", 19) == 0) { snprintf(from, sizeof from, "%s", line + 7); from[strcspn(from, "\r\n")] = 0; break; }
     free(line);
     fclose(in);
+    /* the loaded group's scenes replace those of the current group */
+    char p[PATHMAX];
+    lock();
+    if (sceneGroupNo < 0 || sceneGroupNo == GetSceneGroupNo()) remove_tree(dpath(p, "scenes"));
     int r = unpack(lp, from[0] ? from : NULL, to);
+    unlock();
     free(lp);
     return r;
 }

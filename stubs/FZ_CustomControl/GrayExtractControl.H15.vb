@@ -1,0 +1,26 @@
+' Stand-in for the controller SDK's control library (FZ_CustomControl): GrayExtractControl's number boxes, in which the user types the grey level range; a typed number is a user's change (written to its unit data, ValueChanged).
+Partial Public Class GrayExtractControl
+    Private ReadOnly _boxes As New Dictionary(Of String, NumberEdit)
+
+    Public Sub New()
+        Dim row As New FlowLayoutPanel()
+        row.Dock = DockStyle.Bottom
+        row.Height = 28
+        For Each field As String In New String() {"LowValue", "UppValue"}
+            Dim f As String = field
+            Dim box As New NumberEdit()
+            box.Name = f
+            box.Width = 60
+            box.ShowNumber(0, 0)
+            AddHandler box.Committed, Sub(v As Double) SetNumber(f, v, True)
+            _boxes(f) = box
+            row.Controls.Add(box)
+        Next
+        Me.Controls.Add(row)
+    End Sub
+
+    Private Sub ShowBox(ByVal field As String, ByVal value As Double)
+        Dim box As NumberEdit = Nothing
+        If _boxes.TryGetValue(field, box) Then box.ShowNumber(value, 0)
+    End Sub
+End Class

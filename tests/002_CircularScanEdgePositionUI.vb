@@ -1,0 +1,72 @@
+Imports System.IO
+Imports Xunit
+
+Public Class T002_CircularScanEdgePositionUI
+    Private Shared Function Find(Of T As Control)(ByVal f As Form, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>Unit 1 with a registered region figure on a colour camera; the form of the given type shown.</summary>
+    Private Shared Function Open(Of F As {Form, New})(ByVal ParamArray data() As String) As F
+        Dim dir As String = HostData.Fresh()
+        File.WriteAllLines(Path.Combine(dir, "system.txt"), {"ImageInfo/format=2"})
+        HostData.Unit(1, "CircularScanEdgePosition", "Circle", data)
+        File.AppendAllText(Path.Combine(dir, "scenes", "0", "unit1.txt"), "f0=0,65540,512,320,240,100" & vbLf)
+        ProcItemForm.Initialize.unitNo = 1
+        ProcItemForm.Initialize.exitMode = 0
+        Dim form As New F()
+        form.Show()
+        Return form
+    End Function
+
+    Private Shared ReadOnly Areas() As String = {"scan_num=4", "notch_angle=90", "start_angle=300", "GetAreaEnabled=1", "GetInnerRadius=50"}
+
+    <Fact>
+    Public Sub TheAreaListShowsEachScanAreaAndSwitchesItOffOnOK()
+        Using f As CircularScanEdgePosition_UI.NormalForm = Open(Of CircularScanEdgePosition_UI.NormalForm)(Areas.Concat({"editableData=allEditable"}).ToArray())
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 3
+            Dim list As ListView = Find(Of ListView)(f, "listIndex")
+            Assert.Equal(4, list.Items.Count)
+            ' Start angles run on from 300 by 90 and wrap at 360.
+            Assert.Equal({"300.000", "30.000", "120.000", "210.000"}, list.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text).ToArray())
+            Assert.Equal("ON", list.Items(1).SubItems(1).Text)
+
+            list.Items(1).Checked = False
+            Assert.Equal("OFF", list.Items(1).SubItems(1).Text)
+            Assert.Equal(CStr(1 * 65536 + 0), HostData.Value("scenes/0/unit1.txt", "d:SetAreaEnabled"))
+
+            Find(Of Button)(f, "btnOK").PerformClick()
+            Assert.Equal(1, ProcItemForm.Initialize.exitMode)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnAreaThatIsNotEditableKeepsItsState()
+        Using f As CircularScanEdgePosition_UI.NormalForm = Open(Of CircularScanEdgePosition_UI.NormalForm)(Areas)
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 3
+            Dim list As ListView = Find(Of ListView)(f, "listIndex")
+            list.Items(1).Checked = False
+            Assert.Equal("ON", list.Items(1).SubItems(1).Text)
+            Assert.Null(HostData.Value("scenes/0/unit1.txt", "d:SetAreaEnabled"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheNonstopFormShowsTheResultsAndWritesTheLimitsOnOKOnly()
+        Using f As CircularScanEdgePosition_UI.NonstopForm = Open(Of CircularScanEdgePosition_UI.NonstopForm)("R=100.125", "LOST=2", "lowerRadius=90", "upperRadius=110")
+            Assert.Equal("100.1250", Find(Of Label)(f, "lblMeasRadius").Text)
+            Assert.Equal("2", Find(Of Label)(f, "lblMeasLostPoint").Text)
+            Dim radius As FZ_CustomControl.LimitBox = Find(Of FZ_CustomControl.LimitBox)(f, "limRadius")
+            Assert.Equal({90.0, 110.0}, {radius.LowValue, radius.UppValue})
+            radius.UppValue = 120
+            Find(Of Button)(f, "btnCancel").PerformClick()
+            Assert.Equal("110", HostData.Value("scenes/0/unit1.txt", "d:upperRadius"))
+        End Using
+        Using f As CircularScanEdgePosition_UI.NonstopForm = Open(Of CircularScanEdgePosition_UI.NonstopForm)("lowerRadius=90", "upperRadius=110")
+            Find(Of FZ_CustomControl.LimitBox)(f, "limRadius").UppValue = 120
+            Find(Of Button)(f, "btnOK").PerformClick()
+            Assert.Equal(1, ProcItemForm.Initialize.exitMode)
+        End Using
+        Assert.Equal("120", HostData.Value("scenes/0/unit1.txt", "d:upperRadius"))
+    End Sub
+End Class

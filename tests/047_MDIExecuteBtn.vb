@@ -1,0 +1,59 @@
+Imports System.IO
+Imports Xunit
+Imports MDI_ExecuteBtn
+
+Public Class T047_MDIExecuteBtn
+
+    Private Shared Function Setting(ByVal modeless As Boolean, Optional ByVal dialogId As String = "Lot") As String
+        Dim d As ExecuteBtn.DataDef = ExecuteBtn.StringToObj(ExecuteBtn.DefaultSetting)
+        d.dialogId = dialogId : d.modeless = modeless : d.measureStop = True : d.preFunc = "*Pre" : d.postFunc = "*Post" : d.controlID = 7
+        Return ExecuteBtn.ObjToString(d)
+    End Function
+
+    <Fact>
+    Public Sub AClickRunsThePreMacroAndAModalDialogAlsoThePostMacroWithMeasurementRestarted()
+        HostData.Fresh()
+        For Each modeless As Boolean In {True, False}
+            Using tile As New ExecuteBtn()
+                tile.SettingData = Setting(modeless)
+                tile.Show()
+                CType(tile.Controls.Find("Button", True)(0), Button).PerformClick()
+            End Using
+            Assert.Equal(If(modeless, "*Pre", "*Post"), HostData.Value("scenes/0/scene.txt", "gosub"))
+        Next
+        Assert.Equal("0", HostData.Value("state.txt", "measureStopped"))
+    End Sub
+
+    <Fact>
+    Public Sub OptionEventsForItsControlIdSetItsStateAndOthersAreIgnored()
+        HostData.Fresh()
+        Using tile As New ExecuteBtn()
+            tile.SettingData = Setting(False)
+            Dim button As Button = CType(tile.Controls.Find("Button", True)(0), Button)
+            tile.OptionEventProc(224, 1008)
+            Assert.True(button.Enabled)
+            tile.OptionEventProc(224, 1007)
+            Assert.False(button.Enabled)
+            tile.OptionEventProc(224, 7)
+            Assert.True(button.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheSettingDialogListsTheDialogIdsOfCustomDialogXmlAndStoresTheChosenOne()
+        HostData.Fresh()
+        Dim local As String = Path.Combine(HostData.Folder(), "fz", "FzLocal")
+        Directory.CreateDirectory(local)
+        File.WriteAllText(Path.Combine(local, "CustomDialog.xml"), "<CustomDialog><DialogSetting><DialogList DialogCount=""2"" Dialog0=""D0"" Dialog1=""D1"" /></DialogSetting><D0 DialogID=""Recipe"" /><D1 DialogID=""Lot"" /></CustomDialog>")
+        Using dialog As New ExecuteBtn_setting()
+            dialog.SettingData = Setting(False)
+            dialog.Show()
+            Dim ids As ComboBox = CType(dialog.Controls.Find("cmbDialogId", True)(0), ComboBox)
+            Assert.Equal(New Object() {"Recipe", "Lot", "Lot"}, New Object() {ids.Items(0), ids.Items(1), ids.SelectedItem})
+            ids.SelectedIndex = 0
+            CType(dialog.Controls.Find("btnOK", True)(0), Button).PerformClick()
+            Dim d As ExecuteBtn.DataDef = ExecuteBtn.StringToObj(dialog.SettingData)
+            Assert.Equal(New Object() {"Recipe", "*Pre", "*Post", 7, True}, New Object() {d.dialogId, d.preFunc, d.postFunc, d.controlID, d.measureStop})
+        End Using
+    End Sub
+End Class
