@@ -1,20 +1,6 @@
 Partial Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
 
-#Region " SubNo 定数 "
-    Private Const SUBNO_COMMON As Integer = &H2710
-
-    ''' <summary>
-    ''' &amp;H7530 is 30000 and &amp;H7630 is 30256, the values the Edit-mode branches set.
-    ''' </summary>
-    Private Const SUBNO_MASKIMAGE As Integer = &H7530           'イメージ全体
-    Private Const SUBNO_MASKIMAGE_BIN As Integer = &H7630       'イメージ全体
-    Private Const SUBNO_MASKIMAGE_MEASAREA As Integer = &H200   '計測エリア
-    Private Const SUBNO_MASKIMAGE_COLORDIFF As Integer = &H400  '色差プロファイル
-    Private Const SUBNO_MASKIMAGE_ELEM As Integer = &H800       '要素
-    Private Const SUBNO_MASKIMAGE_DEFECT As Integer = &H1000    '欠陥領域
-#End Region
-
     Private Sub colorsetMaskMake_ColorExtracted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles colorsetMaskMake.ColorExtracted
 
         '登録色取得

@@ -5,8 +5,6 @@ Imports FZ_CustomControl
 Partial Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
 
-    Private Const SUBNO_MEASUREPARAM As Integer = 10032  '測定パラメータタブ
-
 
     ''' <summary>
     ''' フォームのロード処理

@@ -1,0 +1,56 @@
+Imports Xunit
+
+Public Class T015_ProcItemUI
+    ''' <summary>Unit 3 of host data: a scene switch with sceneNo 5; its setup begun as ProcItem_UI's Main begins it.</summary>
+    Private Shared Function OpenSceneUnit() As Form
+        HostData.Fresh()
+        HostData.Unit(3, "Scene", "Scene switch", "sceneNo=5")
+        ProcItemForm.Initialize.unitNo = 3
+        ProcItemForm.Initialize.operateMode = ProcItemForm.Initialize.operateNormal
+        Dim presenter As New DaltaRio.UnitPropertyPresenter2(New DaltaRio.Model(), Nothing, 3)
+        Dim form As Form = presenter.CreateForm()
+        form.Show()
+        Return form
+    End Function
+
+    Private Shared Function Find(Of T As Control)(ByVal f As Form, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    <Fact>
+    Public Sub SceneUnitOpensItsScreenAndOKKeepsTheNewSceneNumber()
+        Using form As Form = OpenSceneUnit()
+            Assert.Equal("3.Scene switch", form.Text)
+            Dim val As FZ_CustomControl.ValueSetControl = Find(Of FZ_CustomControl.ValueSetControl)(form, "valSceneNo")
+            Assert.Equal(5.0, val.Value)
+            val.Value = 7
+            Find(Of Button)(form, "btnOK").PerformClick()
+        End Using
+        ProcItemForm.Initialize.EndSetupUnit()
+        Assert.Equal("7", HostData.Value("scenes/0/unit3.txt", "d:sceneNo"))
+        Assert.Equal("1", HostData.Value("state.txt", "setupExitMode"))
+    End Sub
+
+    <Fact>
+    Public Sub CancelKeepsTheSceneNumberReadAtTheStart()
+        Using form As Form = OpenSceneUnit()
+            Find(Of FZ_CustomControl.ValueSetControl)(form, "valSceneNo").Value = 7
+            Find(Of Button)(form, "btnCancel").PerformClick()
+        End Using
+        ProcItemForm.Initialize.EndSetupUnit()
+        Assert.Equal("5", HostData.Value("scenes/0/unit3.txt", "d:sceneNo"))
+    End Sub
+
+    <Fact>
+    Public Sub NonstopModeOpensTheNonstopFormOfTheUnitsPart()
+        HostData.Fresh()
+        HostData.Unit(2, "CircularScanEdgePosition", "Circle")
+        ProcItemForm.Initialize.unitNo = 2
+        Dim program As Type = Reflection.Assembly.Load("ProcItem_UI").GetType("ProcItem_UI.Program")
+        Dim create As Reflection.MethodInfo = program.GetMethod("CreateNonstopForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Using form As Form = CType(create.Invoke(Nothing, New Object() {2, "CircularScanEdgePosition"}), Form)
+            Assert.Equal("CircularScanEdgePosition_UI.NonstopForm", form.GetType().FullName)
+        End Using
+        Assert.Null(create.Invoke(Nothing, New Object() {2, "NoSuchItem"}))
+    End Sub
+End Class
