@@ -437,7 +437,7 @@ Public Class NormalForm
 
     End Sub
 
-    Private Sub btnEditAddParam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditAddParam.Click
+    Private Sub btnEditAddParam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         '編集ボタン
         If bAddParamEditMode = True Then
             '   入力規則チェック

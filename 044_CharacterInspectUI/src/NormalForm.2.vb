@@ -55,6 +55,8 @@ Partial Public Class NormalForm
             UnitDataN("dicScene3") = -1
         End If
 
+        ' Selections made from the stored data here must not write "None" over the stored dicUnit values.
+        updateFlag = 1
         cmbScene0.SelectedIndex = CInt(UnitDataN("dicScene0") + 1)
         cmbScene1.SelectedIndex = CInt(UnitDataN("dicScene1") + 1)
         cmbScene2.SelectedIndex = CInt(UnitDataN("dicScene2") + 1)
@@ -71,6 +73,7 @@ Partial Public Class NormalForm
         SetUnitIndex(cmbUnitNo1, 1)
         SetUnitIndex(cmbUnitNo2, 2)
         SetUnitIndex(cmbUnitNo3, 3)
+        updateFlag = 0
 
         imgMain.subNo = SUBNO_COMMON
     End Sub

@@ -212,13 +212,13 @@ Partial Public Class NormalForm
             If optName = STAGEDATA_NAME Then
                 ' Item text has the form "[*]n.label". A leading "*" marks a unit that DisableUnit
                 ' reports as nonzero, so "3.label" is enabled and "*3.label" is not.
-                If DisableUnit.GetDisableUnit(CInt(UnitDataN("sceneNo")), i) = 0 Then
+                If DisableUnit2.GetDisableUnit(CInt(UnitDataN("sceneNo")), i) = 0 Then
                     cmbUnitNo.Items.Add(i.ToString + "." + GetText("cmbUnitStage"))
                 Else
                     cmbUnitNo.Items.Add(("*" + i.ToString + "." + GetText("cmbUnitStage")))
                 End If
             ElseIf optName = ROBOTDATA_NAME Then
-                If DisableUnit.GetDisableUnit(CInt(UnitDataN("sceneNo")), i) = 0 Then
+                If DisableUnit2.GetDisableUnit(CInt(UnitDataN("sceneNo")), i) = 0 Then
                     cmbUnitNo.Items.Add(i.ToString + "." + GetText("cmbUnitRobot"))
                 Else
                     cmbUnitNo.Items.Add(("*" + i.ToString + "." + GetText("cmbUnitRobot")))

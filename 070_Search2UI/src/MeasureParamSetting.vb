@@ -73,9 +73,9 @@ Public Class MeasureParamSetting
         cmbSort.DropDownStyle = ComboBoxStyle.DropDownList
 
 
-        ' The top-level control must be a ProcItemForm, so call this only after the panel is on
+        ' The form holding this panel must be a ProcItemForm, so call this only after the panel is on
         ' that form.
-        Dim parent As ProcItemForm.ProcItemForm = Me.TopLevelControl
+        Dim parent As ProcItemForm.ProcItemForm = Me.FindForm()
         unitno = parent.unitNo
         Dim tmp As String = ""
 

@@ -76,7 +76,7 @@ Public Class ModelParamSetting
         Me.Size = grpModelParam.Size
         grpModelParam.Location = New Point(0, 0)
         ' This throws unless the control is already hosted on a ProcItemForm.
-        Dim pif As ProcItemForm.ProcItemForm = DirectCast(Me.TopLevelControl, ProcItemForm.ProcItemForm)
+        Dim pif As ProcItemForm.ProcItemForm = DirectCast(Me.FindForm(), ProcItemForm.ProcItemForm)
         grpModelParam.TitleText = pif.GetText("ModelParameter")
         lblAntei1.Text = pif.GetText("ModelStability")
         lblSeido1.Text = pif.GetText("ModelActually")
@@ -91,7 +91,7 @@ Public Class ModelParamSetting
     End Sub
 
     Public Sub DataUpdate()
-        Dim pif As ProcItemForm.ProcItemForm = DirectCast(Me.TopLevelControl, ProcItemForm.ProcItemForm)
+        Dim pif As ProcItemForm.ProcItemForm = DirectCast(Me.FindForm(), ProcItemForm.ProcItemForm)
         unitno = pif.unitNo
         Dim wP_ModelSettingData As String = ""
         GetUnitData(unitno, _dataident, wP_ModelSettingData)

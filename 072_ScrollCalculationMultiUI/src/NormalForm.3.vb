@@ -291,13 +291,13 @@ Partial Public Class NormalForm
             ' Only stage and robot data units can be referenced; other units are skipped but still
             ' keep their numbers.
             If unitIdent = STAGEDATA_NAME Then
-                If DisableUnit.GetDisableUnit(CInt(UnitDataN("sceneNo")), unitNo) = 0 Then
+                If DisableUnit2.GetDisableUnit(CInt(UnitDataN("sceneNo")), unitNo) = 0 Then
                     cmbUnitNo.Items.Add(unitNo.ToString & "." & GetText("cmbUnitStage"))
                 Else
                     cmbUnitNo.Items.Add("*" & unitNo.ToString & "." & GetText("cmbUnitStage"))
                 End If
             ElseIf unitIdent = ROBOTDATA_NAME Then
-                If DisableUnit.GetDisableUnit(CInt(UnitDataN("sceneNo")), unitNo) = 0 Then
+                If DisableUnit2.GetDisableUnit(CInt(UnitDataN("sceneNo")), unitNo) = 0 Then
                     cmbUnitNo.Items.Add(unitNo.ToString & "." & GetText("cmbUnitRobot"))
                 Else
                     cmbUnitNo.Items.Add("*" & unitNo.ToString & "." & GetText("cmbUnitRobot"))

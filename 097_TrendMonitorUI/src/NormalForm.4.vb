@@ -36,8 +36,8 @@ Partial Public Class NormalForm
                     End If
                 End If
 
-                ' The success message appears only when SetUnitData returns True.
-                If SetUnitData("saveData", filename) Then
+                ' The success message appears only when SetUnitData succeeds (returns 0).
+                If SetUnitData("saveData", filename) = 0 Then
                     'ファイルにデータを書き込みます
                     FZ_CustomControl.MessageDialog.Show(GetText("DataSaveMessage"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
                 End If

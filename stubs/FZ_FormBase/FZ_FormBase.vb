@@ -383,14 +383,16 @@ Public Class FZ_FormBase
         Return GetUnitInfo(-1, unitNo, kind)
     End Function
     ''' <summary>
-    ''' Unit information of a scene (-1: the current one). Enable is 1 for a unit that is there and
-    ''' not disabled; the end-number kinds are -1 when the unit has none; any other is 0 when unset.
+    ''' Unit information of a scene (-1: the current one). Enable is the unit's disable setting (1
+    ''' while it is disabled, 0 for a unit that is not there), as the callers of DisableUnit2 read it:
+    ''' they mark a unit "*" when it is not 0; the end-number kinds are -1 when the unit has none;
+    ''' any other is 0 when unset.
     ''' </summary>
     Public Shared Function GetUnitInfo(ByVal sceneNo As Integer, ByVal unitNo As Integer, ByVal kind As UnitInfoKind) As Integer
         Select Case kind
             Case UnitInfoKind.Enable
                 If GetUnitItemIdent(sceneNo, unitNo) = "" Then Return 0
-                Return If(Host_GetUnitInfo(sceneNo, unitNo, UnitInfoKind.unitMask, 0) = 0, 1, 0)
+                Return Host_GetUnitInfo(sceneNo, unitNo, UnitInfoKind.unitMask, 0)
             Case UnitInfoKind.FolderEndNo, UnitInfoKind.cooperatedNo, 100
                 ' 100: the last unit of the block a unit was inserted with (035), -1 for a single unit.
                 Return Host_GetUnitInfo(sceneNo, unitNo, kind, -1)
@@ -492,7 +494,7 @@ Public Class FZ_FormBase
 #End Region
 
 #Region "Images (the controller's; none is held here)"
-    ''' <summary>Format of a unit's measurement image: system data "ImageInfo/format" (0 mono, 1 color).</summary>
+    ''' <summary>Format of a unit's measurement image: system data "ImageInfo/format" (1 mono, 2 color).</summary>
     Public Shared Function GetImageFormat(ByVal unitNo As Integer, ByVal measureImageNo As Integer) As Integer
         Return GetSystemDataInt("ImageInfo", "format")
     End Function

@@ -26,7 +26,7 @@
  *                        SystemInfo/<SystemInfoKind name>, SystemInfo/OperatingMode,
  *                        CameraInfo/<cameraNo>.SIZE, CameraInfo/<cameraNo>.Type (text),
  *                        ImageLogInfo/LoggingCount, ImageInfo/sizeX, ImageInfo/sizeY (camera
- *                        image size, 640 x 480 when unset), ImageInfo/format (0 mono, 1 color)
+ *                        image size, 640 x 480 when unset), ImageInfo/format (1 mono, 2 color)
  *   global.txt           global data, key "<ident>"
  *   scenes/<S>/scene.txt scene data of scene S, key "<ident>"; the scene's title, maker and
  *                        description are the idents sceneTitle, sceneMaker, sceneDescription
