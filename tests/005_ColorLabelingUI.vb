@@ -77,7 +77,7 @@ Public Class T005_ColorLabelingUI
             Find(Of TabControl)(f, "tcNormal").SelectedIndex = 6
             Dim unitFile As String = Path.Combine(HostData.Folder(), "scenes", "0", "unit1.txt")
             File.AppendAllText(unitFile, "d:featDataVal0=12" & vbLf)
-            Find(Of Button)(f, "btnMeassure2").PerformClick()
+            Find(Of Button)(f, "btnMeassure").PerformClick()
             Assert.Equal("0", Stored("autoMeasure"))
             Assert.Equal("12.0000", Find(Of Label)(f, "lblJudgeNum1").Text)
         End Using

@@ -18,6 +18,7 @@ Public Class T040_MDINumBox
         HostData.Unit(0, "Camera", "Camera image")
         HostData.Unit(1, "Search", "Search", "value=3.5")
         Using tile As New NumBox()
+            tile.Show()
             tile.SettingData = Setting(0, "Search", "value", editFunc:="*OnEdit")
             tile.MeasureDispProc()
             Assert.Equal(3.5, Box(tile).Value)
@@ -32,6 +33,7 @@ Public Class T040_MDINumBox
         HostData.Fresh()
         HostData.Unit(0, "Search", "Search", "value=1", "top=5")
         Using tile As New NumBox()
+            tile.Show()
             tile.SettingData = Setting(0, "0", "value", max:="top")
             Box(tile).Value = 8
         End Using
@@ -44,6 +46,7 @@ Public Class T040_MDINumBox
         Directory.CreateDirectory(Path.Combine(HostData.Folder(), "scenes", "0"))
         File.WriteAllLines(Path.Combine(HostData.Folder(), "scenes", "0", "scene.txt"), {"variableListEx=LEVEL#:RW::0", "LEVEL#=2.25"})
         Using tile As New NumBox()
+            tile.Show()
             tile.SettingData = Setting(1, "", "LEVEL#")
             Assert.Equal(2.25, Box(tile).Value)
             Box(tile).Value = 4
@@ -56,6 +59,7 @@ Public Class T040_MDINumBox
         HostData.Fresh()
         HostData.Unit(0, "Search", "Search", "value=1")
         Using tile As New NumBox()
+            tile.Show()
             tile.SettingData = Setting(0, "0", "value")
             HostData.Unit(0, "Search", "Search", "value=2")
             tile.OptionEventProc(224, 10000 + 6)

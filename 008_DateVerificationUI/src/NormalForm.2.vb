@@ -6,7 +6,7 @@ Partial Public Class NormalForm
     ''' SetControls runs, and subNo only after it, so SetControls sees the unit number while the
     ''' image still has its earlier sub number.
     ''' </summary>
-    Private Sub NormalForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NormalForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         btnOK.Text = GetText("OK")
         btnCancel.Text = GetText("Cancel")

@@ -1161,7 +1161,7 @@ namespace FlexibleSearch_UI
             // 
             this.figsetModel.CautionMessage = "図形登録してください";
             this.figsetModel.CautionMessageFont = new System.Drawing.Font("ＭＳ ゴシック", 10F, System.Drawing.FontStyle.Bold);
-            this.figsetModel.CircleMode = 0;
+            FZ_CustomControl.FigureSetControl.CircleMode = 0;
             this.figsetModel.DataIdent = "ModelRegist";
             this.figsetModel.DataIdentNum_Figure = 0;
             this.figsetModel.DataType = FZ_CustomControl.DATATYPE.Long;

@@ -5,7 +5,8 @@ Partial Public Class NormalForm
 
 #Region " Constant "
 
-    Private Const SUBNO_AUTREGION As Integer = 12304
+    ' Declared once, in NormalForm.vb (11536 + 768, the same 12304).
+    'Private Const SUBNO_AUTREGION As Integer = 12304
 
 #End Region
 

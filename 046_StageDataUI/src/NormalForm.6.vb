@@ -16,10 +16,7 @@ Partial Class NormalForm
 
 #Region "値入力範囲のﾌｨｰﾙﾄﾞ定数"
 
-    ''' <summary>LIMITBOXコントロールに関する入力範囲 最大範囲 角度のとき</summary>
-    Private Const MAXMOVEANGLERANGE As Double = 180
-    ''' <summary>LIMITBOXコントロールに関する入力範囲 最小範囲 角度のとき</summary>
-    Private Const MINMOVEANGLERANGE As Double = -180
+    ' MAXMOVEANGLERANGE and MINMOVEANGLERANGE are declared once, in NormalForm.vb.
 
 #End Region
 

@@ -13,8 +13,7 @@ Partial Public Class NormalForm
 
 #Region " 変数定義 "
 
-    Const MAXMOVEANGLERANGE As Double = 180
-    Const MINMOVEANGLERANGE As Double = -180
+    ' MAXMOVEANGLERANGE and MINMOVEANGLERANGE are declared once, in NormalForm.vb.
 
 #End Region
 

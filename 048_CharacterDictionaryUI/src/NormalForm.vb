@@ -62,7 +62,10 @@ Public Class NormalForm
         btnL.Enabled = False
 
         '初期値設定
+        ' Under isLoading like every selection made in code: the handler would write "code" (re-code the pattern).
+        isLoading = True
         cmbCode.SelectedIndex = get_UnitDataN("codeNo")
+        isLoading = False
         UpdateListCode()
         UpdateListIndex()
         UpdateOperationStatus()

@@ -232,7 +232,7 @@ Public Class NormalForm
         Me.lstOutputDataList.Name = "lstOutputDataList"
         Me.lstOutputDataList.Size = New Size(1004, 440)
         Me.lstOutputDataList.TabIndex = 0
-        Me.lstOutputDataList.OutputDataType = OutputDataListView.OutputTypes.ParallelIo
+        Me.lstOutputDataList.OutputDataType = OutputDataListView.OutputTypes.OutputParallel
         Me.lstOutputDataList.InitControl(Me)
         'プレビューをクリアする。
         Me.lstParallelPreview.Items.Clear()
@@ -477,12 +477,12 @@ Public Class NormalForm
         Dim wrongData As String() = valueStr.Split(","c)   '//Modified at VER.1.1.0
 
         Dim isExistDeleteOutputNo As Boolean = False
-        ' Up to 1024 slots are read, keyed "output0000" to "output1023". The first empty slot ends
+        ' Up to 1024 slots are read, keyed "output000" to "output1023". The first empty slot ends
         ' the list, and it and every later number are returned as deleted. With 3 outputs, that is
         ' 3 to 1023.
         For intCnt As Integer = 0 To &H3FF
-            Dim strOutput As String = get_UnitDataS("output" + intCnt.ToString("D4"))
-            Dim strTitle As String = get_UnitDataS("title" + intCnt.ToString("D4"))
+            Dim strOutput As String = get_UnitDataS("output" + intCnt.ToString("D3"))
+            Dim strTitle As String = get_UnitDataS("title" + intCnt.ToString("D3"))
             If String.IsNullOrEmpty(strOutput) = True Then
                 For lngNo As Integer = intCnt To &H3FF
                     tmpDeleteOutputNos.Add(lngNo)

@@ -1,32 +1,7 @@
 Partial Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
 
-    Friend WithEvents rioDimModePoint As FZ_CustomControl.RadioButtonEx
-    Friend WithEvents rioDimModeWidth As FZ_CustomControl.RadioButtonEx
-    Friend WithEvents btnRegionPoint2 As FZ_CustomControl.ImageButton
-    Friend WithEvents btnModelPoint2 As FZ_CustomControl.ImageButton
-    Friend WithEvents btnRegionPoint1 As FZ_CustomControl.ImageButton
-    Friend WithEvents btnModelPoint1 As FZ_CustomControl.ImageButton
-    Friend WithEvents numDimLength As FZ_CustomControl.NumericBox
-    Friend WithEvents lblDimLength As FZ_CustomControl.LabelEx
-    Friend WithEvents btnClearPoint As FZ_CustomControl.ImageButton
-    Friend WithEvents btnClearSampling As FZ_CustomControl.ImageButton
-    Friend WithEvents cmbUnitSelectX As FZ_CustomControl.ComboBoxEx
-    Friend WithEvents cmbUnitSelectY As FZ_CustomControl.ComboBoxEx
-    Friend WithEvents lblSamplingMemo As FZ_CustomControl.LabelEx
-    Friend WithEvents grpDispSetSampling As FZ_CustomControl.GroupPanel
-    Friend WithEvents rdoYRefUnit As FZ_CustomControl.RadioButtonEx
-    Friend WithEvents rdoXRefUnit As FZ_CustomControl.RadioButtonEx
-    Friend WithEvents rdoInputImage0 As FZ_CustomControl.RadioButtonEx
-    Friend WithEvents grpDispSetWidth As FZ_CustomControl.GroupPanel
-    Friend WithEvents rdoWidthRefUnit As FZ_CustomControl.RadioButtonEx
-    Friend WithEvents rdoInputImage1 As FZ_CustomControl.RadioButtonEx
-    Friend WithEvents grpDispSetPoint As FZ_CustomControl.GroupPanel
-    Friend WithEvents rdoPointRefUnit2 As FZ_CustomControl.RadioButtonEx
-    Friend WithEvents rdoPointRefUnit1 As FZ_CustomControl.RadioButtonEx
-    Friend WithEvents rdoInputImage2 As FZ_CustomControl.RadioButtonEx
-    Friend WithEvents imgMainToolStrip As FZ_CustomControl.SetupImageWindowToolStrip
-    Friend WithEvents tmrCalibCursor As System.Windows.Forms.Timer
+    ' The controls rioDimModePoint .. imgMainToolStrip and tmrCalibCursor (created there) are declared once, in NormalForm.vb.
 
 #Region "Private Method Form"
 

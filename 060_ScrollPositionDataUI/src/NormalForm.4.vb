@@ -8,7 +8,7 @@ Imports FZ_FormBase
 Partial Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
 
-    Private Sub NormalForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NormalForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' コントロールを初期化します。
         Call InitControl()
 

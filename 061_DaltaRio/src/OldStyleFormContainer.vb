@@ -38,7 +38,6 @@ Public Class OldStyleFormContainer
 			m_child.TopLevel = False
 			m_child.Location = New System.Drawing.Point(0, 0)
 			m_child.Dock = DockStyle.Fill
-			m_child.Visible = True
 			Me.Controls.Add(m_child)
 
 		Catch ex As Exception
@@ -87,6 +86,12 @@ Public Class OldStyleFormContainer
 		End Select
 		Return False
 	End Function
+
+	Private Sub OldStyleFormContainer_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+		' Shown once this window exists: made visible before, a form that is not top-level raises
+		' Shown (its controls take their unit data) before its own Load under Mono.
+		If m_child IsNot Nothing Then m_child.Visible = True
+	End Sub
 
 	Private Sub m_child_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles m_child.FormClosed
 		' Only OK commits the edit. Any other close, including the window's close box, cancels

@@ -12,7 +12,7 @@ Partial Public Class NormalForm
 #End Region
 
 #Region " フォームサイズ変更処理 "
-    Private Sub NormalForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NormalForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The order of these calls matters. Captions are set first, and the scene list comes
         ' before the unit list because RefreshUnitList reads a sceneNo that MakeSceneList may
         ' reset to -1. The unit list must exist before SelectRefUnitNo matches against it, and the

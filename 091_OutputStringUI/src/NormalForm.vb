@@ -357,7 +357,7 @@ Public Class NormalForm
         lstOutputDataList.Name = "lstOutputDataList"
         lstOutputDataList.Size = New System.Drawing.Size(1004, 398)
         lstOutputDataList.TabIndex = 0
-        lstOutputDataList.OutputDataType = OutputDataListView.OutputTypes.String
+        lstOutputDataList.OutputDataType = OutputDataListView.OutputTypes.OutputString
         lstOutputDataList.InitControl(Me)
 
         txtPreviewString.Text = ""

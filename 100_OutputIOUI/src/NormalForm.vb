@@ -192,7 +192,7 @@ Partial Public Class NormalForm
         lstOutputDataList.Name = "lstOutputDataList"
         lstOutputDataList.Size = New System.Drawing.Size(1004, 398)
         lstOutputDataList.TabIndex = 0
-        lstOutputDataList.OutputDataType = OutputDataListView.OutputTypes.Normal
+        lstOutputDataList.OutputDataType = OutputDataListView.OutputTypes.OutputIO
         lstOutputDataList.InitControl(Me)
 
         'プレビューをクリア

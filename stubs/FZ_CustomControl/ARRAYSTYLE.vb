@@ -27,7 +27,7 @@ Public Enum ARRAYSTYLE
     FC_SOLID = 24
     FILL = 25
     Free = 26
-    HORIZONTAL = 27
+    Horizontal = 27
     Horizon = 28
     INCREASED = 29
     INCREMENT = 30
@@ -64,7 +64,7 @@ Public Enum ARRAYSTYLE
     UP1_LOW1 = 61
     Unit = 62
     VALUE = 63
-    VERTICAL = 64
+    Vertical = 64
     VT_Normal = 65
     ValueNum = 66
     X = 67

@@ -24,4 +24,5 @@ Public Enum CursorState
     Zoom = 21
     おまかせ = 22
     Cross = 23
+    Move = 24
 End Enum

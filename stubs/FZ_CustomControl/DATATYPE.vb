@@ -15,7 +15,7 @@ Public Enum DATATYPE
     BITFIELD = 10
     BIT_SETBTN = 11
     BNR = 12
-    BOOL = 13
+    Bool = 13
     BOOLEAN_TYPE = 14
     BUFFER = 15
     BUFFERBIT = 16
@@ -139,7 +139,7 @@ Public Enum DATATYPE
     LOCALDATA = 134
     LOCAL_DATA = 135
     LOCAL_DATA_ONLY = 136
-    [LONG] = 137
+    [Long] = 137
     LONG_DATA = 138
     MIN_VALUE = 139
     Momentary = 140
@@ -191,7 +191,7 @@ Public Enum DATATYPE
     [STATIC] = 186
     STATIC_DATA = 187
     STR = 188
-    [STRING] = 189
+    [String] = 189
     STRINGTYPE = 190
     STRING_ = 191
     STRING_0 = 192

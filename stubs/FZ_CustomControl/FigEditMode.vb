@@ -15,7 +15,7 @@ Public Enum FigEditMode
     MODE_ENABLE = 12
     Modify = 13
     None = 14
-    Normal = 15
+    NORMAL = 15
     NotUsed = 16
     Ready = 17
     Record = 18

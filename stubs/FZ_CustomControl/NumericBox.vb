@@ -1,4 +1,4 @@
-' Stand-in for the controller SDK's control library (FZ_CustomControl): a number box; MinValue/MaxValue/DecimalDigits bound the number; with a DataIdent it reads that unit data in UpdateTargetData and writes it when the user changes the number. Measurement is a second number shown beside it.
+' Stand-in for the controller SDK's control library (FZ_CustomControl): a number box; MinValue/MaxValue/DecimalDigits bound the number; with a DataIdent it reads that unit data in UpdateTargetData and writes it when the user changes the number. Measurement is the same number.
 Partial Public Class NumericBox
     Inherits UserControl
 
@@ -22,7 +22,6 @@ Partial Public Class NumericBox
     Public Event ValueChanged As EventHandler
 
     Private _value As Double
-    Private _measurement As Double
     Private WithEvents txtValue As New NumberEdit()
 
     Public Sub New()
@@ -42,13 +41,13 @@ Partial Public Class NumericBox
         End Set
     End Property
 
-    ''' <summary>A measured number shown with the box.</summary>
+    ''' <summary>The number again, as the callers read and set it (the designers give it the same value as Value).</summary>
     Public Property Measurement As Double
         Get
-            Return _measurement
+            Return _value
         End Get
         Set(ByVal value As Double)
-            _measurement = value
+            SetValue(value, False)
         End Set
     End Property
 
@@ -57,7 +56,8 @@ Partial Public Class NumericBox
         Dim changed As Boolean = (v <> _value)
         _value = v
         txtValue.ShowNumber(_value, DecimalDigits)
-        If Not changed OrElse Updating > 0 Then Return
+        ' No event while the designer builds the form (no window yet): 087 sets a page number in InitializeComponent.
+        If Not changed OrElse Updating > 0 OrElse Not IsHandleCreated Then Return
         If byUser AndAlso DataIdent <> "" Then
             WriteNumber(Me, UnitNo, DataIdent, _value)
             RefreshAfterChange(RefreshWindow)

@@ -67,6 +67,7 @@ Partial Public Class PointSetControl
     Private Sub SetNumber(ByVal field As String, ByVal value As Double, ByVal byUser As Boolean)
         Dim changed As Boolean = (GetNumber(field) <> value)
         _values(field) = value
+        ShowNumbers()
         If Not changed OrElse Updating > 0 Then Return
         If byUser AndAlso IdentOf(field) <> "" Then
             WriteNumber(Me, UnitNo, IdentOf(field), value)

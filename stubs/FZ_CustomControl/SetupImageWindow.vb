@@ -63,7 +63,7 @@ Partial Public Class SetupImageWindow
     End Property
 
     ''' <summary>Window pixels per image pixel; -1 or less fits the image into the window.</summary>
-    Public Property Magnification As Double
+    Public Property magnification As Double
         Get
             Return _magnification
         End Get

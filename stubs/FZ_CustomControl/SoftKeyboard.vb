@@ -24,6 +24,8 @@ Partial Public Class SoftKeyboard
 
     Private WithEvents lblCaption As New Label()
     Private WithEvents txtString As New TextBox()
+    ''' <summary>The keyboard button: child 1, which screens bind to their data (Controls(1)); it puts the caret in the text.</summary>
+    Private WithEvents btnKeyboard As New ImageButton() With {.Dock = DockStyle.Right, .Width = 24, .Text = "..."}
     Private _shown As String = ""
 
     Public Sub New()
@@ -31,6 +33,7 @@ Partial Public Class SoftKeyboard
         lblCaption.Dock = DockStyle.Left
         txtString.Dock = DockStyle.Fill
         Me.Controls.Add(txtString)
+        Me.Controls.Add(btnKeyboard)
         Me.Controls.Add(lblCaption)
     End Sub
 
@@ -97,7 +100,7 @@ Partial Public Class SoftKeyboard
         Dim changed As Boolean = (s <> _shown)
         _shown = s
         If txtString.Text <> s Then txtString.Text = s
-        If Not changed OrElse Updating > 0 Then Return
+        If Not changed OrElse Updating > 0 OrElse Building() Then Return
         If byUser AndAlso DataIdent <> "" Then
             WriteString(Me, UnitNo, DataIdent, s)
             RefreshAfterChange(RefreshWindow)
@@ -120,6 +123,10 @@ Partial Public Class SoftKeyboard
         End If
         Return 0
     End Function
+
+    Private Sub btnKeyboard_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnKeyboard.Click
+        txtString.Focus()
+    End Sub
 
     Private Sub txtString_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles txtString.Leave
         SetString(txtString.Text, True)

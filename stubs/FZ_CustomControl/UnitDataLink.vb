@@ -20,6 +20,10 @@ Friend Module UnitDataLink
             ' Only a form (the ProcItemForm, also when nested in another) holds the unit of its controls.
             Dim f As Reflection.FieldInfo = c.GetType().GetField("unitNo", Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase)
             If f IsNot Nothing AndAlso TypeOf c Is Form Then
+                ' A form of the unit shown modally is a sub-dialog of the unit's screen (the output
+                ' units' entry and target dialogs): its own code reads and writes the unit data, and the
+                ' DataIdents of its controls only name what they edit.
+                If CType(c, Form).Modal Then Return -1
                 Return CInt(f.GetValue(c))
             End If
             c = c.Parent

@@ -19,4 +19,20 @@ Public Module FZ_FormBaseCalls
     Public Function GetCoreRAPath() As String
         Return FZ_FormBase.GetCoreRAPath()
     End Function
+
+    Public Function GetUnitItemIdent(ByVal unitNo As Integer) As String
+        Return FZ_FormBase.GetUnitItemIdent(unitNo)
+    End Function
+
+    Public Function GetUnitItemIdent(ByVal sceneNo As Integer, ByVal unitNo As Integer) As String
+        Return FZ_FormBase.GetUnitItemIdent(sceneNo, unitNo)
+    End Function
+
+    Public Function GetUnitTitle(ByVal unitNo As Integer) As String
+        Return FZ_FormBase.GetUnitTitle(unitNo)
+    End Function
+
+    Public Function GetUnitTitle(ByVal sceneNo As Integer, ByVal unitNo As Integer) As String
+        Return FZ_FormBase.GetUnitTitle(sceneNo, unitNo)
+    End Function
 End Module

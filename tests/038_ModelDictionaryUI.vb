@@ -1,0 +1,89 @@
+Imports Xunit
+
+Public Class T038_ModelDictionaryUI
+    Private Shared Function Find(Of T As Control)(ByVal f As Form, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>A dictionary of 36 characters: "0" has models 0 and 1, "1" has model 0; shown.</summary>
+    Private Shared Function Open(ByVal ParamArray data() As String) As ModelDictionary_UI.NormalForm
+        HostData.Fresh()
+        HostData.Unit(0, "ModelDictionary", "Dic", {"string=0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ",
+            "lowerCorrelation=" & String.Concat(Enumerable.Repeat("060", 36)), "roughCandidate=" & String.Concat(Enumerable.Repeat("010", 36)),
+            "detailCandidate=" & String.Concat(Enumerable.Repeat("005", 36)), "modelNum=21" & New String("0"c, 34),
+            "standardX=100", "standardY=50"}.Concat(data).ToArray())
+        IO.File.AppendAllLines(IO.Path.Combine(HostData.Folder(), "scenes", "0", "unit0.txt"), {"n:10001=1100010000" & New String("0"c, 170)})
+        ProcItemForm.Initialize.unitNo = 0
+        ProcItemForm.Initialize.exitMode = 0
+        Dim f As New ModelDictionary_UI.NormalForm()
+        f.Show()
+        Return f
+    End Function
+
+    ''' <summary>Runs action while a timer closes the first message that opens with the given answer; True if one opened.</summary>
+    Private Shared Function AnswerMessage(ByVal answer As DialogResult, ByVal action As Action) As Boolean
+        Dim shown As Boolean = False
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    Dim dlg As Form = Application.OpenForms.OfType(Of FZ_CustomControl.MessageDialog)().FirstOrDefault()
+                                    If dlg Is Nothing Then Return
+                                    closer.Stop()
+                                    shown = True
+                                    dlg.DialogResult = answer
+                                End Sub
+        closer.Start()
+        action()
+        closer.Stop()
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub TheModelsOfEachCharacterAreListedAndAStarInTheStringBecomesADash()
+        Using f As ModelDictionary_UI.NormalForm = Open()
+            Dim chars As ListView = Find(Of ListView)(f, "listIndex")
+            Assert.Equal({"0", "2"}, {chars.Items(0).Text, chars.Items(0).SubItems(1).Text})
+            Assert.Equal({"1", "1"}, {chars.Items(1).Text, chars.Items(1).SubItems(1).Text})
+            Dim models As ListView = Find(Of ListView)(f, "listModel")
+            Assert.Equal({"(100,50)", "(100,50)", ""}, {models.Items(0).SubItems(1).Text, models.Items(1).SubItems(1).Text, models.Items(2).SubItems(1).Text})
+            Assert.False(Find(Of Control)(f, "btnEntry").Enabled)
+            Assert.True(Find(Of Control)(f, "btnEdit").Enabled)
+
+            Dim third As FZ_CustomControl.SoftKeyboard = Find(Of FZ_CustomControl.SoftKeyboard)(f, "string3")
+            Assert.True(AnswerMessage(DialogResult.OK, Sub() third.TextString = "OPQRSTUVWX*Z"))
+            Assert.Equal("OPQRSTUVWX-Z", third.TextString)
+            Assert.Equal("0123456789ABCDEFGHIJKLMNOPQRSTUVWX-Z", HostData.Value("scenes/0/unit0.txt", "d:string"))
+            Assert.Equal("-", chars.Items(34).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AParameterGoesToEveryCharacterAtOnceOrToTheOneSelected()
+        Using f As ModelDictionary_UI.NormalForm = Open()
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 1
+            Dim list As ListView = Find(Of ListView)(f, "listParam")
+            Dim corr As FZ_CustomControl.ValueSetControl = Find(Of FZ_CustomControl.ValueSetControl)(f, "vsCorr")
+            Assert.Equal("60", list.Items(5).SubItems(1).Text)
+            Assert.False(list.Enabled)
+            corr.Value = 70
+            Assert.Equal("-1", HostData.Value("scenes/0/unit0.txt", "d:operateIndexNo"))
+            Assert.Equal("70", HostData.Value("scenes/0/unit0.txt", "d:lowerCorrelation"))
+            Assert.Equal(36, list.Items.Cast(Of ListViewItem).Count(Function(i) i.SubItems(1).Text = "70"))
+
+            Find(Of FZ_CustomControl.CheckBoxEx)(f, "cbAllSet").Checked = False
+            Assert.True(list.Enabled)
+            corr.Value = 40
+            Assert.Equal("0", HostData.Value("scenes/0/unit0.txt", "d:operateIndexNo"))
+            Assert.Equal({"40", "70"}, {list.Items(0).SubItems(1).Text, list.Items(1).SubItems(1).Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OKAsksFirstWhenTheMemoryCheckFails()
+        Using f As ModelDictionary_UI.NormalForm = Open("checkMemory=1")
+            Assert.True(AnswerMessage(DialogResult.No, Sub() Find(Of Button)(f, "btnOK").PerformClick()))
+            Assert.True(f.Visible)
+            Assert.True(AnswerMessage(DialogResult.Yes, Sub() Find(Of Button)(f, "btnOK").PerformClick()))
+            Assert.Equal(1, ProcItemForm.Initialize.exitMode)
+        End Using
+    End Sub
+End Class
