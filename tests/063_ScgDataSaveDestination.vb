@@ -29,27 +29,30 @@ Public Class T063_ScgDataSaveDestination
     ''' <summary>Runs the tool from its start: act works on its window once shown; each confirmation is answered OK and each other
     ''' dialog (login, question) with answer.</summary>
     Private Shared Sub Run(ByVal act As Action(Of Form), ByVal answer As DialogResult)
-        Dim acted As Boolean = False
-        Dim timer As New Timer() With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each d As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                       If Not d.Visible Then Continue For
-                                       If TypeOf d Is FZ_PanDASupport.ConfirmForm Then
-                                           d.DialogResult = DialogResult.OK
-                                       ElseIf TypeOf d Is FZ_CustomControl.MessageDialog OrElse TypeOf d Is FZ_CustomControl.LoginDialog Then
-                                           d.DialogResult = answer
-                                       ElseIf TypeOf d Is ScgDataSaveDestination.ScgDataSaveDestination AndAlso Not acted Then
-                                           acted = True
-                                           act(d)
-                                           d.Close()
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
+        ' Two timers: a tick that waits on a dialog holds its own timer, not the other.
+        Dim driver As New Timer() With {.Interval = 50}
+        Dim answerer As New Timer() With {.Interval = 50}
+        AddHandler driver.Tick, Sub()
+                                    Dim f As Form = Application.OpenForms.OfType(Of ScgDataSaveDestination.ScgDataSaveDestination)().FirstOrDefault()
+                                    If f Is Nothing OrElse Not f.Visible Then Return
+                                    driver.Stop()
+                                    act(f)
+                                    f.Close()
+                                End Sub
+        AddHandler answerer.Tick, Sub()
+                                      For Each d As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                          If Not d.Visible Then Continue For
+                                          If TypeOf d Is FZ_PanDASupport.ConfirmForm Then d.DialogResult = DialogResult.OK
+                                          If TypeOf d Is FZ_CustomControl.MessageDialog OrElse TypeOf d Is FZ_CustomControl.LoginDialog Then d.DialogResult = answer
+                                      Next
+                                  End Sub
+        driver.Start()
+        answerer.Start()
         Try
             GetType(ScgDataSaveDestination.ScgDataSaveDestination).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
         Finally
-            timer.Dispose()
+            driver.Dispose()
+            answerer.Dispose()
         End Try
     End Sub
 

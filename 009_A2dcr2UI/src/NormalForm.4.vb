@@ -6,7 +6,8 @@ Partial Public Class NormalForm
 
 #Region " ソフトキーボード表示 "
     ' ソフトキーボード用のAPI (WindowsMobile,WindowsCE)
-    Public Declare Function SipShowIM Lib "coredll" (ByVal flags As Integer) As Integer
+    ' Declared once, in NormalForm.vb (the same entry point).
+    'Public Declare Function SipShowIM Lib "coredll" (ByVal flags As Integer) As Integer
 
     ''' <summary> 画像のクリック時の処理 </summary>
     Private Sub imgMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgMain.MouseDown

@@ -97,6 +97,6 @@ Partial Public Class FigureSetControl
     ''' <summary>Switches between viewing and editing the figure; raises ModeChanged.</summary>
     Public Sub SwitchEditMode()
         _editing = Not _editing
-        RaiseEvent ModeChanged(Me, New FigEditModeEventArgs(If(_editing, FigEditMode.Edit, FigEditMode.View)))
+        RaiseEvent ModeChanged(Me, New FigEditModeEventArgs(CType(If(_editing, 1, 0), FigEditMode)))
     End Sub
 End Class

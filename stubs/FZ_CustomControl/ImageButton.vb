@@ -1,9 +1,7 @@
 ' Stand-in for the controller SDK's control library (FZ_CustomControl): a push button with images and an optional drop-down menu.
 Partial Public Class ImageButton
-    Inherits Button
+    Inherits ControlBase
 
-    ''' <summary>Ident of the unit data this control shows and edits ("" for none).</summary>
-    Public Property DataIdent As String = ""
     Public Property DataType As DATATYPE
     ''' <summary>Unit of the data; -1 for the unit of the form the control sits on.</summary>
     Public Property UnitNo As Integer = -1
