@@ -127,6 +127,22 @@ Public Class T003_ColorAreaUI
     End Sub
 
     <Fact>
+    Public Sub EditingTheMaskFiguresShowsOnlyTheirEditorUntilTheEditEnds()
+        Using f As ColorArea_UI.NormalForm = Open(2, "isMask=1", "maskType=0", "staticMaskType=0")
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 3
+            Assert.True(Find(Of Control)(f, "grpStaticMask").Visible)
+            Find(Of Button)(f, "btnMaskEdit").PerformClick()
+            Dim editor As FZ_CustomControl.FigureSetControl = Find(Of FZ_CustomControl.FigureSetControl)(f, "figSetMask")
+            Assert.True(editor.Visible)
+            Assert.False(Find(Of Control)(f, "grpStaticMask").Visible)
+
+            editor.Controls.OfType(Of Button)().First(Function(b) b.Visible).PerformClick()
+            Assert.False(editor.Visible)
+            Assert.True(Find(Of Control)(f, "grpStaticMask").Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OkAndCancelCloseTheScreenWithTheirExitMode()
         For Each ok As Boolean In {True, False}
             Using f As ColorArea_UI.NormalForm = Open(2)

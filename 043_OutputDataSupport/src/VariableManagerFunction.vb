@@ -12,8 +12,8 @@ Public Class VariableManagerFunction
     Public Shared Function ShowVariableAssignForm(ByVal modulePath As String, ByVal assignedVariable As String, ByVal scopeFilter As String, ByRef selectedVariable As String) As DialogResult
         Dim asm As Reflection.Assembly = Reflection.Assembly.LoadFrom(modulePath)
         Dim form As Object = Activator.CreateInstance(asm.GetType("VariableManager.Control.VariableAssignForm"), assignedVariable, scopeFilter)
-        Using CType(form, IDisposable)
-            Dim result As DialogResult = form.ShowDialog()
+        Using CType(form, Form)
+            Dim result As DialogResult = CType(form, Form).ShowDialog()
             If result = DialogResult.OK Then
                 selectedVariable = form.AssignedVariable
             End If

@@ -18,7 +18,8 @@ Public Class OldStyleFormContainer
 			Dim asmName As String = itemIdent + "_UI"
 			Dim asm As Reflection.Assembly = Reflection.Assembly.Load(asmName)
 
-			Dim t As Type = asm.GetType(itemIdent + "_UI.NormalForm")
+			' An ident that starts with a digit has its namespace prefixed with "A", as ProcItem_UI's CreateNonstopForm finds it.
+			Dim t As Type = asm.GetType(If(IsNumeric(itemIdent.Chars(0)), "A", "") + itemIdent + "_UI.NormalForm")
 			Dim instance As Object = Activator.CreateInstance(t)
 			m_child = CType(instance, Form)
 
@@ -64,7 +65,7 @@ Public Class OldStyleFormContainer
 	Public Shared Function HasNormalForm(ByVal unitNo As Integer) As Boolean
 		Dim itemIdent As String = FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitNo)
 		Try
-			Return Reflection.Assembly.Load(itemIdent + "_UI").GetType(itemIdent + "_UI.NormalForm") IsNot Nothing
+			Return Reflection.Assembly.Load(itemIdent + "_UI").GetType(If(IsNumeric(itemIdent.Chars(0)), "A", "") + itemIdent + "_UI.NormalForm") IsNot Nothing
 		Catch ex As Exception
 			Return False
 		End Try

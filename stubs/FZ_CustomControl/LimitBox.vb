@@ -76,7 +76,7 @@ Partial Public Class LimitBox
         Dim changed As Boolean = (v <> _low)
         _low = v
         txtLow.ShowNumber(_low, DecimalDigits)
-        If Not changed OrElse Updating > 0 Then Return
+        If Not changed OrElse Updating > 0 OrElse Not IsHandleCreated Then Return
         If byUser AndAlso DataIdentLow <> "" Then
             WriteNumber(Me, UnitNo, DataIdentLow, _low)
             RefreshAfterChange(RefreshWindow)
@@ -90,7 +90,7 @@ Partial Public Class LimitBox
         Dim changed As Boolean = (v <> _upp)
         _upp = v
         txtUpp.ShowNumber(_upp, DecimalDigits)
-        If Not changed OrElse Updating > 0 Then Return
+        If Not changed OrElse Updating > 0 OrElse Not IsHandleCreated Then Return
         If byUser AndAlso DataIdentUpp <> "" Then
             WriteNumber(Me, UnitNo, DataIdentUpp, _upp)
             RefreshAfterChange(RefreshWindow)

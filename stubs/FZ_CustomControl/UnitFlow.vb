@@ -15,7 +15,15 @@ Partial Public Class UnitFlow
     Public Property StopChangeEvent As Boolean = True
     Public Property TransparentBackground As Boolean
     Public Property Mode As UnitFlowMode
+    ''' <summary>True: each entry shows a check box, and the checked entries are the selection (SelectedItemArray).</summary>
     Public Property MultiSelect As Boolean
+        Get
+            Return Me.CheckBoxes
+        End Get
+        Set(ByVal value As Boolean)
+            Me.CheckBoxes = value
+        End Set
+    End Property
     Public Property ItemDragEnabled As Boolean
     Public Property CanDragDrop As Boolean
     Public Property ItemContextMenuStrip As ContextMenuStrip
@@ -94,11 +102,17 @@ Partial Public Class UnitFlow
         End Get
     End Property
 
-    ''' <summary>The selected entries.</summary>
+    ''' <summary>The selected entries (in multi-select mode the checked ones, in unit order).</summary>
     Public ReadOnly Property SelectedItemArray As ArrayList
         Get
             Dim a As New ArrayList()
-            If SelectItem IsNot Nothing Then a.Add(SelectItem)
+            If MultiSelect Then
+                For Each item As UnitFlowItem In _items
+                    If item.Checked Then a.Add(item)
+                Next
+            ElseIf SelectItem IsNot Nothing Then
+                a.Add(SelectItem)
+            End If
             Return a
         End Get
     End Property

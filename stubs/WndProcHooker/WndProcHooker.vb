@@ -5,11 +5,35 @@ Public Module WndProcHooker
 
     Private ReadOnly hooks As New Dictionary(Of Control, HookedWindow)
 
+    <Runtime.InteropServices.UnmanagedFunctionPointer(Runtime.InteropServices.CallingConvention.Cdecl)>
+    Private Delegate Sub PostMessageFunction(ByVal hWnd As IntPtr, ByVal msg As UInteger, ByVal wParam As UInteger, ByVal lParam As Integer)
+
+    <Runtime.InteropServices.DllImport("FZ-VBSupport.dll")>
+    Private Sub SetPostMessage(ByVal post As PostMessageFunction)
+    End Sub
+
+    ''' <summary>Handed to the controller (host), which posts its events to the windows registered for them through it.</summary>
+    Private post As PostMessageFunction
+
+    ''' <summary>A message posted to a hooked window: its callbacks run later from the window's message loop.</summary>
+    Private Sub PostToWindow(ByVal hWnd As IntPtr, ByVal msg As UInteger, ByVal wParam As UInteger, ByVal lParam As Integer)
+        For Each hook As KeyValuePair(Of Control, HookedWindow) In New List(Of KeyValuePair(Of Control, HookedWindow))(hooks)
+            If hook.Value.Handle = hWnd Then
+                Dim window As HookedWindow = hook.Value
+                hook.Key.BeginInvoke(New MethodInvoker(Sub() window.Dispatch(hWnd, msg, wParam, lParam)))
+            End If
+        Next
+    End Sub
+
     ''' <summary>
     ''' Calls callback for every message msg that reaches ctl's window, also after the handle is recreated.
     ''' A callback that sets handled ends the message with its return value; otherwise the window handles it as usual.
     ''' </summary>
     Public Sub HookWndProc(ByVal ctl As Control, ByVal callback As WndProcCallBack, ByVal msg As UInteger)
+        If post Is Nothing Then
+            post = AddressOf PostToWindow
+            SetPostMessage(post)
+        End If
         Dim hook As HookedWindow = Nothing
         If Not hooks.TryGetValue(ctl, hook) Then
             hook = New HookedWindow(ctl)
@@ -35,21 +59,26 @@ Public Module WndProcHooker
         End Sub
 
         Protected Overrides Sub WndProc(ByRef m As Message)
-            Dim list As List(Of WndProcCallBack) = Nothing
-            If callbacks.TryGetValue(CUInt(m.Msg), list) Then
-                Dim wParam As UInteger = CUInt(m.WParam.ToInt64 And &HFFFFFFFFL)
-                Dim lParam As Integer = CInt((m.LParam.ToInt64 << 32) >> 32)
-                For Each callback As WndProcCallBack In list.ToArray
-                    Dim handled As Boolean = False
-                    Dim result As Integer = callback(m.HWnd, CUInt(m.Msg), wParam, lParam, handled)
-                    If handled Then
-                        m.Result = New IntPtr(result)
-                        Return
-                    End If
-                Next
+            Dim result As Integer
+            If Dispatch(m.HWnd, CUInt(m.Msg), CUInt(m.WParam.ToInt64 And &HFFFFFFFFL), CInt((m.LParam.ToInt64 << 32) >> 32), result) Then
+                m.Result = New IntPtr(result)
+                Return
             End If
             MyBase.WndProc(m)
         End Sub
+
+        ''' <summary>Calls the callbacks of msg until one handles it; True with its result when one did.</summary>
+        Public Function Dispatch(ByVal hWnd As IntPtr, ByVal msg As UInteger, ByVal wParam As UInteger, ByVal lParam As Integer, Optional ByRef result As Integer = 0) As Boolean
+            Dim list As List(Of WndProcCallBack) = Nothing
+            If callbacks.TryGetValue(msg, list) Then
+                For Each callback As WndProcCallBack In list.ToArray
+                    Dim handled As Boolean = False
+                    result = callback(hWnd, msg, wParam, lParam, handled)
+                    If handled Then Return True
+                Next
+            End If
+            Return False
+        End Function
     End Class
 
 End Module

@@ -1597,13 +1597,15 @@ static int run_program(const char *program, const char *args, int wait)
     return (WIFEXITED(st) && WEXITSTATUS(st) != 127) ? 0 : -1;
 }
 
-/* Starts a unit's setup program and waits for it, as the controller does. */
+/* Starts a unit's setup program and waits for it, as the controller does; when it has ended,
+ * option event 4 with the unit number tells the editor so (061 MainFormView: EndSetupUnit). */
+EXPORT int RaiseOptionEvent(int coreRANo, int eventNo, int parameter);
 EXPORT int _SetupUnit2(int unitNo, char *exeName, char *argument)
 {
     char *e = vbstr(exeName), *a = vbstr(argument);
-    (void)unitNo;
     int r = run_program(e ? e : "", a ? a : "", 1);
     free(e); free(a);
+    if (r == 0) RaiseOptionEvent(-1, 4, unitNo);
     return r;
 }
 
@@ -1699,9 +1701,34 @@ EXPORT int SetTimeWindow(void *h, int x, int y, int f) { (void)h; (void)x; (void
 EXPORT int RefreshTextWindow(void) { return 0; }
 EXPORT int RefreshJudgeWindow(void) { return 0; }
 EXPORT int RefreshTimeWindow(void) { return 0; }
-/* Window messages of the controller's events: there is no message loop to post them to. */
-EXPORT int AddEventWindow(int eventKind, void *handle) { (void)eventKind; (void)handle; return 0; }
-EXPORT int RemoveEventWindow(int eventKind, void *handle) { (void)eventKind; (void)handle; return 0; }
+/* Window messages of the controller's events. The controller posts an event to the windows
+ * registered for its kind; here a process's own windows get the events raised in that process,
+ * through the function that its UI toolkit hands in (SetPostMessage: posts a window message). */
+typedef void (*post_fn)(void *hwnd, uint32_t msg, uint32_t wParam, int32_t lParam);
+static post_fn post_message;
+#define EVENT_KINDS 9
+#define EVENT_WINDOWS 16
+static void *event_windows[EVENT_KINDS][EVENT_WINDOWS];
+EXPORT void SetPostMessage(post_fn f) { post_message = f; }
+EXPORT int AddEventWindow(int eventKind, void *handle)
+{
+    if (eventKind < 0 || eventKind >= EVENT_KINDS) return -1;
+    for (int i = 0; i < EVENT_WINDOWS; i++)
+        if (!event_windows[eventKind][i] || event_windows[eventKind][i] == handle) { event_windows[eventKind][i] = handle; return 0; }
+    return -1;
+}
+EXPORT int RemoveEventWindow(int eventKind, void *handle)
+{
+    if (eventKind < 0 || eventKind >= EVENT_KINDS) return -1;
+    for (int i = 0; i < EVENT_WINDOWS; i++)
+        if (event_windows[eventKind][i] == handle) event_windows[eventKind][i] = NULL;
+    return 0;
+}
+static void post_event(int kind, uint32_t msg, uint32_t wParam, int32_t lParam)
+{
+    for (int i = 0; post_message && i < EVENT_WINDOWS; i++)
+        if (event_windows[kind][i]) post_message(event_windows[kind][i], msg, wParam, lParam);
+}
 EXPORT int DeleteMessage(uint32_t message) { (void)message; return 0; }
 EXPORT int SetThroughProcMask(uint32_t enabled) { (void)enabled; return 0; }
 
@@ -1711,6 +1738,7 @@ EXPORT int RaiseOptionEvent(int coreRANo, int eventNo, int parameter)
     char v[64];
     (void)coreRANo;
     snprintf(v, sizeof v, "%d,%d", eventNo, parameter);
+    post_event(8, 0x400 + 9, (uint32_t)eventNo, parameter); /* EVENT_OPTIONEVENT, WM_OPTIONEVENT */
     return state_set_str("lastOptionEvent", v);
 }
 

@@ -1,0 +1,60 @@
+Imports Xunit
+
+Public Class T057_A2dcrV400UI
+    Private Shared Function Find(Of T As Control)(ByVal f As Form, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>The user clicks the control (on any tab page).</summary>
+    Private Shared Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A 2D code unit in normal read mode with a read result, shown.</summary>
+    Private Shared Function Open(ByVal ParamArray data() As String) As A2dcrV400_UI.NormalForm
+        HostData.Fresh()
+        HostData.Unit(0, "2dcrV400", "Code", {"readMode=0", "decodeCharNum=7", "decodeCharStr=ABC1234", "overallQualityD=3.26"}.Concat(data).ToArray())
+        ProcItemForm.Initialize.unitNo = 0
+        Dim f As New A2dcrV400_UI.NormalForm()
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub TeachingAndMeasuringRunFromTheScreenAndShowTheirResults()
+        Using f As A2dcrV400_UI.NormalForm = Open("referencePosX=64", "Judge=-12")
+            Assert.Equal({"7", "ABC1234", "3.3"}, {Find(Of Control)(f, "lblReadStrNumOut").Text, Find(Of Control)(f, "lblCompStrOut").Text, Find(Of Control)(f, "lblIntegratedQualityScore").Text})
+
+            Click(Find(Of Button)(f, "btnTeaching"))
+            Assert.Equal("0", HostData.Value("scenes/0/unit0.txt", "d:teachingExcute"))
+            Assert.Equal(64.0, Find(Of FZ_CustomControl.StandardSet)(f, "stdsetRefPos").PositionX)
+
+            Dim shown As Boolean = False
+            Dim closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        Dim dlg As Form = Application.OpenForms.OfType(Of FZ_CustomControl.MessageDialog)().FirstOrDefault()
+                                        If dlg Is Nothing Then Return
+                                        closer.Stop()
+                                        shown = True
+                                        dlg.Close()
+                                    End Sub
+            closer.Start()
+            Click(Find(Of Button)(f, "btnMeasureExcute"))
+            closer.Stop()
+            Assert.Equal("0", HostData.Value("scenes/0/unit0.txt", "d:autoMeasure"))
+            Assert.True(shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheQuietZoneCheckIsOffForPDFCodes()
+        Using f As A2dcrV400_UI.NormalForm = Open()
+            Dim codeType As ComboBox = Find(Of ComboBox)(f, "cmbCodeType")
+            Assert.Equal(5, codeType.Items.Count)
+            codeType.SelectedIndex = 3
+            Assert.False(Find(Of Control)(f, "chkQZ").Enabled)
+            codeType.SelectedIndex = 0
+            Assert.True(Find(Of Control)(f, "chkQZ").Enabled)
+        End Using
+    End Sub
+End Class
