@@ -13,7 +13,10 @@ Public Class T059_CameraCalibrationUI
         HostData.Unit(1, "Search", "Search", "CalibEnable=1")
         File.AppendAllText(Path.Combine(dir, "scenes", "0", "unit1.txt"), "i:0=1" & vbLf)
         HostData.Unit(2, "CameraCalibration", "Calibration", data)
+        Directory.CreateDirectory(Path.Combine(dir, "text"))
+        File.WriteAllLines(Path.Combine(dir, "text", "CameraCalibration.txt"), {"cmbUnitNone=(none)"})
         ProcItemForm.Initialize.unitNo = 2
+        ProcItemForm.Initialize.textHandle = FZ_FormBase.FZ_FormBase.OpenTextData("CameraCalibration", 0)
         Dim f As New CameraCalibration_UI.NormalForm()
         f.Show()
         Return f

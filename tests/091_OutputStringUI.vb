@@ -13,9 +13,10 @@ Public Class T091_OutputStringUI
 
     Private Shared Function Open() As OutputString_UI.NormalForm
         Dim dir As String = HostData.Fresh()
-        HostData.Unit(0, "OutputString", "String", "output0000=NUM,5,2,1,1,SC.A", "title0000=Count", "output0001=STR,0,0,SC.S", "title0001=Name",
+        HostData.Unit(0, "OutputString", "String", "output0000=NUM,5,2,1,1,SC.A#", "title0000=Count", "output0001=STR,0,0,SC.S$", "title0001=Name",
                       "outputString=  42.00ABC", "outputData=20 20 34 32 2E 30 30 41 42 43", "offset_wcs=0,7,7,3,10,0", "offset_mbs=0,7,7,3,10,0",
                       "ioIdent=0", "separator=,")
+        File.WriteAllLines(Path.Combine(dir, "scenes", "0", "scene.txt"), {"variableListEx=A#:RW::;S$:RW::;T$:RW::", "A#=42", "S$=ABC"})
         Directory.CreateDirectory(Path.Combine(dir, "text"))
         File.WriteAllLines(Path.Combine(dir, "text", "OutputString.txt"), {"DataTypes=-:Null;Invalid:Invalid;Number:Numerical;String:String",
                                                                              "OutputTargetIOModules=Built-in:0;Serial:1"})
@@ -44,6 +45,7 @@ Public Class T091_OutputStringUI
         Using f As OutputString_UI.NormalForm = Open()
             Dim list As ListView = Find(Of ListView)(f, "lstOutputData")
             Assert.Equal({"Number", "String", "-"}, list.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).ToArray())
+            Assert.Equal("ABC", list.Items(1).SubItems(3).Text)
             Assert.Equal("10 Byte", Find(Of Control)(f, "lblTotalByte").Text)
             SelectRow(list, 1)
             Assert.Equal("ABC", Find(Of TextBox)(f, "txtPreviewString").SelectedText)
@@ -56,20 +58,20 @@ Public Class T091_OutputStringUI
                     Find(Of RadioButton)(dlg, "rdoZeroSuppressZero").Checked = True
                     Find(Of Button)(dlg, "btnOK").PerformClick()
                 End Sub)
-            Assert.Equal("NUM,5,3,0,1,SC.A", HostData.Value("scenes/0/unit0.txt", "d:output0000"))
+            Assert.Equal("NUM,5,3,0,1,SC.A#", HostData.Value("scenes/0/unit0.txt", "d:output0000"))
 
             SelectRow(list, 2)
             WithDialog(Of OutputString_UI.OutputDataEditForm)(Sub() Find(Of Button)(f, "btnInsert").PerformClick(),
                 Sub(dlg)
                     Dim type As ComboBox = Find(Of ComboBox)(dlg, "cmbDataType")
                     type.SelectedIndex = type.Items.Cast(Of OutputDataSupport.ComboBoxData).ToList().FindIndex(Function(c) CInt(c.Value) = OutputDataSupport.OutputData.DataTypes.String)
-                    Find(Of FZ_CustomControl.SoftKeyboard2)(dlg, "skbDataValue").TextString = "SC.T"
+                    Find(Of FZ_CustomControl.SoftKeyboard2)(dlg, "skbDataValue").TextString = "SC.T$"
                     Find(Of RadioButton)(dlg, "rdoLengthFixed").Checked = True
                     Find(Of FZ_CustomControl.NumericBox)(dlg, "numSize").Value = 12
                     Find(Of RadioButton)(dlg, "rdoLocationRight").Checked = True
                     Find(Of Button)(dlg, "btnOK").PerformClick()
                 End Sub)
-            Assert.Equal("STR,12,1,SC.T", HostData.Value("scenes/0/unit0.txt", "d:output0002"))
+            Assert.Equal("STR,12,1,SC.T$", HostData.Value("scenes/0/unit0.txt", "d:output0002"))
         End Using
     End Sub
 

@@ -14,8 +14,9 @@ Public Class T100_OutputIOUI
 
     Private Shared Function Open() As OutputIO_UI.NormalForm
         Dim dir As String = HostData.Fresh()
-        HostData.Unit(0, "OutputIO", "IO", "output0000=INT,0,SC.A", "title0000=Count", "output0001=DBL,4,12.5", "title0001=Ratio",
-                      "output0002=STR,12,8,932,a,b", "title0002=Name", "ioIdent=1")
+        HostData.Unit(0, "OutputIO", "IO", "output0000=INT,0,SC.COUNT&", "title0000=Count", "output0001=DBL,4,SC.RATIO#", "title0001=Ratio",
+                      "output0002=STR,12,8,932,SC.NAME$", "title0002=Name", "ioIdent=1")
+        File.WriteAllLines(Path.Combine(dir, "scenes", "0", "scene.txt"), {"variableListEx=COUNT&:RW::;RATIO#:RW::;NAME$:RW::;B&:RW::", "COUNT&=42", "RATIO#=12.5", "NAME$=a,b", "B&=7"})
         Directory.CreateDirectory(Path.Combine(dir, "text"))
         File.WriteAllLines(Path.Combine(dir, "text", "OutputIO.txt"), {"DataTypes=-:NoSetting;Invalid:InvalidSetting;Integer:Integer;Double:Double;String:String",
                                                                          "OutputTargetIOModules=Built-in:0;Fieldbus:1;Serial:2"})
@@ -45,43 +46,46 @@ Public Class T100_OutputIOUI
         Using f As OutputIO_UI.NormalForm = Open()
             Dim list As ListView = Find(Of ListView)(f, "lstOutputData")
             Assert.Equal({"Integer", "Double", "String", "-"}, list.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text).ToArray())
-            Assert.Equal("a,b", list.Items(2).SubItems(3).Text)
+            Assert.Equal({"42", "12.5", "a,b"}, Enumerable.Range(0, 3).Select(Function(i) list.Items(i).SubItems(4).Text).ToArray())
 
             SelectRow(list, 3)
             WithDialog(Of OutputIO_UI.OutputDataEditForm)(Sub() Find(Of Button)(f, "btnInsert").PerformClick(),
                 Sub(dlg)
                     Dim type As ComboBox = Find(Of ComboBox)(dlg, "cmbDataType")
                     type.SelectedIndex = type.Items.Cast(Of OutputDataSupport.ComboBoxData).ToList().FindIndex(Function(c) CInt(c.Value) = OutputDataSupport.OutputData.DataTypes.Integer)
-                    Find(Of FZ_CustomControl.SoftKeyboard2)(dlg, "skbDataValue").TextString = "SC.B"
+                    Find(Of FZ_CustomControl.SoftKeyboard2)(dlg, "skbDataValue").TextString = "SC.B&"
                     Find(Of FZ_CustomControl.SoftKeyboard2)(dlg, "skbTitle").TextString = "New"
                     Find(Of Button)(dlg, "btnOK").PerformClick()
                 End Sub)
             ' 4 + 8 + 8 bytes come before it.
-            Assert.Equal("INT,20,SC.B", HostData.Value("scenes/0/unit0.txt", "d:output0003"))
+            Assert.Equal("INT,20,SC.B&", HostData.Value("scenes/0/unit0.txt", "d:output0003"))
             Assert.Equal("New", HostData.Value("scenes/0/unit0.txt", "d:title0003"))
             Assert.Equal(5, list.Items.Count)
 
             SelectRow(list, 1)
             WithDialog(Of OutputIO_UI.OutputDataEditForm)(Sub() Find(Of Button)(f, "btnEdit").PerformClick(),
                 Sub(dlg)
-                    Assert.Equal("12.5", Find(Of FZ_CustomControl.SoftKeyboard2)(dlg, "skbDataValue").TextString)
-                    Find(Of FZ_CustomControl.SoftKeyboard2)(dlg, "skbDataValue").TextString = "7.25"
+                    Assert.Equal("SC.RATIO#", Find(Of FZ_CustomControl.SoftKeyboard2)(dlg, "skbDataValue").TextString)
+                    Find(Of FZ_CustomControl.SoftKeyboard2)(dlg, "skbDataValue").TextString = "SC.B&"
                     Find(Of Button)(dlg, "btnOK").PerformClick()
                 End Sub)
-            Assert.Equal("DBL,4,7.25", HostData.Value("scenes/0/unit0.txt", "d:output0001"))
+            Assert.Equal("DBL,4,SC.B&", HostData.Value("scenes/0/unit0.txt", "d:output0001"))
         End Using
     End Sub
 
     <Fact>
-    Public Sub CancelLeavesTheEntryAndTheOutputTargetIsWrittenOnOk()
+    Public Sub AValueNamingNoVariableIsClearedCancelKeepsTheEntryAndTheTargetIsWrittenOnOk()
         Using f As OutputIO_UI.NormalForm = Open()
             SelectRow(Find(Of ListView)(f, "lstOutputData"), 0)
             WithDialog(Of OutputIO_UI.OutputDataEditForm)(Sub() Find(Of Button)(f, "btnEdit").PerformClick(),
                 Sub(dlg)
-                    Find(Of FZ_CustomControl.SoftKeyboard2)(dlg, "skbDataValue").TextString = "SC.Z"
+                    Dim value As FZ_CustomControl.SoftKeyboard2 = Find(Of FZ_CustomControl.SoftKeyboard2)(dlg, "skbDataValue")
+                    value.TextString = "SC.NONE&"
+                    Assert.Equal("", value.TextString)
+                    value.TextString = "SC.B&"
                     Find(Of Button)(dlg, "btnCancel").PerformClick()
                 End Sub)
-            Assert.Equal("INT,0,SC.A", HostData.Value("scenes/0/unit0.txt", "d:output0000"))
+            Assert.Equal("INT,0,SC.COUNT&", HostData.Value("scenes/0/unit0.txt", "d:output0000"))
 
             WithDialog(Of OutputIO_UI.OutputSelectForm)(Sub() Find(Of Button)(f, "btnOutputSelect").PerformClick(),
                 Sub(dlg)

@@ -168,13 +168,13 @@ Public Class NormalForm
             ' leading "*", which SetRefUnitNo and SelectRefUnitNo skip when parsing.
             If IsCalibUnitArray(listType, unitItem) = True Then
                 If sceneNo = -1 Then
-                    If DisableUnit2.GetDisableUnit(sceneNo, i) = 0 Then
+                    If DisableUnit.GetDisableUnit(sceneNo, i) = 0 Then
                         cmbUnitNoWork.Items.Add(i.ToString + "." + FZ_FormBase.GetUnitTitle(i))
                     Else
                         cmbUnitNoWork.Items.Add("*" + i.ToString + "." + FZ_FormBase.GetUnitTitle(i))
                     End If
                 Else
-                    If DisableUnit2.GetDisableUnit(sceneNo, i) = 0 Then
+                    If DisableUnit.GetDisableUnit(sceneNo, i) = 0 Then
                         cmbUnitNoWork.Items.Add(i.ToString + "." + FZ_FormBase.GetUnitTitle(sceneNo, i))
                     Else
                         cmbUnitNoWork.Items.Add("*" + i.ToString + "." + FZ_FormBase.GetUnitTitle(sceneNo, i))

@@ -377,13 +377,13 @@ Partial Public Class NormalForm
 
             If CalibEnable <> 0.0# Then
                 If CInt(CalibEnable) = 2 Then
-                    If DisableUnit2.GetDisableUnit(i) = 0 Then
+                    If DisableUnit.GetDisableUnit(i) = 0 Then
                         Call Me.cmbWidthUnitNo.Items.Add(i.ToString & "." & GetUnitTitle(i))
                     Else
                         Call Me.cmbWidthUnitNo.Items.Add("*" & i.ToString & "." & GetUnitTitle(i))
                     End If
                 ElseIf CInt(CalibEnable) = 1 Then
-                    If DisableUnit2.GetDisableUnit(i) = 0 Then
+                    If DisableUnit.GetDisableUnit(i) = 0 Then
                         Call Me.cmbUnitSelectX.Items.Add(i.ToString & "." & GetUnitTitle(i))
                         Call Me.cmbUnitSelectY.Items.Add(i.ToString & "." & GetUnitTitle(i))
                         Call Me.cmbPointUnitNo1.Items.Add(i.ToString & "." & GetUnitTitle(i))

@@ -161,13 +161,13 @@ Partial Public Class NormalForm
             ' the unit number. The unit number is the text before the dot.
             If unitIdent = STAGEDATA_NAME Then
                 ' A nonzero result marks the unit disabled, and its entry gets a leading "*".
-                If DisableUnit2.GetDisableUnit(CInt(.UnitDataN("sceneNo")), ii) = 0 Then
+                If DisableUnit.GetDisableUnit(CInt(.UnitDataN("sceneNo")), ii) = 0 Then
                     .cmbUnitNo.Items.Add(ii.ToString() & "." & GetText("cmbUnitStage"))
                 Else
                     .cmbUnitNo.Items.Add("*" & ii.ToString() & "." & GetText("cmbUnitStage"))
                 End If
             ElseIf unitIdent = ROBOTDATA_NAME Then
-                If DisableUnit2.GetDisableUnit(CInt(.UnitDataN("sceneNo")), ii) = 0 Then
+                If DisableUnit.GetDisableUnit(CInt(.UnitDataN("sceneNo")), ii) = 0 Then
                     .cmbUnitNo.Items.Add(ii.ToString() & "." & GetText("cmbUnitRobot"))
                 Else
                     .cmbUnitNo.Items.Add("*" & ii.ToString() & "." & GetText("cmbUnitRobot"))

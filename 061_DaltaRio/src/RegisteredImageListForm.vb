@@ -562,6 +562,8 @@ Public Class RegisteredImageListForm
         ' The track bar runs 1 to 3, which gives 64, 128 or 192 pixel previews. The rebuild
         ' regenerates every preview at the new size.
         m_iconSize = tbarImageSize.Value * 64
+        ' Mono raises this for the designer's Value = 1 (.NET sets it at Minimum without an event), before the list exists.
+        If m_fileList Is Nothing Then Return
         UpdateImage()
     End Sub
 

@@ -37,6 +37,7 @@ Public Class UnitPropertyView
 
         pnlBottom.Dock = DockStyle.Bottom
         pnlBottom.Height = 48
+        pnlBottom.Width = Me.ClientSize.Width ' the buttons keep their place from the right as the panel docks
         btnOk.Text = MessageMgr.GetText("MenuOK")
         btnCancel.Text = MessageMgr.GetText("MenuCancel")
         btnOk.SetBounds(ClientSize.Width - 200, 8, 88, 32)

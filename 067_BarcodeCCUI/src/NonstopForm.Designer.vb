@@ -261,7 +261,7 @@ Partial Class NonstopForm
         Me.limCharNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE.SERIAL_ADR
         Me.limCharNum.DataIdent = ""
         Me.limCharNum.DataIdentLow = "lowerCharNum"
-        Me.limCharNum.DataIdentUpp = "UpperCharNum"
+        Me.limCharNum.DataIdentUpp = "upperCharNum"
         Me.limCharNum.DataType = FZ_CustomControl.DATATYPE.NUMERIC
         Me.limCharNum.DecimalDigits = 0
         Me.limCharNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)

@@ -865,7 +865,7 @@ Partial Public Class NormalForm
         Me.limCharNum.ArrayMode = FZ_CustomControl.ARRAYSTYLE.[Static]
         Me.limCharNum.DataIdent = ""
         Me.limCharNum.DataIdentLow = "lowerCharNum"
-        Me.limCharNum.DataIdentUpp = "UpperCharNum"
+        Me.limCharNum.DataIdentUpp = "upperCharNum"
         Me.limCharNum.DataType = FZ_CustomControl.DATATYPE.Parameter
         Me.limCharNum.DecimalDigits = 0
         Me.limCharNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)

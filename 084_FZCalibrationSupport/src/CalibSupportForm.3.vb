@@ -152,7 +152,7 @@ Partial Public Class CalibSupportForm
                     Exit Sub
                 End If
 
-                Using sSaveProgress As New SaveProgressForm(AddressOf Save, _
+                Using sSaveProgress As New SaveProgressForm(AddressOf FileSaveProcess, _
                                                             Nothing, 1, 0)
                     ' Cancelling the progress dialog returns before the error check, so no failure
                     ' message is shown.
@@ -220,7 +220,7 @@ Partial Public Class CalibSupportForm
                     Exit Sub
                 End If
 
-                Using sSaveProgress As New SaveProgressForm(AddressOf Load, _
+                Using sSaveProgress As New SaveProgressForm(AddressOf FileLoadProcess, _
                                                             Nothing, 1, 2)
                     If sSaveProgress.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                         Exit Sub
@@ -312,7 +312,7 @@ Partial Public Class CalibSupportForm
         Dim valStart As Integer = CInt(Me.ValCPIntervalDataNo1.Value)
         Dim valEnd As Integer = CInt(Me.ValCPIntervalDataNo2.Value)
 
-        ret = CalDataInterval(sender, valStart, valEnd)
+        CalDataInterval(sender, valStart, valEnd)
 
     End Sub
 
@@ -335,7 +335,7 @@ Partial Public Class CalibSupportForm
         Dim valStart As Integer = CInt(Me.ValCPIntervalDataNo1.Value)
         Dim valEnd As Integer = CInt(Me.ValCPIntervalDataNo2.Value)
 
-        ret = CalDataInterval(sender, valStart, valEnd)
+        CalDataInterval(sender, valStart, valEnd)
 
     End Sub
 

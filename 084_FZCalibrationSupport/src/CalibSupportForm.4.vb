@@ -384,6 +384,7 @@ Partial Public Class CalibSupportForm
 
         'テキストボックスの更新
         RefreshText(setData.dispDataNo)
+        CalDataInterval(Me, setData.coordSystemNo1, setData.coordSystemNo2)
 
         '表示設定の更新
         RefreshDispSetting()

@@ -3,17 +3,6 @@ Imports FZ_CustomControl.MouseControl
 Partial Public Class CalibSupportForm
     Inherits FZ_PanDAForm.FZ_PanDAForm
 
-#Region "描画用定数"
-    '描画用定数
-    Private Const maxPoint As Double = 800
-    Private Const minPoint As Double = -800
-    ''' <summary>
-    ''' Grid lines are not clipped; each spans 400 px either side of its base point.
-    ''' </summary>
-    Private Const maxGrid As Double = 400
-    Private Const minGrid As Double = -400
-#End Region
-
 #Region "キャリブ座標の描画"
 
     ''' <summary>
@@ -204,61 +193,61 @@ Partial Public Class CalibSupportForm
                 End If
 
                 If nodePY >= offsetY And nodeNY >= offsetY Then
-                    e.Graphics.DrawLine(penP, nodePX, nodePY, nodeNX, nodeNY)
+                    e.Graphics.DrawLine(penP, CSng(nodePX), CSng(nodePY), CSng(nodeNX), CSng(nodeNY))
                     If flag = 0 Then
                         If nodePY >= nodeNY Then
                             CalArrowNode(nodeNX, nodeNY, nodePX, nodePY, Arx(0), Ary(0), Arx(1), Ary(1))
-                            e.Graphics.DrawLine(penP, nodePX, nodePY, Arx(0), Ary(0))
-                            e.Graphics.DrawLine(penP, nodePX, nodePY, Arx(1), Ary(1))
+                            e.Graphics.DrawLine(penP, CSng(nodePX), CSng(nodePY), CSng(Arx(0)), CSng(Ary(0)))
+                            e.Graphics.DrawLine(penP, CSng(nodePX), CSng(nodePY), CSng(Arx(1)), CSng(Ary(1)))
                         Else
                             CalArrowNode(nodePX, nodePY, nodeNX, nodeNY, Arx(0), Ary(0), Arx(1), Ary(1))
-                            e.Graphics.DrawLine(penP, nodeNX, nodeNY, Arx(0), Ary(0))
-                            e.Graphics.DrawLine(penP, nodeNX, nodeNY, Arx(1), Ary(1))
+                            e.Graphics.DrawLine(penP, CSng(nodeNX), CSng(nodeNY), CSng(Arx(0)), CSng(Ary(0)))
+                            e.Graphics.DrawLine(penP, CSng(nodeNX), CSng(nodeNY), CSng(Arx(1)), CSng(Ary(1)))
                         End If
 
                     End If
                 ElseIf nodePY < offsetY And nodeNY < offsetY Then
-                    e.Graphics.DrawLine(penN, nodePX, nodePY, nodeNX, nodeNY)
+                    e.Graphics.DrawLine(penN, CSng(nodePX), CSng(nodePY), CSng(nodeNX), CSng(nodeNY))
                     If flag = 1 Then
                         If nodePY >= nodeNY Then
                             CalArrowNode(nodePX, nodePY, nodeNX, nodeNY, Arx(0), Ary(0), Arx(1), Ary(1))
-                            e.Graphics.DrawLine(penN, nodeNX, nodeNY, Arx(0), Ary(0))
-                            e.Graphics.DrawLine(penN, nodeNX, nodeNY, Arx(1), Ary(1))
+                            e.Graphics.DrawLine(penN, CSng(nodeNX), CSng(nodeNY), CSng(Arx(0)), CSng(Ary(0)))
+                            e.Graphics.DrawLine(penN, CSng(nodeNX), CSng(nodeNY), CSng(Arx(1)), CSng(Ary(1)))
                         Else
                             CalArrowNode(nodeNX, nodeNY, nodePX, nodePY, Arx(0), Ary(0), Arx(1), Ary(1))
-                            e.Graphics.DrawLine(penN, nodePX, nodePY, Arx(0), Ary(0))
-                            e.Graphics.DrawLine(penN, nodePX, nodePY, Arx(1), Ary(1))
+                            e.Graphics.DrawLine(penN, CSng(nodePX), CSng(nodePY), CSng(Arx(0)), CSng(Ary(0)))
+                            e.Graphics.DrawLine(penN, CSng(nodePX), CSng(nodePY), CSng(Arx(1)), CSng(Ary(1)))
                         End If
                     End If
                 ElseIf nodePY >= offsetY And nodeNY < offsetY Then '中心をまたぐ
                     ' The axis crosses the origin, so it is split there and each half takes its
                     ' own pen. The arrowhead sits on the far end of the positive half.
-                    e.Graphics.DrawLine(penP, nodePX, nodePY, offsetX, offsetY)
+                    e.Graphics.DrawLine(penP, CSng(nodePX), CSng(nodePY), CSng(offsetX), CSng(offsetY))
                     If flag = 0 Then
                         CalArrowNode(offsetX, offsetY, nodePX, nodePY, Arx(0), Ary(0), Arx(1), Ary(1))
-                        e.Graphics.DrawLine(penP, nodePX, nodePY, Arx(0), Ary(0))
-                        e.Graphics.DrawLine(penP, nodePX, nodePY, Arx(1), Ary(1))
+                        e.Graphics.DrawLine(penP, CSng(nodePX), CSng(nodePY), CSng(Arx(0)), CSng(Ary(0)))
+                        e.Graphics.DrawLine(penP, CSng(nodePX), CSng(nodePY), CSng(Arx(1)), CSng(Ary(1)))
                     End If
-                    e.Graphics.DrawLine(penN, offsetX, offsetY, nodeNX, nodeNY)
+                    e.Graphics.DrawLine(penN, CSng(offsetX), CSng(offsetY), CSng(nodeNX), CSng(nodeNY))
                     If flag = 1 Then
                         CalArrowNode(offsetX, offsetY, nodeNX, nodeNY, Arx(0), Ary(0), Arx(1), Ary(1))
-                        e.Graphics.DrawLine(penN, nodeNX, nodeNY, Arx(0), Ary(0))
-                        e.Graphics.DrawLine(penN, nodeNX, nodeNY, Arx(1), Ary(1))
+                        e.Graphics.DrawLine(penN, CSng(nodeNX), CSng(nodeNY), CSng(Arx(0)), CSng(Ary(0)))
+                        e.Graphics.DrawLine(penN, CSng(nodeNX), CSng(nodeNY), CSng(Arx(1)), CSng(Ary(1)))
                     End If
                 Else
                     ' Remaining case: the N node is below and the P node above the origin, so the
                     ' halves are mirrored.
-                    e.Graphics.DrawLine(penP, nodeNX, nodeNY, offsetX, offsetY)
+                    e.Graphics.DrawLine(penP, CSng(nodeNX), CSng(nodeNY), CSng(offsetX), CSng(offsetY))
                     If flag = 0 Then
                         CalArrowNode(offsetX, offsetY, nodeNX, nodeNY, Arx(0), Ary(0), Arx(1), Ary(1))
-                        e.Graphics.DrawLine(penP, nodeNX, nodeNY, Arx(0), Ary(0))
-                        e.Graphics.DrawLine(penP, nodeNX, nodeNY, Arx(1), Ary(1))
+                        e.Graphics.DrawLine(penP, CSng(nodeNX), CSng(nodeNY), CSng(Arx(0)), CSng(Ary(0)))
+                        e.Graphics.DrawLine(penP, CSng(nodeNX), CSng(nodeNY), CSng(Arx(1)), CSng(Ary(1)))
                     End If
-                    e.Graphics.DrawLine(penN, offsetX, offsetY, nodePX, nodePY)
+                    e.Graphics.DrawLine(penN, CSng(offsetX), CSng(offsetY), CSng(nodePX), CSng(nodePY))
                     If flag = 1 Then
                         CalArrowNode(offsetX, offsetY, nodePX, nodePY, Arx(0), Ary(0), Arx(1), Ary(1))
-                        e.Graphics.DrawLine(penN, nodePX, nodePY, Arx(0), Ary(0))
-                        e.Graphics.DrawLine(penN, nodePX, nodePY, Arx(1), Ary(1))
+                        e.Graphics.DrawLine(penN, CSng(nodePX), CSng(nodePY), CSng(Arx(0)), CSng(Ary(0)))
+                        e.Graphics.DrawLine(penN, CSng(nodePX), CSng(nodePY), CSng(Arx(1)), CSng(Ary(1)))
                     End If
                 End If
 
@@ -275,57 +264,57 @@ Partial Public Class CalibSupportForm
                 End If
 
                 If nodePX >= offsetX And nodeNX >= offsetX Then
-                    e.Graphics.DrawLine(penP, nodePX, nodePY, nodeNX, nodeNY)
+                    e.Graphics.DrawLine(penP, CSng(nodePX), CSng(nodePY), CSng(nodeNX), CSng(nodeNY))
                     If flag = 0 Then
                         If nodePX >= nodeNX Then
                             CalArrowNode(nodeNX, nodeNY, nodePX, nodePY, Arx(0), Ary(0), Arx(1), Ary(1))
-                            e.Graphics.DrawLine(penP, nodePX, nodePY, Arx(0), Ary(0))
-                            e.Graphics.DrawLine(penP, nodePX, nodePY, Arx(1), Ary(1))
+                            e.Graphics.DrawLine(penP, CSng(nodePX), CSng(nodePY), CSng(Arx(0)), CSng(Ary(0)))
+                            e.Graphics.DrawLine(penP, CSng(nodePX), CSng(nodePY), CSng(Arx(1)), CSng(Ary(1)))
                         Else
                             CalArrowNode(nodePX, nodePY, nodeNX, nodeNY, Arx(0), Ary(0), Arx(1), Ary(1))
-                            e.Graphics.DrawLine(penP, nodeNX, nodeNY, Arx(0), Ary(0))
-                            e.Graphics.DrawLine(penP, nodeNX, nodeNY, Arx(1), Ary(1))
+                            e.Graphics.DrawLine(penP, CSng(nodeNX), CSng(nodeNY), CSng(Arx(0)), CSng(Ary(0)))
+                            e.Graphics.DrawLine(penP, CSng(nodeNX), CSng(nodeNY), CSng(Arx(1)), CSng(Ary(1)))
                         End If
                     End If
                 ElseIf nodePX < offsetX And nodeNX < offsetX Then
-                    e.Graphics.DrawLine(penN, nodePX, nodePY, nodeNX, nodeNY)
+                    e.Graphics.DrawLine(penN, CSng(nodePX), CSng(nodePY), CSng(nodeNX), CSng(nodeNY))
                     If flag = 1 Then
                         If nodePX >= nodeNX Then
                             CalArrowNode(nodePX, nodePY, nodeNX, nodeNY, Arx(0), Ary(0), Arx(1), Ary(1))
-                            e.Graphics.DrawLine(penN, nodeNX, nodeNY, Arx(0), Ary(0))
-                            e.Graphics.DrawLine(penN, nodeNX, nodeNY, Arx(1), Ary(1))
+                            e.Graphics.DrawLine(penN, CSng(nodeNX), CSng(nodeNY), CSng(Arx(0)), CSng(Ary(0)))
+                            e.Graphics.DrawLine(penN, CSng(nodeNX), CSng(nodeNY), CSng(Arx(1)), CSng(Ary(1)))
                         Else
                             CalArrowNode(nodeNX, nodeNY, nodePX, nodePY, Arx(0), Ary(0), Arx(1), Ary(1))
-                            e.Graphics.DrawLine(penN, nodePX, nodePY, Arx(0), Ary(0))
-                            e.Graphics.DrawLine(penN, nodePX, nodePY, Arx(1), Ary(1))
+                            e.Graphics.DrawLine(penN, CSng(nodePX), CSng(nodePY), CSng(Arx(0)), CSng(Ary(0)))
+                            e.Graphics.DrawLine(penN, CSng(nodePX), CSng(nodePY), CSng(Arx(1)), CSng(Ary(1)))
                         End If
 
                     End If
                 ElseIf nodePX >= offsetX And nodeNX < offsetX Then '中心をまたぐ
-                    e.Graphics.DrawLine(penP, nodePX, nodePY, offsetX, offsetY)
+                    e.Graphics.DrawLine(penP, CSng(nodePX), CSng(nodePY), CSng(offsetX), CSng(offsetY))
                     If flag = 0 Then
                         CalArrowNode(offsetX, offsetY, nodePX, nodePY, Arx(0), Ary(0), Arx(1), Ary(1))
-                        e.Graphics.DrawLine(penP, nodePX, nodePY, Arx(0), Ary(0))
-                        e.Graphics.DrawLine(penP, nodePX, nodePY, Arx(1), Ary(1))
+                        e.Graphics.DrawLine(penP, CSng(nodePX), CSng(nodePY), CSng(Arx(0)), CSng(Ary(0)))
+                        e.Graphics.DrawLine(penP, CSng(nodePX), CSng(nodePY), CSng(Arx(1)), CSng(Ary(1)))
                     End If
-                    e.Graphics.DrawLine(penN, offsetX, offsetY, nodeNX, nodeNY)
+                    e.Graphics.DrawLine(penN, CSng(offsetX), CSng(offsetY), CSng(nodeNX), CSng(nodeNY))
                     If flag = 1 Then
                         CalArrowNode(offsetX, offsetY, nodeNX, nodeNY, Arx(0), Ary(0), Arx(1), Ary(1))
-                        e.Graphics.DrawLine(penN, nodeNX, nodeNY, Arx(0), Ary(0))
-                        e.Graphics.DrawLine(penN, nodeNX, nodeNY, Arx(1), Ary(1))
+                        e.Graphics.DrawLine(penN, CSng(nodeNX), CSng(nodeNY), CSng(Arx(0)), CSng(Ary(0)))
+                        e.Graphics.DrawLine(penN, CSng(nodeNX), CSng(nodeNY), CSng(Arx(1)), CSng(Ary(1)))
                     End If
                 Else
-                    e.Graphics.DrawLine(penP, nodeNX, nodeNY, offsetX, offsetY)
+                    e.Graphics.DrawLine(penP, CSng(nodeNX), CSng(nodeNY), CSng(offsetX), CSng(offsetY))
                     If flag = 0 Then
                         CalArrowNode(offsetX, offsetY, nodeNX, nodeNY, Arx(0), Ary(0), Arx(1), Ary(1))
-                        e.Graphics.DrawLine(penP, nodeNX, nodeNY, Arx(0), Ary(0))
-                        e.Graphics.DrawLine(penP, nodeNX, nodeNY, Arx(1), Ary(1))
+                        e.Graphics.DrawLine(penP, CSng(nodeNX), CSng(nodeNY), CSng(Arx(0)), CSng(Ary(0)))
+                        e.Graphics.DrawLine(penP, CSng(nodeNX), CSng(nodeNY), CSng(Arx(1)), CSng(Ary(1)))
                     End If
-                    e.Graphics.DrawLine(penN, offsetX, offsetY, nodePX, nodePY)
+                    e.Graphics.DrawLine(penN, CSng(offsetX), CSng(offsetY), CSng(nodePX), CSng(nodePY))
                     If flag = 1 Then
                         CalArrowNode(offsetX, offsetY, nodePX, nodePY, Arx(0), Ary(0), Arx(1), Ary(1))
-                        e.Graphics.DrawLine(penN, nodePX, nodePY, Arx(0), Ary(0))
-                        e.Graphics.DrawLine(penN, nodePX, nodePY, Arx(1), Ary(1))
+                        e.Graphics.DrawLine(penN, CSng(nodePX), CSng(nodePY), CSng(Arx(0)), CSng(Ary(0)))
+                        e.Graphics.DrawLine(penN, CSng(nodePX), CSng(nodePY), CSng(Arx(1)), CSng(Ary(1)))
                     End If
                 End If
 
@@ -467,7 +456,7 @@ Partial Public Class CalibSupportForm
         nodePX = Math.Round(nodePX, 6)
         nodeNX = Math.Round(nodeNX, 6)
 
-        e.Graphics.DrawLine(Pen, nodeNX, nodeNY, nodePX, nodePY)
+        e.Graphics.DrawLine(Pen, CSng(nodeNX), CSng(nodeNY), CSng(nodePX), CSng(nodePY))
 
         Dim bnPy As Double = nodePY
         Dim bnNy As Double = nodePY
@@ -482,13 +471,13 @@ Partial Public Class CalibSupportForm
                 bnPy = Math.Round(nodePY + valGrid * i, 6)
                 bnPx = Math.Round(nodeNY + valGrid * i, 6)
 
-                e.Graphics.DrawLine(Pen, nodeNX, bnPx, nodePX, bnPy)
+                e.Graphics.DrawLine(Pen, CSng(nodeNX), CSng(bnPx), CSng(nodePX), CSng(bnPy))
             End If
             If CInt(bnNy) <> CInt(nodePY - valGrid * i) Or CInt(bnNx) <> CInt(nodeNY - valGrid * i) Then
                 bnNy = Math.Round(nodePY - valGrid * i, 6)
                 bnNx = Math.Round(nodeNY - valGrid * i, 6)
 
-                e.Graphics.DrawLine(Pen, nodeNX, bnNx, nodePX, bnNy)
+                e.Graphics.DrawLine(Pen, CSng(nodeNX), CSng(bnNx), CSng(nodePX), CSng(bnNy))
             End If
         Next
 
@@ -545,7 +534,7 @@ Partial Public Class CalibSupportForm
         nodePY = Math.Round(nodePY, 6)
         nodeNY = Math.Round(nodeNY, 6)
 
-        e.Graphics.DrawLine(Pen, nodeNX, nodeNY, nodePX, nodePY)
+        e.Graphics.DrawLine(Pen, CSng(nodeNX), CSng(nodeNY), CSng(nodePX), CSng(nodePY))
 
         Dim bnPx As Double = nodePX
         Dim bnNx As Double = nodePX
@@ -560,13 +549,13 @@ Partial Public Class CalibSupportForm
                 bnPx = Math.Round(nodePX + valGrid * i, 6)
                 bnPy = Math.Round(nodeNX + valGrid * i, 6)
 
-                e.Graphics.DrawLine(Pen, bnPy, nodeNY, bnPx, nodePY)
+                e.Graphics.DrawLine(Pen, CSng(bnPy), CSng(nodeNY), CSng(bnPx), CSng(nodePY))
             End If
             If CInt(bnNx) <> CInt(nodePX - valGrid * i) Or CInt(bnNy) <> CInt(nodeNX - valGrid * i) Then
                 bnNx = Math.Round(nodePX - valGrid * i, 6)
                 bnNy = Math.Round(nodeNX - valGrid * i, 6)
 
-                e.Graphics.DrawLine(Pen, bnNy, nodeNY, bnNx, nodePY)
+                e.Graphics.DrawLine(Pen, CSng(bnNy), CSng(nodeNY), CSng(bnNx), CSng(nodePY))
             End If
         Next
 

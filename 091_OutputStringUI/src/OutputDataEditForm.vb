@@ -286,7 +286,7 @@ Public Class OutputDataEditForm
     ''' <param name="sender">イベント発生元</param>
     ''' <param name="e">イベントデータ</param>
     ''' <remarks></remarks>
-    Private Sub skbVariableName_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub skbVariableName_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles skbDataValue.ValueChanged
 
         Dim strVariableName As String = skbDataValue.TextString.Trim
         Dim strVariableValue As String = ""

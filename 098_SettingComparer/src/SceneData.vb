@@ -1899,7 +1899,7 @@ Public Class SceneData
 				Dim oldVariable As String
 				frm = New VariableManager.Control.VariableAssignForm(title.AssignedVariable, "*")
 				Try
-					If frm.ShowDialog() <> DialogResult.OK Then
+					If frm.ShowDialog(Me.parent) <> DialogResult.OK Then
 						sender.ResumeLayout()
 						Return
 					End If

@@ -214,7 +214,7 @@ Public Class OutputDataEditForm
 
     End Sub
 
-    Private Sub skbVariableName_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub skbVariableName_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles skbDataValue.ValueChanged
 
         Dim strText As String
         Dim strRet As String

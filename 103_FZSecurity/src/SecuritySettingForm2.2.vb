@@ -10,6 +10,10 @@ Partial Public Class SecuritySettingForm2
 
     Private Shared MsgLoginInvalid As String
 
+    Private listAccessControls() As AccessControlBox
+    Private beforeColumn As Integer = 0
+    Private beforeAscending As Boolean = True
+
 
 
     Private Enum ApplicationPanDAMode As Integer

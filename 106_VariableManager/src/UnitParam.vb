@@ -410,6 +410,12 @@ Public Class UnitParam
         InputParam
         ''' <summary>出力パラメータ</summary>
         OutputParam
+        ''' <summary>The kinds below are the ones 098's comparison tells apart; no definition read here makes them.</summary>
+        Repeat
+        Value
+        ACCORDION
+        CHILD_ACCORDION
+        STREAM
     End Enum
 #End Region
 

@@ -55,18 +55,25 @@ Partial Public Class UnitFlow
         End Set
     End Property
 
-    ''' <summary>Lists the units of the current scene again.</summary>
+    ''' <summary>Lists the units of the scene again (the current scene unless MakeUnitFlow(sceneNo) chose another).</summary>
     Public Sub MakeUnitFlow()
         Dim keep As Integer = SelectUnitNo
         _making = True
         Try
             Me.Nodes.Clear()
             _items.Clear()
-            For u As Integer = 0 To FZ_FormBase.FZ_FormBase.GetUnitCount() - 1
-                Dim item As New UnitFlowItem(u, FZ_FormBase.FZ_FormBase.GetUnitItemIdent(u), FZ_FormBase.FZ_FormBase.GetUnitTitle(u))
+            Dim u As Integer = 0
+            ' A unit whose block ends further on (its FolderEndNo) holds the units up to that end as its entries.
+            Dim blocks As New List(Of KeyValuePair(Of UnitFlowItem, Integer))
+            Do While FZ_FormBase.FZ_FormBase.GetUnitItemIdent(_sceneNo, u) <> ""
+                Dim item As New UnitFlowItem(u, FZ_FormBase.FZ_FormBase.GetUnitItemIdent(_sceneNo, u), FZ_FormBase.FZ_FormBase.GetUnitTitle(_sceneNo, u))
                 _items.Add(item)
-                Me.Nodes.Add(item)
-            Next
+                blocks.RemoveAll(Function(b) b.Value < u)
+                If blocks.Count = 0 Then Me.Nodes.Add(item) Else blocks(blocks.Count - 1).Key.Nodes.Add(item)
+                Dim blockEnd As Integer = FZ_FormBase.FZ_FormBase.GetUnitInfo(_sceneNo, u, FZ_FormBase.FZ_FormBase.UnitInfoKind.FolderEndNo)
+                If blockEnd > u Then blocks.Add(New KeyValuePair(Of UnitFlowItem, Integer)(item, blockEnd))
+                u += 1
+            Loop
             UnitSelect(keep)
         Finally
             _making = False
@@ -79,10 +86,12 @@ Partial Public Class UnitFlow
         If reset Then UnitSelect(0)
     End Sub
 
-    ''' <summary>Lists the units of the scene (the host's current scene).</summary>
+    ''' <summary>Lists the units of the scene (-1: the host's current scene); later lists show the same scene.</summary>
     Public Sub MakeUnitFlow(ByVal sceneNo As Integer)
+        _sceneNo = sceneNo
         MakeUnitFlow()
     End Sub
+    Private _sceneNo As Integer = -1
 
     Public ReadOnly Property UnitCount As Integer
         Get

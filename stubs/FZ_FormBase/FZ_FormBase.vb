@@ -866,7 +866,7 @@ Public Class FZ_FormBase
     Public Shared Function SetUserAccount(ByVal userName As String, ByVal password As String, ByVal accountName As String, ByVal group As Integer, ByVal accountPassword As String) As Integer
         Return Host_SetUserAccount(userName, password, accountName, group, accountPassword)
     End Function
-    ''' <summary>Entries "name=group" of the accounts; needs an administrator.</summary>
+    ''' <summary>Entries "name=group,password" of the accounts; needs an administrator.</summary>
     Public Shared Function GetUserAccountList(ByVal userName As String, ByVal password As String, ByRef accountList() As String) As Integer
         Dim sb As New StringBuilder(65536)
         If Host_GetUserAccountList(userName, password, sb, sb.Capacity) < 0 Then Return -1

@@ -51,7 +51,8 @@
  *                        access:<function>=<mask>  bit (1 << level) set = that level may use it;
  *                                                  a function with no entry or mask 0 is open to
  *                                                  all; nobody logs in without an account here
- *                        security:<ident>=<value>  security parameters
+ *                        security:<ident>=<value>  security parameters (passwordMinLength: the
+ *                                                  least password length SetUserAccount takes)
  *   items.txt            optional: processing items, one a line "<itemIdent>[,<group>]" (group 0
  *                        when left out); without it the items are the <ident>_UI.dll files
  *                        beside this library (bin/), all in group 0
@@ -1565,8 +1566,9 @@ static const char *lib_dir(void)
 }
 
 /* Starts "mono <program> <args split at spaces>" (a program without a folder is looked up in
- * bin/); waits for it when wait is set. Returns 0 when it started (and exited with 0), else -1. */
-static int run_program(const char *program, const char *args, int wait)
+ * bin/); waits for it when wait is set. Returns 0 when it started (and exited with 0), else -1.
+ * A program not waited for leaves its process id in *child when child is given. */
+static int run_program_pid(const char *program, const char *args, int wait, pid_t *child)
 {
     char *prog = local_path(program);
     char path[PATHMAX];
@@ -1591,21 +1593,43 @@ static int run_program(const char *program, const char *args, int wait)
     }
     free(a);
     if (pid < 0) return -1;
+    if (child) *child = pid;
     if (!wait) return 0;
     int st = 0;
     while (waitpid(pid, &st, 0) < 0 && errno == EINTR) {}
     return (WIFEXITED(st) && WEXITSTATUS(st) != 127) ? 0 : -1;
 }
 
-/* Starts a unit's setup program and waits for it, as the controller does; when it has ended,
- * option event 4 with the unit number tells the editor so (061 MainFormView: EndSetupUnit). */
+static int run_program(const char *program, const char *args, int wait) { return run_program_pid(program, args, wait, NULL); }
+
+/* A unit's setup program runs beside the program that started it, as on the controller:
+ * _SetupUnit2 starts it and returns; when it has ended, the controller's event 4 (setup ended)
+ * with the unit number tells that program's event windows. A unit whose setup program still
+ * runs is not started twice. */
+#define SETUP_RUNS 64
+static pid_t setup_runs[SETUP_RUNS];
 EXPORT int RaiseOptionEvent(int coreRANo, int eventNo, int parameter);
+
+static void *setup_wait(void *arg)
+{
+    int unitNo = (int)(intptr_t)arg, st;
+    while (waitpid(setup_runs[unitNo], &st, 0) < 0 && errno == EINTR) {}
+    setup_runs[unitNo] = 0;
+    RaiseOptionEvent(-1, (int)0x80000004u, unitNo);
+    return NULL;
+}
+
 EXPORT int _SetupUnit2(int unitNo, char *exeName, char *argument)
 {
     char *e = vbstr(exeName), *a = vbstr(argument);
-    int r = run_program(e ? e : "", a ? a : "", 1);
+    int r = 0;
+    if (unitNo < 0 || unitNo >= SETUP_RUNS) r = -1;
+    else if (!setup_runs[unitNo]) {
+        pthread_t t;
+        r = run_program_pid(e ? e : "", a ? a : "", 0, &setup_runs[unitNo]);
+        if (r == 0 && pthread_create(&t, NULL, setup_wait, (void *)(intptr_t)unitNo) == 0) pthread_detach(t);
+    }
     free(e); free(a);
-    if (r == 0) RaiseOptionEvent(-1, 4, unitNo);
     return r;
 }
 
@@ -1738,7 +1762,10 @@ EXPORT int RaiseOptionEvent(int coreRANo, int eventNo, int parameter)
     char v[64];
     (void)coreRANo;
     snprintf(v, sizeof v, "%d,%d", eventNo, parameter);
-    post_event(8, 0x400 + 9, (uint32_t)eventNo, parameter); /* EVENT_OPTIONEVENT, WM_OPTIONEVENT */
+    /* EVENT_OPTIONEVENT, WM_OPTIONEVENT. The high bit marks the controller's own event raised
+     * for it (065 SetupUnit2: &H80000004, a unit's setup ended without a setup screen); the
+     * windows get it under its number (4: 061 MainFormView ends the unit's setup). */
+    post_event(8, 0x400 + 9, (uint32_t)eventNo & 0x7FFFFFFFu, parameter);
     return state_set_str("lastOptionEvent", v);
 }
 
@@ -2320,6 +2347,12 @@ EXPORT int SetUserAccount(const wch *user, const wch *password, const wch *accou
     char p[PATHMAX], key[512], *n, *ap, *v;
     if (!admin_ok(user, password)) return -1;
     n = w2u(accountName); ap = w2u(accountPassword);
+    /* The password policy: a password shorter than security parameter passwordMinLength is refused. */
+    char *ml = kv_get(acc_path(p), "security:passwordMinLength");
+    int minLen = ml ? atoi(ml) : 0, len = 0;
+    free(ml);
+    for (const char *c = ap ? ap : ""; *c; c++) len += (*c & 0xC0) != 0x80;
+    if (len < minLen) { free(n); free(ap); return -1; }
     snprintf(key, sizeof key, "user:%s", n ? n : "");
     v = malloc(strlen(ap ? ap : "") + 16);
     sprintf(v, "%d,%s", level, ap ? ap : "");
@@ -2338,7 +2371,7 @@ EXPORT int DeleteUserAccount(const wch *user, const wch *password, const wch *ac
     return kv_set(acc_path(p), key, NULL);
 }
 
-/* Account names and levels as "name=level" lines into list (size characters). */
+/* Accounts as "name=level,password" lines into list (size characters). */
 EXPORT int GetUserAccountList(const wch *user, const wch *password, wch *list, int size)
 {
     char p[PATHMAX];
@@ -2358,9 +2391,10 @@ EXPORT int GetUserAccountList(const wch *user, const wch *password, wch *list, i
         char *name = unescape(L.v[i] + 5, e - 5);
         strcat(out, name);
         strcat(out, "=");
-        strncat(out, L.v[i] + e + 1, strcspn(L.v[i] + e + 1, ","));
+        char *value = unescape(L.v[i] + e + 1, strlen(L.v[i] + e + 1));
+        strcat(out, value);
         strcat(out, "\n");
-        free(name);
+        free(name); free(value);
         n++;
     }
     u2w(out, list, size - 1);
