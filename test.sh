@@ -6,4 +6,4 @@ cd "$(dirname "$0")"
 dotnet build FrontEnd.sln -nologo -v q -clp:ErrorsOnly
 export MONO_IOMAP=all FONTCONFIG_FILE="$PWD/fonts.conf"
 export FZ_HOST_DATA="${FZ_HOST_DATA:-$(mktemp -d)}"
-xvfb-run -a bash -c 'openbox >/dev/null 2>&1 & mono bin/xunit/xunit.console.exe bin/Tests.dll -parallel none -noshadow; r=$?; kill $! 2>/dev/null; exit $r'
+xvfb-run -a bash -c 'openbox >/dev/null 2>&1 & timeout 1800 mono bin/xunit/xunit.console.exe bin/Tests.dll -parallel none -noshadow; r=$?; kill $! 2>/dev/null; exit $r'

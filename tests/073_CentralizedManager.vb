@@ -2,9 +2,11 @@ Imports Xunit
 
 Public Class T073_CentralizedManager
     Private Shared Function Press(ByVal dialog As Form, ByVal button As String) As DialogResult
-        dialog.Show()
-        CType(dialog.Controls.Find(button, True)(0), Button).PerformClick()
-        Return dialog.DialogResult
+        Using dialog
+            dialog.Show()
+            CType(dialog.Controls.Find(button, True)(0), Button).PerformClick()
+            Return dialog.DialogResult
+        End Using
     End Function
 
     <Fact>

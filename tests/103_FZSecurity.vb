@@ -21,6 +21,7 @@ Public Class T103_FZSecurity
     ''' window once the login has filled it. Logins are answered as set above, messages with Yes.</summary>
     Private Shared Sub Run(ByVal act As Action(Of Form))
         Config.loginUserName = "" : Config.loginPassword = ""
+        Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
         ' Two timers: a tick that waits on a dialog holds its own timer, not the other.
         Dim driver As New Timer() With {.Interval = 50}
         Dim answerer As New Timer() With {.Interval = 50}
@@ -33,7 +34,7 @@ Public Class T103_FZSecurity
                                 End Sub
         AddHandler answerer.Tick, Sub()
                                       For Each d As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                          If Not d.Visible Then Continue For
+                                          If Not d.Visible OrElse before.Contains(d) Then Continue For
                                           If TypeOf d Is LoginDialog Then
                                               CType(d, LoginDialog).UserName = loginUser
                                               CType(d, LoginDialog).Password = loginPassword
@@ -220,7 +221,7 @@ Public Class T103_FZSecurity
         Data(Accounts)
         Dim file As String = Path.Combine(HostData.Folder(), "saved.dat")
         Run(Sub(f)
-                Member(Of FileDialog)(f, "fldSaveFileName").FileName = file
+                Member(Of FZ_CustomControl.FileDialog)(f, "fldSaveFileName").FileName = file
                 Click(f, "btnSave")
             End Sub)
         Assert.Equal(Accounts, IO.File.ReadAllLines(file))
@@ -234,7 +235,7 @@ Public Class T103_FZSecurity
         Dim shown As String() = Nothing
         Run(Sub(f)
                 loginPassword = "pw2"
-                Member(Of FileDialog)(f, "fldLoadFileName").FileName = file
+                Member(Of FZ_CustomControl.FileDialog)(f, "fldLoadFileName").FileName = file
                 Click(f, "btnLoad")
                 shown = Names(f)
             End Sub)

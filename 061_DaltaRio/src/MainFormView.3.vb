@@ -509,6 +509,8 @@ Partial Public Class MainFormView
                 If TabControl1.TabPages.Contains(TabPage3) Then
                     TabControl1.TabPages.Remove(TabPage3)
                 End If
+                ' Under Mono the page that takes over from a removed selected page stays hidden.
+                CType(TabControl1.SelectedTab, Control).Visible = True
         End Select
 
         ' The File menu stays disabled for as long as a unit is being edited, in every mode.

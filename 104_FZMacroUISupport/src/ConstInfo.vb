@@ -39,7 +39,7 @@ Public Class ConstInfo
     ''' <summary>
     ''' destType is ignored. The constant always renders as its bare name.
     ''' </summary>
-    Public Function ToString(ByVal destType As ValueType) As String Implements IValueInfo.ToString
+    Public Overloads Function ToString(ByVal destType As ValueType) As String Implements IValueInfo.ToString
         Return Me.ToString()
     End Function
 

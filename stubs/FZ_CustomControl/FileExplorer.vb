@@ -6,7 +6,8 @@ Partial Public Class FileExplorer
     Public Enum FileKind
         File
         LoggingImage
-        Registered
+        ' 061 reads a picked image file under this name, 069 under File.
+        Registered = File
     End Enum
 
     Public Property RootFolder As String = ""

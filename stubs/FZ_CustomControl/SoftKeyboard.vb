@@ -46,10 +46,10 @@ Partial Public Class SoftKeyboard
         End Set
     End Property
 
-    ''' <summary>The text; setting it shows it and raises ValueChanged where it differs.</summary>
+    ''' <summary>The text, its lines ending in CR LF as on the controller (Mono's text box gives LF); setting it shows it and raises ValueChanged where it differs.</summary>
     Public Property TextString As String
         Get
-            Return txtString.Text
+            Return txtString.Text.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
         End Get
         Set(ByVal value As String)
             SetString(If(value, ""), False)

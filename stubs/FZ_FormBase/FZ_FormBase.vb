@@ -44,6 +44,11 @@ Public Class FZ_FormBase
         myDocuments
         RootPath
         Folder
+        Setting
+        ' 064: the folder of CommonData\CommonSetting.Ini (086 keeps it in User), and the folder beside which each line's SettingData folder lies.
+        FZ_COMMONDATA = User
+        FzProgramPath = User
+        FzCeFilePath = System
     End Enum
 
     ''' <summary>
@@ -767,6 +772,7 @@ Public Class FZ_FormBase
     ''' <summary>Adds the keys and values of a section of a profile (INI) file to the lists; count is their number.</summary>
     Public Shared Function GetProfileData(ByVal fileName As String, ByVal section As String, ByVal keyList As ArrayList, ByVal dataList As ArrayList, ByRef count As Integer) As Integer
         Dim buffer(65535) As Byte
+        fileName = LocalPath(fileName)
         Dim length As Integer = Host_GetPrivateProfileKeys(section, Nothing, "", buffer, buffer.Length, fileName)
         count = 0
         For Each key As String In Encoding.UTF8.GetString(buffer, 0, length).Split(ControlChars.NullChar)
@@ -780,7 +786,7 @@ Public Class FZ_FormBase
         Return 0
     End Function
     Public Shared Function SetProfileData(ByVal fileName As String, ByVal section As String, ByVal key As String, ByVal data As String) As Integer
-        Return If(Host_WritePrivateProfileString(section, key, data, fileName) <> 0, 0, -1)
+        Return If(Host_WritePrivateProfileString(section, key, data, LocalPath(fileName)) <> 0, 0, -1)
     End Function
     ''' <summary>Removes a section of a profile file.</summary>
     Public Shared Function DeleteProfileData(ByVal fileName As String, ByVal section As String, ByVal mode As Integer) As Integer

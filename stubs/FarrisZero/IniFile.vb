@@ -6,13 +6,15 @@ Public Class IniFile
 
     ''' <summary>Reads the file; a remote file (isRemote) is first copied here through the controller. A missing file throws.</summary>
     Public Sub New(ByVal path As String, ByVal encoding As System.Text.Encoding, ByVal isRemote As Boolean)
+        If Not isRemote Then path = ExistingPath(path)
+        m_path = path : m_encoding = encoding : m_isRemote = isRemote
         Dim localPath As String = path
         If isRemote Then
             localPath = IO.Path.GetTempFileName()
             FZ_FormBase.FZ_FormBase.GetFile(path, localPath)
         End If
         Dim entries As List(Of KeyValuePair(Of String, String)) = Nothing
-        For Each rawLine As String In IO.File.ReadAllLines(localPath, encoding)
+        For Each rawLine As String In IO.File.ReadAllLines(localPath, FileEncoding(localPath, encoding))
             Dim line As String = rawLine.Trim()
             If line.StartsWith("[") AndAlso line.EndsWith("]") Then
                 Dim section As String = line.Substring(1, line.Length - 2)

@@ -20,7 +20,7 @@
  *                        loginLevel, lastOptionEvent ("eventNo,parameter"), imageWindow<N>,
  *                        textWindow, lcdBacklight, applicationVersion<kind>,
  *                        port:<ident>/<no> (parallel I/O), coreRACount (lines of the
- *                        controller, default 1)
+ *                        controller, default 1), coreRANo (the line a program runs on, 0)
  *   system.txt           system data, key "<section>/<ident>". FZ_FormBase also reads its
  *                        system information here (numbers; 0 when unset):
  *                        SystemInfo/<SystemInfoKind name>, SystemInfo/OperatingMode,
@@ -60,7 +60,8 @@
  *   profile files, INI files: wherever the caller's path points (backslashes become '/')
  *   hw.txt               FH-Driver registers written by WriteDwordData
  *   Save/Load of scenes, units, system data and backups write one plain text file holding
- *   copies of the files above, each introduced by a line "@@file <relative path>".
+ *   copies of the files above, each introduced by a line "@@file <relative path>"; so does the
+ *   system variables' .sym (system data Macro_SY saveData / loadData: their lines only).
  *
  * Strings, as Mono passes them: a ByVal String of a VB Declare statement (Unicode, Ansi or
  * neither) comes as UTF-8 and is copied back into the caller's string after the call (see
@@ -541,10 +542,14 @@ static int unit_set(int scene, int unit, const char *key, const char *value)
 
 EXPORT int GetUnitCount(void) { return unit_count_in(-1); }
 
+static char *key_list(const char *path, const char *prefix, int filled);
+
 EXPORT int GetUnitDataS(int unitNo, const wch *dataIdent, wch *data, int size)
 {
-    char *ident = w2u(dataIdent), *key = unit_data_key(ident);
+    char *ident = w2u(dataIdent), *key = unit_data_key(ident), p[PATHMAX];
     char *v = unit_get(-1, unitNo, key);
+    if (!v && strcmp(ident, "refVar") == 0 && unit_exists(-1, unitNo))
+        v = key_list(unit_file(p, -1, unitNo), "d:refVar:", 1);
     int r = v ? 0 : -1;
     if (v) u2w(v, data, size - 1);
     free(v); free(key); free(ident);
@@ -1001,6 +1006,8 @@ static char *var_get_u(const char *path, const char *pfx, const char *key, int *
             free(elem);
         }
         if (res) *status = 0;
+    } else if ((res = kv_get(path, k)) != NULL) {
+        *status = 0; /* a name of no variable: a value a direct command line keeps (scene_direct) */
     }
     free(list); free(u); free(k);
     return res;
@@ -1109,6 +1116,55 @@ static int set_file_str(const char *path, const char *key, const wch *value)
     return r == 0 ? 0 : -1;
 }
 
+/* Lists that the controller keeps of named items: the names of the keys "<prefix><name>" of a file, joined by ','; with
+ * filled, only those with a value. Scene data unitLabel lists the unit labels (unitLabel:<label> holds the unit a label names,
+ * -1 for none); scene data and unit data refVar list a macro's reference values (refVar:<name> holds what it refers to, ""
+ * for a removed one). Where the data holds a list of its own under that ident, that one is read. */
+static char *key_list(const char *path, const char *prefix, int filled)
+{
+    Lines L;
+    char *list = xstrdup("");
+    size_t pl = strlen(prefix);
+    lock();
+    if (lines_read(path, &L) == 0) {
+        for (int i = 0; i < L.n; i++) {
+            int e = split_at(L.v[i]);
+            char *k = e < 0 ? NULL : unescape(L.v[i], e);
+            if (k && strncmp(k, prefix, pl) == 0 && k[pl] && (!filled || L.v[i][e + 1])) {
+                list = realloc(list, strlen(list) + strlen(k) + 2);
+                if (*list) strcat(list, ",");
+                strcat(list, k + pl);
+            }
+            free(k);
+        }
+        lines_free(&L);
+    }
+    unlock();
+    return list;
+}
+
+/* The scene data "direct" carries out a macro command line on the scene data (the macro engine is the controller's and is not
+ * rebuilt; these two commands are): SetSceneData "<ident>",<value> sets an item (a value in quotes stands without them);
+ * GetSceneData "<ident>",<variable> keeps the item's value under the variable's name, as scene data <variable> reads it.
+ * Any other line gives -1. */
+static int scene_direct(const char *path, const char *cmd)
+{
+    char ident[1024], arg[4096];
+    if (sscanf(cmd, " SetSceneData \"%1023[^\"]\" , %4095[^\n]", ident, arg) == 2) {
+        size_t n = strlen(arg);
+        while (n && arg[n - 1] == ' ') arg[--n] = 0;
+        if (n >= 2 && arg[0] == '"' && arg[n - 1] == '"') { arg[n - 1] = 0; memmove(arg, arg + 1, n - 1); }
+        return kv_set(path, ident, arg) == 0 ? 0 : -1;
+    }
+    if (sscanf(cmd, " GetSceneData \"%1023[^\"]\" , %4095[^ \n]", ident, arg) == 2) {
+        char *v = kv_get(path, ident), *u = upper_dup(arg);
+        int r = kv_set(path, u, v ? v : "") == 0 ? 0 : -1;
+        free(v); free(u);
+        return r;
+    }
+    return -1;
+}
+
 /* Scene data of scene sceneNo (-1: the current scene). */
 EXPORT int GetSceneDataS(int sceneNo, const wch *dataIdent, wch *data, int size)
 {
@@ -1116,6 +1172,12 @@ EXPORT int GetSceneDataS(int sceneNo, const wch *dataIdent, wch *data, int size)
     int vr = var_get(scene_file(p, sceneNo), "", dataIdent, data, size);
     if (vr != VAR_PASS) return vr;
     k = w2u(dataIdent);
+    if (strcmp(k, "unitLabel") == 0 || strcmp(k, "refVar") == 0) {
+        char *own = kv_get(p, k), *list = own ? own : key_list(p, k[0] == 'u' ? "unitLabel:" : "refVar:", k[0] == 'r');
+        u2w(list, data, size - 1);
+        free(list); free(k);
+        return 0;
+    }
     int r = get_file_str(scene_file(p, sceneNo), k, data, size);
     free(k);
     return r;
@@ -1127,6 +1189,12 @@ EXPORT int SetSceneDataS(int sceneNo, const wch *dataIdent, const wch *data)
     int vr = var_set(scene_file(p, sceneNo), "", dataIdent, data);
     if (vr != VAR_PASS) return vr;
     k = w2u(dataIdent);
+    if (strcmp(k, "direct") == 0) {
+        char *cmd = w2u(data);
+        int r = scene_direct(p, cmd ? cmd : "");
+        free(cmd); free(k);
+        return r;
+    }
     int r = set_file_str(scene_file(p, sceneNo), k, data);
     free(k);
     return r;
@@ -1407,6 +1475,30 @@ EXPORT int SetSystemDataS(const wch *section, const wch *dataIdent, const wch *d
         int r = save ? copy_file(p, lp) : copy_file(lp, p);
         free(f); free(lp); free(k);
         return r == 0 ? 0 : -1;
+    }
+    if (strcmp(k, "Macro_SY/saveData") == 0 || strcmp(k, "Macro_SY/loadData") == 0) {
+        /* The system variables (the Macro_SY/ lines of system.txt, but the base file's name
+         * "base"): "saveData" writes them to the file named by the value (a .sym: a pack of
+         * system.txt), "loadData" puts those of that file in place of the present ones. */
+        char *f = w2u(data), *lp = local_path(f ? f : "");
+        int save = k[9] == 's', r = -1;
+        Lines S, F = {0}, O = {0};
+        lock();
+        lines_read(dpath(p, "system.txt"), &S);
+        if (save || lines_read(lp, &F) == 0) {
+            if (save) lines_add(&O, "@@file system.txt");
+            for (int i = 0; i < S.n; i++) {
+                int var = strncmp(S.v[i], "Macro_SY/", 9) == 0 && strncmp(S.v[i], "Macro_SY/base=", 14) != 0;
+                if (var == save) lines_add(&O, S.v[i]);
+            }
+            for (int i = 0; !save && i < F.n; i++)
+                if (strncmp(F.v[i], "Macro_SY/", 9) == 0 && strncmp(F.v[i], "Macro_SY/base=", 14) != 0) lines_add(&O, F.v[i]);
+            r = lines_write(save ? lp : p, &O) == 0 ? 0 : -1;
+        }
+        unlock();
+        lines_free(&S); lines_free(&F); lines_free(&O);
+        free(f); free(lp); free(k);
+        return r;
     }
     if (strncmp(k, "Macro_SY/", 9) == 0) {
         int vr = var_set(dpath(p, "system.txt"), "Macro_SY/", dataIdent, data);
@@ -1731,7 +1823,7 @@ EXPORT int RefreshTimeWindow(void) { return 0; }
 typedef void (*post_fn)(void *hwnd, uint32_t msg, uint32_t wParam, int32_t lParam);
 static post_fn post_message;
 #define EVENT_KINDS 9
-#define EVENT_WINDOWS 16
+#define EVENT_WINDOWS 64
 static void *event_windows[EVENT_KINDS][EVENT_WINDOWS];
 EXPORT void SetPostMessage(post_fn f) { post_message = f; }
 EXPORT int AddEventWindow(int eventKind, void *handle)
@@ -2050,7 +2142,8 @@ EXPORT int SetLcdBacklight(int state) { return state_set_int("lcdBacklight", sta
 EXPORT int ExitFzProcess(void) { return 0; }
 EXPORT int SystemReset(void) { return 0; }
 EXPORT int GetCoreRACount2(void) { return state_int("coreRACount", 1); }
-EXPORT int GetCoreRANo2(void) { return 0; }
+/* The controller line this program runs on: state.txt coreRANo (0 when unset; 512-1023 edit templates). */
+EXPORT int GetCoreRANo2(void) { return state_int("coreRANo", 0); }
 EXPORT int SetCurrentCoreRA(int coreRANo) { (void)coreRANo; return 0; }
 EXPORT int IsRemoteOperation(void) { return 0; }
 
@@ -2084,7 +2177,8 @@ static const char *fzpath_names[] = {
     "", "System", "Global", "User", "UserData", "SceneFolder", "SCENE", "fzPath_TSDataDirect_",
     "CustomBlock", "FzRoot", "PdFunz", "FZPATH_TFOL", "RELATIVE", "FzPathKind_Lang", "JPnDA",
     "FZ_DATA", "SaveFolder_PROJECT", "fzPath_DirectLock_", "fzPath_TSDataDirect_", "App", "CONF",
-    "Common", "FzLocal", "FznPackage", "VP_PATH", "ePathKindFz", "myDocuments"
+    "Common", "FzLocal", "FznPackage", "VP_PATH", "ePathKindFz", "myDocuments", "RootPath", "Folder",
+    "Setting"
 };
 
 static void fz_path(int kind, char *out)
@@ -2910,6 +3004,9 @@ EXPORT void *GetForegroundWindow(void) { return NULL; }
 EXPORT int GetWindowThreadProcessId(void *h, int *pid) { (void)h; if (pid) *pid = 0; return 0; }
 EXPORT int GetSystemMetrics(int index) { (void)index; return 0; }
 EXPORT int SendMessage(void *h, int msg, int w, int l) { (void)h; (void)msg; (void)w; (void)l; return 0; }
+/* 104's editor posts a key press to pick the first item of its context menu as Windows opens it; Mono's menus open
+ * their own way: nothing to do. */
+EXPORT int PostMessageW(void *h, unsigned msg, intptr_t w, intptr_t l) { (void)h; (void)msg; (void)w; (void)l; return 1; }
 EXPORT int GetScrollInfo(void *h, int bar, void *si) { (void)h; (void)bar; (void)si; return 0; }
 EXPORT int SetScrollInfo(void *h, int bar, void *si, int redraw) { (void)h; (void)bar; (void)si; (void)redraw; return 0; }
 EXPORT intptr_t GetWindowLong(void *h, int index) { (void)h; (void)index; return 0; }

@@ -1,0 +1,24 @@
+Imports Xunit
+
+Public Class T088_ResultDisplayUI
+    Private Shared Function Find(Of T As Control)(ByVal f As Control, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    <Fact>
+    Public Sub TheScreenOpensOnTheUnitDataAndClosesWithOKOrCancel()
+        For Each ok As Boolean In {True, False}
+            HostData.Fresh()
+            HostData.Unit(0, "ResultDisplay", "Result", "setString_00=Hello")
+            ProcItemForm.Initialize.unitNo = 0
+            ProcItemForm.Initialize.exitMode = If(ok, 0, 1)
+            Using f As New ResultDisplay_UI.NormalForm()
+                f.Show()
+                Assert.Equal("Hello", Find(Of FZ_CustomControl.SoftKeyboard)(f, "skString").TextString)
+                Find(Of Button)(f, If(ok, "btnOK", "btnCancel")).PerformClick()
+                Assert.False(f.Visible)
+                Assert.Equal(If(ok, 1, 0), ProcItemForm.Initialize.exitMode)
+            End Using
+        Next
+    End Sub
+End Class
