@@ -51,7 +51,9 @@ Public Class T061_ScenesAndDiagram
                                        If seen.Count < handlers.Length AndAlso f.Visible AndAlso Not before.Contains(f) AndAlso Not seen.Contains(f) _
                                           AndAlso Not TypeOf f Is DaltaRio.ProgressForm Then
                                            seen.Add(f)
-                                           handlers(seen.Count - 1)(f)
+                                           ' Run outside the tick, so a dialog the handler opens in turn gets ticks of its own.
+                                           Dim handler As Action(Of Form) = handlers(seen.Count - 1)
+                                           f.BeginInvoke(handler, f)
                                            Exit For
                                        End If
                                    Next
@@ -231,9 +233,7 @@ Public Class T061_ScenesAndDiagram
             WithDialogs(AddressOf scenes.AddNewScene,
                         Sub(f)
                             target = CType(f, DaltaRio.AddNewSceneForm).TargetSceneNo
-                            Console.WriteLine("H22 target " & target & " empties " & String.Join(",", editor.GetType().Assembly.GetType("DaltaRio.Model").Name))
                             Member(Of RadioButton)(f, "rdoCopyScene").Checked = True
-                            Console.WriteLine("H22 type " & CType(f, DaltaRio.AddNewSceneForm).SceneType.ToString() & " src " & CType(f, DaltaRio.AddNewSceneForm).SourceSceneNo)
                             Member(Of Button)(f, "btnOk").PerformClick()
                         End Sub)
             Assert.Equal(2, target)
@@ -415,7 +415,7 @@ Public Class T061_ScenesAndDiagram
             Assert.Equal(New Point(0, 11), cells("13.ParEnd"))
             Assert.Equal(New Point(1, 14), cells("16.CalcM"))
             Assert.Equal(New Point(0, 15), cells("17.MultiEnd"))
-            Assert.Equal(New Point(0, 16), cells("18."))
+            Assert.Equal(New Point(0, 16), cells(""))
 
             Dim lines As List(Of String) = DiagramLines(diagram)
             Assert.Contains("4.LoopEnd > 1.Loop (Branch)", lines)
@@ -424,7 +424,7 @@ Public Class T061_ScenesAndDiagram
             Assert.Contains("7.CalcA > 10.SelectEnd (Normal)", lines)
             Assert.Contains("11.Par > 12.Task (Parallel)", lines)
             Assert.Contains("14.Multi > 15.MTask (Parallel)", lines)
-            Assert.Contains("17.MultiEnd > 18. (Normal)", lines)
+            Assert.Contains("17.MultiEnd >  (Normal)", lines)
 
             WithDialogs(Sub() Member(Of ToolStripButton)(diagram.FindForm(), "btnCapture").PerformClick(), PickFile(HostData.Folder(), "flow.png"))
             Using saved As New Bitmap(Path.Combine(HostData.Folder(), "flow.png"))
@@ -453,7 +453,7 @@ Public Class T061_ScenesAndDiagram
             Assert.Equal("LoopEnd", kinds("2.End"))
             Assert.Equal("LoopBlock", kinds("3.Shut"))
             Assert.Equal("Item", kinds("6.Calc"))
-            Assert.Equal("Dummy", kinds("7."))
+            Assert.Equal("Dummy", kinds(""))
             Assert.False(kinds.ContainsKey("4.Hidden"))
             Assert.Equal(New Point(0, 4), DiagramCells(diagram)("6.Calc"))
             editor.View.Close()

@@ -195,15 +195,15 @@ Partial Public Class NormalForm
 
 		' This is the flat model address. For example, if NumModel is 5, index 2 and model 3 give
 		' 13.
-		SetUnitDataN("targetInnerNo", indexNo * NumModel + modelNo)			'編集対象アドレス設定
-		SetUnitDataN("AssignInnerUnit", 1)														'更新フラグセット
+		SetUnitData("targetInnerNo", indexNo * NumModel + modelNo)			'編集対象アドレス設定
+		SetUnitData("AssignInnerUnit", 1)														'更新フラグセット
 
 		' inputType is written from the radio buttons before it is read below, so the figure
 		' limits follow the current choice.
 		If rdoInputImage.Checked = True Then
-			SetUnitDataN("inputType", 0)
+			SetUnitData("inputType", 0)
 		Else
-			SetUnitDataN("inputType", 1)
+			SetUnitData("inputType", 1)
 		End If
 
 		' Only the input-image type sets these limits. For the other type, figsetModel keeps
@@ -337,11 +337,11 @@ Partial Public Class NormalForm
 		Dim BaseIndex(4) As Integer
 
 		' The delete flag is reset to its default before the input type is set back to 0.
-		SetUnitDataN("deleteInnerUnit", 0)			'消去デフォルト
+		SetUnitData("deleteInnerUnit", 0)			'消去デフォルト
 
 		'パラメータのデフォルト値設定
-		SetUnitDataN("inputType", 0)
-		SetUnitDataN("inputTypeFlag", 0)
+		SetUnitData("inputType", 0)
+		SetUnitData("inputTypeFlag", 0)
 		If UnitDataN("inputType") = 0 Then
 			rdoInputImage.Checked = True
 			rdoCreateImage.Checked = False
@@ -401,7 +401,7 @@ Partial Public Class NormalForm
 
 				'インデックス番号：ページ変更時に使用（ページ番号 * 画面表示数 + モデルNo）
 				intPageNo = indexNo Mod 36
-				SetUnitDataN("indexNoInPage", intPageNo * SELECTMODEL_DIVISION + modelNo)
+				SetUnitData("indexNoInPage", intPageNo * SELECTMODEL_DIVISION + modelNo)
 
 				'画面更新
 				If pageChangeFlg = False Then imgModel.Refresh()
@@ -453,7 +453,7 @@ Partial Public Class NormalForm
 
 		listFlg = False'2011-04-20 フラグ追加
 		'モデルデータNoに現在選択されているモデルNoを設定
-		SetUnitDataN("targetInnerNo", indexNo * NumModel + modelNo)
+		SetUnitData("targetInnerNo", indexNo * NumModel + modelNo)
 
 		'パラメータ「入力タイプ」によるコントロールの制御(入力、登録、削除、イメージコマンドボタン)
 		If UnitDataN("inputType") = 0 Then
@@ -521,7 +521,7 @@ Partial Public Class NormalForm
 				
 				'インデックス番号：ページ変更時に使用（ページ番号 * 画面表示数 + モデルNo）
 				Dim intPageNo As Integer = indexNo Mod 36
-				SetUnitDataN("indexNoInPage", intPageNo * SELECTMODEL_DIVISION + modelNo)
+				SetUnitData("indexNoInPage", intPageNo * SELECTMODEL_DIVISION + modelNo)
 				
 				'画面更新
 				If pageChangeFlg = False Then imgModel.Refresh()
@@ -564,7 +564,7 @@ Partial Public Class NormalForm
 
 		'モデルデータNoに現在選択されているモデルNoを設定
 		listFlg = False'2011-04-20 フラグ追加
-		SetUnitDataN("targetInnerNo", indexNo * NumModel + modelNo)
+		SetUnitData("targetInnerNo", indexNo * NumModel + modelNo)
 
 		'パラメータ「入力タイプ」によるコントロールの制御(入力、登録、削除、イメージコマンドボタン)
 		If UnitDataN("inputType") = 0 Then
@@ -624,8 +624,8 @@ Partial Public Class NormalForm
 				' UnitDataN reads below come from that model. After the loop, targetInnerNo is
 				' left on the last registered model, so callers must set it back to the selected
 				' model afterwards.
-				SetUnitDataN("targetDetNo", index * NumModel + detNo)				'検出アドレス設定
-				SetUnitDataN("targetInnerNo", index * NumModel + detNo)				'編集対象アドレス設定
+				SetUnitData("targetDetNo", index * NumModel + detNo)				'検出アドレス設定
+				SetUnitData("targetInnerNo", index * NumModel + detNo)				'編集対象アドレス設定
 
 				' With inputTypeFlag 0 the detection position is shown, otherwise the middle
 				' position. CInt rounds half to even.

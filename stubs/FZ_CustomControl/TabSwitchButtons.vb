@@ -44,13 +44,20 @@ Partial Public Class TabSwitchButtons
     Private Sub MakeButtons()
         Me.Controls.Clear()
         If _tab Is Nothing Then Return
+        ' A page tagged HIDDEN gets no button; COLOR and MONO pages follow the unit's cameraColor (1 mono, 2 colour).
+        Dim cameraColor As Double = 0
+        ReadNumber(Me, -1, "cameraColor", cameraColor)
+        Dim left As Integer = 0
         For i As Integer = 0 To _tab.TabPages.Count - 1
+            Dim tag As String = CStr(If(_tab.TabPages(i).Tag, ""))
+            If tag = "HIDDEN" OrElse (tag = "COLOR" AndAlso cameraColor = 1) OrElse (tag = "MONO" AndAlso cameraColor = 2) Then Continue For
             Dim b As New Button()
             b.Text = _tab.TabPages(i).Text
             b.Tag = i
             b.Width = _buttonWidth
             b.Height = Me.Height
-            b.Left = i * _buttonWidth
+            b.Left = left
+            left += _buttonWidth
             AddHandler b.Click, AddressOf Button_Click
             Me.Controls.Add(b)
         Next

@@ -1,0 +1,63 @@
+Imports Xunit
+
+Public Class T025_SensitiveSearchUI
+    Private Shared Function Find(Of T As Control)(ByVal f As Form, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>The user clicks the control (on any tab page).</summary>
+    Private Shared Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A sensitive search unit with a measured result; its NormalForm shown.</summary>
+    Private Shared Function Open(ByVal ParamArray data() As String) As SensitiveSearch_UI.NormalForm
+        HostData.Fresh()
+        HostData.Unit(0, "SensitiveSearch", "Search", {"correlation=87.5", "searchPositionX=120.25", "count=2", "ModelExistState=1", "modelState=1"}.Concat(data).ToArray())
+        ProcItemForm.Initialize.unitNo = 0
+        ProcItemForm.Initialize.exitMode = 0
+        Dim f As New SensitiveSearch_UI.NormalForm()
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub MeasuringShowsTheResultAndModelDisplaySwitchesTheImage()
+        Using f As SensitiveSearch_UI.NormalForm = Open()
+            Click(Find(Of Button)(f, "btnMeassure"))
+            Assert.Equal("0", HostData.Value("scenes/0/unit0.txt", "d:autoMeasure"))
+            Assert.Equal({"87.5000", "120.2500", "2"}, {"lblSoukanVal", "lblSerchXVal", "lblCountVal"}.Select(Function(n) Find(Of Control)(f, n).Text).ToArray())
+
+            Click(Find(Of Button)(f, "btnModelDisp"))
+            Assert.Equal("1", HostData.Value("scenes/0/unit0.txt", "d:dispimagekind"))
+            Assert.Equal(20004, Find(Of FZ_CustomControl.SetupImageWindow)(f, "imgMain").subNo)
+            Assert.False(Find(Of Control)(f, "figsetSetting").Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OKIsRefusedWhileMemoryIsShort()
+        Using f As SensitiveSearch_UI.NormalForm = Open("checkMemory=1")
+            Dim shown As Boolean = False
+            Dim closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        Dim dlg As Form = Application.OpenForms.OfType(Of FZ_CustomControl.MessageDialog)().FirstOrDefault()
+                                        If dlg Is Nothing Then Return
+                                        closer.Stop()
+                                        shown = True
+                                        dlg.Close()
+                                    End Sub
+            closer.Start()
+            Click(Find(Of Button)(f, "btnOK"))
+            closer.Stop()
+            Assert.True(shown)
+            Assert.True(f.Visible)
+            Assert.Null(HostData.Value("scenes/0/unit0.txt", "d:displayParameter"))
+        End Using
+        Using f As SensitiveSearch_UI.NormalForm = Open("checkMemory=0", "displayParameter=1")
+            Click(Find(Of Button)(f, "btnOK"))
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+            Assert.Equal("0", HostData.Value("scenes/0/unit0.txt", "d:displayParameter"))
+        End Using
+    End Sub
+End Class
