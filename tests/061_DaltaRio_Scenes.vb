@@ -345,6 +345,17 @@ Public Class T061_ScenesAndDiagram
                         End Sub)
             Assert.Equal("Other", DaltaRio.RegisteredImage.GetRegisteredSubDir(0))
             Assert.Equal(2, list.VirtualListSize)
+
+            ' A picked image file is registered under the name given.
+            HostFile(Path.Combine("pick", "leaf.bmp"), "x")
+            WithDialogs(Sub() Member(Of Object)(form, "btnAddFileImage").PerformClick(),
+                        PickFile(Path.Combine(HostData.Folder(), "pick"), "leaf.bmp"),
+                        Sub(f)
+                            Member(Of TextBox)(f, "txtString").Text = "Leaf"
+                            Member(Of Button)(f, "btnOk").PerformClick()
+                        End Sub)
+            Assert.True(File.Exists(Path.Combine(root, "Other", "Leaf.bmp")))
+            Assert.Equal(3, list.VirtualListSize)
         End Using
     End Sub
 #End Region
@@ -491,7 +502,8 @@ Public Class T061_ScenesAndDiagram
                 Assert.NotEqual(Color.Red, nodes("SC.LIMIT&").ForeColor)
                 links.JumpUnitNo(1)
                 Assert.Equal(1, editor.SelectedUnitNo)
-                editor.View.Close()
+                ' Closing offers to drop the link to the missing variable.
+                Assert.Single(WithDialogs(AddressOf editor.View.Close, Answer(DialogResult.No)))
             End Using
         Finally
             File.Delete(itemFile)
