@@ -12,7 +12,7 @@ Public Class UnitPropertyView2
     Private WithEvents tabPages As New TabControl
     Private WithEvents btnOk As New Button
     Private WithEvents btnCancel As New Button
-    Private pnlBottom As New DrawGripPanel
+    Private WithEvents pnlBottom As New DrawGripPanel
     Private m_ending As Boolean = False
 
     Public Sub New()
@@ -23,8 +23,6 @@ Public Class UnitPropertyView2
         pnlBottom.Height = 48
         btnOk.Text = MessageMgr.GetText("MenuOK")
         btnCancel.Text = MessageMgr.GetText("MenuCancel")
-        btnOk.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-        btnCancel.Anchor = AnchorStyles.Top Or AnchorStyles.Right
         pnlBottom.Controls.AddRange(New Control() {btnOk, btnCancel})
         Me.Controls.Add(tabPages)
         Me.Controls.Add(pnlBottom)
@@ -70,7 +68,7 @@ Public Class UnitPropertyView2
         End If
     End Sub
 
-    Private Sub UnitPropertyView2_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
+    Private Sub pnlBottom_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles pnlBottom.Resize
         btnOk.SetBounds(pnlBottom.ClientSize.Width - 200, 8, 88, 32)
         btnCancel.SetBounds(pnlBottom.ClientSize.Width - 104, 8, 88, 32)
     End Sub
