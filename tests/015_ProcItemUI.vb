@@ -53,4 +53,42 @@ Public Class T015_ProcItemUI
         End Using
         Assert.Null(create.Invoke(Nothing, New Object() {2, "NoSuchItem"}))
     End Sub
+
+    <Fact>
+    Public Sub UnitWithAUiDescriptionOpensItsPagesAndOKKeepsTheEditedValue()
+        HostData.Fresh()
+        HostData.Unit(4, "T015Item", "Described unit", "threshold=5", "editableData=threshold")
+        Dim root As String = AppDomain.CurrentDomain.BaseDirectory
+        While Not IO.Directory.Exists(IO.Path.Combine(root, "tests", "data"))
+            root = IO.Path.GetDirectoryName(root.TrimEnd(IO.Path.DirectorySeparatorChar))
+        End While
+        Dim xmlDir As String = IO.Directory.CreateDirectory(IO.Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath(), "XML")).FullName
+        Dim files As String() = {"T015Item_IXVANOR.xml", "T015Item_Define.xml"}
+        For Each name As String In files
+            IO.File.Copy(IO.Path.Combine(root, "tests", "data", "015_ProcItemUI", name), IO.Path.Combine(xmlDir, name), True)
+        Next
+        ProcItemForm.Initialize.unitNo = 4
+        ProcItemForm.Initialize.operateMode = ProcItemForm.Initialize.operateNormal
+        Try
+            Using form As Form = New DaltaRio.UnitPropertyPresenter2(New DaltaRio.Model(), Nothing, 4).CreateForm()
+                form.Show()
+                Dim page As TabPage = form.Controls.OfType(Of TabControl)().Single().TabPages.Cast(Of TabPage)().Single()
+                Assert.Equal("Parameters", page.Text)
+                Dim grid As DataGridView = page.Controls(0).Controls.OfType(Of DataGridView)().Single()
+                Assert.Equal("5", grid.Rows(0).Cells(1).Value)
+                grid.CurrentCell = grid.Rows(0).Cells(1)
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = "9"
+                grid.EndEdit()
+                form.Controls.OfType(Of Panel)().Single().Controls.OfType(Of Button)().First().PerformClick()
+            End Using
+            ProcItemForm.Initialize.EndSetupUnit()
+        Finally
+            For Each name As String In files
+                IO.File.Delete(IO.Path.Combine(xmlDir, name))
+            Next
+        End Try
+        Assert.Equal("9", HostData.Value("scenes/0/unit4.txt", "d:threshold"))
+        Assert.Equal("1", HostData.Value("state.txt", "setupExitMode"))
+    End Sub
 End Class
