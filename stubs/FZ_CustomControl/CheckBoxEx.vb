@@ -2,8 +2,18 @@
 Partial Public Class CheckBoxEx
     Inherits CheckBox
 
-    ''' <summary>Ident of the unit data this control shows and edits ("" for none).</summary>
-    Public Property DataIdent As String = ""
+    Private _dataIdent As String = ""
+    ''' <summary>Ident of the unit data this control shows and edits ("" for none); a new one is shown at once.</summary>
+    Public Property DataIdent As String
+        Get
+            Return _dataIdent
+        End Get
+        Set(ByVal value As String)
+            If value = _dataIdent Then Return
+            _dataIdent = value
+            Rebind(Me, AddressOf UpdateTargetData)
+        End Set
+    End Property
     Public Property DataType As DATATYPE
     ''' <summary>Unit of the data; -1 for the unit of the form the control sits on.</summary>
     Public Property UnitNo As Integer = -1

@@ -12,6 +12,20 @@ Friend Module UnitDataLink
         If window IsNot Nothing Then window.Invalidate()
     End Sub
 
+    ''' <summary>A control on a form whose window exists shows the data of its new DataIdent at once (also on a tab
+    ''' page not shown yet): reload runs quietly (no change event, no write-back). While the designer builds the
+    ''' form (no window yet) nothing is read.</summary>
+    Friend Sub Rebind(ByVal ctrl As Control, ByVal reload As Func(Of Integer))
+        Dim f As Form = ctrl.FindForm()
+        If f Is Nothing OrElse Not f.IsHandleCreated Then Return
+        Updating += 1
+        Try
+            reload()
+        Finally
+            Updating -= 1
+        End Try
+    End Sub
+
     ''' <summary>The unit a control addresses: its own UnitNo, else the nearest ancestor's public unitNo field.</summary>
     Friend Function ResolveUnitNo(ByVal ctrl As Control, ByVal unitNo As Integer) As Integer
         If unitNo >= 0 Then Return unitNo

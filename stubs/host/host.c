@@ -1831,7 +1831,11 @@ EXPORT int AddEventWindow(int eventKind, void *handle)
     if (eventKind < 0 || eventKind >= EVENT_KINDS) return -1;
     for (int i = 0; i < EVENT_WINDOWS; i++)
         if (!event_windows[eventKind][i] || event_windows[eventKind][i] == handle) { event_windows[eventKind][i] = handle; return 0; }
-    return -1;
+    /* All slots taken (windows that went away without removing themselves): the oldest gives way. */
+    static int oldest[EVENT_KINDS];
+    event_windows[eventKind][oldest[eventKind]] = handle;
+    oldest[eventKind] = (oldest[eventKind] + 1) % EVENT_WINDOWS;
+    return 0;
 }
 EXPORT int RemoveEventWindow(int eventKind, void *handle)
 {
