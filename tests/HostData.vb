@@ -36,7 +36,7 @@ Public Module HostData
         Return Nothing
     End Function
 
-    ''' <summary>065's event components keep the last form that took them in shared fields; a form of an earlier test must not stay there.</summary>
+    ''' <summary>065's event components keep the last form that took them, and every component, in shared fields; those of an earlier test must not stay there.</summary>
     Private Sub ReleaseEventForms()
         For Each name As String In {"ErrorProc", "MeasureDisp", "MeasureInit", "MeasureOut", "MeasureProc", "OptionEvent", "ParallelCommand", "SceneChange", "SerialCommand"}
             Dim t As Type = Type.GetType("FZ_PanDAForm." & name & ", FZ_PanDAForm", False)
@@ -45,6 +45,9 @@ Public Module HostData
                 Dim fi As Reflection.FieldInfo = t.GetField(field, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
                 If fi IsNot Nothing Then fi.SetValue(Nothing, If(fi.FieldType Is GetType(IntPtr), CObj(IntPtr.Zero), Nothing))
             Next
+            ' The components of earlier tests' forms are dropped from the shared list the events go to.
+            Dim components As Reflection.FieldInfo = t.GetField("instance", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+            If components IsNot Nothing Then CType(components.GetValue(Nothing), ArrayList).Clear()
         Next
     End Sub
 

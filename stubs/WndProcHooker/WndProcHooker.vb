@@ -18,7 +18,7 @@ Public Module WndProcHooker
     ''' <summary>A message posted to a hooked window: its callbacks run later from the window's message loop.</summary>
     Private Sub PostToWindow(ByVal hWnd As IntPtr, ByVal msg As UInteger, ByVal wParam As UInteger, ByVal lParam As Integer)
         For Each hook As KeyValuePair(Of Control, HookedWindow) In New List(Of KeyValuePair(Of Control, HookedWindow))(hooks)
-            If hook.Value.Handle = hWnd Then
+            If hook.Value.Handle = hWnd AndAlso Not hook.Key.IsDisposed AndAlso hook.Key.IsHandleCreated Then
                 Dim window As HookedWindow = hook.Value
                 hook.Key.BeginInvoke(New MethodInvoker(Sub() window.Dispatch(hWnd, msg, wParam, lParam)))
             End If
