@@ -1,4 +1,4 @@
-' InitializeComponent, which Sub New calls, stands in no file of the part: only the fields of its controls
+' InitializeComponent, which Sub New calls, stands in no file of the part (057 builds this file too): only the fields of its controls
 ' are declared, and their designed layout and data bindings are not in the checkout. Written here: it
 ' creates each declared control and places it plainly.
 Partial Public Class NormalForm
