@@ -133,4 +133,9 @@ Partial Public Class ColorSetControl
     Public Sub GetFigureColor(ByVal figure As Object)
         RaiseEvent ColorExtracted(Me, EventArgs.Empty)
     End Sub
+
+    ''' <summary>The same for a caller that hands its figure buffer by reference (052 is C#: ref int[]).</summary>
+    Public Sub GetFigureColor(ByRef figure() As Integer)
+        GetFigureColor(CObj(figure))
+    End Sub
 End Class

@@ -15,6 +15,7 @@ Public Enum FigEditMode
     INPUT = 1
     MODE_EDIT = 1
     MODE_ENABLE = 0
+    NUMBER = 1
     Modify = 1
     None = 0
     NORMAL = 0
