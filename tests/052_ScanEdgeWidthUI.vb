@@ -45,4 +45,18 @@ Public Class T052_ScanEdgeWidthUI
         TypeAndClose("btnCancel")
         Assert.Equal({"30", "80", "5", "0"}, Values("edgeLevel", "edgeLevelUpper", "scanLines"))
     End Sub
+
+    <Fact>
+    Public Sub AUnitWithItsColourSpecifiedOpensWithItsOwnEdgeLevels()
+        HostData.Fresh()
+        HostData.Unit(3, "ScanEdgeWidth", "Width", "colorSpecification=1", "edgeLevel=30", "edgeLevelAbs=60")
+        ProcItemForm.Initialize.unitNo = 3
+        ProcItemForm.Initialize.operateMode = ProcItemForm.Initialize.operateNormal
+        Using form As Form = New DaltaRio.UnitPropertyPresenter2(New DaltaRio.Model(), Nothing, 3).CreateForm()
+            form.Show()
+            Application.DoEvents()
+            Assert.False(Find(Of Control)(form, "limEdgeLevel").Visible)
+        End Using
+        Assert.Equal({"30", "60"}, {HostData.Value("scenes/0/unit3.txt", "d:edgeLevel"), HostData.Value("scenes/0/unit3.txt", "d:edgeLevelAbs")})
+    End Sub
 End Class

@@ -14,6 +14,20 @@ namespace ScanEdgeWidth_UI
 		public NormalForm()
 		{
 			InitializeComponent();
+			Load += NormalForm_Load;
+		}
+
+		// As 049's Load: the camera's image format picks the page the edge level is bound on, and a unit whose colour is
+		// specified opens laid out for it, so CheckSpecColor doesn't reset its levels when the screen shows the data.
+		private void NormalForm_Load(object sender, System.EventArgs e)
+		{
+			MonoColor = GetImageFormat(0) == 1 ? 1 : 0;
+			if (get_UnitDataN("colorSpecification") == 1)
+			{
+				isCheckState = true;
+				limEdgeLevel.Visible = lblLower.Visible = lblUpper.Visible = false;
+				sldEdgeLevel.Visible = true;
+			}
 		}
 
 		// UnitDataN is ProcItemForm's default property, which C# sees as the indexer and whose
@@ -40,7 +54,6 @@ namespace ScanEdgeWidth_UI
 		// 1 while UpdateTargetData shows the unit data: the change handlers then leave the data alone.
 		private int _updateFlag = 0;
 		// The camera the edge level is bound for: 0 colour (the colour page's controls), else mono (the mono page's).
-		// No file of the part sets it, so the colour page's controls take the level when the screen shows the data.
 		private int MonoColor = 0;
 		// True while an area's enabled state is read or written, so the check boxes' handlers don't write it back.
 		private bool now_edit = false;
