@@ -11,6 +11,14 @@ Public Class T018_PreciseDefectUI
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>The user drags the mouse on the control with the left button (window points).</summary>
+    Private Shared Sub Drag(ByVal c As Control, ByVal x1 As Integer, ByVal y1 As Integer, ByVal x2 As Integer, ByVal y2 As Integer)
+        For Each m As String In {"OnMouseDown", "OnMouseMove", "OnMouseUp"}
+            Dim p As Point = If(m = "OnMouseDown", New Point(x1, y1), New Point(x2, y2))
+            GetType(Control).GetMethod(m, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0)})
+        Next
+    End Sub
+
     ''' <summary>Unit 0 is a precise defect unit with one region figure.</summary>
     Private Shared Function Open(ByVal ParamArray data() As String) As PreciseDefect_UI.NormalForm
         Dim dir As String = HostData.Fresh()
@@ -50,6 +58,22 @@ Public Class T018_PreciseDefectUI
 
             Find(Of Button)(f, "btnOK").PerformClick()
             Assert.Equal(1, ProcItemForm.Initialize.exitMode)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ACircleDrawnOnTheImageIsAddedToTheRegionAndClearsTheTapPoint()
+        Using f As PreciseDefect_UI.NormalForm = Open("checkMeasurementType=1")
+            Dim unitFile As String = Path.Combine(HostData.Folder(), "scenes", "0", "unit0.txt")
+            File.WriteAllText(unitFile, File.ReadAllText(unitFile).Replace("f0=0,65541,256,100,100,300,300", "f0=0,65560,2,10,10,50,50"))
+            Dim region As FZ_CustomControl.FigureSetControl = Find(Of FZ_CustomControl.FigureSetControl)(f, "figRegion")
+            region.UpdateTargetData()
+            region.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).OfType(Of Button)().First(Function(b) b.Text = "Circle").PerformClick()
+            Drag(Find(Of FZ_CustomControl.SetupImageWindow)(f, "imgMain"), 200, 150, 230, 190)
+            ' The region keeps its box and takes the circle about the point pressed: two figures, 10 words.
+            Assert.Equal("0," & (2 * &H10000 + 40) & ",2,10,10,50,50,5,200,150,50", HostData.Value("scenes/0/unit0.txt", "f0"))
+            Assert.Equal("-1", Stored("tapX"))
+            Assert.Equal("-1", Stored("tapY"))
         End Using
     End Sub
 

@@ -11,6 +11,14 @@ Public Class T020_TransPolarUI
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>The user drags the mouse on the control with the left button (window points).</summary>
+    Private Shared Sub Drag(ByVal c As Control, ByVal x1 As Integer, ByVal y1 As Integer, ByVal x2 As Integer, ByVal y2 As Integer)
+        For Each m As String In {"OnMouseDown", "OnMouseMove", "OnMouseUp"}
+            Dim p As Point = If(m = "OnMouseDown", New Point(x1, y1), New Point(x2, y2))
+            GetType(Control).GetMethod(m, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0)})
+        Next
+    End Sub
+
     ''' <summary>Unit 1 with a registered area figure (figure 0) when figure is True; a 1280 x 960 colour camera.</summary>
     Private Shared Function Open(ByVal figure As Boolean, ByVal ParamArray data() As String) As TransPolar_UI.NormalForm
         Dim dir As String = HostData.Fresh()
@@ -45,6 +53,21 @@ Public Class T020_TransPolarUI
 
             Find(Of Button)(f, "btnOK").PerformClick()
             Assert.Equal(1, ProcItemForm.Initialize.exitMode)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADragOnTheImageSetsTheAreaInPlaceOfTheRegisteredOneAndTheScreenTakesIt()
+        Using f As TransPolar_UI.NormalForm = Open(True, "CheckCircle=0", "dispTransImage=0")
+            Dim unitFile As String = Path.Combine(HostData.Folder(), "scenes", "0", "unit1.txt")
+            File.WriteAllText(unitFile, File.ReadAllText(unitFile).Replace("d:ImageRefresh=0", "d:ImageRefresh=1").Replace("d:CheckCircle=0", "d:CheckCircle=1"))
+            Dim img As FZ_CustomControl.SetupImageWindow = Find(Of FZ_CustomControl.SetupImageWindow)(f, "imgMain")
+            img.magnification = 0.5
+            Drag(img, 100, 40, 50, 90)
+            ' One box (a type word and four values) from (100, 80) to (200, 180) in image points.
+            Assert.Equal("3," & (&H10000 + 24) & ",2,100,80,200,180", HostData.Value("scenes/0/unit1.txt", "f0"))
+            Assert.Equal("0", HostData.Value("scenes/0/unit1.txt", "d:ImageRefresh"))
+            Assert.True(Find(Of Control)(f, "sldCutOut").Enabled)
         End Using
     End Sub
 

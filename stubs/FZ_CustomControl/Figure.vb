@@ -193,4 +193,89 @@ Partial Public Class Figure
             Next
         End Using
     End Sub
+
+    ''' <summary>Values after the type word of a figure of this type (a polygon: its point count, then x and y of each point).</summary>
+    Private Shared Function ValueCount(ByVal figType As Integer, ByVal firstValue As Integer) As Integer
+        Select Case figType
+            Case FIG_TYPE.ftCROSS : Return 2
+            Case FIG_TYPE.ftCIRCLE : Return 3
+            Case FIG_TYPE.ftBOX, FIG_TYPE.ftLINE, FIG_TYPE.ftCIRCLEW, FIG_TYPE.ftELLIPSE : Return 4
+            Case FIG_TYPE.ftLINEW, FIG_TYPE.ftARC : Return 5
+            Case FIG_TYPE.ftARCW : Return 6
+            Case FIG_TYPE.ftPOLYGON : Return 1 + 2 * firstValue
+        End Select
+        Return 0
+    End Function
+
+    ''' <summary>The words of each figure of figure data (first word: figure count in the high word, size in bytes in the
+    ''' low word; each figure: a type word, mode in its high word and type in its low word, then its values); Nothing
+    ''' where the data are shorter than their header says.</summary>
+    Friend Shared Function SplitData(ByVal data() As Integer) As List(Of Integer())
+        Dim l As New List(Of Integer())
+        If data Is Nothing OrElse data.Length = 0 Then Return l
+        Dim p As Integer = 1
+        For i As Integer = 1 To (data(0) >> 16) And &HFFFF
+            If p >= data.Length Then Return Nothing
+            Dim n As Integer = 1 + ValueCount(data(p) And &HFFFF, If(p + 1 < data.Length, data(p + 1), 0))
+            If n < 1 OrElse p + n > data.Length Then Return Nothing
+            Dim words(n - 1) As Integer
+            Array.Copy(data, p, words, 0, n)
+            l.Add(words)
+            p += n
+        Next
+        Return l
+    End Function
+
+    ''' <summary>Figure data of the figures' words, with their header.</summary>
+    Friend Shared Function JoinData(ByVal figures As List(Of Integer())) As Integer()
+        Dim words As New List(Of Integer) From {0}
+        For Each f As Integer() In figures
+            words.AddRange(f)
+        Next
+        words(0) = figures.Count * &H10000 + words.Count * 4
+        Return words.ToArray()
+    End Function
+
+    ''' <summary>The figure that the words of one figure describe.</summary>
+    Friend Shared Function FromWords(ByVal w() As Integer) As Figure
+        Dim v As Func(Of Integer, Integer) = Function(i) If(i < w.Length, w(i), 0)
+        Dim f As New Figure()
+        f.type = w(0) And &HFFFF
+        f.mode = (w(0) >> 16) And &HFFFF
+        Select Case f.type
+            Case FIG_TYPE.ftCROSS : f.Cross.x = v(1) : f.Cross.y = v(2)
+            Case FIG_TYPE.ftBOX : f.Box.x1 = v(1) : f.Box.y1 = v(2) : f.Box.x2 = v(3) : f.Box.y2 = v(4)
+            Case FIG_TYPE.ftLINE : f.Line.x1 = v(1) : f.Line.y1 = v(2) : f.Line.x2 = v(3) : f.Line.y2 = v(4)
+            Case FIG_TYPE.ftLINEW : f.LineW.x1 = v(1) : f.LineW.y1 = v(2) : f.LineW.x2 = v(3) : f.LineW.y2 = v(4) : f.LineW.w = v(5)
+            Case FIG_TYPE.ftCIRCLE : f.Circle.cx = v(1) : f.Circle.cy = v(2) : f.Circle.r = v(3)
+            Case FIG_TYPE.ftCIRCLEW : f.CircleW.cx = v(1) : f.CircleW.cy = v(2) : f.CircleW.r = v(3) : f.CircleW.w = v(4)
+            Case FIG_TYPE.ftARC : f.Arc.cx = v(1) : f.Arc.cy = v(2) : f.Arc.r = v(3) : f.Arc.start_th = v(4) : f.Arc.end_th = v(5)
+            Case FIG_TYPE.ftARCW : f.ArcW.cx = v(1) : f.ArcW.cy = v(2) : f.ArcW.r = v(3) : f.ArcW.start_th = v(4) : f.ArcW.end_th = v(5) : f.ArcW.w = v(6)
+            Case FIG_TYPE.ftELLIPSE : f.Ellipse.cx = v(1) : f.Ellipse.cy = v(2) : f.Ellipse.rx = v(3) : f.Ellipse.ry = v(4)
+            Case FIG_TYPE.ftPOLYGON
+                f.Polygon.PCount = Math.Max(0, Math.Min(v(1), PolygonData.MaxPoints))
+                For i As Integer = 0 To f.Polygon.PCount - 1
+                    f.Polygon.x(i) = v(2 + 2 * i)
+                    f.Polygon.y(i) = v(3 + 2 * i)
+                Next
+        End Select
+        Return f
+    End Function
+
+    ''' <summary>The words of a box, circle, ellipse or polygon in figure data.</summary>
+    Friend Function ToWords() As Integer()
+        Dim w As New List(Of Integer) From {mode * &H10000 + type}
+        Select Case type
+            Case FIG_TYPE.ftBOX : w.AddRange({Box.x1, Box.y1, Box.x2, Box.y2})
+            Case FIG_TYPE.ftCIRCLE : w.AddRange({Circle.cx, Circle.cy, Circle.r})
+            Case FIG_TYPE.ftELLIPSE : w.AddRange({Ellipse.cx, Ellipse.cy, Ellipse.rx, Ellipse.ry})
+            Case FIG_TYPE.ftPOLYGON
+                w.Add(Polygon.PCount)
+                For i As Integer = 0 To Polygon.PCount - 1
+                    w.Add(Polygon.x(i))
+                    w.Add(Polygon.y(i))
+                Next
+        End Select
+        Return w.ToArray()
+    End Function
 End Class

@@ -1,5 +1,5 @@
 ' Stand-in for the controller SDK's control library (FZ_CustomControl): FigureSetControl's end of editing: while a figure is edited a button
-' shows, and the user's click ends the editing (ModeChanged back to rest); the figure itself is drawn on the device.
+' shows, and the user's click ends the editing (ModeChanged back to rest), setting a polygon drawn by clicks.
 Partial Public Class FigureSetControl
     Private WithEvents btnEndEdit As Button = NewEndEditButton()
 
@@ -18,6 +18,10 @@ Partial Public Class FigureSetControl
     End Sub
 
     Private Sub btnEndEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnEndEdit.Click
-        If _editing Then SwitchEditMode()
+        If _drawing IsNot Nothing AndAlso HasSize(_drawing) Then
+            AddFigure(_drawing)
+        ElseIf _editing Then
+            SwitchEditMode()
+        End If
     End Sub
 End Class

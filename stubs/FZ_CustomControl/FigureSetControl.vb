@@ -1,4 +1,4 @@
-' Stand-in for the controller SDK's control library (FZ_CustomControl): the figure editor of a unit figure (DataIdentNum_Figure): it holds the figure data (GetFigureData/SetFigureData), writes them to the unit figure when set and reads them in UpdateTargetData; drawing and editing on the image are the device's.
+' Stand-in for the controller SDK's control library (FZ_CustomControl): the figure editor of a unit figure (DataIdentNum_Figure): it holds the figure data (GetFigureData/SetFigureData), writes them to the unit figure when set and reads them in UpdateTargetData; the user draws them on its image window (FigureSetControl.H44.vb).
 Partial Public Class FigureSetControl
     Inherits UserControl
 
@@ -28,9 +28,27 @@ Partial Public Class FigureSetControl
     Public Property CautionMessage As String = ""
     Public Property CautionMessageFont As Font
     Public Property UnregisteredMessage As String = ""
+    ''' <summary>True: no Delete button (the figure can't be removed).</summary>
     Public Property DeleteDisable As Boolean
+        Get
+            Return _deleteDisable
+        End Get
+        Set(ByVal value As Boolean)
+            _deleteDisable = value
+            btnDelete.Visible = Not value
+        End Set
+    End Property
     Public Property ExclusionMode As Boolean
+    ''' <summary>Kinds the unit figure may take (FIG_TYPE.SHOW_* flags): the shapes the editor offers.</summary>
     Public Property FigureKind As Integer
+        Get
+            Return _figureKind
+        End Get
+        Set(ByVal value As Integer)
+            _figureKind = value
+            ShowShapes()
+        End Set
+    End Property
     Public Property FigureMax As Integer = 1
     Public Property LineArrowMode As Boolean
     Public Property NotOnlyFigureEnabled As Boolean
@@ -38,6 +56,15 @@ Partial Public Class FigureSetControl
     Public Property SelectedIndex As Integer
     ''' <summary>The image window the figures are drawn on.</summary>
     Public Property ImageWindow As SetupImageWindow
+        Get
+            Return _window
+        End Get
+        Set(ByVal value As SetupImageWindow)
+            If _window IsNot Nothing Then _window.Invalidate()
+            _window = value
+            If _window IsNot Nothing Then _window.Invalidate()
+        End Set
+    End Property
     ''' <summary>Circle drawing mode; one value for all editors, as the files also read it through the class name.</summary>
     Public Shared Property CircleMode As Global.FZ_CustomControl.CircleMode
 
@@ -47,12 +74,16 @@ Partial Public Class FigureSetControl
 
     Private _figure() As Integer = New Integer() {0}
     Private _editing As Boolean
+    Private _figureKind As Integer
+    Private _deleteDisable As Boolean
     Private WithEvents lblCaution As New Label()
 
     Public Sub New()
         lblCaution.Dock = DockStyle.Fill
         lblCaution.ForeColor = Color.Red
         Me.Controls.Add(lblCaution)
+        ' Docked last, the caution fills what the buttons leave.
+        lblCaution.BringToFront()
     End Sub
 
     ''' <summary>Number of figures in the figure data (the high word of its first word).</summary>
@@ -86,6 +117,7 @@ Partial Public Class FigureSetControl
         Dim figType As Integer
         Dim fig() As Integer = New Integer() {0}
         If FZ_FormBase.FZ_FormBase.GetUnitFigure(u, DataIdentNum_Figure, figType, fig) = 0 AndAlso fig IsNot Nothing Then _figure = fig
+        RefreshAfterChange(ImageWindow)
         Return 0
     End Function
 
@@ -94,9 +126,16 @@ Partial Public Class FigureSetControl
         lblCaution.Text = CautionMessage
     End Sub
 
-    ''' <summary>Switches between viewing and editing the figure; raises ModeChanged.</summary>
+    ''' <summary>Switches between viewing and editing the figure; raises ModeChanged. Leaving drops a figure half drawn.</summary>
     Public Sub SwitchEditMode()
         _editing = Not _editing
+        If _editing Then
+            _active = Me
+        Else
+            _drawing = Nothing
+            If _active Is Me Then _active = Nothing
+        End If
+        RefreshAfterChange(ImageWindow)
         RaiseEvent ModeChanged(Me, New FigEditModeEventArgs(CType(If(_editing, 1, 0), FigEditMode)))
     End Sub
 End Class

@@ -23,6 +23,9 @@ Partial Public Class SetupImageWindow
     Public Property origin As Point
 
     Public Event DisplayUpdate As EventHandler
+    ''' <summary>Raised as the window is painted, after the image and what was drawn on it: the figure editors that name
+    ''' this window draw their figures (toWindow turns an image point into a window point).</summary>
+    Friend Event FigurePaint(ByVal g As Graphics, ByVal pen As Pen, ByVal toWindow As Func(Of Single, Single, PointF))
 
     Private _image As Image
     Private _blank As Bitmap
@@ -154,6 +157,7 @@ Partial Public Class SetupImageWindow
             For Each f As Figure In _figures
                 f.Draw(g, p, AddressOf ToWindow)
             Next
+            RaiseEvent FigurePaint(g, p, AddressOf ToWindow)
         End Using
         If FrameVisible AndAlso FrameWidth > 0 Then
             Using p As New Pen(FrameColor, FrameWidth)
