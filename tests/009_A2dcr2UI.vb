@@ -21,6 +21,33 @@ Public Class T009_A2dcr2UI
         Return form
     End Function
 
+    ''' <summary>The user types a number or a text into the box of a control and presses Enter.</summary>
+    Private Shared Sub Type(ByVal c As Control, ByVal text As String)
+        Dim box As TextBox = c.Controls.OfType(Of TextBox)().First()
+        box.Text = text
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    <Fact>
+    Public Sub SettingsTypedOnTheScreenOfTheUnitAreKeptByOK()
+        HostData.Fresh()
+        HostData.Unit(0, "2dcr2", "Code", "timeout=789", "lowerOverallGrade=2.5", "judgeCompString=HEL")
+        ProcItemForm.Initialize.unitNo = 0
+        ProcItemForm.Initialize.operateMode = ProcItemForm.Initialize.operateNormal
+        Using form As Form = New DaltaRio.UnitPropertyPresenter2(New DaltaRio.Model(), Nothing, 0).CreateForm()
+            form.Show()
+            Assert.Equal(789.0, Find(Of FZ_CustomControl.NumericBox)(form, "numTimeout").Value)
+            Assert.Equal(2.5, Find(Of FZ_CustomControl.ValueSetControl)(form, "vscJudgeGrade0NS").Value)
+            Find(Of TabControl)(form, "tcNormal").SelectedIndex = 1
+            Find(Of Button)(form, "btnDetailedSetting").PerformClick()
+            Type(Find(Of Control)(form, "numTimeout"), "1234")
+            Type(Find(Of Control)(form, "skbJudgeCompStr"), "HELLO")
+            Find(Of Button)(form, "btnOK").PerformClick()
+        End Using
+        ProcItemForm.Initialize.EndSetupUnit()
+        Assert.Equal({"1234", "HELLO", "1"}, {HostData.Value("scenes/0/unit0.txt", "d:timeout"), HostData.Value("scenes/0/unit0.txt", "d:judgeCompString"), HostData.Value("state.txt", "setupExitMode")})
+    End Sub
+
     <Fact>
     Public Sub TeachingAndMeasuringRunFromTheScreenAndShowTheirResults()
         Using f As A2dcr2_UI.NormalForm = Open(Of A2dcr2_UI.NormalForm)("referencePosX=120", "Judge=-12")

@@ -20,6 +20,33 @@ Public Class T057_A2dcrV400UI
         Return f
     End Function
 
+    ''' <summary>The user types a number or a text into the box of a control and presses Enter.</summary>
+    Private Shared Sub Type(ByVal c As Control, ByVal text As String)
+        Dim box As TextBox = c.Controls.OfType(Of TextBox)().First()
+        box.Text = text
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    <Fact>
+    Public Sub SettingsTypedOnTheScreenOfTheUnitAreKeptByOK()
+        HostData.Fresh()
+        HostData.Unit(0, "2dcrV400", "Code", "readMode=0", "timeout=789", "lowerCharNum=1", "upperCharNum=20")
+        ProcItemForm.Initialize.unitNo = 0
+        ProcItemForm.Initialize.operateMode = ProcItemForm.Initialize.operateNormal
+        Using form As Form = New DaltaRio.UnitPropertyPresenter2(New DaltaRio.Model(), Nothing, 0).CreateForm()
+            form.Show()
+            Assert.Equal(789.0, Find(Of FZ_CustomControl.NumericBox)(form, "numTimeout").Value)
+            Assert.Equal(20.0, Find(Of FZ_CustomControl.LimitBox)(form, "lbxReadStrNum").UppValue)
+            Find(Of TabControl)(form, "tcNormal").SelectedIndex = 1
+            Type(Find(Of Control)(form, "lbxReadStrNum"), "36") ' its first box is the upper limit
+            Find(Of Button)(form, "btnDetailedSetting").PerformClick()
+            Type(Find(Of Control)(form, "numTimeout"), "1500")
+            Find(Of Button)(form, "btnOK").PerformClick()
+        End Using
+        ProcItemForm.Initialize.EndSetupUnit()
+        Assert.Equal({"1500", "36", "1"}, {HostData.Value("scenes/0/unit0.txt", "d:timeout"), HostData.Value("scenes/0/unit0.txt", "d:upperCharNum"), HostData.Value("state.txt", "setupExitMode")})
+    End Sub
+
     <Fact>
     Public Sub TeachingAndMeasuringRunFromTheScreenAndShowTheirResults()
         Using f As A2dcrV400_UI.NormalForm = Open("referencePosX=64", "Judge=-12")
