@@ -86,4 +86,23 @@ Public Class T038_ModelDictionaryUI
             Assert.Equal(1, ProcItemForm.Initialize.exitMode)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AClickOnASwitchButtonLandsOnItAndShowsItsOwnPage()
+        Using f As ModelDictionary_UI.NormalForm = Open()
+            Dim buttons As Control = Find(Of Control)(f, "tsbNormal")
+            Assert.Equal(3, buttons.Controls.Count)
+            For i As Integer = 2 To 0 Step -1
+                ' The control a click at the middle of the button reaches: the one on top at that point.
+                Dim target As Point = buttons.Controls(i).PointToScreen(New Point(buttons.Controls(i).Width \ 2, buttons.Controls(i).Height \ 2))
+                Dim hit As Control = f
+                Do While hit.GetChildAtPoint(hit.PointToClient(target)) IsNot Nothing
+                    hit = hit.GetChildAtPoint(hit.PointToClient(target))
+                Loop
+                Assert.Same(buttons.Controls(i), hit)
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(hit, {EventArgs.Empty})
+                Assert.Equal(i, Find(Of TabControl)(f, "tcNormal").SelectedIndex)
+            Next
+        End Using
+    End Sub
 End Class

@@ -38,6 +38,19 @@ Public Class T061_DaltaRio
 
             GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(view, New Object() {New KeyEventArgs(Keys.F5)})
             Assert.Equal(New Integer() {1, -1, 0}, Enumerable.Range(0, 3).Select(Function(u) flow.GetUnitFlowItem(u).Judge).ToArray())
+            ' The flow shows them: under the title a green mark for OK; for NG a red mark and the red "NG ..ms" after it; none for 0.
+            Using shown As Bitmap = flow.CreateCaptureImage()
+                Dim secondLine = Function(u As Integer, fromX As Integer, toX As Integer, green As Boolean) As Boolean
+                                     Dim r As Rectangle = flow.GetUnitFlowItem(u).Bounds
+                                     Return Enumerable.Range(r.Y + r.Height \ 2, r.Height - r.Height \ 2).Any(
+                                         Function(y) Enumerable.Range(r.X + fromX, toX - fromX).Select(Function(x) shown.GetPixel(x, y)).Any(
+                                             Function(c) If(green, c.G, c.R) > 150 AndAlso If(green, c.R, c.G) < 100 AndAlso c.B < 100))
+                                 End Function
+                Assert.True(secondLine(0, 0, 16, True))
+                Assert.True(secondLine(1, 0, 16, False))
+                Assert.True(secondLine(1, 20, 60, False))
+                Assert.False(secondLine(2, 0, 60, False) OrElse secondLine(2, 0, 60, True))
+            End Using
             view.Close()
         End Using
         model.Save()

@@ -35,6 +35,8 @@ Partial Public Class TabSwitchButtons
                 AddHandler _tab.SelectedIndexChanged, AddressOf Tab_SelectedIndexChanged
                 AddHandler _tab.ControlAdded, AddressOf Tab_PagesChanged
                 AddHandler _tab.ControlRemoved, AddressOf Tab_PagesChanged
+                ' The designers lay the tab control's own headers under the buttons: the buttons stay on top.
+                Me.BringToFront()
             End If
             MakeButtons()
         End Set

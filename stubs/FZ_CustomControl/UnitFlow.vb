@@ -41,6 +41,37 @@ Partial Public Class UnitFlow
     Public Sub New()
         Me.HideSelection = False
         Me.FullRowSelect = True
+        Me.DrawMode = TreeViewDrawMode.OwnerDrawText
+    End Sub
+
+    ''' <summary>
+    ''' Draws an entry: its title, and where it has a judge or a SubText, a second line with the judge mark (a green dot
+    ''' for OK, judge 1; a red one for NG, a negative judge; none for 0) and the SubText in its colour.
+    ''' </summary>
+    Protected Overrides Sub OnDrawNode(ByVal e As DrawTreeNodeEventArgs)
+        MyBase.OnDrawNode(e)
+        Dim item As UnitFlowItem = TryCast(e.Node, UnitFlowItem)
+        If item Is Nothing OrElse e.Bounds.IsEmpty Then
+            e.DrawDefault = True
+            Return
+        End If
+        Dim r As Rectangle = item.Bounds ' the whole entry (Mono hands on a rectangle moved into it)
+        Dim font As Font = If(item.NodeFont, Me.Font)
+        Dim selected As Boolean = (e.State And TreeNodeStates.Selected) <> 0
+        Dim judged As Boolean = item.Judge = 1 OrElse item.Judge < 0
+        Dim titleHeight As Integer = If(judged OrElse item.SubText <> "", r.Height \ 2, r.Height)
+        Dim markSize As Integer = If(judged, Math.Min(r.Height - titleHeight, font.Height) - 2, 0)
+        Dim width As Integer = Math.Max(r.Width, markSize + 4 + TextRenderer.MeasureText(item.SubText, font).Width)
+        Using back As New SolidBrush(If(selected, SystemColors.Highlight, Me.BackColor))
+            e.Graphics.FillRectangle(back, r.X, r.Y, width, r.Height)
+        End Using
+        Dim flags As TextFormatFlags = TextFormatFlags.VerticalCenter Or TextFormatFlags.Left
+        TextRenderer.DrawText(e.Graphics, item.Text, font, New Rectangle(r.X, r.Y, width, titleHeight), If(selected, SystemColors.HighlightText, Me.ForeColor), flags)
+        If titleHeight = r.Height Then Return
+        Dim line As New Rectangle(r.X, r.Y + titleHeight, width, r.Height - titleHeight)
+        If judged Then e.Graphics.FillEllipse(If(item.Judge = 1, Brushes.LimeGreen, Brushes.Red), line.X + 2, line.Y + (line.Height - markSize) \ 2, markSize, markSize)
+        Dim subColor As Color = If(selected, SystemColors.HighlightText, If(item.SubtextColor.IsEmpty, Me.ForeColor, item.SubtextColor))
+        TextRenderer.DrawText(e.Graphics, item.SubText, font, New Rectangle(line.X + markSize + 4, line.Y, width, line.Height), subColor, flags)
     End Sub
 
     ''' <summary>False holds redrawing until it is set True again.</summary>
