@@ -10,6 +10,13 @@ Public Class T025_SensitiveSearchUI
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>The user types a number into the n-th box (from the left) of a limit box and presses Enter.</summary>
+    Private Shared Sub Type(ByVal limit As Control, ByVal n As Integer, ByVal text As String)
+        Dim box As TextBox = limit.Controls.OfType(Of TextBox)().OrderBy(Function(b) b.Left).ElementAt(n)
+        box.Text = text
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
     ''' <summary>A sensitive search unit with a measured result; its NormalForm shown.</summary>
     Private Shared Function Open(ByVal ParamArray data() As String) As SensitiveSearch_UI.NormalForm
         HostData.Fresh()
@@ -59,5 +66,28 @@ Public Class T025_SensitiveSearchUI
             Assert.Equal(DialogResult.OK, f.DialogResult)
             Assert.Equal("0", HostData.Value("scenes/0/unit0.txt", "d:displayParameter"))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub JudgeLimitsTypedOnTheMeasurementPageAreKeptAndStoredSettingsShow()
+        HostData.Fresh()
+        HostData.Unit(2, "SensitiveSearch", "Search", "upperCorrelation=95", "rotation=1", "ModelExistState=1", "modelState=1")
+        ProcItemForm.Initialize.unitNo = 2
+        ProcItemForm.Initialize.operateMode = ProcItemForm.Initialize.operateNormal
+        Using form As Form = New DaltaRio.UnitPropertyPresenter2(New DaltaRio.Model(), Nothing, 2).CreateForm()
+            form.Show()
+            Dim pages As TabControl = Find(Of TabControl)(form, "tcNormal")
+            pages.SelectedIndex = 4
+            Dim correlation As FZ_CustomControl.LimitBox = Find(Of FZ_CustomControl.LimitBox)(form, "limValue")
+            Assert.Same(pages.TabPages(4), correlation.Parent.Parent)
+            Assert.Equal(95.0, correlation.UppValue)
+            Assert.True(Find(Of CheckBox)(form, "chkTurn1").Checked)
+            Type(correlation, 0, "80")
+            Type(Find(Of Control)(form, "limCount"), 1, "3")
+            Find(Of Button)(form, "btnOK").PerformClick()
+        End Using
+        ProcItemForm.Initialize.EndSetupUnit()
+        Assert.Equal({"80", "95", "3", "1"}, {"lowerCorrelation", "upperCorrelation", "upperCount", "rotation"}.Select(Function(k) HostData.Value("scenes/0/unit2.txt", "d:" & k)).ToArray())
+        Assert.Equal("1", HostData.Value("state.txt", "setupExitMode"))
     End Sub
 End Class
