@@ -76,9 +76,9 @@ Partial Public Class FigureSetControl
         SetFigureData(Figure.JoinData(figs))
     End Sub
 
-    ''' <summary>True where this editor takes the mouse on its window: shown, enabled, and no other editor editing.</summary>
+    ''' <summary>True where this editor takes the mouse on its window: shown, enabled, and no other editor of it editing.</summary>
     Private Function TakesMouse() As Boolean
-        If _active IsNot Nothing AndAlso _active IsNot Me AndAlso _active.Visible Then Return False
+        If _active IsNot Nothing AndAlso _active IsNot Me AndAlso _active._window Is _window AndAlso Not _active.IsDisposed AndAlso _active.Visible Then Return False
         Return Me.Visible AndAlso Me.Enabled
     End Function
 
