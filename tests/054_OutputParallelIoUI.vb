@@ -15,6 +15,14 @@ Public Class T054_OutputParallelIoUI
     Private Const JUDGE As String = "JDG,0\r\nSC.J0,0,5\r\nSC.J1,1,15\r\n,0,0\r\n,0,0\r\n,0,0\r\n,0,0\r\n,0,0\r\n,0,0\r\n,0,0\r\n,0,0\r\n,0,0\r\n,0,0\r\n,0,0\r\n,0,0\r\n,0,0\r\n,0,0"
 
     Private Shared Function Open() As OutputParallelIo_UI.NormalForm
+        Prepare()
+        Dim f As New OutputParallelIo_UI.NormalForm()
+        f.Show()
+        Return f
+    End Function
+
+    ''' <summary>Unit 0 with a digital switch, a judge and an empty row, and the screen's text data.</summary>
+    Private Shared Sub Prepare()
         Dim dir As String = HostData.Fresh()
         HostData.Unit(0, "OutputParallelIo", "Parallel", "output000=INT,SC.A", "title000=Count", "output001=" & JUDGE, "title001=Judge A\r\nbit1",
                       "outputBitString=42,3", "wrongDataString=" & String.Join(",", Enumerable.Repeat("0", 8)))
@@ -24,10 +32,7 @@ Public Class T054_OutputParallelIoUI
                                                                                  "ParallelPolarityOnAtNG=NG", "ParallelPolarityOnAtOK=OK"})
         ProcItemForm.Initialize.unitNo = 0
         ProcItemForm.Initialize.textHandle = FZ_FormBase.FZ_FormBase.OpenTextData("OutputParallelIo", 0)
-        Dim f As New OutputParallelIo_UI.NormalForm()
-        f.Show()
-        Return f
-    End Function
+    End Sub
 
     Private Shared Sub WithDialog(Of D As Form)(ByVal click As Action, ByVal action As Action(Of D))
         Dim timer As New Timer With {.Interval = 100}
@@ -94,6 +99,24 @@ Public Class T054_OutputParallelIoUI
             Assert.Equal("JDG,0", HostData.Value("scenes/0/unit0.txt", "d:output002").Substring(0, 5))
             Assert.Equal("Digital switch", list.Items(1).SubItems(1).Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ShownByProcItemUIItsContainersOKKeepsAMovedRowAndCancelEndsWithExitModeZero()
+        For Each result As DialogResult In {DialogResult.OK, DialogResult.Cancel}
+            Prepare()
+            ProcItemForm.Initialize.operateMode = ProcItemForm.Initialize.operateNormal
+            Using form As Form = New DaltaRio.UnitPropertyPresenter2(New DaltaRio.Model(), Nothing, 0).CreateForm()
+                form.Show()
+                SelectRow(Find(Of ListView)(form, "lstOutputData"), 1)
+                Find(Of Button)(form, "btnUp").PerformClick()
+                Assert.Equal("INT,SC.A", HostData.Value("scenes/0/unit0.txt", "d:output001"))
+                form.Controls.OfType(Of Button)().Single(Function(b) b.Text = result.ToString()).PerformClick()
+                Assert.True(form.IsDisposed)
+            End Using
+            ProcItemForm.Initialize.EndSetupUnit()
+            Assert.Equal(If(result = DialogResult.OK, "1", "0"), HostData.Value("state.txt", "setupExitMode"))
+        Next
     End Sub
 
     <Fact>

@@ -40,10 +40,33 @@ Public Class OldStyleFormContainer
 			m_child.Location = New System.Drawing.Point(0, 0)
 			m_child.Dock = DockStyle.Fill
 			Me.Controls.Add(m_child)
+			' A form with no OK of its own (001, the output screens) gets an OK and a Cancel of this
+			' window, in a strip below it.
+			If m_child.Controls.Find("btnOK", True).Length = 0 Then
+				Me.Padding = New Padding(0, 0, 0, 40)
+				Me.Height += 40
+				AddEndButton(DialogResult.OK, MessageManager.GetText(itemIdent, "OK"), 180)
+				AddEndButton(DialogResult.Cancel, MessageManager.GetText(itemIdent, "Cancel"), 90)
+			End If
 
 		Catch ex As Exception
 		End Try
 
+	End Sub
+
+	''' <summary>
+	''' A button at the bottom right, right pixels from the right edge, captioned by the unit's
+	''' text data (the result's name where it has none): it sets the child's DialogResult and
+	''' closes it, and m_child_FormClosed ends the edit.
+	''' </summary>
+	Private Sub AddEndButton(ByVal result As DialogResult, ByVal text As String, ByVal right As Integer)
+		Dim button As New Button With {.Text = If(text = "", result.ToString(), text), .Size = New System.Drawing.Size(80, 28), .Anchor = AnchorStyles.Bottom Or AnchorStyles.Right}
+		button.Location = New System.Drawing.Point(Me.ClientSize.Width - right, Me.ClientSize.Height - 34)
+		AddHandler button.Click, Sub()
+									 m_child.DialogResult = result
+									 m_child.Close()
+								 End Sub
+		Me.Controls.Add(button)
 	End Sub
 
 	Private Sub SetStaticFieldByName(ByVal asm As Assembly, ByVal className As String, ByVal fieldName As String, ByVal value As Object)
