@@ -69,4 +69,44 @@ Public Class T002_CircularScanEdgePositionUI
         End Using
         Assert.Equal("120", HostData.Value("scenes/0/unit1.txt", "d:upperRadius"))
     End Sub
+
+    ''' <summary>ProcItem_UI's Nonstop start: no setup copy of the unit, the unit's NonstopForm made by ProcItem_UI's CreateNonstopForm.</summary>
+    Private Shared Function OpenNonstop() As Form
+        Dim program As Type = Reflection.Assembly.Load("ProcItem_UI").GetType("ProcItem_UI.Program")
+        Dim create As Reflection.MethodInfo = program.GetMethod("CreateNonstopForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        ProcItemForm.Initialize.unitNo = 1
+        ProcItemForm.Initialize.operateMode = ProcItemForm.Initialize.operateNonstop
+        Dim form As Form = CType(create.Invoke(Nothing, New Object() {1, "CircularScanEdgePosition"}), Form)
+        form.Show()
+        Return form
+    End Function
+
+    ''' <summary>The user types a number into the lower box of a limit pair and presses Enter.</summary>
+    Private Shared Sub TypeLow(ByVal limit As Control, ByVal text As String)
+        Dim box As TextBox = limit.Controls.OfType(Of TextBox)().Last()
+        box.Text = text
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    <Fact>
+    Public Sub InNonstopModeATypedLimitReachesTheUnitOnlyThroughOK()
+        HostData.Fresh()
+        HostData.Unit(1, "CircularScanEdgePosition", "Circle", "lowerRadius=10", "upperRadius=200")
+        Using f As Form = OpenNonstop()
+            Dim radius As FZ_CustomControl.LimitBox = Find(Of FZ_CustomControl.LimitBox)(f, "limRadius")
+            TypeLow(radius, "95")
+            Assert.Equal(95.0, radius.LowValue)
+            Assert.Equal("10", HostData.Value("scenes/0/unit1.txt", "d:lowerRadius"))
+            Find(Of Button)(f, "btnCancel").PerformClick()
+        End Using
+        ProcItemForm.Initialize.EndSetupUnit()
+        Assert.Equal("10", HostData.Value("scenes/0/unit1.txt", "d:lowerRadius"))
+        Using f As Form = OpenNonstop()
+            TypeLow(Find(Of FZ_CustomControl.LimitBox)(f, "limRadius"), "95")
+            Find(Of Button)(f, "btnOK").PerformClick()
+        End Using
+        ProcItemForm.Initialize.EndSetupUnit()
+        Assert.Equal("95", HostData.Value("scenes/0/unit1.txt", "d:lowerRadius"))
+        Assert.Equal("200", HostData.Value("scenes/0/unit1.txt", "d:upperRadius"))
+    End Sub
 End Class

@@ -61,6 +61,33 @@ Public Class T003_ColorAreaUI
     End Sub
 
     <Fact>
+    Public Sub SwitchingTheColourSlotShowsThatSlotsRangeAndSettings()
+        ' Opened as ProcItem_UI opens it, in 061's container.
+        Dim dir As String = HostData.Fresh()
+        File.WriteAllText(Path.Combine(dir, "system.txt"), "ImageInfo/format=2" & vbLf)
+        HostData.Unit(0, "CameraImage", "Camera")
+        HostData.Unit(1, "ColorArea", "Color area", "multiSelect=1", "flag0=1", "flag1=1", "lowerH0=0", "upperH0=60", "ornot0=0", "backGround0=0", "automatic0=0",
+                      "lowerH1=200", "upperH1=240", "ornot1=1", "backGround1=3", "automatic1=1")
+        ProcItemForm.Initialize.unitNo = 1
+        Using form As Form = New DaltaRio.UnitPropertyPresenter2(New DaltaRio.Model(), Nothing, 1).CreateForm()
+            form.Show()
+            Application.DoEvents()
+            Click(Find(Of RadioButton)(form, "rdArea1"))
+            Assert.Equal({"200", "240"}, {Find(Of TextBox)(form, "H_Low").Text, Find(Of TextBox)(form, "H_Upp").Text})
+            Assert.True(Find(Of CheckBox)(form, "chkOrNot").Checked)
+            Assert.True(Find(Of CheckBox)(form, "chkAutomatic").Checked)
+            Assert.Equal(3, Find(Of ComboBox)(form, "cmbBackground").SelectedIndex)
+
+            Click(Find(Of RadioButton)(form, "rdArea0"))
+            Assert.Equal({"0", "60"}, {Find(Of TextBox)(form, "H_Low").Text, Find(Of TextBox)(form, "H_Upp").Text})
+            Assert.False(Find(Of CheckBox)(form, "chkOrNot").Checked)
+            Assert.False(Find(Of CheckBox)(form, "chkAutomatic").Checked)
+            Assert.Equal(0, Find(Of ComboBox)(form, "cmbBackground").SelectedIndex)
+            Assert.Equal("0", Stored("colorSetArea"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SingleColourModeKeepsOnlyTheFirstSlot()
         Using f As ColorArea_UI.NormalForm = Open(2, "multiSelect=0", "flag0=1", "flag3=1")
             Assert.True(Find(Of CheckBox)(f, "CheckBoxEx1").Checked)

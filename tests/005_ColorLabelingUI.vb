@@ -18,7 +18,7 @@ Public Class T005_ColorLabelingUI
     End Sub
 
     ''' <summary>Unit 1 is a colour labelling unit on a colour camera.</summary>
-    Private Shared Function Open(Of F As {Form, New})(ByVal ParamArray data() As String) As F
+    Private Shared Sub Prepare(ByVal data() As String)
         Dim dir As String = HostData.Fresh()
         File.WriteAllText(Path.Combine(dir, "system.txt"), "ImageInfo/format=2" & vbLf)
         HostData.Unit(0, "CameraImage", "Camera")
@@ -27,6 +27,10 @@ Public Class T005_ColorLabelingUI
         File.WriteAllLines(Path.Combine(dir, "text", "ColorLabeling.txt"), {"LabelCount:=Label count:", "MsgboxTitleA=Label count"})
         ProcItemForm.Initialize.unitNo = 1
         ProcItemForm.Initialize.textHandle = FZ_FormBase.FZ_FormBase.OpenTextData("ColorLabeling", 0)
+    End Sub
+
+    Private Shared Function Open(Of F As {Form, New})(ByVal ParamArray data() As String) As F
+        Prepare(data)
         Dim form As New F()
         form.Show()
         Return form
@@ -35,6 +39,9 @@ Public Class T005_ColorLabelingUI
     Private Shared Function Stored(ByVal ident As String) As String
         Return HostData.Value("scenes/0/unit1.txt", "d:" & ident)
     End Function
+
+    ''' <summary>The host call with which ProcItem_UI takes the unit's setup copy.</summary>
+    Private Declare Function BeginSetupUnit2 Lib "FZ-VBSupport.dll" (ByVal unitNo As Integer) As Integer
 
     <Fact>
     Public Sub TheSortItemAndDirectionAreDecodedFromOneNumberAndWrittenBackTogether()
@@ -84,9 +91,15 @@ Public Class T005_ColorLabelingUI
     End Sub
 
     <Fact>
-    Public Sub ALabelCountAboveTheControllersLimitIsRefusedWithAMessage()
-        Using f As ColorLabeling_UI.NormalForm = Open(Of ColorLabeling_UI.NormalForm)("upperLabelMaxNum=100", "labelMaxNum=10")
-            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 5
+    Public Sub ALabelCountAboveTheControllersLimitIsRefusedWithAMessageAndOkStoresTheLimit()
+        ' Opened as ProcItem_UI opens it: the screen in 061's container, the unit's setup copy taken.
+        Prepare({"upperLabelMaxNum=100", "labelMaxNum=10"})
+        ProcItemForm.Initialize.operateMode = ProcItemForm.Initialize.operateNormal
+        BeginSetupUnit2(1)
+        Using form As Form = New DaltaRio.UnitPropertyPresenter2(New DaltaRio.Model(), Nothing, 1).CreateForm()
+            form.Show()
+            Application.DoEvents()
+            Find(Of TabControl)(form, "tcNormal").SelectedIndex = 5
             Dim shown As String = Nothing
             Dim closer As New Timer With {.Interval = 200}
             AddHandler closer.Tick, Sub()
@@ -97,12 +110,15 @@ Public Class T005_ColorLabelingUI
                                         dlg.Close()
                                     End Sub
             closer.Start()
-            Dim count As FZ_CustomControl.NumericBox = Find(Of FZ_CustomControl.NumericBox)(f, "lblMaxNum")
+            Dim count As FZ_CustomControl.NumericBox = Find(Of FZ_CustomControl.NumericBox)(form, "lblMaxNum")
             Type(count.Controls.OfType(Of TextBox)().First(), "500")
             closer.Stop()
             Assert.Equal("Label count", shown)
             Assert.Equal(100.0, count.Value)
+            Find(Of Button)(form, "btnOK").PerformClick()
         End Using
+        ProcItemForm.Initialize.EndSetupUnit()
+        Assert.Equal("100", Stored("labelMaxNum"))
     End Sub
 
     <Fact>

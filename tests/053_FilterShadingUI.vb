@@ -35,6 +35,8 @@ Public Class T053_FilterShadingUI
 
             Click(Find(Of CheckBox)(f, "chkLightingUnevenRemoval"))
             Assert.Equal("0", HostData.Value("scenes/0/unit4.txt", "d:unevenRemoval"))
+            ' The method change puts the filter size, gain and offset back, on the screen and in the unit.
+            Assert.Equal({"3", "1", "128"}, {"filterSize", "gain", "offset"}.Select(Function(d) HostData.Value("scenes/0/unit4.txt", "d:" & d)).ToArray())
             Assert.False(filter.Visible)
             Assert.Equal(244, Find(Of Control)(f, "grpAdvancedSetting").Top)
 

@@ -69,6 +69,7 @@ Public Class T097_TrendMonitorUI
             Dim judgeMax As FZ_CustomControl.NumericBox = Find(Of FZ_CustomControl.NumericBox)(f, "numJudgeMax")
             Type(judgeMax, "10")
             Assert.Equal(16.0, judgeMax.Value)
+            Assert.Equal("16", HostData.Value("scenes/0/unit0.txt", "d:upperJudge"))
             Assert.True(Find(Of Control)(f, "lblWarningMes3").Visible)
         End Using
     End Sub

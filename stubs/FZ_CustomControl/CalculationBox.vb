@@ -1,4 +1,4 @@
-' Stand-in for the controller SDK's control library (FZ_CustomControl): a caption and a text box for an expression; with a DataIdent it reads that unit data in UpdateTargetData and writes it when the user has edited the expression.
+' Stand-in for the controller SDK's control library (FZ_CustomControl): a caption and a text box for an expression; with a DataIdent it reads that unit data in UpdateTargetData and writes it whenever the expression changes (UnitDataLink.WriteBack).
 Partial Public Class CalculationBox
     Inherits UserControl
 
@@ -64,19 +64,16 @@ Partial Public Class CalculationBox
             Return txtCalc.Text
         End Get
         Set(ByVal value As String)
-            SetCalc(If(value, ""), False)
+            SetCalc(If(value, ""))
         End Set
     End Property
 
-    Private Sub SetCalc(ByVal s As String, ByVal byUser As Boolean)
+    Private Sub SetCalc(ByVal s As String)
         Dim changed As Boolean = (s <> _shown)
         _shown = s
         If txtCalc.Text <> s Then txtCalc.Text = s
         If Not changed OrElse Updating > 0 Then Return
-        If byUser AndAlso DataIdent <> "" Then
-            WriteString(Me, UnitNo, DataIdent, s)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        WriteBack(Me, UnitNo, DataIdent, s, RefreshWindow)
         RaiseEvent CalculateChanged(Me, EventArgs.Empty)
     End Sub
 
@@ -88,7 +85,7 @@ Partial Public Class CalculationBox
         If ReadString(Me, UnitNo, DataIdent, s) Then
             If StopChangeEvent Then Updating += 1
             Try
-                SetCalc(s, False)
+                SetCalc(s)
             Finally
                 If StopChangeEvent Then Updating -= 1
             End Try
@@ -97,10 +94,10 @@ Partial Public Class CalculationBox
     End Function
 
     Private Sub txtCalc_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles txtCalc.Leave
-        SetCalc(txtCalc.Text, True)
+        SetCalc(txtCalc.Text)
     End Sub
 
     Private Sub txtCalc_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtCalc.KeyDown
-        If e.KeyCode = Keys.Enter Then SetCalc(txtCalc.Text, True)
+        If e.KeyCode = Keys.Enter Then SetCalc(txtCalc.Text)
     End Sub
 End Class

@@ -68,10 +68,7 @@ Partial Public Class CheckBoxEx
     Protected Overrides Sub OnCheckedChanged(ByVal e As EventArgs)
         ' No event while the designer builds the form (no window yet): 024 checks a box in InitializeComponent.
         If Updating > 0 OrElse Not IsHandleCreated Then Return
-        If _userClick AndAlso DataIdent <> "" Then
-            WriteNumber(Me, UnitNo, DataIdent, Me.Value)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        If _userClick Then WriteBack(Me, UnitNo, DataIdent, Me.Value, RefreshWindow)
         MyBase.OnCheckedChanged(e)
     End Sub
 

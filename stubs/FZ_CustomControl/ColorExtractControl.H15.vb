@@ -1,4 +1,4 @@
-' Stand-in for the controller SDK's control library (FZ_CustomControl): ColorExtractControl's number boxes, in which the user types the HSV range; a typed number is a user's change (written to its unit data, ValueChanged).
+' Stand-in for the controller SDK's control library (FZ_CustomControl): ColorExtractControl's number boxes, in which the user types the HSV range; a typed number is written to its unit data and raises ValueChanged.
 Partial Public Class ColorExtractControl
     Private ReadOnly _boxes As New Dictionary(Of String, NumberEdit)
 
@@ -12,7 +12,7 @@ Partial Public Class ColorExtractControl
             box.Name = f
             box.Width = 44
             box.ShowNumber(0, 0)
-            AddHandler box.Committed, Sub(v As Double) SetNumber(f, v, True)
+            AddHandler box.Committed, Sub(v As Double) SetNumber(f, v)
             _boxes(f) = box
             row.Controls.Add(box)
         Next

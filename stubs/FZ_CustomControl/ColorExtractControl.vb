@@ -14,12 +14,56 @@ Partial Public Class ColorExtractControl
     ''' <summary>True: reading the unit data in UpdateTargetData raises no change event.</summary>
     Public Property StopChangeEvent As Boolean = True
     Public Property TransparentBackground As Boolean
-    Public Property DataIdent_HLow As String = ""
-    Public Property DataIdent_HUpp As String = ""
-    Public Property DataIdent_SLow As String = ""
-    Public Property DataIdent_SUpp As String = ""
-    Public Property DataIdent_VLow As String = ""
-    Public Property DataIdent_VUpp As String = ""
+    ''' <summary>Idents of the unit data of the six numbers ("" for none); a new one is shown at once.</summary>
+    Private _identHLow As String = "", _identHUpp As String = "", _identSLow As String = "", _identSUpp As String = "", _identVLow As String = "", _identVUpp As String = ""
+    Public Property DataIdent_HLow As String
+        Get
+            Return _identHLow
+        End Get
+        Set(ByVal value As String)
+            SetIdent(_identHLow, value)
+        End Set
+    End Property
+    Public Property DataIdent_HUpp As String
+        Get
+            Return _identHUpp
+        End Get
+        Set(ByVal value As String)
+            SetIdent(_identHUpp, value)
+        End Set
+    End Property
+    Public Property DataIdent_SLow As String
+        Get
+            Return _identSLow
+        End Get
+        Set(ByVal value As String)
+            SetIdent(_identSLow, value)
+        End Set
+    End Property
+    Public Property DataIdent_SUpp As String
+        Get
+            Return _identSUpp
+        End Get
+        Set(ByVal value As String)
+            SetIdent(_identSUpp, value)
+        End Set
+    End Property
+    Public Property DataIdent_VLow As String
+        Get
+            Return _identVLow
+        End Get
+        Set(ByVal value As String)
+            SetIdent(_identVLow, value)
+        End Set
+    End Property
+    Public Property DataIdent_VUpp As String
+        Get
+            Return _identVUpp
+        End Get
+        Set(ByVal value As String)
+            SetIdent(_identVUpp, value)
+        End Set
+    End Property
     Public Property AutoSetting As Boolean
     Public Property GetColorMode As ColorMode
     Public Property ImageWindow As SetupImageWindow
@@ -34,7 +78,7 @@ Partial Public Class ColorExtractControl
             Return CType(GetNumber("H_Low"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("H_Low", value, False)
+            SetNumber("H_Low", value)
         End Set
     End Property
 
@@ -43,7 +87,7 @@ Partial Public Class ColorExtractControl
             Return CType(GetNumber("H_Upp"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("H_Upp", value, False)
+            SetNumber("H_Upp", value)
         End Set
     End Property
 
@@ -52,7 +96,7 @@ Partial Public Class ColorExtractControl
             Return CType(GetNumber("S_Low"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("S_Low", value, False)
+            SetNumber("S_Low", value)
         End Set
     End Property
 
@@ -61,7 +105,7 @@ Partial Public Class ColorExtractControl
             Return CType(GetNumber("S_Upp"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("S_Upp", value, False)
+            SetNumber("S_Upp", value)
         End Set
     End Property
 
@@ -70,7 +114,7 @@ Partial Public Class ColorExtractControl
             Return CType(GetNumber("V_Low"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("V_Low", value, False)
+            SetNumber("V_Low", value)
         End Set
     End Property
 
@@ -79,7 +123,7 @@ Partial Public Class ColorExtractControl
             Return CType(GetNumber("V_Upp"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("V_Upp", value, False)
+            SetNumber("V_Upp", value)
         End Set
     End Property
 
@@ -95,22 +139,25 @@ Partial Public Class ColorExtractControl
         Return ""
     End Function
 
+    Private Sub SetIdent(ByRef ident As String, ByVal value As String)
+        If value = ident Then Return
+        ident = value
+        Rebind(Me, AddressOf UpdateTargetData)
+    End Sub
+
     Private Function GetNumber(ByVal field As String) As Double
         Dim d As Double
         _values.TryGetValue(field, d)
         Return d
     End Function
 
-    ''' <summary>Holds a number; a user's change is written to its unit data and raises ValueChanged.</summary>
-    Private Sub SetNumber(ByVal field As String, ByVal value As Double, ByVal byUser As Boolean)
+    ''' <summary>Holds a number; a change is written to its unit data (WriteBack) and raises ValueChanged.</summary>
+    Private Sub SetNumber(ByVal field As String, ByVal value As Double)
         Dim changed As Boolean = (GetNumber(field) <> value)
         _values(field) = value
         ShowBox(field, value)
         If Not changed OrElse Updating > 0 Then Return
-        If byUser AndAlso IdentOf(field) <> "" Then
-            WriteNumber(Me, UnitNo, IdentOf(field), value)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        WriteBack(Me, UnitNo, IdentOf(field), value, RefreshWindow)
         RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
 
@@ -120,7 +167,7 @@ Partial Public Class ColorExtractControl
         Try
             For Each field As String In New String() {"H_Low", "H_Upp", "S_Low", "S_Upp", "V_Low", "V_Upp"}
                 Dim d As Double
-                If ReadNumber(Me, UnitNo, IdentOf(field), d) Then SetNumber(field, d, False)
+                If ReadNumber(Me, UnitNo, IdentOf(field), d) Then SetNumber(field, d)
             Next
         Finally
             If StopChangeEvent Then Updating -= 1

@@ -34,7 +34,7 @@ Partial Public Class ColorSetControl
             Return CType(GetNumber("R"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("R", value, False)
+            SetNumber("R", value)
         End Set
     End Property
 
@@ -43,7 +43,7 @@ Partial Public Class ColorSetControl
             Return CType(GetNumber("G"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("G", value, False)
+            SetNumber("G", value)
         End Set
     End Property
 
@@ -52,7 +52,7 @@ Partial Public Class ColorSetControl
             Return CType(GetNumber("B"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("B", value, False)
+            SetNumber("B", value)
         End Set
     End Property
 
@@ -61,7 +61,7 @@ Partial Public Class ColorSetControl
             Return CType(GetNumber("GR"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("GR", value, False)
+            SetNumber("GR", value)
         End Set
     End Property
 
@@ -70,7 +70,7 @@ Partial Public Class ColorSetControl
             Return CType(GetNumber("GG"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("GG", value, False)
+            SetNumber("GG", value)
         End Set
     End Property
 
@@ -79,7 +79,7 @@ Partial Public Class ColorSetControl
             Return CType(GetNumber("GB"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("GB", value, False)
+            SetNumber("GB", value)
         End Set
     End Property
 
@@ -101,15 +101,12 @@ Partial Public Class ColorSetControl
         Return d
     End Function
 
-    ''' <summary>Holds a number; a user's change is written to its unit data and raises ValueChanged.</summary>
-    Private Sub SetNumber(ByVal field As String, ByVal value As Double, ByVal byUser As Boolean)
+    ''' <summary>Holds a number; a change is written to its unit data (WriteBack) and raises ValueChanged.</summary>
+    Private Sub SetNumber(ByVal field As String, ByVal value As Double)
         Dim changed As Boolean = (GetNumber(field) <> value)
         _values(field) = value
         If Not changed OrElse Updating > 0 Then Return
-        If byUser AndAlso IdentOf(field) <> "" Then
-            WriteNumber(Me, UnitNo, IdentOf(field), value)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        WriteBack(Me, UnitNo, IdentOf(field), value, RefreshWindow)
         RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
 
@@ -119,7 +116,7 @@ Partial Public Class ColorSetControl
         Try
             For Each field As String In New String() {"R", "G", "B", "GR", "GG", "GB"}
                 Dim d As Double
-                If ReadNumber(Me, UnitNo, IdentOf(field), d) Then SetNumber(field, d, False)
+                If ReadNumber(Me, UnitNo, IdentOf(field), d) Then SetNumber(field, d)
             Next
         Finally
             If StopChangeEvent Then Updating -= 1

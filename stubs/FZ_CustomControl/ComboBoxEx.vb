@@ -49,14 +49,7 @@ Partial Public Class ComboBoxEx
 
     Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
         If Updating > 0 Then Return
-        If DataIdent <> "" AndAlso (Me.Focused OrElse Me.DroppedDown) Then
-            If _textData Then
-                WriteString(Me, UnitNo, DataIdent, Me.Text)
-            Else
-                WriteNumber(Me, UnitNo, DataIdent, Me.SelectedIndex)
-            End If
-            RefreshAfterChange(RefreshWindow)
-        End If
+        If Me.Focused OrElse Me.DroppedDown Then WriteBack(Me, UnitNo, DataIdent, If(_textData, CObj(Me.Text), Me.SelectedIndex), RefreshWindow)
         MyBase.OnSelectedIndexChanged(e)
     End Sub
 

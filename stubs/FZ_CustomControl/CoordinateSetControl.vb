@@ -38,7 +38,7 @@ Partial Public Class CoordinateSetControl
             Return CType(GetNumber("CalibrationMode"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("CalibrationMode", value, False)
+            SetNumber("CalibrationMode", value)
         End Set
     End Property
 
@@ -47,7 +47,7 @@ Partial Public Class CoordinateSetControl
             Return CType(GetNumber("ScrollMode"), Integer)
         End Get
         Set(ByVal value As Integer)
-            SetNumber("ScrollMode", value, False)
+            SetNumber("ScrollMode", value)
         End Set
     End Property
 
@@ -65,15 +65,12 @@ Partial Public Class CoordinateSetControl
         Return d
     End Function
 
-    ''' <summary>Holds a number; a user's change is written to its unit data and raises ValueChanged.</summary>
-    Private Sub SetNumber(ByVal field As String, ByVal value As Double, ByVal byUser As Boolean)
+    ''' <summary>Holds a number; a change is written to its unit data (WriteBack) and raises ValueChanged.</summary>
+    Private Sub SetNumber(ByVal field As String, ByVal value As Double)
         Dim changed As Boolean = (GetNumber(field) <> value)
         _values(field) = value
         If Not changed OrElse Updating > 0 Then Return
-        If byUser AndAlso IdentOf(field) <> "" Then
-            WriteNumber(Me, UnitNo, IdentOf(field), value)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        WriteBack(Me, UnitNo, IdentOf(field), value, RefreshWindow)
         RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
 
@@ -83,7 +80,7 @@ Partial Public Class CoordinateSetControl
         Try
             For Each field As String In New String() {"CalibrationMode", "ScrollMode"}
                 Dim d As Double
-                If ReadNumber(Me, UnitNo, IdentOf(field), d) Then SetNumber(field, d, False)
+                If ReadNumber(Me, UnitNo, IdentOf(field), d) Then SetNumber(field, d)
             Next
         Finally
             If StopChangeEvent Then Updating -= 1

@@ -28,7 +28,7 @@ Partial Public Class GrayExtractControl
             Return CType(GetNumber("LowValue"), Double)
         End Get
         Set(ByVal value As Double)
-            SetNumber("LowValue", value, False)
+            SetNumber("LowValue", value)
         End Set
     End Property
 
@@ -37,7 +37,7 @@ Partial Public Class GrayExtractControl
             Return CType(GetNumber("UppValue"), Double)
         End Get
         Set(ByVal value As Double)
-            SetNumber("UppValue", value, False)
+            SetNumber("UppValue", value)
         End Set
     End Property
 
@@ -55,16 +55,13 @@ Partial Public Class GrayExtractControl
         Return d
     End Function
 
-    ''' <summary>Holds a number; a user's change is written to its unit data and raises ValueChanged.</summary>
-    Private Sub SetNumber(ByVal field As String, ByVal value As Double, ByVal byUser As Boolean)
+    ''' <summary>Holds a number; a change is written to its unit data (WriteBack) and raises ValueChanged.</summary>
+    Private Sub SetNumber(ByVal field As String, ByVal value As Double)
         Dim changed As Boolean = (GetNumber(field) <> value)
         _values(field) = value
         ShowBox(field, value)
         If Not changed OrElse Updating > 0 Then Return
-        If byUser AndAlso IdentOf(field) <> "" Then
-            WriteNumber(Me, UnitNo, IdentOf(field), value)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        WriteBack(Me, UnitNo, IdentOf(field), value, RefreshWindow)
         RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
 
@@ -74,7 +71,7 @@ Partial Public Class GrayExtractControl
         Try
             For Each field As String In New String() {"LowValue", "UppValue"}
                 Dim d As Double
-                If ReadNumber(Me, UnitNo, IdentOf(field), d) Then SetNumber(field, d, False)
+                If ReadNumber(Me, UnitNo, IdentOf(field), d) Then SetNumber(field, d)
             Next
         Finally
             If StopChangeEvent Then Updating -= 1

@@ -57,7 +57,7 @@ Partial Public Class LimitBox
             Return _low
         End Get
         Set(ByVal value As Double)
-            SetLow(value, False)
+            SetLow(value)
         End Set
     End Property
 
@@ -67,34 +67,30 @@ Partial Public Class LimitBox
             Return _upp
         End Get
         Set(ByVal value As Double)
-            SetUpp(value, False)
+            SetUpp(value)
         End Set
     End Property
 
-    Private Sub SetLow(ByVal v As Double, ByVal byUser As Boolean)
+    Private Sub SetLow(ByVal v As Double)
         v = Bound(v, MinValue, MaxValue, DecimalDigits)
         Dim changed As Boolean = (v <> _low)
         _low = v
         txtLow.ShowNumber(_low, DecimalDigits)
-        If Not changed OrElse Updating > 0 OrElse Not IsHandleCreated Then Return
-        If byUser AndAlso DataIdentLow <> "" Then
-            WriteNumber(Me, UnitNo, DataIdentLow, _low)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        If Not changed OrElse Updating > 0 Then Return
+        WriteBack(Me, UnitNo, DataIdentLow, _low, RefreshWindow)
+        If Not IsHandleCreated Then Return
         RaiseEvent ValueChangedLow(Me, EventArgs.Empty)
         RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
 
-    Private Sub SetUpp(ByVal v As Double, ByVal byUser As Boolean)
+    Private Sub SetUpp(ByVal v As Double)
         v = Bound(v, MinValue, MaxValue, DecimalDigits)
         Dim changed As Boolean = (v <> _upp)
         _upp = v
         txtUpp.ShowNumber(_upp, DecimalDigits)
-        If Not changed OrElse Updating > 0 OrElse Not IsHandleCreated Then Return
-        If byUser AndAlso DataIdentUpp <> "" Then
-            WriteNumber(Me, UnitNo, DataIdentUpp, _upp)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        If Not changed OrElse Updating > 0 Then Return
+        WriteBack(Me, UnitNo, DataIdentUpp, _upp, RefreshWindow)
+        If Not IsHandleCreated Then Return
         RaiseEvent ValueChangedUpp(Me, EventArgs.Empty)
         RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
@@ -104,8 +100,8 @@ Partial Public Class LimitBox
         Dim d As Double
         If StopChangeEvent Then Updating += 1
         Try
-            If ReadNumber(Me, UnitNo, DataIdentLow, d) Then SetLow(d, False)
-            If ReadNumber(Me, UnitNo, DataIdentUpp, d) Then SetUpp(d, False)
+            If ReadNumber(Me, UnitNo, DataIdentLow, d) Then SetLow(d)
+            If ReadNumber(Me, UnitNo, DataIdentUpp, d) Then SetUpp(d)
         Finally
             If StopChangeEvent Then Updating -= 1
         End Try
@@ -113,10 +109,10 @@ Partial Public Class LimitBox
     End Function
 
     Private Sub txtLow_Committed(ByVal v As Double) Handles txtLow.Committed
-        SetLow(v, True)
+        SetLow(v)
     End Sub
 
     Private Sub txtUpp_Committed(ByVal v As Double) Handles txtUpp.Committed
-        SetUpp(v, True)
+        SetUpp(v)
     End Sub
 End Class

@@ -1,4 +1,4 @@
-' Stand-in for the controller SDK's control library (FZ_CustomControl): a number box; MinValue/MaxValue/DecimalDigits bound the number; with a DataIdent it reads that unit data in UpdateTargetData and writes it when the user changes the number. Measurement is the same number.
+' Stand-in for the controller SDK's control library (FZ_CustomControl): a number box; MinValue/MaxValue/DecimalDigits bound the number; with a DataIdent it reads that unit data in UpdateTargetData and writes it whenever the number changes (UnitDataLink.WriteBack). Measurement is the same number.
 Partial Public Class NumericBox
     Inherits UserControl
 
@@ -47,7 +47,7 @@ Partial Public Class NumericBox
             Return _value
         End Get
         Set(ByVal value As Double)
-            SetValue(value, False)
+            SetValue(value)
         End Set
     End Property
 
@@ -57,22 +57,19 @@ Partial Public Class NumericBox
             Return _value
         End Get
         Set(ByVal value As Double)
-            SetValue(value, False)
+            SetValue(value)
         End Set
     End Property
 
-    Private Sub SetValue(ByVal v As Double, ByVal byUser As Boolean)
+    Private Sub SetValue(ByVal v As Double)
         v = Bound(v, MinValue, MaxValue, DecimalDigits)
         Dim changed As Boolean = (v <> _value)
         _value = v
         txtValue.ShowNumber(_value, DecimalDigits)
+        If Not changed OrElse Updating > 0 Then Return
+        WriteBack(Me, UnitNo, DataIdent, _value, RefreshWindow)
         ' No event while the designer builds the form (no window yet): 087 sets a page number in InitializeComponent.
-        If Not changed OrElse Updating > 0 OrElse Not IsHandleCreated Then Return
-        If byUser AndAlso DataIdent <> "" Then
-            WriteNumber(Me, UnitNo, DataIdent, _value)
-            RefreshAfterChange(RefreshWindow)
-        End If
-        RaiseEvent ValueChanged(Me, EventArgs.Empty)
+        If IsHandleCreated Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
 
     ''' <summary>Takes the number from the unit data named by DataIdent.</summary>
@@ -81,7 +78,7 @@ Partial Public Class NumericBox
         If ReadNumber(Me, UnitNo, DataIdent, d) Then
             If StopChangeEvent Then Updating += 1
             Try
-                SetValue(d, False)
+                SetValue(d)
             Finally
                 If StopChangeEvent Then Updating -= 1
             End Try
@@ -90,6 +87,6 @@ Partial Public Class NumericBox
     End Function
 
     Private Sub txtValue_Committed(ByVal v As Double) Handles txtValue.Committed
-        SetValue(v, True)
+        SetValue(v)
     End Sub
 End Class

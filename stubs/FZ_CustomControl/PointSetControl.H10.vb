@@ -18,12 +18,12 @@ Partial Public Class PointSetControl
     End Sub
 
     Private Sub txtX_Committed(ByVal value As Double) Handles txtX.Committed
-        SetNumber("PositionX", Math.Max(MinX, Math.Min(MaxX, value)), True)
+        SetNumber("PositionX", Math.Max(MinX, Math.Min(MaxX, value)))
         ShowNumbers()
     End Sub
 
     Private Sub txtY_Committed(ByVal value As Double) Handles txtY.Committed
-        SetNumber("PositionY", Math.Max(MinY, Math.Min(MaxY, value)), True)
+        SetNumber("PositionY", Math.Max(MinY, Math.Min(MaxY, value)))
         ShowNumbers()
     End Sub
 End Class

@@ -36,7 +36,7 @@ Partial Public Class PointSetControl
             Return CType(GetNumber("PositionX"), Double)
         End Get
         Set(ByVal value As Double)
-            SetNumber("PositionX", value, False)
+            SetNumber("PositionX", value)
         End Set
     End Property
 
@@ -45,7 +45,7 @@ Partial Public Class PointSetControl
             Return CType(GetNumber("PositionY"), Double)
         End Get
         Set(ByVal value As Double)
-            SetNumber("PositionY", value, False)
+            SetNumber("PositionY", value)
         End Set
     End Property
 
@@ -63,16 +63,13 @@ Partial Public Class PointSetControl
         Return d
     End Function
 
-    ''' <summary>Holds a number; a user's change is written to its unit data and raises ValueChanged.</summary>
-    Private Sub SetNumber(ByVal field As String, ByVal value As Double, ByVal byUser As Boolean)
+    ''' <summary>Holds a number; a change is written to its unit data (WriteBack) and raises ValueChanged.</summary>
+    Private Sub SetNumber(ByVal field As String, ByVal value As Double)
         Dim changed As Boolean = (GetNumber(field) <> value)
         _values(field) = value
         ShowNumbers()
         If Not changed OrElse Updating > 0 Then Return
-        If byUser AndAlso IdentOf(field) <> "" Then
-            WriteNumber(Me, UnitNo, IdentOf(field), value)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        WriteBack(Me, UnitNo, IdentOf(field), value, RefreshWindow)
         RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
 
@@ -82,7 +79,7 @@ Partial Public Class PointSetControl
         Try
             For Each field As String In New String() {"PositionX", "PositionY"}
                 Dim d As Double
-                If ReadNumber(Me, UnitNo, IdentOf(field), d) Then SetNumber(field, d, False)
+                If ReadNumber(Me, UnitNo, IdentOf(field), d) Then SetNumber(field, d)
             Next
         Finally
             If StopChangeEvent Then Updating -= 1

@@ -56,10 +56,7 @@ Partial Public Class RadioButtonEx
     Protected Overrides Sub OnCheckedChanged(ByVal e As EventArgs)
         ' No event while the designer builds the form (no window yet): 032 checks a radio in InitializeComponent.
         If Updating > 0 OrElse Not IsHandleCreated Then Return
-        If _userClick AndAlso Me.Checked AndAlso DataIdent <> "" Then
-            WriteNumber(Me, UnitNo, DataIdent, Value)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        If _userClick AndAlso Me.Checked Then WriteBack(Me, UnitNo, DataIdent, Value, RefreshWindow)
         MyBase.OnCheckedChanged(e)
     End Sub
 

@@ -1,4 +1,4 @@
-' Stand-in for the controller SDK's control library (FZ_CustomControl): a slider with a number box; Measurement is its number, bounded by MinValue/MaxValue/DecimalDigits; with a DataIdent it reads that unit data in UpdateTargetData and writes it when the user moves the slider or types a number.
+' Stand-in for the controller SDK's control library (FZ_CustomControl): a slider with a number box; Measurement is its number, bounded by MinValue/MaxValue/DecimalDigits; with a DataIdent it reads that unit data in UpdateTargetData and writes it whenever the number changes (UnitDataLink.WriteBack).
 Partial Public Class SliderSet
     Inherits UserControl
 
@@ -81,7 +81,7 @@ Partial Public Class SliderSet
             Return _value
         End Get
         Set(ByVal value As Double)
-            SetValue(value, False)
+            SetValue(value)
         End Set
     End Property
 
@@ -97,16 +97,13 @@ Partial Public Class SliderSet
         End Try
     End Sub
 
-    Private Sub SetValue(ByVal v As Double, ByVal byUser As Boolean)
+    Private Sub SetValue(ByVal v As Double)
         v = Bound(v, MinValue, MaxValue, DecimalDigits)
         Dim changed As Boolean = (v <> _value)
         _value = v
         ShowValue()
         If Not changed OrElse Updating > 0 Then Return
-        If byUser AndAlso DataIdent <> "" Then
-            WriteNumber(Me, UnitNo, DataIdent, _value)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        WriteBack(Me, UnitNo, DataIdent, _value, RefreshWindow)
         RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
 
@@ -118,7 +115,7 @@ Partial Public Class SliderSet
         If ReadNumber(Me, UnitNo, DataIdent, d) Then
             If StopChangeEvent Then Updating += 1
             Try
-                SetValue(d, False)
+                SetValue(d)
             Finally
                 If StopChangeEvent Then Updating -= 1
             End Try
@@ -127,11 +124,11 @@ Partial Public Class SliderSet
     End Function
 
     Private Sub txtValue_Committed(ByVal v As Double) Handles txtValue.Committed
-        SetValue(v, True)
+        SetValue(v)
     End Sub
 
     Private Sub trkValue_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles trkValue.Scroll
         If _showing Then Return
-        SetValue(MinValue + (MaxValue - MinValue) * trkValue.Value / Steps, True)
+        SetValue(MinValue + (MaxValue - MinValue) * trkValue.Value / Steps)
     End Sub
 End Class

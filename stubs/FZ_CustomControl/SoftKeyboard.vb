@@ -1,4 +1,4 @@
-' Stand-in for the controller SDK's control library (FZ_CustomControl): a caption and a text box for a string (the on-screen keyboard is the device's); with a DataIdent it reads that unit data in UpdateTargetData and writes it when the user has edited the text.
+' Stand-in for the controller SDK's control library (FZ_CustomControl): a caption and a text box for a string (the on-screen keyboard is the device's); with a DataIdent it reads that unit data in UpdateTargetData and writes it whenever the text changes (UnitDataLink.WriteBack).
 Partial Public Class SoftKeyboard
     Inherits UserControl
 
@@ -111,10 +111,7 @@ Partial Public Class SoftKeyboard
         _shown = s
         If txtString.Text <> s Then txtString.Text = s
         If Not changed OrElse Updating > 0 OrElse Building() Then Return
-        If byUser AndAlso DataIdent <> "" Then
-            WriteString(Me, UnitNo, DataIdent, s)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        WriteBack(Me, UnitNo, DataIdent, s, RefreshWindow)
         RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
 

@@ -126,10 +126,7 @@ Partial Public Class SoftKeyboard2
         _shown = s
         If txtString.Text <> s Then txtString.Text = s
         If Not changed OrElse Updating > 0 Then Return
-        If byUser AndAlso DataIdent <> "" Then
-            WriteString(Me, UnitNo, DataIdent, s)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        WriteBack(Me, UnitNo, DataIdent, s, RefreshWindow)
         RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
 

@@ -1,4 +1,4 @@
-' Stand-in for the controller SDK's control library (FZ_CustomControl): a text box; with a DataIdent it shows that unit data as text and writes it when the user leaves the box after editing.
+' Stand-in for the controller SDK's control library (FZ_CustomControl): a text box; with a DataIdent it shows that unit data as text and writes it when the user leaves the box after editing, or when the code sets the text (UnitDataLink.WriteBack).
 Partial Public Class TextBoxEx
     Inherits TextBox
 
@@ -52,13 +52,18 @@ Partial Public Class TextBoxEx
 
     Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
         If Updating > 0 Then Return
-        If Me.Focused Then _edited = True
+        ' What the user types is written when they leave the box; a text the form's code sets, at once.
+        If Me.Focused Then
+            _edited = True
+        Else
+            WriteBack(Me, UnitNo, DataIdent, Me.Text, RefreshWindow)
+        End If
         MyBase.OnTextChanged(e)
     End Sub
 
     Protected Overrides Sub OnLeave(ByVal e As EventArgs)
-        If _edited AndAlso DataIdent <> "" Then
-            WriteString(Me, UnitNo, DataIdent, Me.Text)
+        If _edited Then
+            WriteBack(Me, UnitNo, DataIdent, Me.Text, RefreshWindow)
             _edited = False
         End If
         MyBase.OnLeave(e)

@@ -97,10 +97,7 @@ Partial Public Class UnitComboBox
 
     Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
         If Updating > 0 Then Return
-        If DataIdent <> "" AndAlso (Me.Focused OrElse Me.DroppedDown) Then
-            WriteNumber(Me, UnitNo, DataIdent, ItemNo)
-            RefreshAfterChange(RefreshWindow)
-        End If
+        If Me.Focused OrElse Me.DroppedDown Then WriteBack(Me, UnitNo, DataIdent, ItemNo, RefreshWindow)
         MyBase.OnSelectedIndexChanged(e)
     End Sub
 End Class

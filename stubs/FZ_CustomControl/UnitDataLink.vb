@@ -7,6 +7,38 @@ Friend Module UnitDataLink
     ''' write-backs of every control stay quiet meanwhile.</summary>
     Friend Updating As Integer
 
+    ''' <summary>The controls that have read their unit data (ReadNumber, ReadString).</summary>
+    Private ReadOnly HaveRead As New Runtime.CompilerServices.ConditionalWeakTable(Of Control, Object)
+
+    ''' <summary>Writes a bound control's new value (a number, or a text) to its unit data and redraws its image window.
+    ''' A number or text control writes whenever its value changes, by the user or by the form's code; a check box, radio
+    ''' button or list when the user picks (the screens set those from code to show what they work out, and store it
+    ''' themselves: 041's, 044's unit lists, 048's codes). But:
+    ''' - not before the control first reads its unit data: ProcItemForm has its controls read when it is shown, and what
+    '''   the designer and the form's Load set before are defaults that the data replaces;
+    ''' - not while the data is read: in an UpdateTargetData, the control's own or the form's (ProcItemForm calls them by
+    '''   that name), where the form's code shows in its controls what it read;
+    ''' - not on a form shown in Nonstop mode: the controller's program shows a unit's NonstopForm there, without a setup
+    '''   copy of the unit to go back to on Cancel, and the form's own code stores what it shows on OK;
+    ''' - no number over a text: that unit data is a packed value the form's code composes (078's light gains).</summary>
+    Friend Sub WriteBack(ByVal ctrl As Control, ByVal unitNo As Integer, ByVal ident As String, ByVal value As Object, ByVal window As Control)
+        Dim read As Object = Nothing
+        If String.IsNullOrEmpty(ident) OrElse Not HaveRead.TryGetValue(ctrl, read) Then Return
+        Dim f As Form = ctrl.FindForm()
+        If f Is Nothing OrElse f.GetType().Name = "NonstopForm" Then Return
+        For Each frame As Diagnostics.StackFrame In New Diagnostics.StackTrace(False).GetFrames()
+            If frame.GetMethod() IsNot Nothing AndAlso frame.GetMethod().Name.EndsWith("UpdateTargetData") Then Return
+        Next
+        If TypeOf value Is String Then
+            WriteString(ctrl, unitNo, ident, CStr(value))
+        Else
+            Dim s As String = "", d As Double
+            If ReadString(ctrl, unitNo, ident, s) AndAlso s <> "" AndAlso Not TryParseNumber(s, d) Then Return
+            WriteNumber(ctrl, unitNo, ident, CDbl(value))
+        End If
+        RefreshAfterChange(window)
+    End Sub
+
     ''' <summary>Redraws the control's image window after a change.</summary>
     Friend Sub RefreshAfterChange(ByVal window As Control)
         If window IsNot Nothing Then window.Invalidate()
@@ -46,6 +78,7 @@ Friend Module UnitDataLink
     End Function
 
     Friend Function ReadNumber(ByVal ctrl As Control, ByVal unitNo As Integer, ByVal ident As String, ByRef value As Double) As Boolean
+        HaveRead.GetOrCreateValue(ctrl)
         If String.IsNullOrEmpty(ident) Then Return False
         Dim u As Integer = ResolveUnitNo(ctrl, unitNo)
         If u < 0 Then Return False
@@ -56,6 +89,7 @@ Friend Module UnitDataLink
     End Function
 
     Friend Function ReadString(ByVal ctrl As Control, ByVal unitNo As Integer, ByVal ident As String, ByRef value As String) As Boolean
+        HaveRead.GetOrCreateValue(ctrl)
         If String.IsNullOrEmpty(ident) Then Return False
         Dim u As Integer = ResolveUnitNo(ctrl, unitNo)
         If u < 0 Then Return False
