@@ -60,7 +60,7 @@ Partial Public Class FZ_SharedClass
     End Function
 
     Public Shared Function SetTerminateBackslash(ByVal str As String) As String
-        If String.IsNullOrEmpty(str) OrElse str.EndsWith("\") Then Return str
+        If String.IsNullOrEmpty(str) OrElse str.EndsWith("\") OrElse str.EndsWith(IO.Path.DirectorySeparatorChar) Then Return str
         Return str & "\"
     End Function
 

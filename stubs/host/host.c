@@ -2192,6 +2192,8 @@ static void fz_path(int kind, char *out)
     else if (name) snprintf(out, PATHMAX, "%s/fz/%s/", data_dir(), name);
     else snprintf(out, PATHMAX, "%s/fz/kind%d/", data_dir(), kind);
     mkdirs(out);
+    /* the RAM disk the callers name inside a folder of the controller ("<folder>RAMDisk\") */
+    { char ram[PATHMAX + 8]; snprintf(ram, sizeof ram, "%sRAMDisk/", out); mkdirs(ram); }
 }
 
 EXPORT int GetFzPath(int coreRANo, int kind, wch *pathName)
