@@ -6,14 +6,15 @@ Public Class T077_MasterScnEdit
         Return CType(f.Controls.Find(name, True)(0), T)
     End Function
 
-    ''' <summary>Answers the next confirmation with result while the code waits on it.</summary>
+    ''' <summary>Answers the next confirmation with its button that gives result (closes it if it has none) while the code waits on it.</summary>
     Private Shared Function Answer(ByVal result As DialogResult) As Timer
         Dim timer As New Timer() With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    Dim f As Form = Application.OpenForms.OfType(Of FZ_PanDASupport.ConfirmForm)().FirstOrDefault()
                                    If f Is Nothing OrElse Not f.Visible Then Return
                                    timer.Stop()
-                                   f.DialogResult = result
+                                   Dim b As Button = f.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).OfType(Of Button)().FirstOrDefault(Function(x) x.DialogResult = result)
+                                   If b Is Nothing Then f.Close() Else b.PerformClick()
                                End Sub
         timer.Start()
         Return timer
@@ -62,6 +63,28 @@ Public Class T077_MasterScnEdit
             Assert.Equal({"Default.scn"}, Find(Of ComboBox)(f, "cmbSavingScn").Items.Cast(Of String)())
         End Using
         Assert.False(File.Exists(FZ_FormBase.FZ_FormBase.GetCoreRAPath() & "MacroCodeCheck.mcr"))
+    End Sub
+
+    <Fact>
+    Public Sub SavingOverAnExistingSceneFileAsksAndOnlyYesOverwritesIt()
+        Dim dir As String = Scenes("*SCENEINITIALIZE" & vbLf)
+        Dim file As String = Path.Combine(dir, "Default0.scn")
+        IO.File.WriteAllText(file, "old")
+        Using f As New MasterScnEdit.MasterScnEdit()
+            f.Show()
+            Find(Of Button)(f, "btnEdit").PerformClick()
+            Find(Of FZ_CustomControl.FolderBrowser)(f, "dlgSavingFolder").FolderName = dir
+            Using Answer(DialogResult.No)
+                Find(Of Button)(f, "btnSave").PerformClick()
+            End Using
+            Assert.Equal("old", IO.File.ReadAllText(file))
+            Assert.Equal("1", HostData.Value("global.txt", "editState"))
+            Using Answer(DialogResult.Yes)
+                Find(Of Button)(f, "btnSave").PerformClick()
+            End Using
+        End Using
+        Assert.Contains("title=Work", IO.File.ReadAllText(file))
+        Assert.Equal("0", HostData.Value("global.txt", "editState"))
     End Sub
 
     <Fact>

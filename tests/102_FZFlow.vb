@@ -23,6 +23,20 @@ Public Class T102_FZFlow
         Return HostData.Value("scenes/0/unit" & unitNo & ".txt", "title")
     End Function
 
+    ''' <summary>Answers the next confirmation with its button that gives result (closes it if it has none) while the code waits on it.</summary>
+    Private Shared Function Answer(ByVal result As DialogResult) As Timer
+        Dim timer As New Timer() With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim f As Form = Application.OpenForms.OfType(Of FZ_PanDASupport.ConfirmForm)().FirstOrDefault()
+                                   If f Is Nothing OrElse Not f.Visible Then Return
+                                   timer.Stop()
+                                   Dim b As Button = f.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).OfType(Of Button)().FirstOrDefault(Function(x) x.DialogResult = result)
+                                   If b Is Nothing Then f.Close() Else b.PerformClick()
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
     ''' <summary>Scene 0: camera, search A, search B, output; the flow editor shown with unit selectNo selected.</summary>
     Private Shared Function Start(ByVal selectNo As Integer) As FZ_Flow.FZ_FlowForm
         Dim dir As String = HostData.Fresh()
@@ -121,6 +135,27 @@ Public Class T102_FZFlow
             Assert.Equal(0, Run(f, "FileLoadProcess2"))
             Assert.Equal("A", Title(3))
             Assert.Equal("Output", Title(4))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SavingOverAnExistingUnitFileAsksAndOnlyYesOverwritesIt()
+        Using f As FZ_Flow.FZ_FlowForm = Start(1)
+            Dim file As String = Path.Combine(HostData.Folder(), "S0_U1_Search.unt")
+            IO.File.WriteAllText(file, "old")
+            SetField(f, "sceneNo", 0)
+            SetField(f, "unitNo", 1)
+            SetField(f, "unitCount", 1)
+            SetField(f, "SaveFileName", file)
+            SetField(f, "checkRet", CInt(DialogResult.OK))
+            Using Answer(DialogResult.No)
+                Assert.Equal(0, Run(f, "FileSaveProcess2"))
+            End Using
+            Assert.Equal("old", IO.File.ReadAllText(file))
+            Using Answer(DialogResult.Yes)
+                Assert.Equal(0, Run(f, "FileSaveProcess2"))
+            End Using
+            Assert.Contains("title=A", IO.File.ReadAllText(file))
         End Using
     End Sub
 

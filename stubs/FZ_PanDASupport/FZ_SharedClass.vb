@@ -64,8 +64,8 @@ Partial Public Class FZ_SharedClass
         Return str & "\"
     End Function
 
-    ''' <summary>Shows the message with the buttons of type and returns the button chosen.</summary>
-    Public Shared Function ShowMsg(ByVal title As String, ByVal msg As String, Optional ByVal type As ConfirmForm.BUTTON_TYPE = ConfirmForm.BUTTON_TYPE.OK, Optional ByVal eng_mode As Boolean = False) As DialogResult
+    ''' <summary>Shows the message with the buttons of type (by default a Yes/No question, as the callers that pass none read it) and returns the button chosen.</summary>
+    Public Shared Function ShowMsg(ByVal title As String, ByVal msg As String, Optional ByVal type As ConfirmForm.BUTTON_TYPE = ConfirmForm.BUTTON_TYPE.YES_NO, Optional ByVal eng_mode As Boolean = False) As DialogResult
         Using cf As New ConfirmForm(title, type, eng_mode)
             cf.Message = msg
             Return cf.ShowDialog()
@@ -85,7 +85,7 @@ Partial Public Class FZ_SharedClass
         Dim handle As IntPtr = OpenTextData(IDENT_PANDASUPPORT, 0)
         Dim text As String = GetText(handle, "MemoryRemainErr") & vbCrLf & GetText(handle, "MemoryRemainErr2")
         CloseTextData(handle)
-        ShowMsg("", text)
+        ShowMsg("", text, ConfirmForm.BUTTON_TYPE.OK)
     End Sub
 
     ''' <summary>The setup of a unit can be opened only for a unit of the current scene.</summary>
