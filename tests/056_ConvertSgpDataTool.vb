@@ -19,6 +19,11 @@ Public Class T056_ConvertSgpDataTool
         Return timer
     End Function
 
+    ''' <summary>The user presses the dialog's button captioned text.</summary>
+    Private Shared Sub Press(ByVal d As Form, ByVal text As String)
+        d.Controls.OfType(Of FlowLayoutPanel)().First().Controls.OfType(Of Button)().First(Function(x) x.Text = text).PerformClick()
+    End Sub
+
     ''' <summary>The user picks file (in a folder written with the controller's separator) with the file box's button.</summary>
     Private Shared Sub Choose(ByVal f As Form, ByVal dialogName As String, ByVal file As String)
         Using Answer(Of FZ_CustomControl.FileExplorer)(Sub(d)
@@ -121,11 +126,11 @@ Public Class T056_ConvertSgpDataTool
         Dim dir As String = Data()
         Using f As ConvertSgpDataTool.ConvertSgpDataTool = ToScenePage(dir, Nothing)
             Assert.Null(HostData.Value("scenes/0/scene.txt", "sceneTitle"))
-            Using Answer(Of FZ_PanDASupport.ConfirmForm)(Sub(d) d.DialogResult = DialogResult.No)
+            Using Answer(Of FZ_PanDASupport.ConfirmForm)(Sub(d) Press(d, "No"))
                 Find(Of Button)(f, "btnCancel").PerformClick()
             End Using
             Assert.True(Find(Of Control)(f, "grpStep2").Visible)
-            Using Answer(Of FZ_PanDASupport.ConfirmForm)(Sub(d) d.DialogResult = DialogResult.Yes)
+            Using Answer(Of FZ_PanDASupport.ConfirmForm)(Sub(d) Press(d, "Yes"))
                 Find(Of Button)(f, "btnCancel").PerformClick()
             End Using
             Assert.True(Find(Of Control)(f, "grpIntro").Visible)

@@ -75,6 +75,22 @@ Public Class T102_FZFlow
     End Sub
 
     <Fact>
+    Public Sub MovingAUnitAheadOfTheCameraAsksAndOnlyYesMovesIt()
+        Using f As FZ_Flow.FZ_FlowForm = Start(1)
+            File.AppendAllText(Path.Combine(HostData.Folder(), "scenes", "0", "unit0.txt"), "i:7=1" & vbLf)
+            ' The question's Yes and No buttons answer OK and Cancel.
+            Using Answer(DialogResult.Cancel)
+                Run(f, "btnMoveUp_Click", f, EventArgs.Empty)
+            End Using
+            Assert.Equal("Camera", Title(0))
+            Using Answer(DialogResult.OK)
+                Run(f, "btnMoveUp_Click", f, EventArgs.Empty)
+            End Using
+            Assert.Equal("A", Title(0))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DroppedUnitMovesBeforeTheUnitDroppedOn()
         Using f As FZ_Flow.FZ_FlowForm = Start(3)
             Run(f, "UnitFlow1_ItemDragDrop", Flow(f).GetUnitFlowItem(3), Flow(f).GetUnitFlowItem(1))

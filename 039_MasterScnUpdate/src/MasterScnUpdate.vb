@@ -127,7 +127,7 @@ Public Class MasterScnUpdate
         ' マスタシーン更新警告ダイアログ表示
         caption = Me.GetText("WarnTitle")
         message = Me.GetText("WarnMsg1") & vbNewLine & Me.GetText("WarnMsg2")
-        If ShowMsg(caption, message, ConfirmForm.BUTTON_TYPE.YesNo, False) = Windows.Forms.DialogResult.No Then
+        If ShowMsg(caption, message, ConfirmForm.BUTTON_TYPE.YesNo, False) = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
 

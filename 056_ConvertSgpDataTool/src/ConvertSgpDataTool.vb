@@ -157,7 +157,8 @@ Public Class ConvertSgpDataTool
         ' The timer is already stopped, so no step runs while this message is open.
         Dim warnTitle As String = GetText("WarnTitle")
         Dim warnMsg As String = GetText("WarnMsg1") + ControlChars.CrLf + GetText("WarnMsg2")
-        If FZ_SharedClass.ShowMsg(warnTitle, warnMsg, ConfirmForm.BUTTON_TYPE.YESNO, False) = Windows.Forms.DialogResult.Yes Then
+        ' ShowMsg with YESNO reports Yes as DialogResult.OK.
+        If FZ_SharedClass.ShowMsg(warnTitle, warnMsg, ConfirmForm.BUTTON_TYPE.YESNO, False) = Windows.Forms.DialogResult.OK Then
             If pageNo = 4 AndAlso prgSaveProgress.Value > 0 Then
                 prgSaveProgress.Value = 0
             End If

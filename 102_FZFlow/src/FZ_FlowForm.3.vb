@@ -87,7 +87,7 @@ Partial Public Class FZ_FlowForm
                     msg &= GetText("FlowWarnMsg2") & vbCrLf
                     msg &= GetText("ConfirmMsg")
                     Dim ret As Windows.Forms.DialogResult = FZ_SharedClass.ShowMsg(caption, msg, ConfirmForm.BUTTON_TYPE.YesNo, False)
-                    If ret <> Windows.Forms.DialogResult.Yes Then
+                    If ret <> Windows.Forms.DialogResult.OK Then
                         Exit Sub
                     End If
                 End If
@@ -298,7 +298,7 @@ Partial Public Class FZ_FlowForm
                 msg &= GetText("FlowWarnMsg2") & vbCrLf
                 msg &= GetText("ConfirmMsg")
                 Dim ret As Windows.Forms.DialogResult = FZ_SharedClass.ShowMsg(caption, msg, ConfirmForm.BUTTON_TYPE.YesNo, False)
-                If ret <> Windows.Forms.DialogResult.Yes Then
+                If ret <> Windows.Forms.DialogResult.OK Then
                     Exit Sub
                 End If
             End If
@@ -354,7 +354,7 @@ Partial Public Class FZ_FlowForm
                 msg &= GetText("FlowWarnMsg2") & vbCrLf
                 msg &= GetText("ConfirmMsg")
                 Dim ret As Windows.Forms.DialogResult = FZ_SharedClass.ShowMsg(caption, msg, ConfirmForm.BUTTON_TYPE.YesNo, False)
-                If ret <> Windows.Forms.DialogResult.Yes Then
+                If ret <> Windows.Forms.DialogResult.OK Then
                     Exit Sub
                 End If
             End If

@@ -67,7 +67,7 @@ Partial Public Class FZ_FlowForm
                                     GetText("FlowWarnMsg2") & vbCrLf &
                                     GetText("ConfirmMsg")
                 ret = FZ_SharedClass.ShowMsg(sName, mes, ConfirmForm.BUTTON_TYPE.YesNo, False)
-                If ret <> System.Windows.Forms.DialogResult.Yes Then
+                If ret <> System.Windows.Forms.DialogResult.OK Then
                     Exit Sub
                 End If
             End If
@@ -465,7 +465,7 @@ Partial Public Class FZ_FlowForm
                                     GetText("FlowWarnMsg2") & vbCrLf &
                                     GetText("ConfirmMsg")
                 Dim ret As DialogResult = FZ_SharedClass.ShowMsg(sName, mes, ConfirmForm.BUTTON_TYPE.YesNo, False)
-                If ret <> System.Windows.Forms.DialogResult.Yes Then
+                If ret <> System.Windows.Forms.DialogResult.OK Then
                     Exit Sub
                 End If
             End If

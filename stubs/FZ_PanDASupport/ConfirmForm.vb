@@ -12,6 +12,7 @@ Partial Public Class ConfirmForm
         ALL_YES_NO_CANCEL
         CLOSE
         EXECUTE_CANCEL
+        YESNO
         OKOnly = OK
         BTN_OK = OK
         BUTTON_OK = OK
@@ -22,7 +23,6 @@ Partial Public Class ConfirmForm
         BUTTON1 = OK
         OK_CENCEL = OK_CANCEL
         CANCEL_BUTTON = OK_CANCEL
-        YESNO = YES_NO
         YESNO_BUTTON = YES_NO
         Button3 = YES_NO_CANCEL
     End Enum
@@ -53,6 +53,8 @@ Partial Public Class ConfirmForm
                 AddButtons(handle, "OK", DialogResult.OK, "Cancel", DialogResult.Cancel)
             Case BUTTON_TYPE.YES_NO
                 AddButtons(handle, "Yes", DialogResult.Yes, "No", DialogResult.No)
+            Case BUTTON_TYPE.YESNO
+                AddButtons(handle, "Yes", DialogResult.OK, "No", DialogResult.Cancel)
             Case BUTTON_TYPE.YES_NO_CANCEL
                 AddButtons(handle, "Yes", DialogResult.Yes, "No", DialogResult.No, "Cancel", DialogResult.Cancel)
             Case BUTTON_TYPE.YES_NO_ALL
