@@ -10,15 +10,44 @@ Public Class T047_MDIExecuteBtn
         Return ExecuteBtn.ObjToString(d)
     End Function
 
+    ''' <summary>
+    ''' Waits for the CustomDialog.exe that this process starts, ends it, and returns its arguments with the scene's gosub
+    ''' and measureStopped as they stood while it ran.
+    ''' </summary>
+    Private Shared Function EndDialogProgram() As Task(Of String)
+        Dim self As String = Process.GetCurrentProcess().Id.ToString()
+        Return Task.Run(Function()
+                            For i As Integer = 1 To 300
+                                For Each proc As String In Directory.GetDirectories("/proc")
+                                    Dim args As String = "", stat As String = ""
+                                    Try
+                                        args = File.ReadAllText(Path.Combine(proc, "cmdline")).Replace(ChrW(0), " ").Trim()
+                                        stat = File.ReadAllText(Path.Combine(proc, "stat"))
+                                    Catch ex As Exception
+                                    End Try
+                                    Dim at As Integer = args.IndexOf("CustomDialog.exe ")
+                                    If at < 0 OrElse stat.Substring(stat.LastIndexOf(")"c) + 2).Split(" "c)(1) <> self Then Continue For
+                                    Dim seen As String = args.Substring(at + 17) & "|" & HostData.Value("scenes/0/scene.txt", "gosub") & "|" & HostData.Value("state.txt", "measureStopped")
+                                    Process.GetProcessById(CInt(Path.GetFileName(proc))).Kill()
+                                    Return seen
+                                Next
+                                Threading.Thread.Sleep(100)
+                            Next
+                            Return ""
+                        End Function)
+    End Function
+
     <Fact>
-    Public Sub AClickRunsThePreMacroAndAModalDialogAlsoThePostMacroWithMeasurementRestarted()
+    Public Sub AClickRunsThePreMacroTheDialogProgramAndForAModalDialogThePostMacroWithMeasurementRestartedOnceItEnded()
         HostData.Fresh()
         For Each modeless As Boolean In {True, False}
+            Dim dialogRun As Task(Of String) = EndDialogProgram()
             Using tile As New ExecuteBtn()
                 tile.SettingData = Setting(modeless)
                 tile.Show()
                 CType(tile.Controls.Find("Button", True)(0), Button).PerformClick()
             End Using
+            Assert.Equal(If(modeless, "DialogStart ID=Lot Modeless|*Pre|", "DialogStart ID=Lot|*Pre|1"), dialogRun.Result)
             Assert.Equal(If(modeless, "*Pre", "*Post"), HostData.Value("scenes/0/scene.txt", "gosub"))
         Next
         Assert.Equal("0", HostData.Value("state.txt", "measureStopped"))
