@@ -78,6 +78,22 @@ Public Class T038_ModelDictionaryUI
     End Sub
 
     <Fact>
+    Public Sub AChosenCharacterShowsAndKeepsItsOwnValues()
+        Using f As ModelDictionary_UI.NormalForm = Open("lowerCorrelation00=60", "roughCandidate00=10", "detailCandidate00=5",
+                                                        "lowerCorrelation05=75", "roughCandidate05=12", "detailCandidate05=7")
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 1
+            Find(Of FZ_CustomControl.CheckBoxEx)(f, "cbAllSet").Checked = False
+            Dim list As ListView = Find(Of ListView)(f, "listParam")
+            list.Focus()
+            list.Items(5).Focused = True
+            list.Items(5).Selected = True
+            Assert.Equal({"75", "12", "7"}, {list.Items(5).SubItems(1).Text, list.Items(5).SubItems(2).Text, list.Items(5).SubItems(3).Text})
+            Assert.Equal(12.0, Find(Of FZ_CustomControl.ValueSetControl)(f, "vsRCand").Value)
+            Assert.Equal({"75", "12", "7"}, {HostData.Value("scenes/0/unit0.txt", "d:lowerCorrelation05"), HostData.Value("scenes/0/unit0.txt", "d:roughCandidate05"), HostData.Value("scenes/0/unit0.txt", "d:detailCandidate05")})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OKAsksFirstWhenTheMemoryCheckFails()
         Using f As ModelDictionary_UI.NormalForm = Open("checkMemory=1")
             Assert.True(AnswerMessage(DialogResult.No, Sub() Find(Of Button)(f, "btnOK").PerformClick()))

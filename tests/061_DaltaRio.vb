@@ -221,8 +221,8 @@ Public Class T061_FlowAndVariables
         presenter.ChangeUnitEnable()
         presenter.InsertFolder()
         presenter.InsertFreeBlock()
-        Assert.Equal({"Calculation:Total", "Calculation:Calc", "Wait:Pause", "Folder:Folder", "FreeBlock:FreeBlock", "Scene:Switch"}, Units())
-        Assert.Equal("1", HostData.Value("scenes/0/unit5.txt", "i:0"))
+        Assert.Equal({"Calculation:Total", "Calculation:Calc", "Wait:Pause", "Folder:Folder", "FreeBlock:FreeBlock", "FreeBlockEnd:FreeBlockEnd", "FolderEnd:FolderEnd", "Scene:Switch"}, Units())
+        Assert.Equal("1", HostData.Value("scenes/0/unit7.txt", "i:0"))
         Dim flow As FZ_CustomControl.UnitFlow = CType(presenter.View.Controls.Find("ufwFlow", True)(0), FZ_CustomControl.UnitFlow)
         Assert.Equal("0.Total", flow.Nodes(0).Text)
 
@@ -231,6 +231,20 @@ Public Class T061_FlowAndVariables
         Assert.True(model.SaveUnit(2, file))
         Assert.True(model.LoadUnit(0, file))
         Assert.Equal("Wait:Pause", Units()(0))
+        Close(presenter)
+    End Sub
+
+    <Fact>
+    Public Sub ANewFolderHoldsItsEndAndTheUnitsInsertedAtItsSelection()
+        ThreeUnits()
+        Dim presenter As DaltaRio.MainFormPresenter = Start()
+        presenter.SelectedUnitNo = 1
+        presenter.InsertFolder()
+        presenter.InsertUnit("Wait", presenter.SelectedUnitNo)
+        Assert.Equal({"Calculation:Calc", "Folder:Folder", "Wait:Wait", "FolderEnd:FolderEnd", "Wait:Pause", "Scene:Switch"}, Units())
+        Assert.Equal("3", HostData.Value("scenes/0/unit1.txt", "i:8"))
+        Dim flow As FZ_CustomControl.UnitFlow = CType(presenter.View.Controls.Find("ufwFlow", True)(0), FZ_CustomControl.UnitFlow)
+        Assert.Equal({"2.Wait", "3.FolderEnd"}, flow.Nodes(1).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
         Close(presenter)
     End Sub
 

@@ -564,10 +564,20 @@ EXPORT int SetUnitDataS(int unitNo, const wch *dataIdent, const wch *data)
     return r;
 }
 
+/* A number read of ident X of a unit whose unit data operateIndexNo is i >= 0 answers the unit's
+ * X<i as two digits> where the unit holds it (038: the values of the character chosen). */
 EXPORT int GetUnitDataN(int unitNo, const wch *dataIdent, double *data)
 {
     char *ident = w2u(dataIdent), *key = unit_data_key(ident);
-    char *v = unit_get(-1, unitNo, key);
+    char *v = NULL, *op = unit_get(-1, unitNo, "d:operateIndexNo");
+    if (op && strtod(op, NULL) >= 0) {
+        char *k = malloc(strlen(key) + 16);
+        sprintf(k, "%s%02d", key, (int)strtod(op, NULL));
+        v = unit_get(-1, unitNo, k);
+        free(k);
+    }
+    free(op);
+    if (!v) v = unit_get(-1, unitNo, key);
     int r = v ? 0 : -1;
     if (v && data) *data = strtod(v, NULL);
     free(v); free(key); free(ident);
@@ -752,15 +762,39 @@ static int write_new_unit(int scene, int unitNo, const char *ident)
     return r;
 }
 
-/* Puts a new unit of item itemIdent at unitNo (appended at the end when unitNo >= count). */
+/* The block items and the end item that the controller puts right after each. */
+static const char *const block_ends[][2] = {
+    {"Folder", "FolderEnd"}, {"If", "IfEnd"}, {"Select", "SelectEnd"}, {"Loop", "LoopEnd"},
+    {"Parallelize", "ParallelizeEnd"}, {"MultiImaging", "MultiImagingEnd"}, {"FreeBlock", "FreeBlockEnd"}};
+
+/* Puts a new unit of item itemIdent at unitNo (appended at the end when unitNo >= count); a block
+ * item gets its end item right after it, which its i:8 names. The block ends (i:8) of the units
+ * there follow the units they name. */
 EXPORT int InsertUnit(int unitNo, char *itemIdent)
 {
-    char *ident = vbstr(itemIdent);
+    char *ident = vbstr(itemIdent), b[16];
+    const char *end = NULL;
+    for (size_t i = 0; ident && i < sizeof block_ends / sizeof block_ends[0]; i++)
+        if (strcmp(ident, block_ends[i][0]) == 0) end = block_ends[i][1];
     lock();
-    int n = unit_count_in(-1);
+    int n = unit_count_in(-1), r = 0;
     if (unitNo < 0 || unitNo > n) unitNo = n;
+    for (int u = 0; u < n; u++) {
+        char *v = unit_get(-1, u, "i:8");
+        if (v && atoi(v) >= unitNo) {
+            snprintf(b, sizeof b, "%d", atoi(v) + (end ? 2 : 1));
+            unit_set(-1, u, "i:8", b);
+        }
+        free(v);
+    }
+    if (end) {
+        shift_units(-1, unitNo, n++, +1);
+        r = write_new_unit(-1, unitNo, end);
+    }
     shift_units(-1, unitNo, n, +1);
-    int r = write_new_unit(-1, unitNo, ident ? ident : "");
+    if (r == 0) r = write_new_unit(-1, unitNo, ident ? ident : "");
+    snprintf(b, sizeof b, "%d", unitNo + 1);
+    if (r == 0 && end) r = unit_set(-1, unitNo, "i:8", b);
     unlock();
     free(ident);
     return r;
