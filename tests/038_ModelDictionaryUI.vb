@@ -79,8 +79,9 @@ Public Class T038_ModelDictionaryUI
 
     <Fact>
     Public Sub AChosenCharacterShowsAndKeepsItsOwnValues()
-        Using f As ModelDictionary_UI.NormalForm = Open("lowerCorrelation00=60", "roughCandidate00=10", "detailCandidate00=5",
-                                                        "lowerCorrelation05=75", "roughCandidate05=12", "detailCandidate05=7")
+        Dim perCharacter = From i In Enumerable.Range(0, 36), p In {"lowerCorrelation", "roughCandidate", "detailCandidate"}
+                           Select p & i.ToString("00") & "=" & If(i <> 5, "1", If(p = "lowerCorrelation", "75", If(p = "roughCandidate", "12", "7")))
+        Using f As ModelDictionary_UI.NormalForm = Open(perCharacter.ToArray())
             Find(Of TabControl)(f, "tcNormal").SelectedIndex = 1
             Find(Of FZ_CustomControl.CheckBoxEx)(f, "cbAllSet").Checked = False
             Dim list As ListView = Find(Of ListView)(f, "listParam")
@@ -90,6 +91,12 @@ Public Class T038_ModelDictionaryUI
             Assert.Equal({"75", "12", "7"}, {list.Items(5).SubItems(1).Text, list.Items(5).SubItems(2).Text, list.Items(5).SubItems(3).Text})
             Assert.Equal(12.0, Find(Of FZ_CustomControl.ValueSetControl)(f, "vsRCand").Value)
             Assert.Equal({"75", "12", "7"}, {HostData.Value("scenes/0/unit0.txt", "d:lowerCorrelation05"), HostData.Value("scenes/0/unit0.txt", "d:roughCandidate05"), HostData.Value("scenes/0/unit0.txt", "d:detailCandidate05")})
+            ' A value set for the character goes to its own data, and the list read back from the unit shows it.
+            Find(Of FZ_CustomControl.ValueSetControl)(f, "vsCorr").Value = 80
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 0
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 1
+            Assert.Equal({"80", "1"}, {list.Items(5).SubItems(1).Text, list.Items(4).SubItems(1).Text})
+            Assert.Equal("80", HostData.Value("scenes/0/unit0.txt", "d:lowerCorrelation05"))
         End Using
     End Sub
 

@@ -544,10 +544,35 @@ EXPORT int GetUnitCount(void) { return unit_count_in(-1); }
 
 static char *key_list(const char *path, const char *prefix, int filled);
 
+/* Per-index unit data (038: the characters' parameters). Of a unit that holds operateIndexNo i,
+ * ident X stands for the unit's X<i as two digits> where the unit holds it when i >= 0; when i is
+ * -1 a number written to X goes to every X<ii> it holds, and a string read of X lists them as
+ * 3-digit fields. operate_index gives i, or -2 where the unit holds no operateIndexNo. */
+static int operate_index(int unitNo)
+{
+    char *op = unit_get(-1, unitNo, "d:operateIndexNo");
+    int r = op ? (int)strtod(op, NULL) : -2;
+    free(op);
+    return r;
+}
+
+static char *indexed_get(int unitNo, const char *key, int i, char *k)
+{
+    sprintf(k, "%s%02d", key, i);
+    return unit_get(-1, unitNo, k);
+}
+
 EXPORT int GetUnitDataS(int unitNo, const wch *dataIdent, wch *data, int size)
 {
     char *ident = w2u(dataIdent), *key = unit_data_key(ident), p[PATHMAX];
-    char *v = unit_get(-1, unitNo, key);
+    char *v = NULL, *f, *k = malloc(strlen(key) + 16);
+    for (int j = 0; operate_index(unitNo) != -2 && (f = indexed_get(unitNo, key, j, k)); j++) {
+        v = realloc(v, 3 * j + 8);
+        sprintf(v + 3 * j, "%03d", (int)strtod(f, NULL));
+        free(f);
+    }
+    free(k);
+    if (!v) v = unit_get(-1, unitNo, key);
     if (!v && strcmp(ident, "refVar") == 0 && unit_exists(-1, unitNo))
         v = key_list(unit_file(p, -1, unitNo), "d:refVar:", 1);
     int r = v ? 0 : -1;
@@ -564,32 +589,30 @@ EXPORT int SetUnitDataS(int unitNo, const wch *dataIdent, const wch *data)
     return r;
 }
 
-/* A number read of ident X of a unit whose unit data operateIndexNo is i >= 0 answers the unit's
- * X<i as two digits> where the unit holds it (038: the values of the character chosen). */
 EXPORT int GetUnitDataN(int unitNo, const wch *dataIdent, double *data)
 {
-    char *ident = w2u(dataIdent), *key = unit_data_key(ident);
-    char *v = NULL, *op = unit_get(-1, unitNo, "d:operateIndexNo");
-    if (op && strtod(op, NULL) >= 0) {
-        char *k = malloc(strlen(key) + 16);
-        sprintf(k, "%s%02d", key, (int)strtod(op, NULL));
-        v = unit_get(-1, unitNo, k);
-        free(k);
-    }
-    free(op);
+    char *ident = w2u(dataIdent), *key = unit_data_key(ident), *k = malloc(strlen(key) + 16);
+    int i = operate_index(unitNo);
+    char *v = i >= 0 ? indexed_get(unitNo, key, i, k) : NULL;
     if (!v) v = unit_get(-1, unitNo, key);
     int r = v ? 0 : -1;
     if (v && data) *data = strtod(v, NULL);
-    free(v); free(key); free(ident);
+    free(v); free(k); free(key); free(ident);
     return r;
 }
 
 EXPORT int SetUnitDataN(int unitNo, const wch *dataIdent, double data)
 {
-    char *ident = w2u(dataIdent), *key = unit_data_key(ident), b[64];
+    char *ident = w2u(dataIdent), *key = unit_data_key(ident), b[64], *k = malloc(strlen(key) + 16), *v;
     fmt_double(b, sizeof b, data);
-    int r = unit_set(-1, unitNo, key, b);
-    free(key); free(ident);
+    int i = operate_index(unitNo);
+    if (i >= 0 && (v = indexed_get(unitNo, key, i, k))) free(v);
+    else {
+        for (int j = 0; i == -1 && (v = indexed_get(unitNo, key, j, k)); j++) { free(v); unit_set(-1, unitNo, k, b); }
+        strcpy(k, key);
+    }
+    int r = unit_set(-1, unitNo, k, b);
+    free(k); free(key); free(ident);
     return r;
 }
 
