@@ -126,4 +126,31 @@ Public Class T084_FZCalibrationSupport
         IO.File.WriteAllText(ini, old.Replace("type3=Count", ""))
         Assert.Equal(-1, FZ_CalibrationSupport.SaveLoad.LoadProfileData(ini))
     End Sub
+
+    <Fact>
+    Public Sub AFileItsReaderCannotTakeGetsTheLoadMessage()
+        Dim dir As String = Prepare()
+        IO.File.AppendAllText(IO.Path.Combine(dir, "text", "FZ-Main.txt"), "LoadErrorRead1=Not read" & vbLf & "LoadErrorRead2=Check the file" & vbLf)
+        Dim ini As String = IO.Path.Combine(dir, "fz", "Calibration", "FZ-CalibrationSupport.ini")
+        Using f As New FZ_CalibrationSupport.CalibSupportForm()
+            f.Show()
+            Application.DoEvents()
+            ClickWithFile(f, "btnSave", "FZ-CalibrationSupport.ini")
+            ' A 1.03 file without its reference units' type: the reader throws inside the progress dialog.
+            IO.File.WriteAllText(ini, IO.File.ReadAllText(ini).Replace("type=CameraImage_1_1;Calibration_2_1", ""))
+            Dim shown As String = Nothing
+            Dim closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each d As FZ_PanDASupport.ConfirmForm In Application.OpenForms.OfType(Of FZ_PanDASupport.ConfirmForm)().ToList()
+                                            shown = d.Message
+                                            d.DialogResult = DialogResult.OK
+                                        Next
+                                    End Sub
+            closer.Start()
+            Assert.Equal(1, ClickWithFile(f, "btnLoad", "FZ-CalibrationSupport.ini"))
+            closer.Stop()
+            Assert.Equal("Not read" & vbCrLf & "Check the file", shown)
+            Assert.Empty(Application.OpenForms.OfType(Of FZ_PanDASupport.SaveProgressForm)())
+        End Using
+    End Sub
 End Class

@@ -8,11 +8,12 @@ Partial Public Class SaveProgressForm
     Private ReadOnly m_process As ProcessFunction
     Private ReadOnly m_count As Integer
     Private ReadOnly prgProgress As New ProgressBar
+    Private m_error As System.Runtime.ExceptionServices.ExceptionDispatchInfo
 
     ''' <summary>
     ''' process runs count times once the form is shown; the dialog then ends with OK, with Cancel when a step is
-    ''' suspended, or with Abort when a step fails. param is not used (every caller passes Nothing); mode names the
-    ''' work in the title: 0 save, 2 load.
+    ''' suspended, or with Abort when a step fails or throws (ShowDialog then raises that exception). param is not
+    ''' used (every caller passes Nothing); mode names the work in the title: 0 save, 2 load.
     ''' </summary>
     Public Sub New(ByVal process As ProcessFunction, ByVal param As Object, ByVal count As Integer, ByVal mode As Integer)
         m_process = process
@@ -34,7 +35,13 @@ Partial Public Class SaveProgressForm
         Application.DoEvents()
         Dim result As DialogResult = DialogResult.OK
         For i As Integer = 1 To m_count
-            Dim status As Integer = m_process()
+            Dim status As Integer
+            Try
+                status = m_process()
+            Catch ex As Exception
+                m_error = System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                status = -1
+            End Try
             If status = 1 Then
                 result = DialogResult.Cancel
                 Exit For
@@ -47,5 +54,12 @@ Partial Public Class SaveProgressForm
         Next
         Me.DialogResult = result
     End Sub
+
+    ''' <summary>Shows the dialog until the process ends; an exception of the process is raised to the caller once the dialog is closed.</summary>
+    Public Shadows Function ShowDialog() As DialogResult
+        Dim result As DialogResult = MyBase.ShowDialog()
+        If m_error IsNot Nothing Then m_error.Throw()
+        Return result
+    End Function
 
 End Class
