@@ -148,6 +148,25 @@ Public Class T104_FZMacroUISupport
     End Sub
 
     <Fact>
+    Public Sub TypingOverTheWholeMacroReplacesItsLines()
+        Dim macroFile As String = Scene("A& = 1" & vbCrLf & "B& = 2" & vbCrLf & "C& = 3" & vbCrLf)
+        Using f As FunctionInputForm = Editor(macroFile, -1, "SceneMacro")
+            Dim txt As RichTextEditor = Find(Of RichTextEditor)(f, "txtMacro")
+            Dim paint As MethodInfo = GetType(RichTextEditor).GetMethod("PaintScreen", BindingFlags.NonPublic Or BindingFlags.Instance)
+            txt.SelectAll()
+            Using bmp As New Bitmap(txt.Width, txt.Height), g As Graphics = Graphics.FromImage(bmp)
+                For Each c As Char In "X& = 9"
+                    paint.Invoke(txt, New Object() {g})
+                    txt.WndProc(txt.Handle, &H102UI, New IntPtr(AscW(c)), IntPtr.Zero)
+                Next
+            End Using
+            Assert.Equal("X& = 9", txt.Text)
+            Find(Of Button)(f, "btnOk").PerformClick()
+        End Using
+        Assert.Equal("X& = 9", IO.File.ReadAllText(macroFile))
+    End Sub
+
+    <Fact>
     Public Sub ReplaceAllReplacesEveryMatchOfAnyCase()
         Dim macroFile As String = Scene("A& = ABS(1)" & vbCrLf & "B& = abs(2)")
         Using f As FunctionInputForm = Editor(macroFile, -1, "SceneMacro")

@@ -80,6 +80,23 @@ Partial Public Class TextBoxEx
         End Set
     End Property
 
+    ''' <summary>Length of the selection: the selected text's (Mono's text box counts each line break in it twice).</summary>
+    Public Overrides Property SelectionLength As Integer
+        Get
+            Return MyBase.SelectedText.Length
+        End Get
+        Set(ByVal value As Integer)
+            MyBase.SelectionLength = value
+        End Set
+    End Property
+
+    ''' <summary>Ctrl+A selects the whole text (Mono's own select-all selects nothing while the caret is on an empty last line).</summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        If keyData <> (Keys.Control Or Keys.A) OrElse Not Me.ShortcutsEnabled Then Return MyBase.ProcessCmdKey(msg, keyData)
+        Me.Select(0, Me.TextLength)
+        Return True
+    End Function
+
     ''' <summary>Line (from 0) of the character at index; Mono's text box counts its lines from 1.</summary>
     Public Overrides Function GetLineFromCharIndex(ByVal index As Integer) As Integer
         Return MyBase.GetLineFromCharIndex(index) - If(s_onMono, 1, 0)
