@@ -2249,8 +2249,14 @@ static void fz_path(int kind, char *out)
     else if (name) snprintf(out, PATHMAX, "%s/fz/%s/", data_dir(), name);
     else snprintf(out, PATHMAX, "%s/fz/kind%d/", data_dir(), kind);
     mkdirs(out);
-    /* the RAM disk the callers name inside a folder of the controller ("<folder>RAMDisk\") */
-    { char ram[PATHMAX + 8]; snprintf(ram, sizeof ram, "%sRAMDisk/", out); mkdirs(ram); }
+    /* the RAM disk folder that callers name inside these folders ("<folder>RAMDisk\\") */
+    static const char *ramdisk_in[] = {"", "System", "FzRoot", "JPnDA", "App", "Setting"};
+    for (size_t i = 0; name && i < sizeof ramdisk_in / sizeof *ramdisk_in; i++)
+        if (strcmp(name, ramdisk_in[i]) == 0) {
+            char ram[PATHMAX + 8];
+            snprintf(ram, sizeof ram, "%sRAMDisk/", out);
+            mkdirs(ram);
+        }
 }
 
 EXPORT int GetFzPath(int coreRANo, int kind, wch *pathName)
