@@ -91,6 +91,8 @@ Public Class T038_ModelDictionaryUI
             Assert.Equal({"75", "12", "7"}, {list.Items(5).SubItems(1).Text, list.Items(5).SubItems(2).Text, list.Items(5).SubItems(3).Text})
             Assert.Equal(12.0, Find(Of FZ_CustomControl.ValueSetControl)(f, "vsRCand").Value)
             Assert.Equal({"75", "12", "7"}, {HostData.Value("scenes/0/unit0.txt", "d:lowerCorrelation05"), HostData.Value("scenes/0/unit0.txt", "d:roughCandidate05"), HostData.Value("scenes/0/unit0.txt", "d:detailCandidate05")})
+            ' The character chosen before keeps its own values.
+            Assert.Equal({"1", "1", "1"}, {HostData.Value("scenes/0/unit0.txt", "d:lowerCorrelation00"), HostData.Value("scenes/0/unit0.txt", "d:roughCandidate00"), HostData.Value("scenes/0/unit0.txt", "d:detailCandidate00")})
             ' A value set for the character goes to its own data, and the list read back from the unit shows it.
             Find(Of FZ_CustomControl.ValueSetControl)(f, "vsCorr").Value = 80
             Find(Of TabControl)(f, "tcNormal").SelectedIndex = 0

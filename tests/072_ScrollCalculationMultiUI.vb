@@ -32,4 +32,22 @@ Public Class T072_ScrollCalculationMultiUI
             Assert.Equal("U0.X+5", points.Items(1).SubItems(1).Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ChoosingAPointShowsItsExpressionsAndLeavesThePointBeforeAsItWas()
+        HostData.Fresh()
+        HostData.Unit(0, "StageData", "Stage")
+        HostData.Unit(1, "ScrollCalculationMulti", "Multi", "sceneNo=-1", "unitNo=0", "machineType=0", "measureType=0",
+                      "pointNumSide=2", "pointNumMulti=2", "expStdX0=10", "expMeasX0=U0.X", "expStdX1=20", "expMeasX1=U1.X")
+        ProcItemForm.Initialize.unitNo = 1
+        Using f As New ScrollCalculationMulti_UI.NormalForm()
+            f.Show()
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 1
+            Dim points As ListView = Find(Of ListView)(f, "lstPosition")
+            points.Items(1).Focused = True
+            points.Items(1).Selected = True
+            Assert.Equal({"20", "U1.X"}, {Find(Of FZ_CustomControl.CalculationBox)(f, "calcStandX").CalculateStr, Find(Of FZ_CustomControl.CalculationBox)(f, "calcMeasX").CalculateStr})
+            Assert.Equal({"10", "U0.X"}, {HostData.Value("scenes/0/unit1.txt", "d:expStdX0"), HostData.Value("scenes/0/unit1.txt", "d:expMeasX0")})
+        End Using
+    End Sub
 End Class

@@ -20,22 +20,26 @@ Friend Module UnitDataLink
     '''   that name), where the form's code shows in its controls what it read;
     ''' - not on a form shown in Nonstop mode: the controller's program shows a unit's NonstopForm there, without a setup
     '''   copy of the unit to go back to on Cancel, and the form's own code stores what it shows on OK;
-    ''' - no number over a text: that unit data is a packed value the form's code composes (078's light gains).</summary>
+    ''' - no number over a text: that unit data is a packed value the form's code composes (078's light gains).
+    ''' What a value of the form's code writes over is kept (Overwritten), for Rebind.</summary>
     Friend Sub WriteBack(ByVal ctrl As Control, ByVal unitNo As Integer, ByVal ident As String, ByVal value As Object, ByVal window As Control)
         Dim read As Object = Nothing
         If String.IsNullOrEmpty(ident) OrElse Not HaveRead.TryGetValue(ctrl, read) Then Return
         Dim f As Form = ctrl.FindForm()
         If f Is Nothing OrElse f.GetType().Name = "NonstopForm" Then Return
-        For Each frame As Diagnostics.StackFrame In New Diagnostics.StackTrace(False).GetFrames()
+        Dim frames() As Diagnostics.StackFrame = New Diagnostics.StackTrace(False).GetFrames()
+        For Each frame As Diagnostics.StackFrame In frames
             If frame.GetMethod() IsNot Nothing AndAlso frame.GetMethod().Name.EndsWith("UpdateTargetData") Then Return
         Next
+        Dim s As String = "", held As Boolean = ReadString(ctrl, unitNo, ident, s)
         If TypeOf value Is String Then
             WriteString(ctrl, unitNo, ident, CStr(value))
         Else
-            Dim s As String = "", d As Double
-            If ReadString(ctrl, unitNo, ident, s) AndAlso s <> "" AndAlso Not TryParseNumber(s, d) Then Return
+            Dim d As Double
+            If held AndAlso s <> "" AndAlso Not TryParseNumber(s, d) Then Return
             WriteNumber(ctrl, unitNo, ident, CDbl(value))
         End If
+        If held Then KeepOverwritten(ctrl, unitNo, ident, s, Callers(frames))
         RefreshAfterChange(window)
     End Sub
 
@@ -48,6 +52,7 @@ Friend Module UnitDataLink
     ''' page not shown yet): reload runs quietly (no change event, no write-back). While the designer builds the
     ''' form (no window yet) nothing is read.</summary>
     Friend Sub Rebind(ByVal ctrl As Control, ByVal reload As Func(Of Integer))
+        PutBackOverwritten(ctrl)
         Dim f As Form = ctrl.FindForm()
         If f Is Nothing OrElse Not f.IsHandleCreated Then Return
         Updating += 1
@@ -56,6 +61,67 @@ Friend Module UnitDataLink
         Finally
             Updating -= 1
         End Try
+    End Sub
+
+    ''' <summary>A unit datum that a value set by the form's code wrote over: the datum, its text before, and the calls
+    ''' that set the value.</summary>
+    Private Class Overwritten
+        Public UnitNo As Integer, Ident As String, Before As String, Callers As List(Of Reflection.MethodBase)
+    End Class
+
+    Private ReadOnly OverwrittenBy As New Runtime.CompilerServices.ConditionalWeakTable(Of Control, List(Of Overwritten))
+
+    ''' <summary>The methods on the call stack, from its bottom up to the innermost one outside this library, the .NET and
+    ''' the VB runtime: the form's code that set a value, or for the user's action the window's message handling.</summary>
+    Private Function Callers(ByVal frames() As Diagnostics.StackFrame) As List(Of Reflection.MethodBase)
+        Dim skip() As Reflection.Assembly = {GetType(UnitDataLink).Assembly, GetType(Object).Assembly, GetType(Microsoft.VisualBasic.Interaction).Assembly}
+        Dim methods As New List(Of Reflection.MethodBase)
+        Dim inner As Boolean = True
+        For Each frame As Diagnostics.StackFrame In frames
+            Dim m As Reflection.MethodBase = frame.GetMethod()
+            If m Is Nothing OrElse (inner AndAlso Array.IndexOf(skip, m.Module.Assembly) >= 0) Then Continue For
+            inner = False
+            methods.Insert(0, m)
+        Next
+        Return methods
+    End Function
+
+    ''' <summary>True where the two call stacks run within one call of the screen's own code: the innermost method they
+    ''' share from their bottom is one of the type of the control's form, or of a control that holds it.</summary>
+    Private Function OneCall(ByVal ctrl As Control, ByVal first As List(Of Reflection.MethodBase), ByVal second As List(Of Reflection.MethodBase)) As Boolean
+        Dim i As Integer = 0
+        While i < first.Count AndAlso i < second.Count AndAlso first(i).Equals(second(i))
+            i += 1
+        End While
+        If i = 0 Then Return False
+        Dim c As Control = ctrl.Parent
+        While c IsNot Nothing
+            If first(i - 1).DeclaringType.IsInstanceOfType(c) Then Return True
+            c = c.Parent
+        End While
+        Return False
+    End Function
+
+    ''' <summary>Keeps what a write of the control's value goes over; the first write of a call keeps the datum's text before it.</summary>
+    Private Sub KeepOverwritten(ByVal ctrl As Control, ByVal unitNo As Integer, ByVal ident As String, ByVal before As String, ByVal calls As List(Of Reflection.MethodBase))
+        Dim kept As List(Of Overwritten) = OverwrittenBy.GetOrCreateValue(ctrl)
+        Dim same As Overwritten = kept.Find(Function(o) o.Ident = ident)
+        If same IsNot Nothing AndAlso OneCall(ctrl, same.Callers, calls) Then Return
+        kept.Remove(same)
+        kept.Add(New Overwritten With {.UnitNo = unitNo, .Ident = ident, .Before = before, .Callers = calls})
+    End Sub
+
+    ''' <summary>Where the screen's code points the control at other data within the call that set its value (038, 072 and
+    ''' 009 load the chosen row's values into their controls before they point them at that row's data), the value was that
+    ''' row's, not the old data's: the old data gets back its text.</summary>
+    Private Sub PutBackOverwritten(ByVal ctrl As Control)
+        Dim kept As List(Of Overwritten) = Nothing
+        If Not OverwrittenBy.TryGetValue(ctrl, kept) Then Return
+        Dim calls As List(Of Reflection.MethodBase) = Callers(New Diagnostics.StackTrace(False).GetFrames())
+        For Each o As Overwritten In kept.FindAll(Function(k) OneCall(ctrl, calls, k.Callers))
+            WriteString(ctrl, o.UnitNo, o.Ident, o.Before)
+            kept.Remove(o)
+        Next
     End Sub
 
     ''' <summary>The unit a control addresses: its own UnitNo, else the nearest ancestor's public unitNo field.</summary>
