@@ -38,6 +38,20 @@ Public Class T049_ScanEdgePositionUI
     End Sub
 
     <Fact>
+    Public Sub OnAColourCameraThePageButtonsLeaveOutTheMonoPage()
+        ' Last set up on a mono camera: Load writes the colour after the buttons get their tab control.
+        Using f As ScanEdgePosition_UI.NormalForm = Open("cameraColor=1")
+            Dim tabs As TabControl = Find(Of TabControl)(f, "tcNormal")
+            Dim pages() As String = Find(Of Control)(f, "tsbNormal").Controls.OfType(Of Button)().Select(
+                Function(b)
+                    b.PerformClick()
+                    Return tabs.SelectedTab.Name
+                End Function).ToArray()
+            Assert.Equal({"tabMenuArea", "tabMenuColor", "TabPageStdPos", "TabPageParaC", "TabPageJudge", "TabPageOutput"}, pages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WithTheComparisonModeTheRatioIsAskedForAndManyLinesWarn()
         Using f As ScanEdgePosition_UI.NormalForm = Open("noisePointCut=1", "compMode=1", "scanLines=101")
             Assert.True(Find(Of Control)(f, "valFncRata").Visible)

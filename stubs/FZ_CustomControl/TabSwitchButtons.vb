@@ -8,6 +8,8 @@ Partial Public Class TabSwitchButtons
 
     Private _tab As TabControl
     Private _buttonWidth As Integer = 120
+    ''' <summary>The width, page numbers and texts the buttons were last made for.</summary>
+    Private _made As String
 
     Public Property ButtonWidth As Integer
         Get
@@ -42,29 +44,46 @@ Partial Public Class TabSwitchButtons
         End Set
     End Property
 
-    ''' <summary>One button per tab page, captioned with the page text.</summary>
+    ''' <summary>One button per tab page, captioned with the page text; made anew only when the pages they stand for,
+    ''' their texts or the width change.</summary>
     Private Sub MakeButtons()
-        Me.Controls.Clear()
-        If _tab Is Nothing Then Return
         ' A page tagged HIDDEN gets no button; COLOR and MONO pages follow the unit's cameraColor (1 mono, 2 colour).
-        Dim cameraColor As Double = 0
-        ReadNumber(Me, -1, "cameraColor", cameraColor)
-        Dim left As Integer = 0
-        For i As Integer = 0 To _tab.TabPages.Count - 1
-            Dim tag As String = CStr(If(_tab.TabPages(i).Tag, ""))
-            If tag = "HIDDEN" OrElse (tag = "COLOR" AndAlso cameraColor = 1) OrElse (tag = "MONO" AndAlso cameraColor = 2) Then Continue For
-            Dim b As New Button()
-            b.Text = _tab.TabPages(i).Text
-            b.Tag = i
-            b.Width = _buttonWidth
-            b.Height = Me.Height
-            b.Left = left
-            left += _buttonWidth
-            AddHandler b.Click, AddressOf Button_Click
-            Me.Controls.Add(b)
-        Next
+        Dim pages As New List(Of Integer)
+        If _tab IsNot Nothing Then
+            Dim cameraColor As Double = 0
+            ReadNumber(Me, -1, "cameraColor", cameraColor)
+            For i As Integer = 0 To _tab.TabPages.Count - 1
+                Dim tag As String = CStr(If(_tab.TabPages(i).Tag, ""))
+                If tag = "HIDDEN" OrElse (tag = "COLOR" AndAlso cameraColor = 1) OrElse (tag = "MONO" AndAlso cameraColor = 2) Then Continue For
+                pages.Add(i)
+            Next
+        End If
+        Dim made As String = _buttonWidth & String.Concat(pages.Select(Function(i) vbTab & i & vbTab & _tab.TabPages(i).Text))
+        If made <> _made Then
+            _made = made
+            Me.Controls.Clear()
+            Dim left As Integer = 0
+            For Each i As Integer In pages
+                Dim b As New Button()
+                b.Text = _tab.TabPages(i).Text
+                b.Tag = i
+                b.Width = _buttonWidth
+                b.Height = Me.Height
+                b.Left = left
+                left += _buttonWidth
+                AddHandler b.Click, AddressOf Button_Click
+                Me.Controls.Add(b)
+            Next
+        End If
         ShowSelected()
     End Sub
+
+    ''' <summary>The ProcItemForm it sits on calls this when shown and on each activation, after its Load has set the
+    ''' unit's camera colour: the buttons follow the pages and the unit data as they stand then.</summary>
+    Public Function UpdateTargetData() As Integer
+        MakeButtons()
+        Return 0
+    End Function
 
     Private Sub ShowSelected()
         For Each b As Control In Me.Controls
