@@ -50,6 +50,24 @@ Public Class T078_FHVLightSettingControl
     End Sub
 
     <Fact>
+    Public Sub TheGainSlidersKeepTheGainsOfThePackedTextAndAChangedGainIsPackedAgain()
+        Dim panel As New FHV_LightSettingControl.FHV_LightSettingControlLTM_MultiColor()
+        Using f As ProcItemForm.ProcItemForm = Open(panel, "internalLightModelInfo0=LIGHT-M,1,S1", "internalLightGain0=8040201000000000",
+                                                    "internalLightGainInfo0=g,0,255,1", "internalLightAlwaysLightInfo0=a,0,1,0", "editableData=internalLightGain0")
+            ' The form's controls take their unit data again, as on every activation.
+            GetType(Form).GetMethod("OnShown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {EventArgs.Empty})
+            Dim red As FZ_CustomControl.SliderSet = Find(Of FZ_CustomControl.SliderSet)(f, "sldBrightnessValueRed")
+            Assert.Equal(128.0, red.Measurement)
+            Assert.Equal("8040201000000000", HostData.Value("scenes/0/unit0.txt", "d:internalLightGain0"))
+            ' The sliders' Paint handlers store the gains: once when drawn, again when one is changed.
+            Application.DoEvents()
+            red.Measurement = 100
+            Application.DoEvents()
+            Assert.Equal("64402010", HostData.Value("scenes/0/unit0.txt", "d:internalLightGain0"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SingleColourChannelsAreListedAndTheSliderWritesTheSelectedChannel()
         Dim panel As New FHV_LightSettingControl.FHV_LightSettingControlLTM_Single()
         Using f As ProcItemForm.ProcItemForm = Open(panel, "internalLightModelInfo0=LIGHT-S,1,S1", "internalLightGain0=00407F10",

@@ -102,8 +102,10 @@ Partial Public Class SliderSet
         Dim changed As Boolean = (v <> _value)
         _value = v
         ShowValue()
+        ' It redraws as a drawn slider does: 078 takes the number in its Paint handlers.
+        If changed Then Invalidate()
         If Not changed OrElse Updating > 0 Then Return
-        WriteBack(Me, UnitNo, DataIdent, _value, RefreshWindow)
+        If Not HoldsPackedText() Then WriteBack(Me, UnitNo, DataIdent, _value, RefreshWindow)
         RaiseEvent ValueChanged(Me, EventArgs.Empty)
     End Sub
 
@@ -112,7 +114,7 @@ Partial Public Class SliderSet
         Dim s As String = FormText(Me, TextIdent)
         If s IsNot Nothing Then Title = s
         Dim d As Double
-        If ReadNumber(Me, UnitNo, DataIdent, d) Then
+        If ReadNumber(Me, UnitNo, DataIdent, d) AndAlso Not HoldsPackedText() Then
             If StopChangeEvent Then Updating += 1
             Try
                 SetValue(d)
@@ -121,6 +123,17 @@ Partial Public Class SliderSet
             End Try
         End If
         Return 0
+    End Function
+
+    ''' <summary>True where the control is of DataType Integer and its unit data is a text other than a plain whole number
+    ''' in MinValue..MaxValue: a packed value that the form's code composes and reads itself (078's light gains, two hex
+    ''' digits a channel). The slider neither takes it as its number nor writes its number over it.</summary>
+    Private Function HoldsPackedText() As Boolean
+        Dim u As Integer = ResolveUnitNo(Me, UnitNo), s As String = "", n As Integer
+        If DataType <> DATATYPE.[Integer] OrElse DataIdent = "" OrElse u < 0 Then Return False
+        If FZ_FormBase.FZ_FormBase.GetUnitData(u, DataIdent, s) <> 0 OrElse s = "" Then Return False
+        Return Not (Integer.TryParse(s, Globalization.NumberStyles.AllowLeadingSign, Globalization.CultureInfo.InvariantCulture, n) AndAlso
+                    n.ToString(Globalization.CultureInfo.InvariantCulture) = s AndAlso n >= MinValue AndAlso n <= MaxValue)
     End Function
 
     Private Sub txtValue_Committed(ByVal v As Double) Handles txtValue.Committed
