@@ -75,6 +75,21 @@ Public Class T102_FZFlow
     End Sub
 
     <Fact>
+    Public Sub OneClickOnARowSetsTheButtonsForItSoMoveUpMovesIt()
+        Using f As FZ_Flow.FZ_FlowForm = Start(0)
+            Dim row As Rectangle = Flow(f).GetUnitFlowItem(2).Bounds
+            Dim click As New MouseEventArgs(MouseButtons.Left, 1, row.X + row.Width \ 2, row.Y + row.Height \ 2, 0)
+            For Each m As String In {"OnMouseDown", "OnMouseUp"}
+                GetType(Control).GetMethod(m, Flags).Invoke(Flow(f), {click})
+            Next
+            Dim moveUp As Button = CType(f.Controls.Find("btnMoveUp", True)(0), Button)
+            Assert.True(moveUp.Enabled)
+            moveUp.PerformClick()
+            Assert.Equal("B", Title(1))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MovingAUnitAheadOfTheCameraAsksAndOnlyYesMovesIt()
         Using f As FZ_Flow.FZ_FlowForm = Start(1)
             File.AppendAllText(Path.Combine(HostData.Folder(), "scenes", "0", "unit0.txt"), "i:7=1" & vbLf)

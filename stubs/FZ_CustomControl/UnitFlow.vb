@@ -207,8 +207,32 @@ Partial Public Class UnitFlow
         Return bmp
     End Function
 
+    ''' <summary>
+    ''' A left click selects its entry before MouseDown is raised, so that the MouseDown handlers read the new selection
+    ''' (Mono's TreeView selects only on the button's release). A click on a plus/minus or check box selects nothing.
+    ''' </summary>
+    Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+        If e.Button = MouseButtons.Left Then
+            Dim hit As TreeViewHitTestInfo = Me.HitTest(e.Location)
+            Dim item As UnitFlowItem = TryCast(hit.Node, UnitFlowItem)
+            If item IsNot Nothing AndAlso item IsNot Me.SelectedNode AndAlso hit.Location <> TreeViewHitTestLocations.PlusMinus AndAlso hit.Location <> TreeViewHitTestLocations.StateImage Then
+                Me.SelectedNode = item
+                _clickSelected = item
+            End If
+        End If
+        MyBase.OnMouseDown(e)
+    End Sub
+    ''' <summary>The entry selected by the press of the click under way: its selection again on the release raises no change.</summary>
+    Private _clickSelected As TreeNode
+
+    Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
+        MyBase.OnMouseUp(e)
+        _clickSelected = Nothing
+    End Sub
+
     Protected Overrides Sub OnAfterSelect(ByVal e As TreeViewEventArgs)
         MyBase.OnAfterSelect(e)
+        If e.Action = TreeViewAction.ByMouse AndAlso e.Node Is _clickSelected Then Return
         If Not _making Then RaiseEvent SelectedItemChange(TryCast(e.Node, UnitFlowItem))
     End Sub
 
