@@ -21,7 +21,7 @@ Friend Module UnitDataLink
     ''' - not on a form shown in Nonstop mode: the controller's program shows a unit's NonstopForm there, without a setup
     '''   copy of the unit to go back to on Cancel, and the form's own code stores what it shows on OK;
     ''' - no number over a text: that unit data is a packed value the form's code composes (078's light gains).
-    ''' What a value of the form's code writes over is kept (Overwritten), for Rebind.</summary>
+    ''' What each write goes over is kept (Overwritten), for Rebind.</summary>
     Friend Sub WriteBack(ByVal ctrl As Control, ByVal unitNo As Integer, ByVal ident As String, ByVal value As Object, ByVal window As Control)
         Dim read As Object = Nothing
         If String.IsNullOrEmpty(ident) OrElse Not HaveRead.TryGetValue(ctrl, read) Then Return
