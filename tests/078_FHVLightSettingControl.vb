@@ -83,4 +83,18 @@ Public Class T078_FHVLightSettingControl
             Assert.Equal("20407F1000000000", HostData.Value("scenes/0/unit0.txt", "d:internalLightGain0"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub TheSinglePanelSliderKeepsThePackedGainsAndAChangedGainIsPackedAgain()
+        Dim panel As New FHV_LightSettingControl.FHV_LightSettingControlLTM_Single()
+        Using f As ProcItemForm.ProcItemForm = Open(panel, "internalLightModelInfo0=LIGHT-S,1,S1", "internalLightGain0=8040201000000000",
+                                                    "internalLightGainInfo0=g,0,255,1", "internalLightAlwaysLightInfo0=a,0,1,0")
+            GetType(Form).GetMethod("OnShown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {EventArgs.Empty})
+            Dim slider As FZ_CustomControl.SliderSet = Find(Of FZ_CustomControl.SliderSet)(f, "sldPartsValue")
+            Assert.Equal(128.0, slider.Measurement)
+            Assert.Equal("8040201000000000", HostData.Value("scenes/0/unit0.txt", "d:internalLightGain0"))
+            slider.Measurement = 100
+            Assert.Equal("6440201000000000", HostData.Value("scenes/0/unit0.txt", "d:internalLightGain0"))
+        End Using
+    End Sub
 End Class

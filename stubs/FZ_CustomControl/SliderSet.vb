@@ -1,4 +1,4 @@
-' Stand-in for the controller SDK's control library (FZ_CustomControl): a slider with a number box; Measurement is its number, bounded by MinValue/MaxValue/DecimalDigits; with a DataIdent it reads that unit data in UpdateTargetData and writes it whenever the number changes (UnitDataLink.WriteBack).
+﻿' Stand-in for the controller SDK's control library (FZ_CustomControl): a slider with a number box; Measurement is its number, bounded by MinValue/MaxValue/DecimalDigits; with a DataIdent it reads that unit data in UpdateTargetData and writes it whenever the number changes (UnitDataLink.WriteBack).
 Partial Public Class SliderSet
     Inherits UserControl
 
@@ -125,12 +125,12 @@ Partial Public Class SliderSet
         Return 0
     End Function
 
-    ''' <summary>True where the control is of DataType Integer and its unit data is a text other than a plain whole number
-    ''' in MinValue..MaxValue: a packed value that the form's code composes and reads itself (078's light gains, two hex
-    ''' digits a channel). The slider neither takes it as its number nor writes its number over it.</summary>
+    ''' <summary>True where the control is of DataType Integer or BITFIELD and its unit data is a text other than a plain whole
+    ''' number in MinValue..MaxValue: a packed value that the form's code composes and reads itself (078's light gains, two
+    ''' hex digits a channel). The slider neither takes it as its number nor writes its number over it.</summary>
     Private Function HoldsPackedText() As Boolean
         Dim u As Integer = ResolveUnitNo(Me, UnitNo), s As String = "", n As Integer
-        If DataType <> DATATYPE.[Integer] OrElse DataIdent = "" OrElse u < 0 Then Return False
+        If (DataType <> DATATYPE.[Integer] AndAlso DataType <> DATATYPE.BITFIELD) OrElse DataIdent = "" OrElse u < 0 Then Return False
         If FZ_FormBase.FZ_FormBase.GetUnitData(u, DataIdent, s) <> 0 OrElse s = "" Then Return False
         Return Not (Integer.TryParse(s, Globalization.NumberStyles.AllowLeadingSign, Globalization.CultureInfo.InvariantCulture, n) AndAlso
                     n.ToString(Globalization.CultureInfo.InvariantCulture) = s AndAlso n >= MinValue AndAlso n <= MaxValue)
