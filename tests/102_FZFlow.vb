@@ -190,17 +190,42 @@ Public Class T102_FZFlow
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Presses on an entry of a list and releases over a row of the flow, as Mono reports a release left of the list: with
+    ''' its Y -1, and the pointer at the release.
+    ''' </summary>
+    Private Shared Sub DragOntoRow(ByVal f As Form, ByVal list As TreeView, ByVal entry As TreeNode, ByVal unitNo As Integer)
+        Dim press As New Point(entry.Bounds.X + entry.Bounds.Width \ 2, entry.Bounds.Y + entry.Bounds.Height \ 2)
+        GetType(Control).GetMethod("OnMouseDown", Flags).Invoke(list, {New MouseEventArgs(MouseButtons.Left, 1, press.X, press.Y, 0)})
+        Dim row As Rectangle = Flow(f).GetUnitFlowItem(unitNo).Bounds
+        Cursor.Position = Flow(f).PointToScreen(New Point(row.X + row.Width \ 2, row.Y + row.Height \ 2))
+        GetType(Control).GetMethod("OnMouseUp", Flags).Invoke(list, {New MouseEventArgs(MouseButtons.Left, 1, list.PointToClient(Cursor.Position).X, -1, 0)})
+    End Sub
+
     <Fact>
-    Public Sub UnitOfAnotherSceneIsCopiedIntoTheFlow()
-        Using f As FZ_Flow.FZ_FlowForm = Start(2)
+    Public Sub APaletteItemPressedAndDroppedOnARowIsInsertedThere()
+        Using f As FZ_Flow.FZ_FlowForm = Start(0)
+            Dim palette As TreeView = CType(f.Controls.Find("tvwItemList", True)(0), TreeView)
+            palette.SelectedNode = palette.Nodes(1)
+            DragOntoRow(f, palette, palette.Nodes(0).Nodes(0), 2)
+            Assert.Equal("Search", Title(2))
+            Assert.Equal("B", Title(3))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AUnitOfAnotherSceneDroppedOnARowIsCopiedThere()
+        Using f As FZ_Flow.FZ_FlowForm = Start(0)
             Directory.CreateDirectory(Path.Combine(HostData.Folder(), "scenes", "1"))
-            File.WriteAllLines(Path.Combine(HostData.Folder(), "scenes", "1", "unit0.txt"), {"itemIdent=Search", "title=Other"})
+            File.WriteAllLines(Path.Combine(HostData.Folder(), "scenes", "1", "unit0.txt"), {"itemIdent=Search", "title=X"})
+            File.WriteAllLines(Path.Combine(HostData.Folder(), "scenes", "1", "unit1.txt"), {"itemIdent=Search", "title=Y"})
             SetField(f, "SelectSceneNo", 1)
             Flow(f, "UnitFlow2").MakeUnitFlow(1)
-            SetField(f, "m_DragItemArray", New Integer() {0})
-            SetField(f, "m_DragItemCount", 1)
-            Assert.True(CBool(Run(f, "AddItemArray2", 2)))
-            Assert.Equal("Other", Title(2))
+            CType(f.Controls.Find("chkUseOtherScene", True)(0), CheckBox).Checked = True
+            Using Answer(DialogResult.OK)
+                DragOntoRow(f, Flow(f, "UnitFlow2"), Flow(f, "UnitFlow2").GetUnitFlowItem(1), 2)
+            End Using
+            Assert.Equal("Y", Title(2))
             Assert.Equal("B", Title(3))
         End Using
     End Sub

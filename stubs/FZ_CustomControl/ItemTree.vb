@@ -1,6 +1,6 @@
-' Stand-in for the controller SDK's control library (FZ_CustomControl): a tree of processing items.
+' Stand-in for the controller SDK's control library (FZ_CustomControl): a tree of processing items (a press selects its item: ClickTreeView).
 Partial Public Class ItemTree
-    Inherits TreeView
+    Inherits ClickTreeView
 
     ''' <summary>False holds redrawing until it is set True again.</summary>
     Public Property RefreshEnabled As Boolean

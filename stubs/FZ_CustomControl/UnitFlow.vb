@@ -1,6 +1,6 @@
 ' Stand-in for the controller SDK's control library (FZ_CustomControl): the flow (list) of the units of the scene, from the host data; the selected unit is SelectUnitNo.
 Partial Public Class UnitFlow
-    Inherits TreeView
+    Inherits ClickTreeView
 
     ''' <summary>Ident of the unit data this control shows and edits ("" for none).</summary>
     Public Property DataIdent As String = ""
@@ -207,32 +207,9 @@ Partial Public Class UnitFlow
         Return bmp
     End Function
 
-    ''' <summary>
-    ''' A left click selects its entry before MouseDown is raised, so that the MouseDown handlers read the new selection
-    ''' (Mono's TreeView selects only on the button's release). A click on a plus/minus or check box selects nothing.
-    ''' </summary>
-    Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
-        If e.Button = MouseButtons.Left Then
-            Dim hit As TreeViewHitTestInfo = Me.HitTest(e.Location)
-            Dim item As UnitFlowItem = TryCast(hit.Node, UnitFlowItem)
-            If item IsNot Nothing AndAlso item IsNot Me.SelectedNode AndAlso hit.Location <> TreeViewHitTestLocations.PlusMinus AndAlso hit.Location <> TreeViewHitTestLocations.StateImage Then
-                Me.SelectedNode = item
-                _clickSelected = item
-            End If
-        End If
-        MyBase.OnMouseDown(e)
-    End Sub
-    ''' <summary>The entry selected by the press of the click under way: its selection again on the release raises no change.</summary>
-    Private _clickSelected As TreeNode
-
-    Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
-        MyBase.OnMouseUp(e)
-        _clickSelected = Nothing
-    End Sub
-
     Protected Overrides Sub OnAfterSelect(ByVal e As TreeViewEventArgs)
         MyBase.OnAfterSelect(e)
-        If e.Action = TreeViewAction.ByMouse AndAlso e.Node Is _clickSelected Then Return
+        If RepeatsPress(e) Then Return
         If Not _making Then RaiseEvent SelectedItemChange(TryCast(e.Node, UnitFlowItem))
     End Sub
 
