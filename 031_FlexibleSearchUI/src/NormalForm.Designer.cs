@@ -400,7 +400,7 @@ namespace FlexibleSearch_UI
             this.limTurnRange2.DataIdent = "";
             this.limTurnRange2.DataIdentLow = "startAngle";
             this.limTurnRange2.DataIdentUpp = "endAngle";
-            this.limTurnRange2.DataType = FZ_CustomControl.DATATYPE.Bool;
+            this.limTurnRange2.DataType = FZ_CustomControl.DATATYPE.Long;
             this.limTurnRange2.DecimalDigits = 0;
             this.limTurnRange2.Font = new System.Drawing.Font("ＭＳ ゴシック", 10F);
             this.limTurnRange2.Location = new System.Drawing.Point(109, 18);
