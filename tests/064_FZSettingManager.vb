@@ -65,6 +65,8 @@ Public Class T064_FZSettingManager
         Dim qa As String = Directory.GetDirectories(project, "Data*").Single(Function(d) HostData.Value(Path.Combine(d, "DataSetting.ini"), "NameIdent") = "DATAINFO.QuickAccess.<qa1>")
         Assert.Equal("QuickAccess", HostData.Value(Path.Combine(qa, "DataSetting.ini"), "DeleteFiles"))
         Assert.Equal("qa", File.ReadAllText(Path.Combine(qa, "Root", "QuickAccess", "note.txt")))
+        ' The set holds a copy of the common setting file that names its folder.
+        Assert.Contains("qa1=", File.ReadAllText(Path.Combine(qa, "Root", "CommonSetting.ini")))
     End Sub
 
     ''' <summary>A project of scene group data and a QuickAccess folder, as a save writes it.</summary>

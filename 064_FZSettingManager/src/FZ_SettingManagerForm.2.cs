@@ -405,9 +405,9 @@ namespace FZ_SettingManager
             IniFile commonSetting;
             string srcPath = Path.Combine(Path.Combine(GetFzPath(FzPathKind.FzProgramPath), "CommonData"), "CommonSetting.Ini");
             string dstPath = Path.Combine(savePath, Path.GetFileName(srcPath));
-            if (IsExistFile(dstPath) == 1)
+            if (IsExistFile(srcPath) == 1)
             {
-                if (CopyFile(dstPath, srcPath) != 0)
+                if (CopyFile(srcPath, dstPath) != 0)
                 {
                     return -1;
                 }
