@@ -208,6 +208,10 @@ namespace FZ_SettingManager
 
       //得られたRootノードのリストをツリー形式にして表示
       tvReadSetting.Nodes.Add(rootTreeListNode);
+      if (baseTreeListNode.Nodes.Count > 0)
+      {
+        tvReadSetting.Nodes.Add(baseTreeListNode);
+      }
 
       tvReadSetting.ExpandAll();
       // Nodes[0] always exists because the root node was just added.
