@@ -18,7 +18,7 @@ namespace FZ_SettingManager
             int dataNum;
             int saveDataNo = 0;
             string outDir = "";
-            dataNum = Conversions.ToInteger(GetDataNum());   // Root + Area for Preset
+            dataNum = GetDataNum();   // Root + Area for Preset
             var progress = new ProgressForm();
             string dataFldName = "";
             progress.prgProgress.Value = 0;
@@ -109,7 +109,7 @@ namespace FZ_SettingManager
                                 return -5;
                             }
                     }
-                    progress.prgProgress.Value = Conversions.ToInteger(progress.prgProgress.Value + 1);
+                    progress.prgProgress.Value = progress.prgProgress.Value + 1;
                     progress.Refresh();
                     progress.ProgressMove();
                 }
@@ -265,10 +265,9 @@ namespace FZ_SettingManager
             }
             else
             {
-                var loopTo = 0;
-                // loopTo is 0, so only index 0 is restored. This matches SaveDataRegImg2, which
+                // Only index 0 is restored. This matches SaveDataRegImg2, which
                 // saves only index 0.
-                for (i = 0; i <= loopTo; i++)
+                for (i = 0; i <= 0; i++)
                 {
                     string regPath = SharedClass.GetRegisteredImagePathRoot(i);
                     RemoveFile(regPath);
@@ -382,9 +381,8 @@ namespace FZ_SettingManager
                 }
             }
 
-            var loopTo = 0;
             // Only registered-image root 0 is saved, into the subfolder ID_REGIMG + "0".
-            for (i = 0; i <= loopTo; i++)
+            for (i = 0; i <= 0; i++)
             {
                 string regPath = SharedClass.GetRegisteredImagePathRoot(i);
                 // An empty root path means there is nothing to copy for this index.
@@ -525,8 +523,7 @@ namespace FZ_SettingManager
             if (Operators.CompareString(srcPathSCG, "", false) == 0)
             {
                 // SceneGroupなしに全てを格納する場合
-                var loopTo = fileNameList.Length - 1;
-                for (int i = 0; i <= loopTo; i++)
+                for (int i = 0; i < fileNameList.Length; i++)
                 {
                     srcFile = fileNameList[i].Split('\\')[0];
                     if (CopyFile(srcPath + @"\" + srcFile, dstPath + @"\" + srcFile) != 0)
@@ -544,8 +541,7 @@ namespace FZ_SettingManager
             {
                 // SceneGroupの既定場所に保存する場合
 
-                var loopTo1 = fileNameList.Length - 1;
-                for (int i = 0; i <= loopTo1; i++)
+                for (int i = 0; i < fileNameList.Length; i++)
                 {
                     srcFile = fileNameList[i].Split('\\')[0];
                     if (CopyFile(srcPath + @"\" + srcFile, dstPath + @"\" + srcFile) != 0)
@@ -562,8 +558,7 @@ namespace FZ_SettingManager
                 // Scene group files are copied after the plain ones, so a file with the same name
                 // from the scene group overwrites the first copy.
                 GetFileList(srcPathSCG + @"\" + copyFile, 15, ref SceneGroupList);
-                var loopTo2 = SceneGroupList.Length - 1;
-                for (int i = 0; i <= loopTo2; i++)
+                for (int i = 0; i < SceneGroupList.Length; i++)
                 {
                     srcFile = SceneGroupList[i].Split('\\')[0];
                     if (CopyFile(srcPathSCG + @"\" + srcFile, dstPath + @"\" + srcFile) != 0)
@@ -645,7 +640,7 @@ namespace FZ_SettingManager
                         if (i >= progress.prgProgress.Maximum)
                             break;
                         ret = LoadProjectData(i, ref nameIdent);
-                        progress.prgProgress.Value = Conversions.ToInteger(progress.prgProgress.Value + 1);
+                        progress.prgProgress.Value = progress.prgProgress.Value + 1;
                         progress.Refresh();
                         // 3 is the result a dialog gives when the user cancels in LoadProjectData.
                         // Loading stops with no error dialog.
@@ -677,8 +672,7 @@ namespace FZ_SettingManager
                                     }
                                     else
                                     {
-                                        var loopTo1 = nameidents.Length - 1;
-                                        for (int j = 1; j <= loopTo1; j++)
+                                        for (int j = 1; j < nameidents.Length; j++)
                                             frm.nameIdent += this.GetText(nameidents[j]) + " ";
                                     }
                                 }
@@ -703,7 +697,7 @@ namespace FZ_SettingManager
         {
             // loadPath の指定データフォルダに対する
 
-            var retnum = default(int);
+            int retnum = 0;
             string loadDataFolderName;
             loadDataFolderName = fldReadFileName.FolderName + FLD_DATA + dataNo;
             // A missing numbered folder means the project is broken. It gets its own code, so no
@@ -775,9 +769,9 @@ namespace FZ_SettingManager
                     if (!loadSceneData.isDataSkip)
                     {
                         // SCG設定スキップフラグがfalseの時のみ
-                        retnum = Conversions.ToInteger(loadSceneData.CopySceneGropData(copyFile, loadDataFolderName, dataIdent));
+                        retnum = loadSceneData.CopySceneGropData(copyFile, loadDataFolderName, dataIdent);
                         if (retnum != 0)
-                            return Conversions.ToInteger(retnum);
+                            return retnum;
                         // SceneGroup
                     }
                 }
@@ -791,7 +785,7 @@ namespace FZ_SettingManager
                     srcFolderSCG = "";
                     retnum = GetFilePath(pData, ref destPath, ref srcFolderSCG);
                     if (retnum == -4 | retnum == -6)
-                        return Conversions.ToInteger(retnum);
+                        return retnum;
                     // 1 from GetFilePath means this set has no target here, so it is skipped.
                     if (retnum != 1)
                     {
@@ -823,7 +817,7 @@ namespace FZ_SettingManager
                         }
 
                         if (retnum != 0)
-                            return Conversions.ToInteger(retnum);
+                            return retnum;
                         // SCG or SCG以外
                     }
                 }
