@@ -1,4 +1,4 @@
-' Stand-in for the controller SDK's control library (FZ_CustomControl): the figure editor of a unit figure (DataIdentNum_Figure): it holds the figure data (GetFigureData/SetFigureData), writes them to the unit figure when set and reads them in UpdateTargetData; the user draws them on its image window (FigureSetControl.H44.vb).
+' Stand-in for the controller SDK's control library (FZ_CustomControl): the figure editor of a unit figure (DataIdentNum_Figure): it holds the figure data (GetFigureData/SetFigureData), writes them to the unit figure when set and reads them in UpdateTargetData; the user draws them on its image window (FigureSetControl.Editor.vb).
 Partial Public Class FigureSetControl
     Inherits UserControl
 
