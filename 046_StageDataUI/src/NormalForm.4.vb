@@ -1,4 +1,0 @@
-Partial Public Class NormalForm
-    Inherits ProcItemForm.ProcItemForm
-
-End Class
