@@ -136,7 +136,7 @@ namespace EcatMpuUpDate
 			ret1 = MpuComCtrl_SetEnable(115200);//RS232C通信開始I/F
 			
 			// BOT送信口ポートOpen
-			ret2 = Module1.jn();
+			ret2 = Module1.OpenBotPort();
 
 			// Up to 100 link attempts. The receive buffer is cleared before each one so leftover
 			// bytes from a failed try cannot be read as a reply.
@@ -148,17 +148,17 @@ namespace EcatMpuUpDate
 				ret = BotLdrCtrl_LinkUsart();
 				if( ret==0 )							// USART接続成功
 				{
-					// ea becomes 1 only after a successful link. BotLdrCtrl_End and
+					// BotCommEnabled becomes 1 only after a successful link. BotLdrCtrl_End and
 					// BotLdrCtrl_GetFlashInfo check this flag, so End does nothing after a failed
 					// start.
-					Module1.ea = 1;	// BOTドライバ通信可
+					Module1.BotCommEnabled = 1;	// BOTドライバ通信可
 					break;								// リトライループを抜ける
 				}
 			}
-			// If every attempt failed, the port opened by jn is closed again here.
+			// If every attempt failed, the port opened by OpenBotPort is closed again here.
 			if(ret != 0)
 			{
-				Module1.jo();
+				Module1.CloseBotPort();
 			}
 
 			return ret;
@@ -166,11 +166,11 @@ namespace EcatMpuUpDate
 
 		public void BotLdrCtrl_End()
 		{
-			if( Module1.ea == 1 )
+			if( Module1.BotCommEnabled == 1 )
 			{
 				MpuComCtrl_SetDisable();	// ポートクローズ
-				Module1.jo();
-				Module1.ea = 0;
+				Module1.CloseBotPort();
+				Module1.BotCommEnabled = 0;
 			}
 		}
 
@@ -180,7 +180,7 @@ namespace EcatMpuUpDate
 
 			// Flash info is available only after a link. The values are fixed: base 0x8000000 and
 			// 256 * 1024 = 262144 bytes.
-			if( Module1.ea != 1 ){
+			if( Module1.BotCommEnabled != 1 ){
 				ret = -1;
 			} else {
 				*flashTopAddr = 0x8000000;
