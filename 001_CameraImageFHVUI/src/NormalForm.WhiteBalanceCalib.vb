@@ -123,14 +123,13 @@ Partial Public Class NormalForm
 
     Private Sub tmrWhiteBalance_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrWhiteBalance.Tick
         ' Static keeps the last shown state between ticks. Starting at 1 makes the first tick with
-        ' 0, -1 or -2 set the label.
+        ' 0, -1, -2 or -3 set the label.
         Static whiteBalance_bitFlag As Integer = 1
         Dim whiteBalanceState As Integer
 
         whiteBalanceState = Me.UnitDataN("checkWhiteBalance" & iCameraNo)
 
-        ' The label is rewritten only when the state changes. A state of -3 is recorded but leaves
-        ' the text as it was.
+        ' The label is rewritten only when the state changes.
         If whiteBalance_bitFlag <> whiteBalanceState Then
             If whiteBalanceState = 0 Then
                 lblAutoSetting.Text = GetText("AutoSetPossible")
@@ -138,6 +137,8 @@ Partial Public Class NormalForm
                 lblAutoSetting.Text = GetText("AutoSetBright")
             ElseIf whiteBalanceState = -2 Then
                 lblAutoSetting.Text = GetText("AutoSetDark")
+            ElseIf whiteBalanceState = -3 Then
+                lblAutoSetting.Text = GetText("AutoSetError")
             End If
             whiteBalance_bitFlag = whiteBalanceState
         End If
