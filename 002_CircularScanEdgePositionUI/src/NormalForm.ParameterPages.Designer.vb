@@ -805,7 +805,7 @@ Partial Public Class NormalForm
         '
         'lblWarning2
         '
-        Me.lblWarning2.DataIdent = "WARNING2"
+        Me.lblWarning2.DataIdent = ""
         Me.lblWarning2.DataType = FZ_CustomControl.DATATYPE.VT_BSTR
         Me.lblWarning2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
         Me.lblWarning2.ForeColor = System.Drawing.Color.Red
@@ -818,7 +818,7 @@ Partial Public Class NormalForm
         Me.lblWarning2.TabIndex = 10
         Me.lblWarning2.Text = "分割数が360以下になるように設定してください。"
         Me.lblWarning2.TextAlign = System.Drawing.ContentAlignment.TopLeft
-        Me.lblWarning2.TextIdent = ""
+        Me.lblWarning2.TextIdent = "WARNING2"
         Me.lblWarning2.TransparentBackground = True
         Me.lblWarning2.UnitNo = -1
         '
