@@ -134,7 +134,7 @@ Partial Public Class NormalForm
                 Dim index As Integer
                 ' With no selected row, SelectedIndices(0) throws. The empty Catch then ends the
                 ' handler without showing the menu.
-                index = listIndex.SelectedIndices(0)
+                index = listIndex.Items(listIndex.SelectedIndices(0)).Text
                 ' The ident has the form "area_enabled" plus a four-digit number, for example
                 ' "area_enabled0003".
                 _jumpIdent = "area_enabled" & index.ToString("0000")
