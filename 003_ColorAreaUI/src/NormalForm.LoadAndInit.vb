@@ -531,11 +531,15 @@ Partial Public Class NormalForm
         If bInit = False Then Exit Sub
 
         Select Case tcNormal.SelectedIndex
-            ' Tabs 5 and 6 show the preview with the measurement-result overlay.
-            Case 5, 6
+            ' Tab 4 shows the reference overlay and tab 5 the measurement-result overlay.
+            Case 4
+                imgMain.subNo = GetSubNo(tcNormal.SelectedIndex) + SUBNO_REF
+            Case 5
                 imgMain.subNo = GetSubNo(tcNormal.SelectedIndex) + SUBNO_MEASURERESULT
-            Case Else
+            Case 0, 1, 2, 3
                 imgMain.subNo = GetSubNo(tcNormal.SelectedIndex)
+            Case Else
+                imgMain.subNo = SUBNO_COMMON
         End Select
 
         imgMain.Refresh()
