@@ -132,7 +132,7 @@ Partial Public Class NormalForm
         errFlg = UnitDataN("GetImageFormate")
 
         'エラーフラグがオンだったらエラーメッセージを表示
-        ShowErrorMessage(errFlg, lblStaticErrorMes)
+        ShowErrorMessage(errFlg, lblDynErrorMes)
         imgMain.Refresh()
 
     End Sub
