@@ -387,8 +387,10 @@ Inherits ProcItemForm.ProcItemForm
         ' resets paintSize and the dot size to 1.
         Call InitControl()
         If MonoColor = 0 Then
+            Me.cbStandard.Visible = True
             Me.btnMonoColor.Text = "モノクロに変更"
         Else
+            Me.cbStandard.Visible = False
             Me.btnMonoColor.Text = "カラーに変更"
         End If
     End Sub
