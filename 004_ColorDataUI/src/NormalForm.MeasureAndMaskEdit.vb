@@ -687,7 +687,7 @@ Partial Public Class NormalForm
         If (DrawFlag = True And
             X < imgMain.Size.Width And
             Y < imgMain.Size.Height And
-            X <> 0 And Y > 0) Then
+            X > 0 And Y > 0) Then
 
             ' Painting happens only in free-hand mode (mode 6), where pnlFreeHandEdit is shown.
             If pnlFreeHandEdit.Visible Then
