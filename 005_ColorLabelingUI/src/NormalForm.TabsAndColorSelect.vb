@@ -32,7 +32,7 @@ Partial Public Class NormalForm
                 Case 4 '基準設定
                     tcNormal.TabPages(No).Controls.Add(grpDispSet)
                     If UnitDataN("refSettingType") = 0 Then
-                        grpDispSet.Location = New Point(13, 300)
+                        grpDispSet.Location = New Point(13, 381)
                     Else
                         grpDispSet.Location = New Point(13, 178)
                     End If
