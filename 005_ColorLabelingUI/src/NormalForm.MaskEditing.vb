@@ -665,7 +665,7 @@ Partial Public Class NormalForm
         Dim figCnt As Double
         ' A point outside the image, or on its left or top edge, ends the stroke. Painting resumes
         ' only on the next MouseDown.
-        If DrawFlag = True And X < imgMain.Size.Width And Y < imgMain.Size.Height And X <> 0 And Y > 0 Then
+        If DrawFlag = True And X < imgMain.Size.Width And Y < imgMain.Size.Height And X > 0 And Y > 0 Then
             If pnlFreeHandEdit.Visible = True Then
                 ' Control coordinates are converted to image coordinates before they are sent to
                 ' the unit.
