@@ -13,13 +13,13 @@ Partial Public Class NormalForm
         ' Handlers are detached while the stored state is pushed into the buttons and reattached
         ' afterwards, so the loading itself is not meant to write the data back.
         RemoveHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp1_CheckedChanged
-        RemoveHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp2_CheckedChanged
-        RemoveHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp3_CheckedChanged
-        RemoveHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp4_CheckedChanged
-        RemoveHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp5_CheckedChanged
-        RemoveHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp6_CheckedChanged
-        RemoveHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp7_CheckedChanged
-        RemoveHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp8_CheckedChanged
+        RemoveHandler rbtJudgeExtDisp2.CheckedChanged, AddressOf rbtJudgeExtDisp2_CheckedChanged
+        RemoveHandler rbtJudgeExtDisp3.CheckedChanged, AddressOf rbtJudgeExtDisp3_CheckedChanged
+        RemoveHandler rbtJudgeExtDisp4.CheckedChanged, AddressOf rbtJudgeExtDisp4_CheckedChanged
+        RemoveHandler rbtJudgeExtDisp5.CheckedChanged, AddressOf rbtJudgeExtDisp5_CheckedChanged
+        RemoveHandler rbtJudgeExtDisp6.CheckedChanged, AddressOf rbtJudgeExtDisp6_CheckedChanged
+        RemoveHandler rbtJudgeExtDisp7.CheckedChanged, AddressOf rbtJudgeExtDisp7_CheckedChanged
+        RemoveHandler rbtJudgeExtDisp8.CheckedChanged, AddressOf rbtJudgeExtDisp8_CheckedChanged
         For iTempID = 0 To 7
             Select Case iTempID
                 Case "0"
@@ -82,19 +82,18 @@ Partial Public Class NormalForm
 
         Next iTempID
         AddHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp1_CheckedChanged
-        AddHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp2_CheckedChanged
-        AddHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp3_CheckedChanged
-        AddHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp4_CheckedChanged
-        AddHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp5_CheckedChanged
-        AddHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp6_CheckedChanged
-        AddHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp7_CheckedChanged
-        AddHandler rbtJudgeExtDisp1.CheckedChanged, AddressOf rbtJudgeExtDisp8_CheckedChanged
+        AddHandler rbtJudgeExtDisp2.CheckedChanged, AddressOf rbtJudgeExtDisp2_CheckedChanged
+        AddHandler rbtJudgeExtDisp3.CheckedChanged, AddressOf rbtJudgeExtDisp3_CheckedChanged
+        AddHandler rbtJudgeExtDisp4.CheckedChanged, AddressOf rbtJudgeExtDisp4_CheckedChanged
+        AddHandler rbtJudgeExtDisp5.CheckedChanged, AddressOf rbtJudgeExtDisp5_CheckedChanged
+        AddHandler rbtJudgeExtDisp6.CheckedChanged, AddressOf rbtJudgeExtDisp6_CheckedChanged
+        AddHandler rbtJudgeExtDisp7.CheckedChanged, AddressOf rbtJudgeExtDisp7_CheckedChanged
+        AddHandler rbtJudgeExtDisp8.CheckedChanged, AddressOf rbtJudgeExtDisp8_CheckedChanged
     End Sub
 
     ''' <summary>
     ''' Only the chosen feature's key is written as 1. Clearing the other buttons re-enters their
-    ''' handlers with Checked False, and those handlers write nothing, so the other keys keep their
-    ''' stored values.
+    ''' handlers with Checked False, and those handlers write 0 to their own keys.
     ''' </summary>
     Private Sub rbtJudgeExtDisp1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtJudgeExtDisp1.CheckedChanged
         If rbtJudgeExtDisp1.Checked = True Then
@@ -107,6 +106,8 @@ Partial Public Class NormalForm
             rbtJudgeExtDisp6.Checked = False
             rbtJudgeExtDisp7.Checked = False
             rbtJudgeExtDisp8.Checked = False
+        Else
+            UnitDataN("featDisp" & "0") = 0
         End If
     End Sub
 
@@ -121,6 +122,8 @@ Partial Public Class NormalForm
             rbtJudgeExtDisp6.Checked = False
             rbtJudgeExtDisp7.Checked = False
             rbtJudgeExtDisp8.Checked = False
+        Else
+            UnitDataN("featDisp" & "1") = 0
         End If
     End Sub
 
@@ -135,6 +138,8 @@ Partial Public Class NormalForm
             rbtJudgeExtDisp6.Checked = False
             rbtJudgeExtDisp7.Checked = False
             rbtJudgeExtDisp8.Checked = False
+        Else
+            UnitDataN("featDisp" & "2") = 0
         End If
     End Sub
 
@@ -149,6 +154,8 @@ Partial Public Class NormalForm
             rbtJudgeExtDisp6.Checked = False
             rbtJudgeExtDisp7.Checked = False
             rbtJudgeExtDisp8.Checked = False
+        Else
+            UnitDataN("featDisp" & "3") = 0
         End If
     End Sub
 
@@ -163,6 +170,8 @@ Partial Public Class NormalForm
             rbtJudgeExtDisp6.Checked = False
             rbtJudgeExtDisp7.Checked = False
             rbtJudgeExtDisp8.Checked = False
+        Else
+            UnitDataN("featDisp" & "4") = 0
         End If
     End Sub
 
@@ -177,6 +186,8 @@ Partial Public Class NormalForm
             UnitDataN("featDisp" & "5") = 1
             rbtJudgeExtDisp7.Checked = False
             rbtJudgeExtDisp8.Checked = False
+        Else
+            UnitDataN("featDisp" & "5") = 0
         End If
     End Sub
 
@@ -191,6 +202,8 @@ Partial Public Class NormalForm
             rbtJudgeExtDisp7.Checked = True
             UnitDataN("featDisp" & "6") = 1
             rbtJudgeExtDisp8.Checked = False
+        Else
+            UnitDataN("featDisp" & "6") = 0
         End If
     End Sub
 
@@ -205,6 +218,8 @@ Partial Public Class NormalForm
             rbtJudgeExtDisp7.Checked = False
             rbtJudgeExtDisp8.Checked = True
             UnitDataN("featDisp" & "7") = 1
+        Else
+            UnitDataN("featDisp" & "7") = 0
         End If
     End Sub
 #End Region
