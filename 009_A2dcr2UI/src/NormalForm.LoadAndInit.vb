@@ -431,7 +431,7 @@ Partial Public Class NormalForm
             lvi.SubItems.Add("")
             listIndex.Items.Add(lvi)
             ' Row i was just added above, so Items(i) is lvi.
-            listIndex.Items(i).SubItems(1).Text = UnitDataS("compString" & i) 'コード名(文字列)
+            listIndex.Items(i).SubItems(1).Text = UnitDataS("compString" & i.ToString("00")) 'コード名(文字列)
             '変数設定されていた場合、背景色を変更する
             If isVariableSet("compString" & i.ToString("00")) Then
                 listIndex.Items(i).BackColor = Color.Cyan
@@ -551,7 +551,7 @@ Partial Public Class NormalForm
         ' The edit is written to both the list row and the unit data. The row is then refocused
         ' and reselected so it stays the current row.
         listIndex.Items(indexNo).SubItems(1).Text = skbResultCompString.TextString
-        UnitDataS("compString" & indexNo) = skbResultCompString.TextString
+        UnitDataS("compString" & indexNo.ToString("00")) = skbResultCompString.TextString
         listIndex.Focus()
         listIndex.Items(indexNo).Selected = True
     End Sub
