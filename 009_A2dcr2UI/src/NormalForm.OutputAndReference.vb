@@ -584,8 +584,6 @@ Partial Public Class NormalForm
 			Exit Sub
 		End If
 
-		SelectChangeVerRefPos()
-
 		Select Case lvVerReferencePos.FocusedItem.Index
 			Case 0
 				' Rebinding DataIdent makes slider edits apply to the stored keys of the focused
@@ -602,6 +600,8 @@ Partial Public Class NormalForm
 				vscVerRefPosX.DataIdent = "referencePosSXD"
 				vscVerRefPosY.DataIdent = "referencePosSYD"
 		End Select
+
+		SelectChangeVerRefPos()
 
 	End Sub
 

@@ -111,8 +111,8 @@ Friend Module UnitDataLink
         kept.Add(New Overwritten With {.UnitNo = unitNo, .Ident = ident, .Before = before, .Callers = calls})
     End Sub
 
-    ''' <summary>Where the screen's code points the control at other data within the call that set its value (038, 072 and
-    ''' 009 load the chosen row's values into their controls before they point them at that row's data), the value was that
+    ''' <summary>Where the screen's code points the control at other data within the call that set its value (038 and 072
+    ''' load the chosen row's values into their controls before they point them at that row's data), the value was that
     ''' row's, not the old data's: the old data gets back its text.</summary>
     Private Sub PutBackOverwritten(ByVal ctrl As Control)
         Dim kept As List(Of Overwritten) = Nothing
