@@ -290,14 +290,15 @@ Partial Public Class NormalForm
     End Sub
 
     Private Sub btnResultCompString_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnResultCompString.Click
-        Dim f As New ResultCompStringForm()
-        f.Text = Me.GetText("skbResultCompString")
-        f.txbReadStr.Text = skbResultCompString.TextString
-        f.ShowDialog()
-        ' Only OK copies the edited string back; any other result keeps the previous one.
-        If f.DialogResult = System.Windows.Forms.DialogResult.OK Then
-            skbResultCompString.TextString = f.txbReadStr.Text
-        End If
+        Using f As New ResultCompStringForm()
+            f.Text = Me.GetText("skbResultCompString")
+            f.txbReadStr.Text = skbResultCompString.TextString
+            f.ShowDialog()
+            ' Only OK copies the edited string back; any other result keeps the previous one.
+            If f.DialogResult = System.Windows.Forms.DialogResult.OK Then
+                skbResultCompString.TextString = f.txbReadStr.Text
+            End If
+        End Using
     End Sub
 #End Region
 
