@@ -256,7 +256,7 @@ Partial Public Class NormalForm
         UnitDataN("dynImageNo") = vscDynImageNum.Value
 
         ret = UnitDataN("getImageFormate")
-        ShowErrorMessage(ret, lblStaticErrorMes)
+        ShowErrorMessage(ret, lblDynErrorMes)
 
         '描画処理呼び出し
         Call imgMain.Refresh()
@@ -381,9 +381,9 @@ Partial Public Class NormalForm
         Dim Pos As System.Drawing.Point
 
         ' A point is painted only while DrawFlag is set and the point lies inside the image
-        ' window, with X not 0 and Y above 0. Any other point clears DrawFlag, so painting stays
+        ' window, with X and Y above 0. Any other point clears DrawFlag, so painting stays
         ' off until DrawFlag is set again.
-        If DrawFlag = True And X < imgMain.Size.Width And Y < imgMain.Size.Height And X <> 0 And Y > 0 Then
+        If DrawFlag = True And X < imgMain.Size.Width And Y < imgMain.Size.Height And X > 0 And Y > 0 Then
             If pnlFreeHandEdit.Visible = True Then
 
                 ' Window coordinates are turned into image coordinates before they are stored.
