@@ -84,6 +84,7 @@ Public Class AllViewerForm
         Catch ex As Exception
             ClearPicture()
             Me.Close()
+            Return
         End Try
 
         m_ParentForm.Hide()
@@ -256,10 +257,11 @@ Public Class AllViewerForm
     End Sub
 
     Private Sub btnNarrow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNarrow.Click
-        magnification -= ratio
-        ' 47 becomes 37 and then 30, the next multiple of 10 below it.
+        ' 47 becomes 40, the next multiple of 10 below it.
         If magnification Mod ratio <> 0 Then
             magnification = magnification \ ratio * ratio
+        Else
+            magnification -= ratio
         End If
         If magnification < minMag Then
             magnification = minMag
@@ -341,6 +343,7 @@ Public Class AllViewerForm
         ClearPicture()
         bmpView = New Bitmap(m_SplitSize.Width, m_SplitSize.Height)
         Dim g As System.Drawing.Graphics = Graphics.FromImage(bmpView)
+        Dim borderPen As New Pen(Color.Black, 1)
         ' clear the circuit picture
         g.Clear(SystemColors.Control)
 
@@ -350,10 +353,10 @@ Public Class AllViewerForm
             If m_ParentForm.m_isSplitMode Then
                 ' In split mode the bottom line falls outside the bitmap, leaving the first page
                 ' open at the bottom.
-                g.DrawRectangle(New Pen(Color.Black, 1), 0, 0, _
+                g.DrawRectangle(borderPen, 0, 0, _
                                 m_SplitSize.Width - 1, m_SplitSize.Height)
             Else
-                g.DrawRectangle(New Pen(Color.Black, 1), 0, 0, _
+                g.DrawRectangle(borderPen, 0, 0, _
                                 m_SplitSize.Width - 1, m_SplitSize.Height - 1)
             End If
 
@@ -361,15 +364,15 @@ Public Class AllViewerForm
             ' next or forward
             If Not btnForward.Enabled Then
                 ' the first page but except on first refresh time
-                g.DrawRectangle(New Pen(Color.Black, 1), 0, 0, _
+                g.DrawRectangle(borderPen, 0, 0, _
                                 m_SplitSize.Width - 1, m_SplitSize.Height)
             ElseIf Not btnNext.Enabled Then
                 ' the last page
-                g.DrawRectangle(New Pen(Color.Black, 1), 0, -1, _
+                g.DrawRectangle(borderPen, 0, -1, _
                                 m_SplitSize.Width - 1, m_SplitSize.Height)
             Else
                 ' the other pages
-                g.DrawRectangle(New Pen(Color.Black, 1), 0, -1, _
+                g.DrawRectangle(borderPen, 0, -1, _
                                 m_SplitSize.Width - 1, m_SplitSize.Height + 1)
             End If
 
@@ -403,6 +406,7 @@ Public Class AllViewerForm
             picFlow.Image = bmpView
         End If
 
+        borderPen.Dispose()
         g.Dispose()
     End Sub
 
