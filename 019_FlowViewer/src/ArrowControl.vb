@@ -17,6 +17,7 @@ Partial Public Class ArrowControl
         arrowPainter = New SolidBrush(arrowColor)
 
         graphic.FillPolygon(arrowPainter, xyPoint)
+        arrowPainter.Dispose()
     End Sub
 
     ''' <summary>
