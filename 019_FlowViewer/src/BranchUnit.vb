@@ -66,14 +66,20 @@ Public Class BranchUnit
         ' Selection wins over the disabled or masked gray, so a selected masked unit still shows
         ' turquoise.
         If (Me.Selected) Then
-            graphic.FillPolygon(New SolidBrush(Color.PaleTurquoise), polygon)
-            graphic.DrawPolygon(New Pen(Color.Black, 2), polygon)
+            Using unitBrush As New SolidBrush(Color.PaleTurquoise), unitPen As New Pen(Color.Black, 2)
+                graphic.FillPolygon(unitBrush, polygon)
+                graphic.DrawPolygon(unitPen, polygon)
+            End Using
         ElseIf (Not Me.UnitEnable Or Me.m_parentForm.GetDisableUnit(UnitNo, 1) = 1) Then
-            graphic.FillPolygon(New SolidBrush(Color.DarkGray), polygon)
-            graphic.DrawPolygon(New Pen(Color.Black, 1), polygon)
+            Using unitBrush As New SolidBrush(Color.DarkGray), unitPen As New Pen(Color.Black, 1)
+                graphic.FillPolygon(unitBrush, polygon)
+                graphic.DrawPolygon(unitPen, polygon)
+            End Using
         ElseIf (Me.UnitEnable) Then
-            graphic.FillPolygon(New SolidBrush(Color.White), polygon)
-            graphic.DrawPolygon(New Pen(Color.Black, 1), polygon)
+            Using unitBrush As New SolidBrush(Color.White), unitPen As New Pen(Color.Black, 1)
+                graphic.FillPolygon(unitBrush, polygon)
+                graphic.DrawPolygon(unitPen, polygon)
+            End Using
         End If
 
         If (Me.UnitJudge = 1) Then
@@ -84,7 +90,9 @@ Public Class BranchUnit
             graphic.DrawImage(Me.m_parentForm.ImageListOKNG.Images(1), locationX + 160 - 24, locationY + 8 + 2)
         End If
 
-        graphic.DrawString(UnitString, New Font("ＭＳ ゴシック", 9, FontStyle.Regular), New SolidBrush(Color.Black), locationX + 27, locationY + 14)
+        Using textFont As New Font("ＭＳ ゴシック", 9, FontStyle.Regular), textBrush As New SolidBrush(Color.Black)
+            graphic.DrawString(UnitString, textFont, textBrush, locationX + 27, locationY + 14)
+        End Using
 
         If (Not IconImage Is Nothing) Then
             graphic.DrawImage(IconImage, locationX + 2, locationY + 8)
