@@ -472,13 +472,13 @@ Public Class Connecter
 
         If (connecterX(2) = connecterX(3)) AndAlso (connecterY(2) = connecterY(3)) Then
             connecterX(2) = connecterX(4)
-            connecterX(2) = connecterX(4)
+            connecterY(2) = connecterY(4)
 
             connecterX(3) = -1
-            connecterX(3) = -1
+            connecterY(3) = -1
 
             connecterX(4) = -1
-            connecterX(4) = -1
+            connecterY(4) = -1
         End If
     End Sub
 
