@@ -510,18 +510,20 @@ Partial Public Class FlowViewerForm
 
                             ' flowBmp生成、Graphicsメソッド
                             flowBmp = New Bitmap(presentSize.Width, unitMaxHeight)
-                            Dim grfx As Graphics = Graphics.FromImage(flowBmp)
+                            Using grfx As Graphics = Graphics.FromImage(flowBmp)
 
                             grfx.Clear(System.Drawing.SystemColors.Control)
 
                             ' 上下の境界線を作成
+                            Using borderPen As New Pen(Color.Black, 1)
                             If i = 0 Then
-                                grfx.DrawRectangle(New Pen(Color.Black, 1), 0, 0, flowBmp.Width - 1, flowBmp.Height)
+                                grfx.DrawRectangle(borderPen, 0, 0, flowBmp.Width - 1, flowBmp.Height)
                             ElseIf i = maxRow - 1 Then
-                                grfx.DrawRectangle(New Pen(Color.Black, 1), 0, -1, flowBmp.Width - 1, flowBmp.Height)
+                                grfx.DrawRectangle(borderPen, 0, -1, flowBmp.Width - 1, flowBmp.Height)
                             Else
-                                grfx.DrawRectangle(New Pen(Color.Black, 1), 0, -1, flowBmp.Width - 1, flowBmp.Height + 1)
+                                grfx.DrawRectangle(borderPen, 0, -1, flowBmp.Width - 1, flowBmp.Height + 1)
                             End If
+                            End Using
                             For iUn As Integer = 0 To m_AllUnitList.Count - 1
                                 Dim unitTmp As Unit_Base = m_AllUnitList(iUn)
                                 ' A unit is drawn when any part of it overlaps the page band, so a
@@ -562,7 +564,7 @@ Partial Public Class FlowViewerForm
                                 SaveFileName = SplitFileName & "_0" & i.ToString & ".JPG"
                             End If
                             flowBmp.Save(SaveFileName, System.Drawing.Imaging.ImageFormat.Jpeg)
-                            grfx.Dispose()
+                            End Using
                         Next
 
                     Else
@@ -704,6 +706,7 @@ Partial Public Class FlowViewerForm
             If unitDel.UnitIdent = "FolderStart" Then
                 If GetUnitItemIdent(unitDel.FolderEndNo) <> "FolderEnd" Then
                     DeleteUnit(unitNo)
+                    Exit Sub
                 End If
 
                 Dim i As Integer
