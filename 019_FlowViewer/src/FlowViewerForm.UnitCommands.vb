@@ -492,7 +492,7 @@ Partial Public Class FlowViewerForm
                 '--全体の中で、サイズがオーバーの時
                 targetNo -= 1                                           '目的のユニットNoを-1 する（一つ上のNoにする）
             End If
-            ExpandAllParent(unitNo)
+            ExpandAllParent(targetNo)
             '--削除位置の直後に選択
             SetFlowStatus(targetNo, True)
 
@@ -607,7 +607,7 @@ Partial Public Class FlowViewerForm
             End If
 
             '--既存の分岐の分岐元を現在の処理の次のユニットにする
-            If unitNo < GetUnitCount() Then SetBranch(unitNo + 2, unitNo)                                           ' 2:終端フォルダユニット
+            If nextUnitNo <> unitNo AndAlso unitNo < GetUnitCount() Then SetBranch(unitNo + 2, unitNo)                                           ' 2:終端フォルダユニット
             '--ユニット情報リストを更新
             If SetAllUnitList(m_AllUnitList) = False Then
                 ' If the list cannot be refreshed, expansion and selection are left as they were.
