@@ -141,6 +141,7 @@ Partial Public Class FlowViewerForm
             Dim warnmsg As String
 
             'ロードされたファイルの'BEGIN*****の階層が10以下なら配置
+            If SetAllUnitList(m_AllUnitList) = False Then Exit Sub
             unitFld = m_AllUnitList(saveUnitNo)
             ' Every unit from the loaded one to its FolderEndNo is checked. If one of them is
             ' deeper than 10 levels, the whole block at saveUnitNo is deleted again.
