@@ -521,7 +521,9 @@ Partial Public Class FlowViewerForm
                 End If
                 If isDrawLine = False Then
                     ' lineStyle is used as the pen width.
-                    g.DrawLine(New Pen(penColor, intlineStyle), ptStartpoint.X, ptStartpoint.Y, ptEndpoint.X, ptEndpoint.Y)
+                    Using linePen As New Pen(penColor, intlineStyle)
+                        g.DrawLine(linePen, ptStartpoint.X, ptStartpoint.Y, ptEndpoint.X, ptEndpoint.Y)
+                    End Using
                 End If
 
                 ' The next segment starts from the unclamped bend, so clamping one segment never
@@ -562,7 +564,9 @@ Partial Public Class FlowViewerForm
             ptEndpoint.Y = pnlHeight + 46
         End If
         If isDrawLine = False Then
-            g.DrawLine(New Pen(penColor, intlineStyle), ptStartpoint.X, ptStartpoint.Y, ptEndpoint.X, ptEndpoint.Y)
+            Using linePen As New Pen(penColor, intlineStyle)
+                g.DrawLine(linePen, ptStartpoint.X, ptStartpoint.Y, ptEndpoint.X, ptEndpoint.Y)
+            End Using
 
             arrow = New ArrowControl()
             ArrowPoint = New Point(ptEndpoint.X - 4, ptEndpoint.Y - 4)
