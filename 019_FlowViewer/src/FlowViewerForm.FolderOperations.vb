@@ -531,7 +531,7 @@ Partial Public Class FlowViewerForm
             If unit.UnitAreaNo > 0 Then
                 If unit.UnitType = Unit_Base.UNIT_TYPE.TYPE_PARALLELIZE_ED Then
                     unit.UnitAreaNo = 1
-                    unit.UnitAreaNo = UnitRow
+                    unit.UnitLayerNo = UnitRow
                     If UnitList.Count >= 2 Then
                         tmpUnit = UnitList(0)
                         unit.UnitLayerNo = tmpUnit.UnitLayerNo + 1
