@@ -102,19 +102,27 @@ Public Class FolderUnit
         If (Me.ExpandFlag = 0) Then
 
             If (Me.Selected) Then
-                graphic.FillRectangle(New SolidBrush(Color.PaleTurquoise), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
-                graphic.DrawRectangle(New Pen(Color.Black, 2), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                Using fillBrush As New SolidBrush(Color.PaleTurquoise), framePen As New Pen(Color.Black, 2)
+                    graphic.FillRectangle(fillBrush, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                    graphic.DrawRectangle(framePen, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                End Using
             ElseIf (Not Me.UnitEnable Or Me.m_parentForm.GetDisableUnit(UnitNo, 1) = 1) Then
-                graphic.FillRectangle(New SolidBrush(Color.DarkGray), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
-                graphic.DrawRectangle(New Pen(Color.Black, 1), locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+                Using fillBrush As New SolidBrush(Color.DarkGray), framePen As New Pen(Color.Black, 1)
+                    graphic.FillRectangle(fillBrush, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                    graphic.DrawRectangle(framePen, locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+                End Using
             ElseIf (Me.UnitEnable) Then
-                graphic.FillRectangle(New SolidBrush(Color.White), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
-                graphic.DrawRectangle(New Pen(Color.Black, 1), locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+                Using fillBrush As New SolidBrush(Color.White), framePen As New Pen(Color.Black, 1)
+                    graphic.FillRectangle(fillBrush, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                    graphic.DrawRectangle(framePen, locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+                End Using
             End If
 
             ' ">>" marks a folded unit and "<<" an open one, both 40 px left of the header's right
             ' edge.
-            graphic.DrawString(">>", New Font("ＭＳ ゴシック", 9, FontStyle.Regular), New SolidBrush(Color.Black), locationX + 160 - 40, locationY + 13 - 5)
+            Using textFont As New Font("ＭＳ ゴシック", 9, FontStyle.Regular), textBrush As New SolidBrush(Color.Black)
+                graphic.DrawString(">>", textFont, textBrush, locationX + 160 - 40, locationY + 13 - 5)
+            End Using
 
             ' Drawing a folded unit zeroes the layout extents, so they must be set again before it
             ' is drawn expanded.
@@ -133,20 +141,28 @@ Public Class FolderUnit
             Dim polygon As Point() = GetPolygonPoints(location, width, height, pnlWidth, pnlHeight, 0)
 
             If (Me.Selected) Then
-                graphic.FillPolygon(New SolidBrush(Color.PaleTurquoise), polygon)
-                graphic.DrawPolygon(New Pen(Color.Black, 2), polygon)
+                Using fillBrush As New SolidBrush(Color.PaleTurquoise), framePen As New Pen(Color.Black, 2)
+                    graphic.FillPolygon(fillBrush, polygon)
+                    graphic.DrawPolygon(framePen, polygon)
+                End Using
             ElseIf (Not Me.UnitEnable Or Me.m_parentForm.GetDisableUnit(UnitNo, 1) = 1) Then
-                graphic.FillPolygon(New SolidBrush(Color.DarkGray), polygon)
-                graphic.DrawPolygon(New Pen(Color.Black, 1), polygon)
+                Using fillBrush As New SolidBrush(Color.DarkGray), framePen As New Pen(Color.Black, 1)
+                    graphic.FillPolygon(fillBrush, polygon)
+                    graphic.DrawPolygon(framePen, polygon)
+                End Using
             ElseIf (Me.UnitEnable) Then
                 ' Fill follows the nesting level; the second argument is False here and True in
                 ' the parallel types.
-                graphic.FillPolygon(New SolidBrush(Common.GetBackGroundColor(Me.UnitLevel, False)), polygon)
-                graphic.DrawPolygon(New Pen(Color.Black, 1), polygon)
+                Using fillBrush As New SolidBrush(Common.GetBackGroundColor(Me.UnitLevel, False)), framePen As New Pen(Color.Black, 1)
+                    graphic.FillPolygon(fillBrush, polygon)
+                    graphic.DrawPolygon(framePen, polygon)
+                End Using
             End If
 
             If (locationX > -180 OrElse locationX < pnlWidth + 180 OrElse locationY > -46 OrElse locationY < pnlHeight + 46) Then
-                graphic.DrawString("<<", New Font("ＭＳ ゴシック", 9, FontStyle.Regular), New SolidBrush(Color.Black), locationX + 160 - 40, locationY + 13 - 5)
+                Using textFont As New Font("ＭＳ ゴシック", 9, FontStyle.Regular), textBrush As New SolidBrush(Color.Black)
+                    graphic.DrawString("<<", textFont, textBrush, locationX + 160 - 40, locationY + 13 - 5)
+                End Using
             End If
         End If
 
@@ -159,7 +175,9 @@ Public Class FolderUnit
             If (Not IconImage Is Nothing) Then
                 graphic.DrawImage(IconImage, locationX + 1, locationY + 1)
             End If
-            graphic.DrawString(UnitString, New Font("ＭＳ ゴシック", 9, FontStyle.Regular), New SolidBrush(Color.Black), locationX + 27, locationY + 6)
+            Using textFont As New Font("ＭＳ ゴシック", 9, FontStyle.Regular), textBrush As New SolidBrush(Color.Black)
+                graphic.DrawString(UnitString, textFont, textBrush, locationX + 27, locationY + 6)
+            End Using
             If (Me.m_parentForm.GetDisableUnit(UnitNo, 1) = 1) Then
                 DrawMaskIcon(graphic, locationY + 1, locationX + 1)
             End If
