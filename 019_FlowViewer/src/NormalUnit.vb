@@ -32,14 +32,20 @@ Public Class NormalUnit
         ' The 2 px selected border uses the full width and height. The 1 px borders are one pixel
         ' smaller, because DrawRectangle covers width + 1 pixels.
         If (Me.Selected) Then
-            graphic.FillRectangle(New SolidBrush(Color.PaleTurquoise), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
-            graphic.DrawRectangle(New Pen(Color.Black, 2), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+            Using fillBrush As New SolidBrush(Color.PaleTurquoise), borderPen As New Pen(Color.Black, 2)
+                graphic.FillRectangle(fillBrush, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                graphic.DrawRectangle(borderPen, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+            End Using
         ElseIf (Not Me.UnitEnable Or Me.m_parentForm.GetDisableUnit(UnitNo, 1) = 1) Then
-            graphic.FillRectangle(New SolidBrush(Color.DarkGray), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
-            graphic.DrawRectangle(New Pen(Color.Black, 1), locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+            Using fillBrush As New SolidBrush(Color.DarkGray), borderPen As New Pen(Color.Black, 1)
+                graphic.FillRectangle(fillBrush, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                graphic.DrawRectangle(borderPen, locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+            End Using
         ElseIf (Me.UnitEnable) Then
-            graphic.FillRectangle(New SolidBrush(Color.White), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
-            graphic.DrawRectangle(New Pen(Color.Black, 1), locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+            Using fillBrush As New SolidBrush(Color.White), borderPen As New Pen(Color.Black, 1)
+                graphic.FillRectangle(fillBrush, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                graphic.DrawRectangle(borderPen, locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+            End Using
         End If
 
         ' Folder end, parallel end and end rows never show a pass/fail icon.
@@ -51,7 +57,9 @@ Public Class NormalUnit
             End If
         End If
 
-        graphic.DrawString(UnitString, New Font("ＭＳ ゴシック", 9, FontStyle.Regular), New SolidBrush(Color.Black), locationX + 27, locationY + 6)
+        Using textFont As New Font("ＭＳ ゴシック", 9, FontStyle.Regular), textBrush As New SolidBrush(Color.Black)
+            graphic.DrawString(UnitString, textFont, textBrush, locationX + 27, locationY + 6)
+        End Using
 
         If (Not IconImage Is Nothing) Then
             graphic.DrawImage(IconImage, locationX + 1, locationY + 1)
