@@ -101,14 +101,20 @@ Public Class ParallelizeTask
         If (Me.ExpandFlag = 0 Or Me.UnitList.Count = 0) Then
 
             If (Me.Selected) Then
-                graphic.FillRectangle(New SolidBrush(Color.PaleTurquoise), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
-                graphic.DrawRectangle(New Pen(Color.Black, 2), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                Using unitBrush As New SolidBrush(Color.PaleTurquoise), unitPen As New Pen(Color.Black, 2)
+                    graphic.FillRectangle(unitBrush, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                    graphic.DrawRectangle(unitPen, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                End Using
             ElseIf (Not Me.UnitEnable Or Me.m_parentForm.GetDisableUnit(UnitNo, 1) = 1) Then
-                graphic.FillRectangle(New SolidBrush(Color.DarkGray), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
-                graphic.DrawRectangle(New Pen(Color.Black, 1), locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+                Using unitBrush As New SolidBrush(Color.DarkGray), unitPen As New Pen(Color.Black, 1)
+                    graphic.FillRectangle(unitBrush, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                    graphic.DrawRectangle(unitPen, locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+                End Using
             ElseIf (Me.UnitEnable) Then
-                graphic.FillRectangle(New SolidBrush(Color.White), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
-                graphic.DrawRectangle(New Pen(Color.Black, 1), locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+                Using unitBrush As New SolidBrush(Color.White), unitPen As New Pen(Color.Black, 1)
+                    graphic.FillRectangle(unitBrush, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                    graphic.DrawRectangle(unitPen, locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+                End Using
             End If
 
             ' Zeroed whenever the task draws folded, including when it is expanded but empty.
@@ -124,24 +130,34 @@ Public Class ParallelizeTask
                 ' Only the selected outline uses off 0. The other states use off 1, which pulls
                 ' the right and bottom edges in by 1 px.
                 Dim polygon As Point() = GetPolygonPoints(location, width, height, pnlWidth, pnlHeight, 0)
-                graphic.FillPolygon(New SolidBrush(Color.PaleTurquoise), polygon)
-                graphic.DrawPolygon(New Pen(Color.Black, 2), polygon)
+                Using unitBrush As New SolidBrush(Color.PaleTurquoise), unitPen As New Pen(Color.Black, 2)
+                    graphic.FillPolygon(unitBrush, polygon)
+                    graphic.DrawPolygon(unitPen, polygon)
+                End Using
             ElseIf (Not Me.UnitEnable Or Me.m_parentForm.GetDisableUnit(UnitNo, 1) = 1) Then
                 Dim polygon As Point() = GetPolygonPoints(location, width, height, pnlWidth, pnlHeight, 1)
-                graphic.FillPolygon(New SolidBrush(Color.DarkGray), polygon)
-                graphic.DrawPolygon(New Pen(Color.Black, 1), polygon)
+                Using unitBrush As New SolidBrush(Color.DarkGray), unitPen As New Pen(Color.Black, 1)
+                    graphic.FillPolygon(unitBrush, polygon)
+                    graphic.DrawPolygon(unitPen, polygon)
+                End Using
             ElseIf (Me.UnitEnable) Then
                 Dim polygon As Point() = GetPolygonPoints(location, width, height, pnlWidth, pnlHeight, 1)
                 ' True selects the parallel variant of the level color; the folder passes False.
-                graphic.FillPolygon(New SolidBrush(Common.GetBackGroundColor(Me.UnitLevel, True)), polygon)
-                graphic.DrawPolygon(New Pen(Color.Black, 1), polygon)
+                Using unitBrush As New SolidBrush(Common.GetBackGroundColor(Me.UnitLevel, True)), unitPen As New Pen(Color.Black, 1)
+                    graphic.FillPolygon(unitBrush, polygon)
+                    graphic.DrawPolygon(unitPen, polygon)
+                End Using
             End If
         End If
 
         If (Me.ExpandFlag = 0) Then
-            graphic.DrawString(">>", New Font("ＭＳ ゴシック", 9, FontStyle.Regular), New SolidBrush(Color.Black), locationX + 160 - 40, locationY + 13 - 5)
+            Using textFont As New Font("ＭＳ ゴシック", 9, FontStyle.Regular), textBrush As New SolidBrush(Color.Black)
+                graphic.DrawString(">>", textFont, textBrush, locationX + 160 - 40, locationY + 13 - 5)
+            End Using
         ElseIf (locationX > -180 OrElse locationX < pnlWidth + 180 OrElse locationY > -46 OrElse locationY < pnlHeight + 46) Then
-            graphic.DrawString("<<", New Font("ＭＳ ゴシック", 9, FontStyle.Regular), New SolidBrush(Color.Black), locationX + 160 - 40, locationY + 13 - 5)
+            Using textFont As New Font("ＭＳ ゴシック", 9, FontStyle.Regular), textBrush As New SolidBrush(Color.Black)
+                graphic.DrawString("<<", textFont, textBrush, locationX + 160 - 40, locationY + 13 - 5)
+            End Using
         End If
 
         ' Result icon, label, unit icon and mask are drawn last so they sit on top of the fill.
@@ -152,7 +168,9 @@ Public Class ParallelizeTask
                 graphic.DrawImage(Me.m_parentForm.ImageListOKNG.Images(1), locationX + 160 - 24, locationY + 2)
             End If
 
-            graphic.DrawString(UnitString, New Font("ＭＳ ゴシック", 9, FontStyle.Regular), New SolidBrush(Color.Black), locationX + 27, locationY + 6)
+            Using textFont As New Font("ＭＳ ゴシック", 9, FontStyle.Regular), textBrush As New SolidBrush(Color.Black)
+                graphic.DrawString(UnitString, textFont, textBrush, locationX + 27, locationY + 6)
+            End Using
 
             If (Not IconImage Is Nothing) Then
                 graphic.DrawImage(IconImage, locationX + 1, locationY + 1)
