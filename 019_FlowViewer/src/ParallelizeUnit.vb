@@ -99,19 +99,23 @@ Public Class ParallelizeUnit
         If (Me.ExpandFlag = 0) Then
 
             If (Me.Selected) Then
-                graphic.FillRectangle(New SolidBrush(Color.PaleTurquoise), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                graphic.FillRectangle(Brushes.PaleTurquoise, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
                 ' Selected uses the full size with a 2 px pen; the unselected 1 px borders are
                 ' drawn one pixel smaller to stay inside the fill.
-                graphic.DrawRectangle(New Pen(Color.OrangeRed, 2), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                Using selPen As New Pen(Color.OrangeRed, 2)
+                    graphic.DrawRectangle(selPen, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                End Using
             ElseIf (Not Me.UnitEnable Or Me.m_parentForm.GetDisableUnit(UnitNo, 1) = 1) Then
-                graphic.FillRectangle(New SolidBrush(Color.DarkGray), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
-                graphic.DrawRectangle(New Pen(Color.OrangeRed, 1), locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+                graphic.FillRectangle(Brushes.DarkGray, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                graphic.DrawRectangle(Pens.OrangeRed, locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
             ElseIf (Me.UnitEnable) Then
-                graphic.FillRectangle(New SolidBrush(Color.White), locationX, locationY, Me.UnitWidth, Me.UnitHeight)
-                graphic.DrawRectangle(New Pen(Color.OrangeRed, 1), locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
+                graphic.FillRectangle(Brushes.White, locationX, locationY, Me.UnitWidth, Me.UnitHeight)
+                graphic.DrawRectangle(Pens.OrangeRed, locationX, locationY, Me.UnitWidth - 1, Me.UnitHeight - 1)
             End If
 
-            graphic.DrawString(">>", New Font("ＭＳ ゴシック", 9, FontStyle.Regular), New SolidBrush(Color.Black), locationX + 160 - 40, locationY + 13 - 5)
+            Using labelFont As New Font("ＭＳ ゴシック", 9, FontStyle.Regular)
+                graphic.DrawString(">>", labelFont, Brushes.Black, locationX + 160 - 40, locationY + 13 - 5)
+            End Using
 
             ' Drawing folded zeroes the extents; they must be recomputed before the group is drawn
             ' open.
@@ -127,23 +131,29 @@ Public Class ParallelizeUnit
 
             If (Me.Selected) Then
                 Dim polygon As Point() = GetPolygonPoints(location, width, height, pnlWidth, pnlHeight, 0)
-                graphic.FillPolygon(New SolidBrush(Color.PaleTurquoise), polygon)
-                graphic.DrawPolygon(New Pen(Color.OrangeRed, 2), polygon)
+                graphic.FillPolygon(Brushes.PaleTurquoise, polygon)
+                Using selPen As New Pen(Color.OrangeRed, 2)
+                    graphic.DrawPolygon(selPen, polygon)
+                End Using
             ElseIf (Not Me.UnitEnable Or Me.m_parentForm.GetDisableUnit(UnitNo, 1) = 1) Then
                 ' off 1 insets the right and bottom edges for the 1 px outlines; the selected
                 ' outline keeps off 0.
                 Dim polygon As Point() = GetPolygonPoints(location, width, height, pnlWidth, pnlHeight, 1)
-                graphic.FillPolygon(New SolidBrush(Color.DarkGray), polygon)
-                graphic.DrawPolygon(New Pen(Color.OrangeRed, 1), polygon)
+                graphic.FillPolygon(Brushes.DarkGray, polygon)
+                graphic.DrawPolygon(Pens.OrangeRed, polygon)
             ElseIf (Me.UnitEnable) Then
                 Dim polygon As Point() = GetPolygonPoints(location, width, height, pnlWidth, pnlHeight, 1)
                 ' The level color uses True, as in ParallelizeTask; the folder passes False.
-                graphic.FillPolygon(New SolidBrush(Common.GetBackGroundColor(Me.UnitLevel, True)), polygon)
-                graphic.DrawPolygon(New Pen(Color.OrangeRed, 1), polygon)
+                Using levelBrush As New SolidBrush(Common.GetBackGroundColor(Me.UnitLevel, True))
+                    graphic.FillPolygon(levelBrush, polygon)
+                End Using
+                graphic.DrawPolygon(Pens.OrangeRed, polygon)
             End If
 
             If (locationX > -180 OrElse locationX < pnlWidth + 180 OrElse locationY > -46 OrElse locationY < pnlHeight + 46) Then
-                graphic.DrawString("<<", New Font("ＭＳ ゴシック", 9, FontStyle.Regular), New SolidBrush(Color.Black), locationX + 160 - 40, locationY + 13 - 5)
+                Using labelFont As New Font("ＭＳ ゴシック", 9, FontStyle.Regular)
+                    graphic.DrawString("<<", labelFont, Brushes.Black, locationX + 160 - 40, locationY + 13 - 5)
+                End Using
             End If
         End If
 
@@ -155,7 +165,9 @@ Public Class ParallelizeUnit
                 graphic.DrawImage(Me.m_parentForm.ImageListOKNG.Images(1), locationX + 160 - 24, locationY + 2)
             End If
 
-            graphic.DrawString(UnitString, New Font("ＭＳ ゴシック", 9, FontStyle.Regular), New SolidBrush(Color.Black), locationX + 27, locationY + 6)
+            Using labelFont As New Font("ＭＳ ゴシック", 9, FontStyle.Regular)
+                graphic.DrawString(UnitString, labelFont, Brushes.Black, locationX + 27, locationY + 6)
+            End Using
 
             If (Not IconImage Is Nothing) Then
                 graphic.DrawImage(IconImage, locationX + 1, locationY + 1)
