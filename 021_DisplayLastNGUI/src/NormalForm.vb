@@ -126,7 +126,7 @@ Public Class NormalForm
         Else
             chkViewCmt.Checked = False
         End If
-        chkViewCmt.DataIdent = "commentView" + Me.currentIndex.ToString("00")
+        chkViewCmt.DataIdent = "commentView" + Me.currentIndex.ToString
         isIndexChanged = False
     End Sub
 
