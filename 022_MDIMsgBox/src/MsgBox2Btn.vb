@@ -39,7 +39,7 @@ Public Class MsgBox2Btn
 
         button.BackColor = Color.FromArgb(endBtnColor)
 
-        Dim bmp As New Bitmap(Button1.Width, Button1.Height)
+        Dim bmp As New Bitmap(button.Width, button.Height)
 
         Dim g As Graphics = Graphics.FromImage(bmp)
 
