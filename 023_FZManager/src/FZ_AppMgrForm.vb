@@ -490,8 +490,8 @@ Public Class FZ_AppMgrForm
 
     Private Sub FZ_AppMgrForm_MemoryCheckEvent() Handles Me.MemoryCheckEvent
 
-        ' The flag is only read by the polling thread. Setting it while the dialog is open is
-        ' lost, because the thread clears it after the dialog closes.
+        ' The flag is polled by the background thread and cleared on the UI thread. Setting it
+        ' while the dialog is open is lost, because it is cleared after the dialog closes.
         If IsOutOfMemory Then
             RaiseDisplayWarning_OutOfMemory()
             showOutOfMemoryWarning = True
@@ -529,13 +529,7 @@ Public Class FZ_AppMgrForm
 
         Do
             If showOutOfMemoryWarning Then
-                Using dlg As New SubConfirmForm(title, SubConfirmForm.BUTTON_TYPE.OK)
-                    dlg.Message = msg
-                    dlg.Owner = Me
-                    dlg.TopMost = True
-                    dlg.ShowDialog()
-                End Using
-                showOutOfMemoryWarning = False
+                Me.Invoke(New Action(Of String, String)(AddressOf ShowOutOfMemoryWarningDialog), title, msg)
             End If
 
             ' The flag is polled every 500 ms, so a warning appears up to half a second after it
@@ -544,6 +538,17 @@ Public Class FZ_AppMgrForm
         Loop
     End Sub
 
+
+    Private Sub ShowOutOfMemoryWarningDialog(ByVal title As String, ByVal msg As String)
+        If Not showOutOfMemoryWarning Then Return
+        Using dlg As New SubConfirmForm(title, SubConfirmForm.BUTTON_TYPE.OK)
+            dlg.Message = msg
+            dlg.Owner = Me
+            dlg.TopMost = True
+            dlg.ShowDialog()
+        End Using
+        showOutOfMemoryWarning = False
+    End Sub
 
     Private Sub RaiseDisplayWarning_OutOfMemory()
         Dim coreRACount As Integer = GetCoreRACount()
