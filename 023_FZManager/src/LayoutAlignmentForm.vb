@@ -155,7 +155,7 @@ Public Class LayoutAlignmentForm
         ' Sends e.g. SetGlobalData "Layout_Alignment" "640,0,640,1080" to that unit. A zero result
         ' raises event 508 for the same unit.
         Dim hMacroUI As IntPtr = Macro_CreateMacro_UI(lineNo)
-        If Not Macro_DirectExecute(hMacroUI, String.Format("SetGlobalData ""Layout_Alignment"" ""{0}""", setData)) Then
+        If Macro_DirectExecute(hMacroUI, String.Format("SetGlobalData ""Layout_Alignment"" ""{0}""", setData)) = 0 Then
             RaiseOptionEvent2(lineNo, 508, 0)
         End If
     End Function

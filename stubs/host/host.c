@@ -2762,7 +2762,7 @@ EXPORT int Calculate(char *expression, int option, double *result)
 /* ---------------------------------------------------------------- Macro_UI, FH-Driver */
 
 /* The macro engine is the controller's and is not rebuilt: of a command line only the command
- * SetGlobalData "<ident>" "<value>" is carried out (-1, VB's True: 023 tests the result with Not);
+ * SetGlobalData "<ident>" "<value>" is carried out (-1, VB's True: 023 takes 0 as a failure);
  * any other gives 0. The command line is
  * read as UTF-8, as 023 passes it (Declare Unicode); 050 declares it with CharSet.Unicode but
  * never calls it. */
