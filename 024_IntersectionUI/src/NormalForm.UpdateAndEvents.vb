@@ -58,7 +58,7 @@ Partial Public Class NormalForm
             Me.limEdgeLevel.MinValue = 0
             Me.limEdgeLevel.DataIdentUpp = "edgeLevelUpper" + Me.UnitDataN("lineNo").ToString
             Me.limEdgeLevel.DataIdentLow = "edgeLevel" + Me.UnitDataN("lineNo").ToString
-            If Me.UnitDataN("edgeLevel") < Me.limEdgeLevel.UppValue Then
+            If Me.UnitDataN("edgeLevel" + Me.UnitDataN("lineNo").ToString) < Me.limEdgeLevel.UppValue Then
                 Me.limEdgeLevel.LowValue = Me.UnitDataN("edgeLevel" + Me.UnitDataN("lineNo").ToString)
                 Me.limEdgeLevel.UppValue = Me.UnitDataN("edgeLevelUpper" + Me.UnitDataN("lineNo").ToString)
             Else
@@ -520,8 +520,9 @@ Partial Public Class NormalForm
             Me.limEdgeLevel.MinValue = 0
             Me.limEdgeLevel.DataIdentLow = "edgeLevel" + Me.UnitDataN("lineNo").ToString
             Me.limEdgeLevel.DataIdentUpp = "edgeLevelUpper" + Me.UnitDataN("lineNo").ToString
+            Me.sldEdgeLevel.TickFrequency = 20
 
-            If Me.UnitDataN("edgeLevel") < Me.limEdgeLevel.UppValue Then
+            If Me.UnitDataN("edgeLevel" + Me.UnitDataN("lineNo").ToString) < Me.limEdgeLevel.UppValue Then
                 Me.limEdgeLevel.LowValue = Me.UnitDataN("edgeLevel" + Me.UnitDataN("lineNo").ToString)
                 Me.limEdgeLevel.UppValue = Me.UnitDataN("edgeLevelUpper" + Me.UnitDataN("lineNo").ToString)
             Else
