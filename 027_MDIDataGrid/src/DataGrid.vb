@@ -541,7 +541,9 @@ Public Class DataGrid
                 gridParam.maxVal(gridMain.RowCount - 1, i) = raMaxVal(i)
             Next
             With gridMain.Rows(rowIndex)
-                .Height = GetValueFromArray(source, dataDef.rowHeight, rowIndex)
+                Dim height As Integer = GetValueFromArray(source, dataDef.rowHeight, rowIndex)
+                If (height = 0) Then height = ROW_PARAM.DEFAULT_HEIGHT
+                .Height = height
                 Dim j As Integer
                 For j = 0 To gridMain.Columns.Count - 1
                     .Cells(j).Value = TryGetLanguageString(raCellData(j))
