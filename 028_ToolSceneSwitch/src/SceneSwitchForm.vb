@@ -93,6 +93,7 @@ Public Class SceneSwitchForm
         Dim SceneGroupSwitchForm As New DaltaRio.SceneGroupSwitchForm
         If FZ_PanDA.MainWindow.FJ_ShowDialog(SceneGroupSwitchForm) = Windows.Forms.DialogResult.OK Then
             'シーン情報リスト更新
+            sceneNum = GetSelectSceneNum()
             MakeSceneList()
         End If
         ' The group dialog is disposed whatever its result.
