@@ -109,7 +109,7 @@ Partial Public Class NormalForm
         Else
             chkViewCmt.Checked = False
         End If
-        chkViewCmt.DataIdent = ("commentView" + currentIndex.ToString("00"))
+        chkViewCmt.DataIdent = ("commentView" + currentIndex.ToString)
         isIndexChanged = False
     End Sub
 
