@@ -145,6 +145,7 @@ Partial Public Class ParallelIo
         Catch ex As Exception
             ' Any failure shows the full exception text, and indicators not yet reached on this
             ' tick keep their previous colours.
+            Timer1.Enabled = False
             MsgBox(ex.ToString)
         Finally
             ' Re-enabled whether or not the reads failed, so polling resumes after an error is
