@@ -387,7 +387,7 @@ Partial Class Intervention_UI
         Me.rdoLine1EndPoint.TextIdent = ""
         Me.rdoLine1EndPoint.TransparentBackground = True
         Me.rdoLine1EndPoint.UnitNo = -1
-        Me.rdoLine1EndPoint.Value = 2
+        Me.rdoLine1EndPoint.Value = 3
         '
         'rdoLine0StartPoint
         '
