@@ -693,7 +693,6 @@ Partial Public Class Intervention_UI
             Me.Text = GetText(textPtr, "FormTitle") + " (Line" + GetCoreRANo().ToString() + ")"
         End If
 
-        Me.Text = GetText(textPtr, "FormTitle") + " (Line" + GetCoreRANo().ToString() + ")"
         tabPositionSetting.Text = GetText(textPtr, "PositionSetting")
         grpTargetSetting.TitleText = GetText(textPtr, "TargetSetting")
 
