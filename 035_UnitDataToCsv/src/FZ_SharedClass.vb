@@ -61,7 +61,7 @@ Public Class FZ_SharedClass
     Public Const CM_DRP_PHYSICAL_DEVICE_OBJECT_NAME As Integer = 15 '0x0000000F
     Public Const SPDRP_SERVICE As Integer = 4 '0x00000004
 
-    Private Shared ReadOnly INVALID_HANDLE_VALUE As IntPtr '-1
+    Private Shared ReadOnly INVALID_HANDLE_VALUE As IntPtr = New IntPtr(-1) '-1
     Private Const GENERIC_READ As Integer = &H80000000
     Private Const FILE_SHARE_READ As Integer = &H1
     Private Const OPEN_EXISTING As Integer = 3
@@ -209,11 +209,11 @@ Public Class FZ_SharedClass
         Dim dt As Long
 
         dt = GetDriveType(DriveLetter)
-        ' RAMDisk must be tested first because 6 also carries the bit of 2, so a RAM disk would
-        ' otherwise count as removable.
-        If (dt And DRIVE_RAMDISK) = DRIVE_RAMDISK Then
+        ' Drive types are whole values, not bits, so a RAM disk (6) or fixed disk (3) does not
+        ' count as removable.
+        If dt = DRIVE_RAMDISK Then
             Return False
-        ElseIf (dt And DRIVE_REMOVABLE) = DRIVE_REMOVABLE Then
+        ElseIf dt = DRIVE_REMOVABLE Then
             Return True
         End If
 
