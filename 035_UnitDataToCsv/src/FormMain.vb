@@ -373,6 +373,7 @@ Public Class FormMain
                 Dim sceneNo As Integer = cmbDLScene.SelectedIndex
                 ' シーン変更
                 FZ_PanDAForm.FZ_PanDAForm.ChangeScene(sceneNo)
+                Try
                 ' The first row is SceneTitle,"title","maker","description"; the upload reads
                 ' fields 1 to 3 from it.
                 sw.WriteLine(String.Format("{0},{1},{2},{3}", _
@@ -463,12 +464,12 @@ Public Class FormMain
                             ' both.
                             sw.WriteLine(String.Format("{0},{1},{2}", _
                                                         INNERASSIGN + pageIndex.ToString, _
-                                                        tempItemName, _
-                                                        tempItemKey))
+                                                        EditCsvField(tempItemName), _
+                                                        EditCsvField(tempItemKey)))
                             sw.WriteLine(String.Format("{0},{1},{2}", _
                                                         INNERTITLE + pageIndex.ToString, _
-                                                        tempItemKey, _
-                                                        tempItemName))
+                                                        EditCsvField(tempItemKey), _
+                                                        EditCsvField(tempItemName)))
                             '----------------------------------------
                             ' 定義ファイル名を取得する
                             definitionFilename = GetDefinitionFileName(tempItemKey)
@@ -530,10 +531,12 @@ Public Class FormMain
 
                 Next
 
+                Finally
                 '----------------------------------------
                 ' シーン情報の復元
                 '----------------------------------------
                 FZ_PanDAForm.FZ_PanDAForm.ChangeScene(originalSceneNo)
+                End Try
 
 
             End Using
@@ -761,8 +764,9 @@ Public Class FormMain
                                         Dim listCount As Integer = figureListOther.Count
                                         For figIndex As Integer = 0 To listCount - 1
                                             Dim strList As String = figureListOther.Item(figIndex)
-                                            strArray = strList.Split(","c)
-                                            If (strArray(0) = lineData(0)) Then
+                                            Dim candidate() As String = strList.Split(","c)
+                                            If (candidate(0) = lineData(0)) Then
+                                                strArray = candidate
                                                 Exit For
                                             End If
                                         Next
@@ -771,7 +775,7 @@ Public Class FormMain
                                     ' Otherwise the current series is read first and written back
                                     ' if setting the new one fails. A failed read records an error
                                     ' without setting anything.
-                                    If CType(strArray(strArray.Length - 1), Integer) = 0 Then
+                                    If strArray IsNot Nothing AndAlso CType(strArray(strArray.Length - 1), Integer) = 0 Then
                                         result = FZ_FormBase.FZ_FormBase.SetUnitFigure(unitNo, figureNo, seriesArray)
                                         If result <> 0 Then
 
@@ -819,6 +823,7 @@ Public Class FormMain
                                 FZ_FormBase.FZ_FormBase.SetUnitData(unitNo, lineData(0), lineData(2))
                             End If
                         Catch ex As Exception
+                            FZ_PanDAForm.FZ_PanDAForm.ChangeScene(originalSceneNo)
                             Return False
                         End Try
                     End If
@@ -1021,6 +1026,7 @@ Public Class FormMain
                 End Select
 
             Next
+            FZ_FormBase.FZ_FormBase.CloseTextData(nIndex)
         End If
 
     End Sub
@@ -1134,6 +1140,7 @@ Public Class FormMain
                     End If
                 End If
             End While
+            msgf(lnIndex).Close()
         Next
         Return strArray
     End Function
