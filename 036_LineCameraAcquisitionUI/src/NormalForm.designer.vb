@@ -723,7 +723,7 @@ Partial Class NormalForm
         Me.sldWhiteBalanceG.TabStop = False
         Me.sldWhiteBalanceG.Text = "SliderSet2"
         Me.sldWhiteBalanceG.TextIdent = ""
-        Me.sldWhiteBalanceG.TickFrequency = 99.99R
+        Me.sldWhiteBalanceG.TickFrequency = 1.0R
         Me.sldWhiteBalanceG.TickStyle = System.Windows.Forms.TickStyle.BottomRight
         Me.sldWhiteBalanceG.Title = "G :"
         Me.sldWhiteBalanceG.TrackBarOnly = False
