@@ -762,9 +762,9 @@ Public Class NormalForm
 
 
             ' Rounds the offset from MinValue to the nearest whole number of SmallChange steps.
-            ' The result is that step count times SmallChange. For example, with MinValue 0,
+            ' The result is MinValue plus that step count times SmallChange. For example, with MinValue 0,
             ' SmallChange 4 and LowValue 9, Fix(2.25 + 0.5) = 2, so the start becomes 8.
-            stY = Fix((stY - limsldPartial.MinValue) / limsldPartial.SmallChange + 0.5) _
+            stY = limsldPartial.MinValue + Fix((stY - limsldPartial.MinValue) / limsldPartial.SmallChange + 0.5) _
                             * limsldPartial.SmallChange
 
             ' Keeps at least minPartialWidth lines up to the current end. For example, with end 99
@@ -832,7 +832,7 @@ Public Class NormalForm
             ' Rounds to a step boundary and then steps back one line, so the range ends just
             ' before a boundary. For example, with MinValue 0, step 4 and UppValue 50, Fix(12.5 +
             ' 0.5) = 13, which gives 52 - 1 = 51.
-            enY = CInt(Fix((enY - limsldPartial.MinValue) / limsldPartial.SmallChange + 0.5) _
+            enY = CInt(limsldPartial.MinValue + Fix((enY - limsldPartial.MinValue) / limsldPartial.SmallChange + 0.5) _
                             * limsldPartial.SmallChange) - 1
 
             If enY - stY + 1 < minPartialWidth Then
