@@ -116,6 +116,7 @@ Public Class NumBox
     Protected Overrides Sub SettingDataChange()
         MyBase.SettingDataChange()
         Dim obj As DataDef = StringToObj(SettingData)
+        If obj Is Nothing Then Exit Sub
 
         ' The source must be assigned before the limits, because GetValue resolves limit
         ' identifiers using DataType and DataIdent0.
@@ -311,6 +312,7 @@ Public Class NumBox
     ''' </summary>
     Private Sub UpdateControlState()
         Dim obj As DataDef = StringToObj(SettingData)
+        If obj Is Nothing Then Exit Sub
 
         'ZOrderの更新
         If obj.stateZOrder <> "" Then
