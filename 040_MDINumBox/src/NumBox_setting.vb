@@ -214,10 +214,12 @@ Public Class NumBox_setting
         lblDataIdent.Visible = True
         varScene.Visible = False
         varSystem.Visible = False
+        skIdent.Visible = False
 
         Select Case cbMacroType.SelectedIndex
             Case 0
                 lblDataIdent.Visible = True
+                skIdent.Visible = True
                 lblVariable.Visible = False
                 lblUnitName.Visible = True
                 skUnitIdent.Visible = True
@@ -227,9 +229,11 @@ Public Class NumBox_setting
                 varScene.Visible = True
             Case 2
                 lblDataIdent.Visible = True
+                skIdent.Visible = True
                 lblVariable.Visible = False
             Case 3
                 lblDataIdent.Visible = True
+                skIdent.Visible = True
                 lblVariable.Visible = False
                 lblSystemIdent0.Visible = True
                 cbSystemDataIdent0.Visible = True
