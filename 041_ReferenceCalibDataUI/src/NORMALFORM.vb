@@ -540,7 +540,7 @@ Public Class NormalForm
         Dim correctUnitStr() As String
 
         ' Same format as CalibUnit; calibDataType from this list is what getRefType returns.
-        correctUnitArrayCount = Split(correctUnit, ";").Length
+        correctUnitArrayCount = If(correctUnit = "", 0, Split(correctUnit, ";").Length)
         ReDim correctUnitArray(correctUnitArrayCount - 1)
         Dim correctUnitArrayStr() As String = New String(correctUnitArrayCount - 1) {}
         'だれか作ったデータの配列を利用して、構造体配列に直す
