@@ -712,7 +712,7 @@ Public Class OutputDataListView
     Public Sub DispOutputDataList(Optional ByVal dataList As List(Of OutputData) = Nothing, Optional ByVal initSelectIndex As Boolean = True)
 
         If Not dataList Is Nothing Then
-            If Not m_clsOutputDataList Is Nothing Then
+            If Not m_clsOutputDataList Is Nothing AndAlso Not m_clsOutputDataList Is dataList Then
                 Me.m_clsOutputDataList.Clear()
                 Me.m_clsOutputDataList = Nothing
             End If
@@ -981,7 +981,7 @@ Public Class OutputDataListView
 
             Case OutputTypes.OutputIO
                 item.SubItems(OutputIOListViewColumns.DataType).Text = dataType
-                item.SubItems(OutputIOListViewColumns.Offset).Text = data.Offset
+                item.SubItems(OutputIOListViewColumns.Offset).Text = If(data.Offset < 0, "", data.Offset.ToString)
                 item.SubItems(OutputIOListViewColumns.DataValue).Text = data.DataValue
                 item.SubItems(OutputIOListViewColumns.DataValuePreview).Text = data.DataValuePreview
                 item.SubItems(OutputIOListViewColumns.Title).Text = FZ_FormBase.FZ_FormBase.GetLanguageString(data.Title)
@@ -1105,7 +1105,7 @@ Public Class OutputDataListView
         ' the entry changed.
         If Not origOutputData.Equals(dataAfter.OriginalOutputData) Then
             Me.UnitDataUpdate()
-            RaiseEvent OutputDataUpdate(Me, New OutputDataChangeEventArgs(OutputDataChangeEventArgs.ChangeKinds.Delete, 0, 0, Nothing))
+            RaiseEvent OutputDataUpdate(Me, New OutputDataChangeEventArgs(OutputDataChangeEventArgs.ChangeKinds.Edit, 0, 0, Nothing))
             Me.OnPreviewDataUpdate()
         End If
 
