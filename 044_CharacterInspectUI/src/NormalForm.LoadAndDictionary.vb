@@ -231,7 +231,7 @@ Partial Public Class NormalForm
         ElseIf rdoMeasMode1.Checked Then
             lmtCharNum.Enabled = True
             txtCompareString.Enabled = False
-        ElseIf rdoMeasMode2.Enabled Then
+        ElseIf rdoMeasMode2.Checked Then
             lmtCharNum.Enabled = False
             txtCompareString.Enabled = True
         Else
