@@ -495,7 +495,7 @@ Partial Public Class NormalForm
         Dim strAdditionalParam As String
 
         ' 格納されていたテキストのループカウント値を記憶
-        Dim alreadyExistsParamIdent As Integer = 0 ' 初期値0には理由有り
+        Dim alreadyExistsParamIdent As Integer = -1 ' 初期値-1には理由有り
 
         ' 編集されたテキストの各行をパラメータに設定する
         For intLoopCount = 0 To editorAddParam.Lines.Length - 1
