@@ -190,6 +190,7 @@ Public Class NormalForm
         Else
             imgMain.subNo = SUBNO_MESUREIMAGE + 1
         End If
+        imgMain.Refresh()
     End Sub
 
     Private Sub lmsCorrelationBright_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lmsCorrelationBright.ValueChanged
