@@ -143,13 +143,6 @@ Public Class NormalForm
     ' 補正方法による内容の変更
     '-----------------------------------------------------------------------------------
     Private Sub ChangeMethodType()
-        ' This runs at load and on every toggle of the correction checkbox, so these values are
-        ' reapplied each time.
-        Me.rdoDirectionNormal.Checked = True
-        Me.sldFilterSize.Measurement = 3
-        Me.sldGain.Measurement = 1
-        Me.sldOffset.Measurement = 128
-
         '補正方法
         Dim method As Double = UnitDataN("unevenRemoval")
         'フィルタサイズの非表示制御
@@ -169,6 +162,12 @@ Public Class NormalForm
     ' 照明ムラ除去の状態で項目切り替え
     '-----------------------------------------------------------------------------------
     Private Sub chkLightingUnevenRemoval_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkLightingUnevenRemoval.CheckStateChanged
+        ' A change of the correction by the user puts these values back to their defaults; opening
+        ' the form leaves the stored ones.
+        Me.rdoDirectionNormal.Checked = True
+        Me.sldFilterSize.Measurement = 3
+        Me.sldGain.Measurement = 1
+        Me.sldOffset.Measurement = 128
         '補正方法による表示内容変更
         ChangeMethodType()
     End Sub
