@@ -288,10 +288,10 @@ Public Class NormalForm
     Private Sub SyncPreviewScrollBar(ByVal trigger As SyncPreviewScrollBarTriggers, _
         Optional ByVal moveLineCount As Integer = 0)
         Dim scrollInfo As Win32.SCROLLINFO = Me.GetPreviewScrollBarInfo()
-        ' When the page covers the whole range (nPage - 1 = nMax), every row fits. Setting Maximum
-        ' equal to Minimum leaves the bar nothing to scroll. For example, 10 rows with a page of
-        ' 10 gives nMax 9.
-        If scrollInfo.nPage - 1 = scrollInfo.nMax Then
+        ' When the page covers the whole range (nPage - 1 >= nMax), or there is no page, every row
+        ' fits. Setting Maximum equal to Minimum leaves the bar nothing to scroll. For example, 10
+        ' rows with a page of 10 gives nMax 9.
+        If scrollInfo.nPage = 0 OrElse scrollInfo.nPage - 1 >= scrollInfo.nMax Then
             '--- scroll is not required
             vsbPreview.Enabled = False
             vsbPreview.Maximum = vsbPreview.Minimum
@@ -446,6 +446,7 @@ Public Class NormalForm
         ' The preview row index is the same as the output list row index. A row with no preview
         ' line, such as the trailing blank, is ignored.
         If Me.lstParallelPreview.Items.Count > rowIndex Then
+            Me.PreviewListSelectionClear()
             Me.lstParallelPreview.Items(rowIndex).Selected = True
             Me.lstParallelPreview.EnsureVisible(rowIndex)
 
