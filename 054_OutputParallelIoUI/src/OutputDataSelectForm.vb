@@ -121,10 +121,10 @@ Public Class OutputDataSelectForm
     ''' <remarks></remarks>
     Private Sub InitControl()
         'Control Initialize
-        Me.cmbDataType.SelectedIndex = -1
         ' ParentProcItemForm must be set before the form loads, because every caption here is read
         ' through its GetText.
         SetMessage()
+        Me.cmbDataType.SelectedIndex = -1
     End Sub
 #End Region
 
