@@ -115,6 +115,7 @@ Public Class OutputParallelData
             m_enmDataType = newClass.DataType
             m_strDataValue = newClass.DataValue
             m_strDataValuePreview = newClass.DataValuePreview
+            m_strTitle = title
             m_clsIntegerCfg = newClass.IntegerCfg
             m_clsJudgeCfg = newClass.JudgeCfg
             newClass = Nothing
