@@ -28,6 +28,8 @@ Public Class ConvertSgpDataTool
     Private srcCount As Integer = 0
     ''' <summary>変換工程管理</summary>
     Private partCount As Integer = 0
+    ''' <summary>Set while ErrorProc runs after a failed group restore</summary>
+    Private inRestoreError As Boolean = False
 
     ''' <summary>
     ''' アプリケーションのメイン エントリ ポイントです。
@@ -96,6 +98,7 @@ Public Class ConvertSgpDataTool
     ''' 一時フォルダーを削除して画面を閉じます
     ''' </remarks>
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        DeleteTempFile()
         If FZ_FormBase.FZ_FormBase.IsExistDirectory(tempFolderPath) Then
             FZ_FormBase.FZ_FormBase.RemoveFile(tempFolderPath)
         End If
@@ -110,6 +113,9 @@ Public Class ConvertSgpDataTool
     ''' <remarks></remarks>
     Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
         '前の表示項目を呼び出し
+        If pageNo = 2 Then
+            DeleteTempFile()
+        End If
         pageNo -= 1
         SetPageControl()
     End Sub
@@ -1029,6 +1035,9 @@ Public Class ConvertSgpDataTool
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub DeleteTempFile()
+        If inRestoreError Then
+            Exit Sub
+        End If
         ' IsExistFile reports 1 when the file exists. The backup exists only after
         ' DataSettingProc has saved it, and it is removed once restored.
         If FZ_FormBase.FZ_FormBase.IsExistFile(saveFolder + "CurrentSceneGroup.sgp") = 1 Then
@@ -1039,7 +1048,9 @@ Public Class ConvertSgpDataTool
                 Dim errorTitle As String = GetText("ErrorTitle")
                 Dim errorMsg As String = GetText("ErrorMsg21")
                 FZ_SharedClass.ShowMsg(errorTitle, errorMsg, ConfirmForm.BUTTON_TYPE.BUTTON1, False)
+                inRestoreError = True
                 ErrorProc()
+                inRestoreError = False
                 Exit Sub
             End If
             FZ_SharedClass.CheckMemoryRemain()
@@ -1192,6 +1203,7 @@ startDataSetting:
                 Dim errorTitle As String = GetText("ErrorTitle")
                 Dim errorMsg As String = GetText("ErrorMsg7") + ControlChars.CrLf + GetText("ErrorMsg8")
                 FZ_SharedClass.ShowMsg(errorTitle, errorMsg, ConfirmForm.BUTTON_TYPE.BUTTON1, False)
+                DeleteTempFile()
                 Exit Sub
             End If
         End If
@@ -1302,7 +1314,7 @@ startDataSetting:
         '変換先の一時保存データにシーン数設定
         If partCount = 3 Then
             ' The system "sceneCount" holds the chosen count only around LoadDestSceneGroup.
-            ' It is set back to oldSceneCount after a successful reload.
+            ' It is set back to oldSceneCount after the reload, whether or not it succeeded.
             FZ_FormBase.FZ_FormBase.SetSystemData("Configuration", "sceneCount", CStr(sceneCount))
 
             If LoadDestSceneGroup() = False Then
@@ -1310,6 +1322,7 @@ startDataSetting:
                 Dim errorTitle As String = GetText("ErrorTitle")
                 Dim errorMsg As String = GetText("ErrorMsg9") + ControlChars.CrLf + GetText("ErrorMsg10")
                 FZ_SharedClass.ShowMsg(errorTitle, errorMsg, ConfirmForm.BUTTON_TYPE.BUTTON1, False)
+                FZ_FormBase.FZ_FormBase.SetSystemData("Configuration", "sceneCount", CStr(oldSceneCount))
                 ErrorProc()
                 Return False
             End If
