@@ -578,7 +578,7 @@ Partial Public Class NormalForm
         ' every change of the checkbox.
         imbErrorMessage = CType(Me.skbErrorMessage.Controls(1), FZ_CustomControl.ImageButton)
         imbErrorMessage.DataIdent = "errorMessage"
-        imbErrorMessage.DataType = DATATYPE.VARIABLE_NUMERIC
+        imbErrorMessage.DataType = DATATYPE.VARIABLE_STRING
     End Sub
     '－－－－－－－－－－－－－－－ 描画領域設定ボタンクリク処理 －－－－－－－－－－－－－－－
     '＊＊概説＊＊
