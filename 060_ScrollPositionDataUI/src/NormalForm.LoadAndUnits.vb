@@ -86,7 +86,7 @@ Partial Public Class NormalForm
 
         calBoxTHsrcAxisX2.Caption = GetText("calcBoxCaptionBfX")
         calBoxTHsrcAxisY2.Caption = GetText("calcBoxCaptionBfY")
-        calBoxTHsrcAxisAngle2.Caption = GetText("calcBoxCaptionAfAngle")
+        calBoxTHsrcAxisAngle2.Caption = GetText("calcBoxCaptionBfAngle")
         calBoxTHdestAxisX2.Caption = GetText("calcBoxCaptionAfX")
         calBoxTHdestAxisY2.Caption = GetText("calcBoxCaptionAfY")
         calBoxTHdestAxisAngle2.Caption = GetText("calcBoxCaptionAfAngle")
