@@ -730,6 +730,8 @@ Partial Public Class NormalForm
                         ' previous stage refresh may have bound them to srcAxisTheta and
                         ' destAxisTheta.
                         calBoxTHdestAxisAngle.DataIdent = "destAxisAngle"
+                        calBoxTHsrcAxisAngle.Caption = Me.GetText("calcBoxCaptionBfAngle")
+                        calBoxTHdestAxisAngle.Caption = Me.GetText("calcBoxCaptionAfAngle")
 
                         '▼L-STAGE/TH-STAGE選択                           
                         grpbfAmendXYθ.Location = grpbfAmendUVWR.Location
