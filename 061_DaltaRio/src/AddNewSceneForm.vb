@@ -223,10 +223,11 @@ Public Class AddNewSceneForm
     ''' </summary>
     Private Sub AdjustDropDownWidth(ByVal cmb As ComboBox)
         Dim itemWidth As Integer = cmb.Width
-        Dim g As Graphics = cmb.CreateGraphics()
-        For Each item As Object In cmb.Items
-            itemWidth = Math.Max(itemWidth, CInt(g.MeasureString(item.ToString(), cmb.Font).Width))
-        Next
+        Using g As Graphics = cmb.CreateGraphics()
+            For Each item As Object In cmb.Items
+                itemWidth = Math.Max(itemWidth, CInt(g.MeasureString(item.ToString(), cmb.Font).Width))
+            Next
+        End Using
 
         cmb.DropDownWidth = itemWidth
     End Sub
