@@ -109,7 +109,7 @@ Public Class ArrayValueSetForm
             ' The match is exact and case-insensitive, and the first match wins. Nothing happens
             ' when no element matches.
             If String.Compare(findElement, CType(dgvVarValue.Rows(index).Cells(colElement.Index).Value, String), True) = 0 Then
-                dgvVarValue.Rows(index).Cells(colValue.Index).Selected = True
+                dgvVarValue.CurrentCell = dgvVarValue.Rows(index).Cells(colValue.Index)
                 Return
             End If
         Next
