@@ -425,8 +425,8 @@ Friend Class DiagramContainer : Inherits TableLayoutPanel
         ' Before the first MakeUnitFlow there are no parts, so nothing is selected.
         If m_rootItem Is Nothing Then Exit Sub
 
-        For Each node As Item In m_rootItem.Nodes
-            node.DiagramParts.IsSelected = False
+        For Each otherParts As DiagramParts In Controls
+            otherParts.IsSelected = False
         Next
 
         parts.IsSelected = True
