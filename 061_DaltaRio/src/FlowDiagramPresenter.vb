@@ -281,7 +281,7 @@ Public Class FlowDiagramPresenter
     End Sub
 
     Public Sub UnitFlowDragOver(unitNo As Integer, e As DragEventArgs)
-        m_parent.UnitFlowDragOver(UnitCount, e)
+        m_parent.UnitFlowDragOver(unitNo, e)
     End Sub
 
     Public Property IsDragging As Boolean
