@@ -206,7 +206,7 @@ Friend Class Item
     Get
       If (HasChild = True) Then
         Dim result As Item = GetChildItemByUnitNo(Me, m_unitFlowItem.last_unitno)
-        If (result Is Nothing) Then result = DirectCast(MyBase.LastNode, Item)
+        If (result Is Nothing) OrElse (result Is Me) OrElse (result.UnitNo <> m_unitFlowItem.last_unitno) Then result = DirectCast(MyBase.LastNode, Item)
         Return result
       End If
       Return Me
