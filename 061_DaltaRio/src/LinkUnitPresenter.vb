@@ -51,9 +51,26 @@ Public Class LinkUnitPresenter
         ' window is shown again.
         If (Me.View.Visible) Then
             ' Viewが表示されているならば更新する
+            Dim oldInfo = m_assignInfo
             m_assignInfo = m_model.GetAllAssignParams()
             RaiseUpdate(UPDATE_TYPE.VariableList)
+            DisposeUnits(oldInfo)
         End If
+    End Sub
+
+    ''' --------------------------------------------------------------------------------
+    ''' <summary>
+    '''     割り当て情報のユニットを破棄する</summary>
+    ''' --------------------------------------------------------------------------------
+    Private Shared Sub DisposeUnits(ByVal info As Dictionary(Of String, VariableManager.Unit()))
+        If (info Is Nothing) Then
+            Return
+        End If
+        For Each units In info.Values
+            For Each unit In units
+                unit.Dispose()
+            Next
+        Next
     End Sub
 
     ''' --------------------------------------------------------------------------------
@@ -115,8 +132,10 @@ Public Class LinkUnitPresenter
         Me.View.BringToFront()
         ' Reloaded on every display, so the list reflects the model at the moment the window
         ' appears.
+        Dim oldInfo = m_assignInfo
         m_assignInfo = m_model.GetAllAssignParams()
         RaiseUpdate(UPDATE_TYPE.VariableList)
+        DisposeUnits(oldInfo)
     End Sub
 
     ''' --------------------------------------------------------------------------------
