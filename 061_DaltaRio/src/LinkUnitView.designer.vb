@@ -38,6 +38,7 @@ Partial Class LinkUnitView
         '
         'treeLinkdData
         '
+        Me.treeLinkdData.ContextMenuStrip = Me.ContextMenuStrip1
         Me.treeLinkdData.Dock = System.Windows.Forms.DockStyle.Fill
         Me.treeLinkdData.Font = New System.Drawing.Font("Meiryo UI", 9.0!)
         Me.treeLinkdData.Location = New System.Drawing.Point(0, 25)
