@@ -1579,20 +1579,21 @@ Partial Public Class MainFormPresenter
         If Not type.IsArray Then Exit Sub
         Dim elements = m_model.GetSystemVariableArrayElements(name)
 
-        Dim newDlg As New ArrayDefineForm(name, elements)
-        If newDlg.ShowDialog(View) = DialogResult.OK Then
-            Dim result = m_model.SetSystemVariableArrayElements(name, newDlg.Elements)
+        Using newDlg As New ArrayDefineForm(name, elements)
+            If newDlg.ShowDialog(View) = DialogResult.OK Then
+                Dim result = m_model.SetSystemVariableArrayElements(name, newDlg.Elements)
 
-            If Not result Then
-                ShowErrorDialog(View, "MessageErrorChangeError", "MessageErrorTitle")
-                Exit Sub
+                If Not result Then
+                    ShowErrorDialog(View, "MessageErrorChangeError", "MessageErrorTitle")
+                    Exit Sub
+                End If
+                m_editRow = index
+                ' Changed element definitions mark variable assignments for re-checking.
+                m_requiredVariableCheck = True
+
+                RaiseUpdate(UPDATE_TYPE.SystemRowUpdate)
             End If
-            m_editRow = index
-            ' Changed element definitions mark variable assignments for re-checking.
-            m_requiredVariableCheck = True
-
-            RaiseUpdate(UPDATE_TYPE.SystemRowUpdate)
-        End If
+        End Using
     End Sub
 
     ''' <summary>
@@ -1624,6 +1625,7 @@ Partial Public Class MainFormPresenter
             m_editRow = index
             RaiseUpdate(UPDATE_TYPE.SystemRowUpdate)
         End If
+        CType(valueSet, IDisposable).Dispose()
     End Sub
 
     ''' <summary>
@@ -2429,19 +2431,20 @@ Partial Public Class MainFormPresenter
         If Not type.IsArray Then Exit Sub
         Dim elements = m_model.GetSceneVariableArrayElements(name)
 
-        Dim newDlg As New ArrayDefineForm(name, elements)
-        If newDlg.ShowDialog(View) = DialogResult.OK Then
-            Dim result = m_model.SetSceneVariableArrayElements(name, newDlg.Elements)
+        Using newDlg As New ArrayDefineForm(name, elements)
+            If newDlg.ShowDialog(View) = DialogResult.OK Then
+                Dim result = m_model.SetSceneVariableArrayElements(name, newDlg.Elements)
 
-            If Not result Then
-                ShowErrorDialog(View, "MessageErrorChangeError", "MessageErrorTitle")
-                Exit Sub
+                If Not result Then
+                    ShowErrorDialog(View, "MessageErrorChangeError", "MessageErrorTitle")
+                    Exit Sub
+                End If
+                m_editRow = index
+                m_requiredVariableCheck = True
+
+                RaiseUpdate(UPDATE_TYPE.SceneRowUpdate)
             End If
-            m_editRow = index
-            m_requiredVariableCheck = True
-
-            RaiseUpdate(UPDATE_TYPE.SceneRowUpdate)
-        End If
+        End Using
     End Sub
 
     ''' <summary>
@@ -2784,6 +2787,7 @@ Partial Public Class MainFormPresenter
             End If
             ' Runs after a failed load too, selecting the last scene variable.
             m_scVarSelectedIndex = m_model.GetSceneVariableCount() - 1
+            m_requiredVariableCheck = True
             RaiseUpdate(UPDATE_TYPE.SceneVarList Or UPDATE_TYPE.SceneVarTool)
         End Using
     End Sub
@@ -3972,6 +3976,8 @@ Partial Public Class MainFormPresenter
                 If m_editUnitList.Contains(unitNo) Then
                     m_editUnitList.Remove(unitNo)
                 End If
+                m_uiShowing = False
+                Exit Sub
             End If
 
             ' The side windows stay disabled until EndSetupUnit finds no unit left in setup.
