@@ -661,9 +661,9 @@ Partial Public Class MainFormView
             Return
         End If
 
-        ' The raw tab index is handed over as the Page value, so the tab order in TabControl1 has
-        ' to line up with the values of the Page enumeration.
-        Presenter.SelectedTabPage = TabControl1.SelectedIndex
+        ' The selected tab is mapped to its Page value through SelectedTabPage, so the tab order
+        ' in TabControl1 does not have to line up with the values of the Page enumeration.
+        Presenter.SelectedTabPage = SelectedTabPage
     End Sub
 #End Region
 
