@@ -168,7 +168,10 @@ Partial Public Class MainFormView
 
     Private Sub MainFormView_ResizeEnd(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ResizeEnd
         'サスペンド中なら終了
-        If IsSuspend Then Exit Sub
+        If IsSuspend Then
+            m_resizing = False
+            Exit Sub
+        End If
 
         ' Before Shown has finished embedding the child panels, a resize end does nothing,
         ' including leaving m_resizing unchanged.
@@ -860,13 +863,16 @@ Partial Public Class MainFormView
                 Dim iconSize As Integer = 12
                 ' The 12-pixel icon is centred vertically in the header. For example, a height of
                 ' 24 gives y = (24 - 12) \ 2 = 6. The caption then starts 12 pixels further right.
-                e.Graphics.DrawImage(My.Resources.Filter2HS, rect.X, (rect.Height - iconSize) \ 2, iconSize, iconSize)
+                Using icon As Image = My.Resources.Filter2HS
+                    e.Graphics.DrawImage(icon, rect.X, (rect.Height - iconSize) \ 2, iconSize, iconSize)
+                End Using
                 rect.X += iconSize
             End If
 
-            Dim sf As New StringFormat()
-            sf.LineAlignment = StringAlignment.Center
-            e.Graphics.DrawString(MessageMgr.GetText("VarName"), dgvSceneVar.Font, Brushes.Black, rect, sf)
+            Using sf As New StringFormat()
+                sf.LineAlignment = StringAlignment.Center
+                e.Graphics.DrawString(MessageMgr.GetText("VarName"), dgvSceneVar.Font, Brushes.Black, rect, sf)
+            End Using
             e.Handled = True
 
         End If
