@@ -487,6 +487,7 @@ Partial Public Class MainFormView
             Dim sf As New StringFormat()
             sf.LineAlignment = StringAlignment.Center
             e.Graphics.DrawString(MessageMgr.GetText("VarName"), Me.dgvSceneVar.Font, Brushes.Black, CType(rect, RectangleF), sf)
+            sf.Dispose()
             e.Handled = True
         End If
     End Sub
