@@ -312,13 +312,13 @@ Public Class MessageDialogEx
         ' 画面の適切な大きさを求める
         Dim btnAreaHeight As Integer = pnlButtonArea.Height
 
-        ' This height counts only the button area and the message row, and the width has no 480
-        ' floor, unlike SetExpandState.
-        Dim clientHeight As Integer = btnAreaHeight + layoutMessage.PreferredSize.Height
+        ' This height counts the button area, the detail panel and the message row, and the width
+        ' has a 480 floor, as in SetExpandState.
+        Dim clientHeight As Integer = btnAreaHeight + pnlDetail.Height + layoutMessage.PreferredSize.Height
         Dim widthL As Integer = layoutMessage.PreferredSize.Width
         Dim checkW As Integer = IIf(pnlCheckBoxArea.Enabled, pnlCheckBoxArea.Width, 8)
         Dim widthR As Integer = checkW + layoutButton.PreferredSize.Width
-        Dim clientWidth As Integer = Math.Max(widthL, widthR)
+        Dim clientWidth As Integer = Math.Max(Math.Max(widthL, widthR), 480)
         Me.ClientSize = New Size(clientWidth, clientHeight)
     End Sub
 End Class
