@@ -1328,7 +1328,7 @@ Public Class Model
 
             afterFormat += beforeFormat.Substring(indexStart, temp - indexStart)
             If "%".Equals(beforeFormat.Substring(temp + 1, 1)) Then
-                afterFormat += "%%"
+                afterFormat += "%"
                 indexStart = temp + 2
             Else
                 ' Flags, width, precision and length modifiers are dropped by jumping to the
@@ -1673,6 +1673,10 @@ Public Class Model
             Dim tempPath As String = System.IO.Path.GetTempFileName()
             ret = Me.SaveScene(0, tempPath)
             If ret = False Then
+                Try
+                    System.IO.File.Delete(tempPath)
+                Catch ex As Exception
+                End Try
                 Return False
             End If
             ret = Me.LoadScene(0, tempPath)
@@ -1979,9 +1983,9 @@ Public Class Model
 
     Public Function LoadBaseSystemVariables(ByVal path As String) As Boolean
         If IsRemoteCoreRA2 = False Then
-            LoadSystemVariables(path)
+            Return LoadSystemVariables(path)
         Else
-            LoadSystemVariables(GetLocalBaseSystemVariablePath(path))
+            Return LoadSystemVariables(GetLocalBaseSystemVariablePath(path))
         End If
     End Function
 
@@ -2023,7 +2027,7 @@ Public Class Model
             System.IO.Directory.CreateDirectory(path)
         End If
 
-        Dim result As Boolean
+        Dim result As Boolean = True
         Dim subFolderPath As String
         Dim baseFolderName As String
         Dim sysDataPath As String
@@ -2036,7 +2040,9 @@ Public Class Model
                 Continue For
             End If
             storeSysDataPath = System.IO.Path.Combine(path, baseFolderName & ".sym")
-            FZ_FormBase.FZ_FormBase.GetFile(sysDataPath, storeSysDataPath)
+            If FZ_FormBase.FZ_FormBase.GetFile(sysDataPath, storeSysDataPath) <> 0 Then
+                result = False
+            End If
         Next
         Return result
     End Function
