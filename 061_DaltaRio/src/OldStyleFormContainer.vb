@@ -50,6 +50,7 @@ Public Class OldStyleFormContainer
 			End If
 
 		Catch ex As Exception
+			Throw
 		End Try
 
 	End Sub
