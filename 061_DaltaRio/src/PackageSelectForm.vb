@@ -135,7 +135,7 @@ Public Class PackageSelectForm
 
         Dim enteredPassword As String = GetPassword(SelectedPackagePath)
 
-        If enteredPassword <> txtPassword.Text Then
+        If enteredPassword <> "" AndAlso enteredPassword <> txtPassword.Text Then
             MessageMgr.ShowWarnningDialog(Me, "MessagePasswordError", "FlowErrorTitle")
             Exit Sub
         End If
