@@ -12,11 +12,16 @@ Public Class PictureForm
         If File.Exists(filePath) = True Then
             Dim fs As IO.FileStream
             Dim bmp As Bitmap
-            fs = New IO.FileStream(filePath, IO.FileMode.Open)
-            bmp = New System.Drawing.Bitmap(fs)
+            fs = New IO.FileStream(filePath, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
+            Try
+                Using src As New System.Drawing.Bitmap(fs)
+                    bmp = New System.Drawing.Bitmap(src)
+                End Using
+            Finally
+                fs.Dispose()
+            End Try
             picMain.Image = bmp
             Me.ClientSize = bmp.Size
-            fs.Dispose()
         End If
     End Sub
 
