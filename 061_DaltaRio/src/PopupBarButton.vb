@@ -65,6 +65,7 @@ Friend Class PopupBarButton
     ''' </summary>
     Private Function SetAutoDrawImage() As Boolean
         Try
+            Dim oldImage As Bitmap = _AutoDrawImage
             If _ButtonOnFlag Then
                 If _FocusedFlag Then
                     _DrawBackColor = _FocusedNoMouseColor
@@ -124,6 +125,9 @@ Friend Class PopupBarButton
             End If
             ' Red pixels in the icon become transparent.
             _AutoDrawImage.MakeTransparent(Color.Red)
+            If oldImage IsNot Nothing AndAlso oldImage IsNot _AutoDrawImage Then
+                oldImage.Dispose()
+            End If
             Return True
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
