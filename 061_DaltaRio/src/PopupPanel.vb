@@ -69,6 +69,7 @@ Public Class PopupPanel
                 .Visible = True
                 .Dock = DockStyle.Top
                 .TitleBackColor = Me.m_titleColor
+                .Title = page.Text
             End With
             page.Controls.Add(title)
             page.Padding = New Padding(0, 0, 0, 0)
@@ -236,11 +237,12 @@ Public Class PopupPanel
                 End If
 
                 If Me.ImageList IsNot Nothing AndAlso page.ImageIndex >= 0 Then
-                    Dim img As Image = Me.ImageList.Images(page.ImageIndex)
+                    Using img As Image = Me.ImageList.Images(page.ImageIndex)
 
-                    If img IsNot Nothing Then
-                        tabGraphics.DrawImage(img, New Point(2, 4))
-                    End If
+                        If img IsNot Nothing Then
+                            tabGraphics.DrawImage(img, New Point(2, 4))
+                        End If
+                    End Using
                 End If
 
                 If Me.Alignment = TabAlignment.Bottom Then
@@ -284,7 +286,9 @@ Public Class PopupPanel
     '折叠Panel
     Private Sub PanelClose()
         '保持当前的大小，然后改变大小
-        m_panelNormalSize = Me.Size
+        If m_panelState = PanelState.Open Then
+            m_panelNormalSize = Me.Size
+        End If
         ' The page is hidden while folded: under Mono a form shown on it that shrinks to no size
         ' loops without end once it grows again.
         If SelectedTab IsNot Nothing Then SelectedTab.Hide()
