@@ -199,21 +199,27 @@ Public Class ProcItemListPresenter
 			Dim item As ProcItemIdent = m_procItemIdentManager.GetItem(index)
 			Dim itemBitmap As String = Path.Combine(folder, item.ItemImage)
 			If File.Exists(itemBitmap) Then
-				retImages.Images.Add(item.ItemIdent, New Bitmap(itemBitmap))
+				retImages.Images.Add(item.ItemIdent, LoadBitmapCopy(itemBitmap))
 			Else
-				retImages.Images.Add(item.ItemIdent, New Bitmap(dummy))
+				retImages.Images.Add(item.ItemIdent, LoadBitmapCopy(dummy))
 			End If
 		Next
 
 		Dim folderImageFile As String = Path.Combine(folder, "Folder.png")
 		If File.Exists(folderImageFile) Then
-			retImages.Images.Add("Folder", New Bitmap(folderImageFile))
+			retImages.Images.Add("Folder", LoadBitmapCopy(folderImageFile))
 		Else
-			retImages.Images.Add("Folder", New Bitmap(dummy))
+			retImages.Images.Add("Folder", LoadBitmapCopy(dummy))
 		End If
 
-		retImages.Images.Add(ICONIDENT_DUMMY, New Bitmap(dummy))
+		retImages.Images.Add(ICONIDENT_DUMMY, LoadBitmapCopy(dummy))
 		Return retImages
+	End Function
+
+	Private Shared Function LoadBitmapCopy(ByVal fileName As String) As Bitmap
+		Using source As New Bitmap(fileName)
+			Return New Bitmap(source)
+		End Using
 	End Function
 
 	Public Property SelectedItem() As ProcItemIdent
@@ -269,6 +275,7 @@ Public Class ProcItemListPresenter
 			' DoDragDrop blocks until the drop ends. The cleanup below runs only after that.
 			parent.DoDragDrop(dragData, DragDropEffects.Copy)
 			Win32ImageList.ImageList_EndDrag()
+			dragBitmap.Dispose()
 
 			RemoveHandler parent.QueryContinueDrag, AddressOf QueryContinueDrag
 			m_parent.IsDragging = False
@@ -364,6 +371,7 @@ Public Class ProcItemListPresenter
 			Win32ImageList.ImageList_DragEnter(Win32ImageList.GetDesktopWindow(), Cursor.Position.X, Cursor.Position.Y)
 			parent.DoDragDrop(dragData, DragDropEffects.Copy)
 			Win32ImageList.ImageList_EndDrag()
+			dragBitmap.Dispose()
 
 			RemoveHandler parent.QueryContinueDrag, AddressOf QueryContinueDrag
 		End If
