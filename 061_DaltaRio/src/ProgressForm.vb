@@ -104,9 +104,11 @@ Public Class ProgressForm
 
     Private Sub m_background_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
         ' e.Result is read as a Result.
-        Me.m_result = e.Result
+        If e.Error Is Nothing AndAlso Not e.Cancelled Then
+            Me.m_result = e.Result
+        End If
 
-        If Me.m_result.h Then
+        If Me.m_result IsNot Nothing AndAlso Me.m_result.h Then
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Else
             Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
