@@ -96,7 +96,7 @@ Public Class SceneGroupMaintenanceForm
 
         Dim title As String = GetOmittedString(FZ_PanDAForm.FZ_PanDAForm.GetSceneGroupTitle(lstSceneGroup.SceneGroupNo), 31)
         Dim message As String = "{0} '{1}' {2}"
-        message = String.Format(message, title, MessageMgr.GetText("MaintenanceClearConfirm1"), MessageMgr.GetText("MaintenanceClearConfirm2"))
+        message = String.Format(message, MessageMgr.GetText("MaintenanceClearConfirm1"), title, MessageMgr.GetText("MaintenanceClearConfirm2"))
         If MessageMgr.ShowConfirmDialog(Me, message, New String() {}, "MaintenanceClearTitle") = System.Windows.Forms.DialogResult.Yes Then
             Dim currentIndex As Integer = lstSceneGroup.SelectedIndex
             Dim sceneGroupNo As Integer = lstSceneGroup.SceneGroupNo
