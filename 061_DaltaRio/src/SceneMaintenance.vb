@@ -218,6 +218,9 @@ Public Class SceneMaintenance
 
         'get scene no to be switched
         m_selectedSceneNo = lstScene.SelectedIndex
+        If m_selectedSceneNo < 0 Then
+            Exit Sub
+        End If
         'switch scene
         SwitchScene(m_selectedSceneNo)
 
@@ -652,6 +655,9 @@ Public Class SceneMaintenance
         Next i
 
         '最後に選択されていた項目を選択
+        If m_selectedSceneNo >= lstScene.Items.Count Then
+            m_selectedSceneNo = -1
+        End If
         lstScene.SelectedIndex = m_selectedSceneNo
 
         ' Must run on every path, or selection, switch and double-click stay ignored for the life
