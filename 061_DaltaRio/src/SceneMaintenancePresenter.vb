@@ -130,7 +130,7 @@ Public Class SceneMaintenancePresenter
 
                         ' If the loaded slot is the current scene, its state is reinitialized.
                         ' Otherwise only a view update is raised.
-                        If m_selectedSceneNo <> SceneNo Then
+                        If sceneLoadArgs.SceneNo <> SceneNo Then
                             m_parent.RaiseUpdate(196608)
                         Else
                             m_parent.InitializeState()
