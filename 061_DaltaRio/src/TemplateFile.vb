@@ -18,7 +18,7 @@ Public Class TemplateFile
       ' 1024. Fewer than three parts or a non-numeric size throws.
       Dim tmp As String() = Split(infoString, "\")
       Me.m_name = tmp(0)
-      Me.m_displayName = Nothing
+      Me.m_displayName = displayName
       Me.m_size = CType(tmp(1), Long)
       Me.m_timestamp = tmp(2)
       Me.m_path = System.IO.Path.Combine(Me.m_rootPath, Me.m_name)
