@@ -236,8 +236,7 @@ Public Class TemplateFileCollection
       End If
 
       ' Return codes are ORed, so one failure marks the whole download failed while the remaining
-      ' files are still fetched. An exception for one file is swallowed and leaves result
-      ' unchanged.
+      ' files are still fetched. An exception for one file also marks the download failed.
       For Each file As TemplateFile In Me
          Try
             Dim dest As String = System.IO.Path.Combine(Me.m_tmpRoot, file.FileName)
@@ -248,6 +247,7 @@ Public Class TemplateFileCollection
             '' Get file to local from remote
             result = result Or FZ_FormBase.FZ_FormBase.GetFile(file.Path, dest)
          Catch ex As Exception
+            result = result Or 1
          End Try
       Next
 
