@@ -149,25 +149,28 @@ Public Class UnitPropertyPresenter2
         ' Links are cleared on every build, so links added before CreateForm are lost and must
         ' be added again afterwards.
         m_parameterLink.Clear()
-        For i As Integer = 0 To info.ChildCount - 1
-            ' Pages are built from the layout node's children in order, but empty pages are
-            ' skipped, so a page index need not match its child index.
-            Dim pageContent As ProcItemSettingPage = ProcItemUiFactory.CreateProcItemSettingPage(info.Child(i), SetupUnitNo)
-            If pageContent IsNot Nothing Then
-                ' Every page gets the fixed rank 99; m_userLevel is not used here.
-                pageContent.SetUserRank(99)
-                pageContent.TemplateMode = Me.IsTemplate
-                ' Pages built later take the stored read-only flag, so the setting survives a
-                ' rebuild.
-                pageContent.ShowReadOnlyParameters = Me.m_showReadOnlyParameters
+        If info IsNot Nothing Then
+            For i As Integer = 0 To info.ChildCount - 1
+                ' Pages are built from the layout node's children in order, but empty pages are
+                ' skipped, so a page index need not match its child index.
+                Dim pageContent As ProcItemSettingPage = ProcItemUiFactory.CreateProcItemSettingPage(info.Child(i), SetupUnitNo)
+                If pageContent IsNot Nothing Then
+                    ' Every page gets the fixed rank 99; m_userLevel is not used here.
+                    pageContent.SetUserRank(99)
+                    pageContent.AutoScrollState = Me.m_autoScroll
+                    pageContent.TemplateMode = Me.IsTemplate
+                    ' Pages built later take the stored read-only flag, so the setting survives a
+                    ' rebuild.
+                    pageContent.ShowReadOnlyParameters = Me.m_showReadOnlyParameters
 
-                ' 設定可能な項目が存在しないときは追加しない
-                If Not pageContent.IsEmpty Then
-                    AddHandler pageContent.StateChanged, AddressOf Content_StateChanged
-                    m_pageContents.Add(pageContent)
+                    ' 設定可能な項目が存在しないときは追加しない
+                    If Not pageContent.IsEmpty Then
+                        AddHandler pageContent.StateChanged, AddressOf Content_StateChanged
+                        m_pageContents.Add(pageContent)
+                    End If
                 End If
-            End If
-        Next
+            Next
+        End If
 
         RaiseUpdate(&H1000)      ' ページを更新
     End Sub
@@ -278,7 +281,7 @@ Public Class UnitPropertyPresenter2
     ''' </summary>
     Public ReadOnly Property IsEditing() As Boolean
         Get
-            If m_selectedPageIndex >= 0 AndAlso m_pageContents(m_selectedPageIndex).State = SettingState.editing Then Return True
+            If m_selectedPageIndex >= 0 AndAlso m_selectedPageIndex < PageCount AndAlso m_pageContents(m_selectedPageIndex).State = SettingState.editing Then Return True
             Return False
         End Get
     End Property
@@ -550,8 +553,8 @@ Public Class UnitPropertyPresenter2
         End Get
         Set(ByVal value As Boolean)
             m_autoScroll = value
-            ' Only pages that already exist get the value; pages built later by
-            ' InitializeSettingForm do not get it.
+            ' Pages that already exist get the value here; pages built later by
+            ' InitializeSettingForm take the stored value.
             For Each content As ProcItemSettingPage In m_pageContents
                 content.AutoScrollState = value
             Next
