@@ -30,7 +30,7 @@ Public Class Common
         While (targetSize >= 1024)
             targetSize /= 1024
             sizeCounter += 1
-            If (sizeCounter > 5) Then
+            If (sizeCounter >= 5) Then
                 Exit While
             End If
         End While
