@@ -44,6 +44,13 @@ Public Class ErrorProc
         instance.Add(Me)
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            instance.Remove(Me)
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ' メインフォーム側のロードイベントで実行する
     Public Shared Sub OnFormLoad()
         If instance.Count > 0 AndAlso _userForm IsNot Nothing Then
@@ -87,9 +94,9 @@ Public Class ErrorProc
     Private Function OnErrorProc(ByVal hWnd As IntPtr, ByVal msg As UInteger, ByVal wParam As UInteger, ByVal lParam As Integer,
                     ByRef handled As Boolean) As Integer
         Dim kindValue As Integer
-        ' Every constructed component raises the event, so one message reaches the listeners of
-        ' all instances.
-        For Each inst As ErrorProc In instance
+        ' Every component not yet disposed raises the event, so one message reaches the listeners of
+        ' all such instances.
+        For Each inst As ErrorProc In instance.ToArray()
             ' Reinterpret the bits of wParam rather than convert it, so a value above
             ' Int32.MaxValue becomes negative instead of throwing OverflowException. Values with
             ' no matching member are still raised unchanged.
