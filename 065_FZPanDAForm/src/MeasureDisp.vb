@@ -16,12 +16,17 @@ Public Class MeasureDisp
 	Public Delegate Sub MeasureDispEventHandler()
 
 	''' <summary>
-	''' Instances are added on construction and never removed, so each one receives every
-	''' display message.
+	''' Instances are added on construction and removed when disposed, so each live one receives
+	''' every display message.
 	''' </summary>
 	Private Shared instance As ArrayList = New ArrayList()
 	Public Sub New()
 		instance.Add(Me)
+	End Sub
+
+	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing Then instance.Remove(Me)
+		MyBase.Dispose(disposing)
 	End Sub
 
 
@@ -60,7 +65,7 @@ Public Class MeasureDisp
 	Public Event MeasureDisp As MeasureDispEventHandler
 	Private Function OnMeasureDisp(ByVal hWnd As IntPtr, ByVal msg As UInt32, ByVal wParam As UInt32, ByVal lParam As Integer, ByRef handled As Boolean) As Integer
 		Dim sample As MeasureDisp
-		For Each sample In instance
+		For Each sample In instance.ToArray()
 			sample.EventFunc()
 		Next
 
