@@ -61,11 +61,14 @@ Public Class MeasureInit
 		' all ones, and it goes back to zero afterwards.
 		DeleteMessage(msg)
 		SetThroughProcMask(&HFFFFFFFFUI)
-		Dim sample As MeasureInit
-		For Each sample In instance
-			sample.EventFunc()
-		Next
-		SetThroughProcMask(&H0)
+		Try
+			Dim sample As MeasureInit
+			For Each sample In instance
+				sample.EventFunc()
+			Next
+		Finally
+			SetThroughProcMask(&H0)
+		End Try
 		handled = True
 		Return 0
 	End Function
