@@ -16,6 +16,13 @@ Public Class MeasureOut
 		instance.Add(Me)
 	End Sub
 
+	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing Then
+			instance.Remove(Me)
+		End If
+		MyBase.Dispose(disposing)
+	End Sub
+
 
 	Private Shared loadFlag As Boolean = False
 	Public Shared Sub OnFormLoad()
@@ -51,7 +58,7 @@ Public Class MeasureOut
 		Dim sample As MeasureOut
 		' Every instance fires with no filter. The message is always marked handled and
 		' answers 0.
-		For Each sample In instance
+		For Each sample In instance.ToArray()
 			sample.EventFunc()
 		Next
 
