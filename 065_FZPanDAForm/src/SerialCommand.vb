@@ -115,7 +115,7 @@ Public Class SerialCommand
 		Dim result As Integer
 		If Not sample Is Nothing Then
 			result = 0
-			sample.EventFunc(errorVisual, argumentCount, argumentVisual, result)
+			sample.EventFunc(ioIdent, argumentCount, argumentVisual, result)
 		Else
 			handled = True
 			Return 2147483646
