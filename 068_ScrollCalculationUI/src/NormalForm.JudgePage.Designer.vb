@@ -1341,7 +1341,7 @@ Partial Public Class NormalForm
         '
         'lblMovingY2.DataIdent
         '
-        Me.lblMovingY2.DataIdent = "moveX"
+        Me.lblMovingY2.DataIdent = "moveY"
         '
         'lblMovingY2.DataType
         '
