@@ -317,14 +317,14 @@ Partial Class NormalForm
                     lmtXYMoveX.Enabled = boolSetting
                     lmtXYMoveY.Enabled = boolSetting
 
-                    ' These assignments override the two just above, so for robot type 0 both X
-                    ' and Y stay enabled whatever referenceSetting holds.
-                    lmtXYMoveX.Enabled = True
+                    ' These assignments repeat the two just above, so for robot type 0 both X
+                    ' and Y follow referenceSetting.
+                    lmtXYMoveX.Enabled = boolSetting
                     LabelEx51.Visible = True
                     lblMovingX2.Visible = True
                     lmtXYMoveX.Visible = True
 
-                    lmtXYMoveY.Enabled = True
+                    lmtXYMoveY.Enabled = boolSetting
                     LabelEx50.Location = New Point(13, LOCATION_Y)
                     lblMovingY2.Location = New Point(155, LOCATION_Y)
                     lmtXYMoveY.Location = New Point(106, LOCATION_LMTY)
