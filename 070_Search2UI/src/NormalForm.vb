@@ -300,10 +300,10 @@ Public Class NormalForm
         Dim ret As Double
 
         ret = Me.get_UnitDataN("modelStatus")
-        ' Status 0 and 2 both show the update-parameter caution and 1 clears it. Any other value
+        ' Status 0 shows the no-model caution, 2 the update-parameter caution, and 1 clears it. Any other value
         ' leaves the last message in place. This is polled on each timer tick, every 1000 ms.
         If ret = 0 Then
-            Me.FigureSetControl_model.CautionMessage = modelCoutionUpdateParam
+            Me.FigureSetControl_model.CautionMessage = modelCoutionNoModel
             Me.FigureSetControl_model.Caution()
         ElseIf ret = 1 Then
             Me.FigureSetControl_model.CautionMessage = ""
