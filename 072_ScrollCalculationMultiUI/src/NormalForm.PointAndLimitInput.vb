@@ -323,6 +323,7 @@ Partial Public Class NormalForm
         flagIndexChange = True
 
         If lstPosition.Items.Count = 0 Then
+            flagIndexChange = False
             Exit Sub
         End If
 
@@ -502,6 +503,7 @@ Partial Public Class NormalForm
         flagIndexChange = True
 
         If lstPositionM.Items.Count = 0 Then
+            flagIndexChange = False
             Exit Sub
         End If
         If lstPositionM.FocusedItem IsNot Nothing Then
