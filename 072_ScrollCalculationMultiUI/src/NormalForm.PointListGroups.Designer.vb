@@ -421,7 +421,7 @@ Partial Public Class NormalForm
         '
         Me.valDiviationPermit.AdjustMode = FZ_CustomControl.ARRAYSTYLE.TOKEI
         Me.valDiviationPermit.DataIdent = "errorPermit"
-        Me.valDiviationPermit.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.valDiviationPermit.DataType = FZ_CustomControl.DATATYPE.DOUBLE
         Me.valDiviationPermit.DecimalDigits = 4
         Me.valDiviationPermit.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.valDiviationPermit.Interval = 100
