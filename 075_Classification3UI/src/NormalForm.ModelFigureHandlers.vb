@@ -39,11 +39,6 @@ Partial Public Class NormalForm
         Select Case tcNormal.SelectedIndex()
             Case 0
 
-                ' An empty figure leaves before any flag, reference point or level is cleared.
-                If figsetModel.FigCount = 0 Then
-                    figsetModel.SwitchEditMode()
-                    Exit Sub
-                End If
                 ' One is added to the figure number when the page number is above 1. For example,
                 ' with NumModel 10, indexNo 2 and modelNo 3 the number is 23 on page 1 and 24 on
                 ' later pages.
