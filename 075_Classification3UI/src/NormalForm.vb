@@ -52,6 +52,10 @@ Partial Public Class NormalForm
             components.Dispose()
         End If
         MyBase.Dispose(disposing)
+        If disposing Then
+            fontRegular.Dispose()
+            fontBold.Dispose()
+        End If
     End Sub
 
 End Class
