@@ -90,15 +90,16 @@ Public Class DispSetupBtn_setting
         cmbTextDataType.SelectedIndex = data.textDataType
         Select Case data.textDataType
             Case 0
-                ' Only the field for the stored type is loaded; the other keeps its designer value
-                ' and is saved back as found.
+                ' Both fields are loaded so the one not shown is saved back as stored.
                 skDisplayTextIdent.TextString = data.textIdent
+                varText.Variable = data.textVariable
                 lblDisplayTextIdent.Visible = True
                 skDisplayTextIdent.Visible = True
                 lblTextVar.Visible = False
                 varText.Visible = False
             Case 1
                 varText.Variable = data.textVariable
+                skDisplayTextIdent.TextString = data.textIdent
                 lblDisplayTextIdent.Visible = False
                 skDisplayTextIdent.Visible = False
                 lblTextVar.Visible = True
@@ -109,12 +110,14 @@ Public Class DispSetupBtn_setting
         Select Case data.textDataTypeSelected
             Case 0
                 skSelectedDisplayTextIdent.TextString = data.textIdentSelected
+                varSelectedText.Variable = data.textVariableSelected
                 lblSelectedDisplayTextIdent.Visible = True
                 skSelectedDisplayTextIdent.Visible = True
                 lblSelectedTextVar.Visible = False
                 varSelectedText.Visible = False
             Case 1
                 varSelectedText.Variable = data.textVariableSelected
+                skSelectedDisplayTextIdent.TextString = data.textIdentSelected
                 lblSelectedDisplayTextIdent.Visible = False
                 skSelectedDisplayTextIdent.Visible = False
                 lblSelectedTextVar.Visible = True
