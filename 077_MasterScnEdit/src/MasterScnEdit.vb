@@ -225,10 +225,12 @@ Public Class MasterScnEdit
             'メッセージ
             msg2 = Me.GetText("ErrorMsg6")
             FZ_SharedClass.ShowMsg(msg, msg2, ConfirmForm.BUTTON_TYPE.Button1)
+            SetSceneData("disableMacroSaveProc", 0)
+            Return
         End If
 
-        ' The error branch above does not return, so the macro-save flag is reset even after a
-        ' failed save.
+        ' The error branch above resets the macro-save flag and returns, so edit mode stays on
+        ' after a failed save.
         SetSceneData("disableMacroSaveProc", 0)
         'レジストリ（編集状態フラグ）設定
         SetGlobalData("editState", "0")
