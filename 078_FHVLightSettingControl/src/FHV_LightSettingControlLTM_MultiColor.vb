@@ -92,10 +92,10 @@ Public Class FHV_LightSettingControlLTM_MultiColor
 
         SaveLightGain()
 
-        ' The slider is disabled only when the gain parameter is not in the editable list.
+        ' The slider is disabled only when the gain parameter is in the editable list.
         ' Disabling it raises EnabledChanged, which does the rollback.
         If lightGainOverFlagr = True Then
-            If Not (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
+            If (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
                 sldBrightnessValueRed.Enabled = False
             End If
         Else
@@ -118,7 +118,7 @@ Public Class FHV_LightSettingControlLTM_MultiColor
         If sldBrightnessValueRed.Enabled = False AndAlso lightGainOverFlagr Then
             'スライダーを移動する前の光量値にセットする
             sldBrightnessValueRed.Measurement = originLightGainArray(0)
-            If Not (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
+            If (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
                 sldBrightnessValueRed.Enabled = True
             End If
 
@@ -149,7 +149,7 @@ Public Class FHV_LightSettingControlLTM_MultiColor
         SaveLightGain()
 
         If lightGainOverFlagr = True Then
-            If Not (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
+            If (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
                 sldBrightnessValueGreen.Enabled = False
             End If
         Else
@@ -168,7 +168,7 @@ Public Class FHV_LightSettingControlLTM_MultiColor
         If sldBrightnessValueGreen.Enabled = False AndAlso lightGainOverFlagr Then
             'スライダーを移動する前の光量値にセットする
             sldBrightnessValueGreen.Measurement = originLightGainArray(1)
-            If Not (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
+            If (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
                 sldBrightnessValueGreen.Enabled = True
             End If
 
@@ -200,7 +200,7 @@ Public Class FHV_LightSettingControlLTM_MultiColor
         ' Unlike the other three sliders, blue reacts to the save result only while it is enabled.
         If sldBrightnessValueBlue.Enabled Then
             If lightGainOverFlagr = True Then
-                If Not (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
+                If (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
                     sldBrightnessValueBlue.Enabled = False
                 End If
             Else
@@ -220,7 +220,7 @@ Public Class FHV_LightSettingControlLTM_MultiColor
         If lightGainOverFlagr AndAlso sldBrightnessValueBlue.Enabled = False Then
             'スライダーを移動する前の光量値にセットする
             sldBrightnessValueBlue.Measurement = originLightGainArray(2)
-            If Not (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
+            If (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
                 sldBrightnessValueBlue.Enabled = True
             End If
 
@@ -250,7 +250,7 @@ Public Class FHV_LightSettingControlLTM_MultiColor
         SaveLightGain()
 
         If lightGainOverFlagr = True Then
-            If Not (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
+            If (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
                 sldBrightnessValueIR.Enabled = False
             End If
         Else
@@ -269,7 +269,7 @@ Public Class FHV_LightSettingControlLTM_MultiColor
         If sldBrightnessValueIR.Enabled = False AndAlso lightGainOverFlagr Then
             'スライダーを移動する前の光量値にセットする
             sldBrightnessValueIR.Measurement = originLightGainArray(3)
-            If Not (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
+            If (isEditableParam("internalLightGain0") Or isEditableParam("allEditable")) Then
                 sldBrightnessValueIR.Enabled = True
             End If
 
@@ -587,7 +587,7 @@ Public Class FHV_LightSettingControlLTM_MultiColor
 
         ' The always-light flag is read again from the unit on every save. A value of 0 sends the
         ' gains to the normal key and any other value sends them to the always-light key.
-        ' LoadLightGain always reads the normal key.
+        ' LoadLightGain reads from the same key.
         If alwaysLightCheck = 0 Then
             result = parentForm.SetUnitData("internalLightGain" & strCameraNo, strLightGain)
         Else
@@ -614,7 +614,11 @@ Public Class FHV_LightSettingControlLTM_MultiColor
 
         Dim lightGainValue As String
 
-        lightGainValue = parentForm.UnitDataS("internalLightGain" & strCameraNo)
+        If parentForm.UnitDataN("internalLightAlwaysLight" & strCameraNo) = 0 Then
+            lightGainValue = parentForm.UnitDataS("internalLightGain" & strCameraNo)
+        Else
+            lightGainValue = parentForm.UnitDataS("internalLightAlwaysLightGain" & strCameraNo)
+        End If
 
         Dim idx As Integer
         For idx = 0 To NUMBEROFCHANNEL - 1
@@ -795,6 +799,7 @@ Public Class FHV_LightSettingControlLTM_MultiColor
             cyanBrush.Dispose()
             glayBrush.Dispose()
             whiteBrush.Dispose()
+            blackBrush.Dispose()
 
         End Using
     End Sub
