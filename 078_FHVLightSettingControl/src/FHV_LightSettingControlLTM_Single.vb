@@ -350,6 +350,7 @@ Public Class FHV_LightSettingControlLTM_Single
             sbrLed.Dispose()
             sbrParts.Dispose()
             sbrLedW.Dispose()
+            sbrTarget.Dispose()
         End Using
     End Sub
 
