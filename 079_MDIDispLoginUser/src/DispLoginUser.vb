@@ -57,6 +57,7 @@ Partial Public Class DispLoginUser
         '----- set initialized value -----
         'Get setting data
         ds = StringToObj(SettingData)
+        If ds Is Nothing Then ds = StringToObj(DefaultSetting)
 
         ' The colours are stored as ToArgb integers, and FromArgb restores them with their alpha.
         backColor = Color.FromArgb(ds.backColor)
