@@ -714,7 +714,7 @@ Partial Public Class NormalForm
         'sldChannelOffset
         '
         Me.sldChannelOffset.DataIdent = "channelOffset"
-        Me.sldChannelOffset.DataType = FZ_CustomControl.DATATYPE.BOOL
+        Me.sldChannelOffset.DataType = FZ_CustomControl.DATATYPE.INT
         Me.sldChannelOffset.DecimalDigits = 0
         Me.sldChannelOffset.Interval = 100
         Me.sldChannelOffset.LargeChange = 1.0R
