@@ -458,9 +458,11 @@ Partial Public Class NormalForm
             End If
             Dim strLightGain As String = UnitDataS("lightGain" & iCameraNo.ToString)
             ' Only the first two characters are parsed, as hexadecimal, so "1F" gives 31.
-            Dim HexStr As String = strLightGain.Substring(0, 2)
-            Dim value As Integer = System.Convert.ToInt32(HexStr, 16)
-            sldLightGain.Measurement = value
+            If Not strLightGain = "" Then
+                Dim HexStr As String = strLightGain.Substring(0, 2)
+                Dim value As Integer = System.Convert.ToInt32(HexStr, 16)
+                sldLightGain.Measurement = value
+            End If
             lblTypeWarnMsg.Visible = bIsChannelOffsetEnable
         Else
             Dim strLightInfo As String
@@ -628,7 +630,7 @@ Partial Public Class NormalForm
             Dim strInfo As String() = strPartial.Split("/".ToCharArray)
             Dim strStartInfo As String() = strInfo(3).Split(",".ToCharArray)
             Dim strEndInfo As String() = strInfo(4).Split(",".ToCharArray)
-            If (Not strStartInfo(3) = "0") And (Not strEndInfo(3) = "") Then
+            If (Not strStartInfo(3) = "0") And (Not strStartInfo(3) = "") Then
                 startYMin = CInt(strStartInfo(1))
                 startYMax = CInt(strStartInfo(2))
                 endYMin = CInt(strEndInfo(1))
