@@ -262,6 +262,8 @@ Partial Public Class NormalForm
                     lblAutoSetting.Text = GetText("AutoSetBright")
                 Case -2
                     lblAutoSetting.Text = GetText("AutoSetDark")
+                Case -3
+                    lblAutoSetting.Text = GetText("AutoSetError")
             End Select
 
             forceUpdate = isOK
