@@ -426,9 +426,9 @@ Partial Public Class NormalForm
 
                 Dim inputPattern As Double = UnitDataN("inputPattern")
                 Dim imageNum As Integer = ImageNo.IN_IMAGE_FULLLIGHT8
-                ' Only inputPattern 1 picks the 4-image full light. Every other value, including
-                ' 0, picks the 8-image one.
-                If inputPattern = 1 Then
+                ' Only inputPattern 0 picks the 4-image full light. Every other value picks the
+                ' 8-image one.
+                If inputPattern = 0 Then
                     imageNum = ImageNo.IN_IMAGE_FULLLIGHT4
                 End If
                 imageNoMap.Add(ImageWindowSettingInfo.ImageWindowNo.IMAGE_MAIN, imageNum)
@@ -451,9 +451,8 @@ Partial Public Class NormalForm
 
                 'ピント調整時
                 Dim imageIndex As ImageNo = ImageNo.IN_IMAGE_FULLLIGHT8
-                ' This uses the opposite test to FILTER_SET_FULLLIGHT. Only inputPattern 0 picks
-                ' IN_IMAGE_5, and any other value picks IN_IMAGE_FULLLIGHT8. CALIBRATION picks the
-                ' same way.
+                ' As in FILTER_SET_FULLLIGHT, only inputPattern 0 picks IN_IMAGE_5, and any other
+                ' value picks IN_IMAGE_FULLLIGHT8. CALIBRATION picks the same way.
                 If UnitDataN("inputPattern") = 0 Then
                     imageIndex = ImageNo.IN_IMAGE_5
                 End If
