@@ -184,10 +184,13 @@ Public Class TypeViewImageManager
         End If
     End Function
     Public Shared Function GetIndexFromValue(ByVal value As Double, ByVal inputPattern As Double) As Integer
-        ' Value 20 never reaches the search loop: it gives 9 when inputPattern is 1 and -1
-        ' otherwise.
-        If value = CInt(TypeCommonMacro.ImageNo.IN_IMAGE_FULLLIGHT4) Then
+        ' Values 20 and 24 never reach the search loop: 24 gives 4 when inputPattern is 1; 20 gives
+        ' 9 when inputPattern is 1 and 4 when it is 0.
+        If value = CInt(TypeCommonMacro.ImageNo.IN_IMAGE_FULLLIGHT8) Then
+            If inputPattern = 1 Then Return CInt(TypeCommonMacro.FilterTabNo.FULLLIGHT_INDEX)
+        ElseIf value = CInt(TypeCommonMacro.ImageNo.IN_IMAGE_FULLLIGHT4) Then
             If inputPattern = 1 Then Return 9
+            If inputPattern = 0 Then Return CInt(TypeCommonMacro.FilterTabNo.FULLLIGHT_INDEX)
         Else
             For index As Integer = 0 To s_table.Length - 1
                 If s_table(index) = value Then Return index
