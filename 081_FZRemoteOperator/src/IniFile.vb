@@ -57,8 +57,12 @@ Public Class IniFile
         ' Despite its name, this binds to the ANSI entry point, so the bytes are decoded with
         ' Encoding.Default.
         rslt = GetPrivateProfileSectionNamesW(tmp, tmp.Length, ini)
-        strTemp = System.Text.Encoding.Default.GetString(tmp, 0, rslt - 1)
-        strSection = strTemp.Split(New Char() {vbNullChar})
+        If rslt > 0 Then
+            strTemp = System.Text.Encoding.Default.GetString(tmp, 0, rslt - 1)
+            strSection = strTemp.Split(New Char() {vbNullChar})
+        Else
+            strSection = {}
+        End If
 
         ' Returns how many section names were found.
         GetSectionList = UBound(strSection) + 1
