@@ -66,10 +66,11 @@ Partial Public Class CalibSupportForm
             lineDataVal.R = 255
             lineDataVal.G = 0
             lineDataVal.B = 0
+        Else
+            lineDataVal.R = clrLineRGB.R
+            lineDataVal.G = clrLineRGB.G
+            lineDataVal.B = clrLineRGB.B
         End If
-        lineDataVal.R = clrLineRGB.R
-        lineDataVal.G = clrLineRGB.G
-        lineDataVal.B = clrLineRGB.B
     End Sub
 
     Private Sub btnDataIntervalLine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDataIntervalLine.Click
@@ -369,7 +370,7 @@ Partial Public Class CalibSupportForm
             Dim unitItem As String = GetUnitItemIdent(para(dataNo).unitNo)
             Dim idx As Integer
             For idx = 0 To refUnitArray.Length - 1
-                If unitItem = refUnitArray(idx).itemIdent Then
+                If dataNo = setData.dispDataNo AndAlso unitItem = refUnitArray(idx).itemIdent Then
                     'データ数が1より大きい場合にデータが選択可能
                     If refUnitArray(idx).dataNum <= 1 Then
                         valDataNo.Enabled = False
