@@ -573,6 +573,7 @@ Partial Public Class CalibSupportForm
 
         ' 描画範囲初期化
         e.Graphics.FillRectangle(brush, 0, 0, pnlMain.Width, pnlMain.Height)
+        brush.Dispose()
 
         If tab = 0 Then
             If para(index).unitNo <> -1 Then
@@ -634,6 +635,7 @@ Partial Public Class CalibSupportForm
 
         ' 描画範囲初期化
         e.Graphics.FillRectangle(brush, 0, 0, pnlZoom.Width, pnlZoom.Height)
+        brush.Dispose()
 
         If tab = 0 Then
             If para(index).unitNo <> -1 Then
