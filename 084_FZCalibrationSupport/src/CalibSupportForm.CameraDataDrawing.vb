@@ -145,6 +145,7 @@ Partial Public Class CalibSupportForm
 
         'カメラ蛇行線（計測原点－拡大率算出時にいったところ
         DrawCameraLine(e, cameraPen, originSrcX(3), originSrcY(3), originSrcX(0), originSrcY(0))
+        cameraPen.Dispose()
 
 
     End Sub
@@ -312,6 +313,7 @@ Partial Public Class CalibSupportForm
 
         e.Graphics.DrawRectangle(framePen, CSng(startX), CSng(startY), CSng(pnlZoom.Width / setting.ratio - 1), _
                                 CSng(pnlZoom.Height / setting.ratio - 1))
+        framePen.Dispose()
 
     End Sub
 
@@ -327,6 +329,8 @@ Partial Public Class CalibSupportForm
         Dim strBrush As New SolidBrush(Color.Black)
 
         e.Graphics.DrawString(dataNo.ToString(), font, strBrush, destX, destY)
+        font.Dispose()
+        strBrush.Dispose()
 
     End Sub
 
@@ -519,6 +523,7 @@ Partial Public Class CalibSupportForm
             e.Graphics.DrawLine(crossPen, CSng(srcCrossX(0)), CSng(srcCrossY(0)), CSng(srcCrossX(1)), CSng(srcCrossY(1)))
             e.Graphics.DrawLine(crossPen, CSng(srcCrossX(2)), CSng(srcCrossY(2)), CSng(srcCrossX(3)), CSng(srcCrossY(3)))
         End If
+        crossPen.Dispose()
 
     End Sub
 
@@ -737,6 +742,7 @@ Partial Public Class CalibSupportForm
                                                       setData.lineDataInterval.lineWidth)
         pathPen.DashStyle = CType(setData.lineDataInterval.lineStyle, Drawing2D.DashStyle)
         e.Graphics.DrawLine(pathPen, CSng(srcPosX(0)), CSng(srcPosY(0)), CSng(srcPosX(1)), CSng(srcPosY(1)))
+        pathPen.Dispose()
 
     End Sub
 
