@@ -136,7 +136,7 @@ Public Class T084_FZCalibrationSupport
             f.Show()
             Application.DoEvents()
             ClickWithFile(f, "btnSave", "FZ-CalibrationSupport.ini")
-            ' A 1.03 file without its reference units' type: the reader throws inside the progress dialog.
+            ' A 1.03 file without its reference units' type: the reader fails inside the progress dialog.
             IO.File.WriteAllText(ini, IO.File.ReadAllText(ini).Replace("type=CameraImage_1_1;Calibration_2_1", ""))
             Dim shown As String = Nothing
             Dim closer As New Timer With {.Interval = 200}

@@ -274,6 +274,9 @@ Public Class SaveLoad
         ' "AxisX_0_8;Origin_1_4" gives two entries: AxisX is Double with 8 values, and Origin is
         ' Longword with 4.
         Dim refUnitStr() As String = Split(GetSettingData(fileName, "ReferenceUnit", "type", success), ";")
+        If success <> 0 Then
+            Return success
+        End If
         ' The array is sized from the entry count, so it is replaced rather than appended to.
         ReDim loadRefUnit(refUnitStr.Length - 1)
         Dim tempRefUnit() As String
