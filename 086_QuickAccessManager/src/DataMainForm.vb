@@ -114,14 +114,17 @@ Public Class DataMainForm
             ' still runs on this exit and deletes the .sav file.
             Dim retList As List(Of AccessData) = GetAccessDataList(False)
 
-            If CmpAccessDataList(retList, m_clsListAccessDataList) = True Then
+            If retList IsNot Nothing AndAlso CmpAccessDataList(retList, m_clsListAccessDataList) = True Then
                 Me.Close()
                 Exit Sub
             End If
 
             ' The whole section is deleted before rewriting, so the file ends up holding exactly
             ' the list in its current order.
-            DeleteProfileDataEx(IniFileNamePath, PRARAMETER, m_isRemote)
+            If DeleteProfileDataEx(IniFileNamePath, PRARAMETER, m_isRemote) <> 0 Then
+                MessageMgr.ShowWarnningDialog(Me, "IniFileErr", "InputErr")
+                Exit Sub
+            End If
 
             For Each object1 In m_clsListAccessDataList
                 Dim strSetKey As String = Nothing
@@ -131,9 +134,12 @@ Public Class DataMainForm
                 ' two comma-separated fields are used, so a comma inside a path or name does not
                 ' round-trip.
                 strSetData = object1.DestinationDirectory & "," & object1.DispName
-                ' A non-zero result leaves the handler at once. Entries after this one stay
-                ' unwritten, and no closing message is shown.
-                If SetProfileDataEx(IniFileNamePath, PRARAMETER, strSetKey, strSetData, m_isRemote) <> 0 Then Exit Sub
+                ' A non-zero result shows the I/O warning and leaves the handler at once. Entries
+                ' after this one stay unwritten, and no closing message is shown.
+                If SetProfileDataEx(IniFileNamePath, PRARAMETER, strSetKey, strSetData, m_isRemote) <> 0 Then
+                    MessageMgr.ShowWarnningDialog(Me, "IniFileErr", "InputErr")
+                    Exit Sub
+                End If
             Next
 
         Catch ex As Exception
@@ -432,6 +438,11 @@ Public Class DataMainForm
 
         ' True drops entries with an empty path from the display.
         Dim gpList As List(Of AccessData) = GetAccessDataList(True)
+        If gpList Is Nothing Then
+            MessageMgr.ShowWarnningDialog(Me, "IniFileErr", "InputErr")
+            btnOk.Enabled = False
+            gpList = New List(Of AccessData)
+        End If
 
         DispOutputDataList(gpList, True)
 
@@ -524,8 +535,10 @@ Public Class DataMainForm
 
         Try
 
-            ' The return value is not checked, so a failed read shows as an empty list.
-            GetProfileDataEx(IniFileNamePath, PRARAMETER, keyList, dataList, dataCount, m_isRemote)
+            ' A failed read returns Nothing.
+            If GetProfileDataEx(IniFileNamePath, PRARAMETER, keyList, dataList, dataCount, m_isRemote) <> 0 Then
+                Return Nothing
+            End If
 
             For iLineIdx As Integer = 0 To dataCount - 1
 
@@ -628,8 +641,8 @@ Public Class DataMainForm
         ' never clears them.
         Dim dwStyle As Integer = CType(GetWindowLong(Me.lstAccessData.Handle, GWL_STYLE), Integer)
 
-        If (enableStyles And ListViewStyles.GridLines) = ListViewStyles.GridLines AndAlso (dwStyle And ListViewStyles.GridLines) <> ListViewStyles.GridLines Then
-            dwStyle = dwStyle Or ListViewStyles.GridLines
+        If (enableStyles And ListViewStyles.GridLines) = ListViewStyles.GridLines Then
+            lstAccessData.GridLines = True
         End If
 
         If (enableStyles And ListViewStyles.SingleSelect) = ListViewStyles.SingleSelect AndAlso (dwStyle And ListViewStyles.SingleSelect) <> ListViewStyles.SingleSelect Then
