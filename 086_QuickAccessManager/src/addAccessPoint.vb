@@ -182,13 +182,14 @@ Public Class addAccessPoint
     ' フォルダー選択ボタン押下処理
     '*******************************************
     Private Sub btnFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder.Click
-        Dim quickDispDlg As New FZ_CustomControl.FolderExplorer()
-        InitXMLFolderExplorer(quickDispDlg, False)
-        If quickDispDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' The path changes only when the browser returns OK, so cancelling keeps the earlier
-            ' folder.
-            TextPass.Text = quickDispDlg.SelectedFolder
-        End If
+        Using quickDispDlg As New FZ_CustomControl.FolderExplorer()
+            InitXMLFolderExplorer(quickDispDlg, False)
+            If quickDispDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ' The path changes only when the browser returns OK, so cancelling keeps the
+                ' earlier folder.
+                TextPass.Text = quickDispDlg.SelectedFolder
+            End If
+        End Using
     End Sub
 #End Region
 
