@@ -111,7 +111,7 @@ Public Class PressEffectButton
 
                 ' Tint from fully transparent at the top to alpha 80 of PushColor at the bottom,
                 ' drawn over the text.
-                Dim bluebrush As New System.Drawing.Drawing2D.LinearGradientBrush(pevent.ClipRectangle, _
+                Dim bluebrush As New System.Drawing.Drawing2D.LinearGradientBrush(Me.ClientRectangle, _
                                          Color.FromArgb(0, m_pushColor.R, m_pushColor.G, m_pushColor.B), _
                                          Color.FromArgb(80, m_pushColor.R, m_pushColor.G, m_pushColor.B), _
                                          System.Drawing.Drawing2D.LinearGradientMode.Vertical)
