@@ -58,7 +58,14 @@ Public Class Serializer
             ret = FZ_FormBase.FZ_FormBase.GetFile(fileName, loadFileName)
         End If
         If ret = 0 Then
-            _xml.Load(loadFileName)
+            Try
+                _xml.Load(loadFileName)
+            Catch
+                If m_isRemote AndAlso System.IO.File.Exists(loadFileName) Then
+                    System.IO.File.Delete(loadFileName)
+                End If
+                Throw
+            End Try
             ' Item returns Nothing when the document element has another name. errFlag is then set
             ' below, and later path calls have no root to start from.
             _rootElement = _xml.Item(root)
@@ -70,9 +77,11 @@ Public Class Serializer
             _xml.AppendChild(_rootElement)
         End If
         If _rootElement Is Nothing Then
-            ' errFlag is only ever set here and reset in the constructors, so it stays True after
-            ' a later successful Load.
+            ' errFlag is set here and cleared below when the root is found, so each Load reports
+            ' its own result.
             errFlag = True
+        Else
+            errFlag = False
         End If
         If m_isRemote AndAlso System.IO.File.Exists(loadFileName) Then
             ' The temporary copy is removed once it has been read.
@@ -142,8 +151,8 @@ Public Class Serializer
         For Each attr As XmlAttribute In srcElem.Attributes
             dstElem.SetAttribute(attr.Name, attr.Value)
         Next
-        ' Every child must be an element. A text or comment child fails the cast.
-        For Each elem As XmlElement In srcElem.ChildNodes
+        ' Every child node is cloned, including any text or comment nodes.
+        For Each elem As XmlNode In srcElem.ChildNodes
             dstElem.AppendChild(elem.CloneNode(True))
         Next
     End Sub
@@ -178,9 +187,9 @@ Public Class Serializer
         ' A missing path gives an empty array, not Nothing.
         If elem Is Nothing Then Return New String() {}
         Dim result As New List(Of String)
-        ' As in CopyElements, a text or comment child fails the cast to XmlElement.
-        For Each child As XmlElement In elem.ChildNodes
-            result.Add(child.Name)
+        ' Text or comment children are skipped; only element names are listed.
+        For Each child As XmlNode In elem.ChildNodes
+            If TypeOf child Is XmlElement Then result.Add(child.Name)
         Next
         Return result.ToArray
     End Function
@@ -193,8 +202,8 @@ Public Class Serializer
         Dim elem As XmlElement = GetElementByName(fullName, False)
         If elem Is Nothing Then Return New XmlElement() {}
         Dim result As New List(Of XmlElement)
-        For Each child As XmlElement In elem.ChildNodes
-            result.Add(child)
+        For Each child As XmlNode In elem.ChildNodes
+            If TypeOf child Is XmlElement Then result.Add(DirectCast(child, XmlElement))
         Next
         Return result.ToArray
     End Function
@@ -223,9 +232,9 @@ Public Class Serializer
         If elem.Attributes.Count <= 0 Then Return False
 
         Dim text As String = GetAttribute(elem, paramName)
-        ' XmlElement.GetAttribute returns an empty string for a missing attribute. A missing name
-        ' therefore returns True with value Nothing, or "" for String.
-        If text Is Nothing Then Return False
+        ' XmlElement.GetAttribute returns an empty string for a missing attribute, so a missing
+        ' name is detected with HasAttribute and reads as not found.
+        If Not elem.HasAttribute(paramName) Then Return False
         value = GetConvertedObject(type, text)
         Return True
     End Function
@@ -236,7 +245,7 @@ Public Class Serializer
         If elem.Attributes.Count <= 0 Then Return False
 
         Dim text As String = GetAttribute(elem, paramName)
-        If text Is Nothing Then Return False
+        If Not elem.HasAttribute(paramName) Then Return False
         value = GetConvertedObject(type, text)
         Return True
     End Function
@@ -280,11 +289,11 @@ Public Class Serializer
             Case text = "" AndAlso Not type Is GetType(String)
                 ret = Nothing
             Case type Is GetType(Integer)
-                ' Text that is not numeric gives Nothing. IsNumeric still accepts text
-                ' Integer.Parse rejects, such as "1.5" or a value past Integer range, and those
-                ' throw.
-                If IsNumeric(text) Then
-                    ret = Integer.Parse(text)
+                ' Text that is not a valid Integer, such as "1.5" or a value past Integer range,
+                ' gives Nothing.
+                Dim intValue As Integer
+                If Integer.TryParse(text, intValue) Then
+                    ret = intValue
                 End If
             Case type Is GetType(Double)
                 If IsNumeric(text) Then
