@@ -311,7 +311,7 @@ Partial Class NonstopForm
         '
         'lblLackWidthValue
         '
-        Me.lblLackWidthValue.DataIdent = "gravityY"
+        Me.lblLackWidthValue.DataIdent = "lackWidth"
         Me.lblLackWidthValue.DataType = FZ_CustomControl.DATATYPE.Str
         Me.lblLackWidthValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblLackWidthValue.Location = New System.Drawing.Point(175, 279)
