@@ -481,7 +481,14 @@ Public Class NormalForm
 
         '契機別の処理
         Select Case trigger
-            ' Only a selection moves this thumb; loading and resizing keep its current Value.
+            ' Loading new text puts the thumb back at the top; resizing keeps its current Value.
+            Case SyncPreviewScrollBarTriggers.OutputDataSeted
+                '一覧作成時は先頭
+                m_blnDoSyncScrollBar = False
+                vsbPreviewString.Value = 0
+                'スクロール変化値
+                m_intPreviousPreviewStringScrollPos = vsbPreviewString.Value
+                m_blnDoSyncScrollBar = True
             Case SyncPreviewScrollBarTriggers.OutputDataSelected
                 '選択された行が先頭になるようにスクロール
                 m_blnDoSyncScrollBar = False
