@@ -331,6 +331,7 @@ Public Class OutputDataEditForm
 
         ' メッセージを設定(作成時)
         SetMessage()
+        cmbDataType.SelectedIndex = -1
     End Sub
 
     ''' <summary>コントロールデータ設定（データが渡された場合に呼ぶ）</summary>
