@@ -93,15 +93,16 @@ Public Class OutputSelectForm
     '	@param	args	e	-	(in)	イベント引数
     '-------------------------------------------------------------------------------
     Private Sub btnLogFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLogFile.Click
-        Dim form As New FileExplorer
-        InitXMLFileExplorer(form, False)
-        If form.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' The stored path joins the chosen quick-access folder and the file name with a single
-            ' backslash.
-            lgFileName.Text = form.SelectedFolderQuickAccess & "\" & form.SelectedFile
-        Else
-            '何もしない
-        End If
+        Using form As New FileExplorer
+            InitXMLFileExplorer(form, False)
+            If form.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ' The stored path joins the chosen quick-access folder and the file name with a single
+                ' backslash.
+                lgFileName.Text = form.SelectedFolderQuickAccess & "\" & form.SelectedFile
+            Else
+                '何もしない
+            End If
+        End Using
 
     End Sub
 
@@ -119,7 +120,7 @@ Public Class OutputSelectForm
         Dim str As String = lgFileName.Text
         Dim sl As String() = Split(str, "\")
         Dim FileName As String = System.IO.Path.GetFileName(sl(sl.Length - 1))
-        form.SelectedFolder = str.Replace("\" & FileName, "")
+        form.SelectedFolder = If(str.EndsWith("\" & FileName, StringComparison.Ordinal), str.Substring(0, str.Length - FileName.Length - 1), str)
         form.SelectedFile = FileName
         form.FilterIndex = 0
 
