@@ -114,7 +114,7 @@ Partial Class NormalForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.ClientSize = New System.Drawing.Size(365, 100)
+        Me.ClientSize = New System.Drawing.Size(365, 125)
         Me.ControlBox = False
         Me.Controls.Add(Me.CalcBoxA0)
         Me.Controls.Add(Me.lblLoopCount)
