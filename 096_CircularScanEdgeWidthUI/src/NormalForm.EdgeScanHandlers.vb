@@ -131,16 +131,17 @@ Partial Public Class NormalForm
                     ' The area number goes in the upper 16 bits and the on/off state in the lowest
                     ' bit. For example, area 3 off gives 3 * 65536 + 0 = 196608, and on gives
                     ' 196609.
-                    Me.SetUnitData("SetAreaEnabled", i * 65536 + 0)
+                    Me.SetUnitData("SetAreaEnabled", CInt(listIndex.Items.Item(i).Text) * 65536 + 0)
                 Else
                     listIndex.Items.Item(i).Checked = True
                     listIndex.Items.Item(i).SubItems(1).Text = "ON"
-                    Me.SetUnitData("SetAreaEnabled", i * 65536 + 1)
+                    Me.SetUnitData("SetAreaEnabled", CInt(listIndex.Items.Item(i).Text) * 65536 + 1)
                 End If
 
             End If
         Next
         IsImgUpdataFlag = True
+        Me.imgMain.Refresh()
     End Sub
 
     Private Sub imgMain_MouseUp(ByVal sender As Object, _
@@ -269,13 +270,13 @@ Partial Public Class NormalForm
             If Me.rdoSou.Checked = True Then
                 Me.limEdgeLevel.MinValue = 0
                 Me.limEdgeLevel.MaxValue = 100
-                Me.limEdgeLevel.LowValue = Me.get_UnitDataN("edgeLevel")
                 Me.limEdgeLevel.UppValue = Me.get_UnitDataN("edgeLevelUpper")
+                Me.limEdgeLevel.LowValue = Me.get_UnitDataN("edgeLevel")
             Else
                 Me.limEdgeLevel.MinValue = 0
                 Me.limEdgeLevel.MaxValue = 442
-                Me.limEdgeLevel.LowValue = Me.get_UnitDataN("edgeLevelAbs")
                 Me.limEdgeLevel.UppValue = Me.get_UnitDataN("edgeLevelUpperAbs")
+                Me.limEdgeLevel.LowValue = Me.get_UnitDataN("edgeLevelAbs")
             End If
         End If
 
@@ -364,7 +365,7 @@ Partial Public Class NormalForm
             If e.Button = Windows.Forms.MouseButtons.Right Then
                 ' With nothing selected, SelectedIndices(0) throws. The Catch then returns without
                 ' showing a menu.
-                Dim selectIndex As Integer = Me.listIndex.SelectedIndices(0)
+                Dim selectIndex As Integer = Me.listIndex.Items.Item(Me.listIndex.SelectedIndices(0)).Text
                 ' The four-digit index follows the parameter ident format. For example, area 5
                 ' gives "area_enabled0005".
                 Me._jumpIdent = "area_enabled" & selectIndex.ToString("0000")
