@@ -86,6 +86,7 @@ Public Class SceneData
 	Private cellStyle As New DataGridViewCellStyle
 	Private valueCellStyle As New DataGridViewCellStyle
 	Private valueSetCellStyle As New DataGridViewCellStyle
+	Private variableRegularFont As System.Drawing.Font
 
     ''' <summary>
     ''' An editable side is read later by ProgressDialog_DoWork; a read-only scene is read here, at
@@ -500,6 +501,7 @@ Public Class SceneData
 		' instead of the ShowDialog return.
 		rtn = CType(dlg.Result, DialogResult)
         If rtn = DialogResult.Abort Then
+            dlg.Dispose()
             Exit Sub
         End If
         dlg.Dispose()
@@ -1291,7 +1293,10 @@ Public Class SceneData
 		styleLabelEnable = New DataGridViewCellStyle
 		styleLabelEnable.Padding = New Padding(0, 0, 0, 0)
 
-		e.CellStyle.Font = New System.Drawing.Font(target.Font, FontStyle.Regular)
+		If Me.variableRegularFont Is Nothing Then
+			Me.variableRegularFont = New System.Drawing.Font(target.Font, FontStyle.Regular)
+		End If
+		e.CellStyle.Font = Me.variableRegularFont
 
         '設定ボタン類
         If e.ColumnIndex = Me.colVariableTypeSet.Index Or _
@@ -1520,6 +1525,7 @@ Public Class SceneData
         targetGrid.Columns.Add(Me.colFlowVariableSet)
         targetGrid.Columns.Add(Me.colFlowSrcValue)
         targetGrid.Columns.Add(Me.colFlowValueSet)
+        targetGrid.Columns.Add(Me.colFlowMerge)
         targetGrid.Columns.Add(Me.colFlowDstVariable)
         targetGrid.Columns.Add(Me.colFlowDstValue)
         targetGrid.Columns.Add(Me.colFlowDescription)
@@ -1921,9 +1927,9 @@ Public Class SceneData
 							Me.Compare(Me.m_dstData, dataGrid)
 						Else
 							If paramtitle = 1 Then
-								CType(Me.m_UnitList.Item(unitNo), UnitDataFromMemory).SetInputAssignVariable(CStr(title.Index), oldVariable)
+								CType(Me.m_UnitList.Item(unitNo), UnitDataFromMemory).SetInputAssignVariable(title.Ident, oldVariable)
 							Else
-								CType(Me.m_UnitList.Item(unitNo), UnitDataFromMemory).SetOutputAssignVariable(CStr(title.Index), oldVariable)
+								CType(Me.m_UnitList.Item(unitNo), UnitDataFromMemory).SetOutputAssignVariable(title.Ident, oldVariable)
 							End If
 							CType(Me.m_UnitList.Item(unitNo), UnitDataFromMemory).FlushAssignInfo()
 						End If
@@ -2111,13 +2117,13 @@ Public Class SceneData
 
                             SetInParamIdxList.Add(k_)
 
-                            SetInParamList.Add(CStr(k_))
+                            SetInParamList.Add(param4.Ident)
                             setInValue.Add(param4.SettingValue)
                             setNewVariable.Add(param4.AssignedVariable)
                             Me.SetDstParam(param4, unitNo, paramKind, Me.m_dstData.m_UnitList(unitNo).InParams(k_))
                         Else 'OUTパラメータ
 
-                            setOutIdentList.Add(CStr(k_))
+                            setOutIdentList.Add(param4.Ident)
                             setOutVariable.Add(param4.AssignedVariable)
                             Me.SetDstParam(param4, unitNo, paramKind, Me.m_dstData.m_UnitList(unitNo).OutParams(k_))
                         End If
@@ -3193,12 +3199,12 @@ Public Class SceneData
 			If Me.m_UnitList.Item(unitIndex).OutParams.Count > 0 Then
 				paramKind = RowKind.OutParam
 				paramIndex = Me.m_UnitList.Item(unitIndex).OutParams.Last.Index
-				Return SearchBeforeParamIndex(unitIndex, paramKind, paramIndex)
+				Return True
 			End If
 			If Me.m_UnitList.Item(unitIndex).InParams.Count > 0 Then
 				paramKind = RowKind.InParam
 				paramIndex = Me.m_UnitList.Item(unitIndex).InParams.Last.Index
-				Return SearchBeforeParamIndex(unitIndex, paramKind, paramIndex)
+				Return True
 			End If
 			Return SearchBeforeParamIndex(unitIndex, paramKind, paramIndex)
 		End If
@@ -3214,12 +3220,12 @@ Public Class SceneData
                 If Me.m_UnitList.Item(unitIndex).OutParams.Count > 0 Then
                     paramKind = RowKind.OutParam
                     paramIndex = Me.m_UnitList.Item(unitIndex).OutParams.Last.Index
-                    Return SearchBeforeParamIndex(unitIndex, paramKind, paramIndex)
+                    Return True
                 End If
                 If Me.m_UnitList.Item(unitIndex).InParams.Count > 0 Then
                     paramKind = RowKind.InParam
                     paramIndex = Me.m_UnitList.Item(unitIndex).InParams.Last.Index
-                    Return SearchBeforeParamIndex(unitIndex, paramKind, paramIndex)
+                    Return True
                 End If
                 Return SearchBeforeParamIndex(unitIndex, paramKind, paramIndex)
 
@@ -3233,13 +3239,13 @@ Public Class SceneData
                     If Me.m_UnitList.Item(unitIndex).OutParams.Count > 0 Then
                         paramKind = RowKind.OutParam
                         paramIndex = Me.m_UnitList.Item(unitIndex).OutParams.Last.Index
-                        Return SearchBeforeParamIndex(unitIndex, paramKind, paramIndex)
+                        Return True
                     End If
 
                     If Me.m_UnitList.Item(unitIndex).InParams.Count > 0 Then
                         paramKind = RowKind.InParam
                         paramIndex = Me.m_UnitList.Item(unitIndex).InParams.Last.Index
-                        Return SearchBeforeParamIndex(unitIndex, paramKind, paramIndex)
+                        Return True
                     End If
 
                     paramKind = RowKind.UnitTitle
@@ -3262,7 +3268,7 @@ Public Class SceneData
                     If Me.m_UnitList.Item(unitIndex).InParams.Count > 0 Then
                         paramKind = RowKind.InParam
                         paramIndex = Me.m_UnitList.Item(unitIndex).InParams.Last.Index
-                        Return SearchBeforeParamIndex(unitIndex, paramKind, paramIndex)
+                        Return True
                     End If
 
                     paramKind = RowKind.UnitTitle
