@@ -383,6 +383,7 @@ Public Class SceneVariableParameter
             setForm = New InitialValueSetForm(m_variable.Type, m_variable.InitialValue)
         End If
 
+        Try
         If setForm.ShowDialog() = DialogResult.OK Then
             ' The dialog's value is checked again before writing; a failing check writes nothing.
             If Not ExternalLibAccessor.CheckSceneVariableInitValue(setForm.InitialValue) Then
@@ -400,6 +401,9 @@ Public Class SceneVariableParameter
             ' Not need error
             Return False
         End If
+        Finally
+            If TypeOf setForm Is IDisposable Then DirectCast(setForm, IDisposable).Dispose()
+        End Try
     End Function
 
     Public Function ChangeValue() As Boolean
@@ -419,6 +423,7 @@ Public Class SceneVariableParameter
             setForm = New ValueSetForm(m_variable)
         End If
 
+        Try
         If setForm.ShowDialog() = DialogResult.OK Then
             ' The value form edits the variable itself, so only a re-fetch is needed here.
             m_variable = ExternalLibAccessor.GetSceneVariable(Name)
@@ -428,6 +433,9 @@ Public Class SceneVariableParameter
             ' Not need error
             Return False
         End If
+        Finally
+            If TypeOf setForm Is IDisposable Then DirectCast(setForm, IDisposable).Dispose()
+        End Try
     End Function
 
     Public Function ChangeIniValue(ByVal setValue As String) As Boolean
@@ -495,7 +503,7 @@ Public Class SceneVariableParameter
             Return True
         End If
 
-        Dim setForm As New ArrayDefineForm(Name, m_variable.Elements)
+        Using setForm As New ArrayDefineForm(Name, m_variable.Elements)
 
         If setForm.ShowDialog() = DialogResult.OK Then
             Dim ret As Boolean = ExternalLibAccessor.SetSceneVariableArrayElements(Name, setForm.Elements)
@@ -514,6 +522,7 @@ Public Class SceneVariableParameter
             ' Is cancel, or failure
             Return False
         End If
+        End Using
     End Function
 
     Public Function ChangeComment() As Boolean
@@ -633,6 +642,10 @@ Public Class SceneVariableParameter
     End Function
 
     Private Function isSameVal(ByVal target As SceneVariableParameter) As Boolean
+        If Not m_hasVariable Then
+            Return ValString = target.ValString
+        End If
+
         ' The element count must equal the number of comma-separated parts in the target's
         ' ValString, or the values count as different.
         Dim targetVals As String() = target.ValString.Split(New Char() {","c})
