@@ -13,6 +13,8 @@ Public Class SystemSetting : Inherits TargetData
     Private m_dstData As SystemSetting                          ''表示先データ
 
     Private titleColor As Color = Color.FromArgb(185, 209, 234) ''タイトル色
+    Private m_regularFont As Font                               ''通常フォント
+    Private m_regularFontBase As Font                           ''通常フォントの元フォント
 
     '' 表示列
     Private colExpand As New DataGridViewButtonColumn
@@ -468,7 +470,7 @@ Public Class SystemSetting : Inherits TargetData
                 ' セクション名チェック
                 If (section = "PanDA") Then
                     ' スキップ
-                    Return True
+                    Continue For
 
                 Else
                     Dim infoTemp As New SectionInfo
@@ -549,7 +551,11 @@ Public Class SystemSetting : Inherits TargetData
 
         sender.SuspendLayout()
 
-        e.CellStyle.Font = New Font(targetView.Font, FontStyle.Regular)
+        If m_regularFont Is Nothing OrElse m_regularFontBase IsNot targetView.Font Then
+            m_regularFontBase = targetView.Font
+            m_regularFont = New Font(targetView.Font, FontStyle.Regular)
+        End If
+        e.CellStyle.Font = m_regularFont
 
         If e.ColumnIndex <> colExpand.Index Then
             e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
