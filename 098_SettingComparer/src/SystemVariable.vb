@@ -51,6 +51,10 @@ Friend Class SystemVariable
     ''' </summary>
     Dim isCellValChanging As Boolean = False
 
+    'CellFormatting用フォント（グリッドのフォント毎に一度だけ作成）
+    Dim m_regularFont As Font
+    Dim m_regularFontSource As Font
+
 #End Region
 
 #Region "Constractors"
@@ -431,6 +435,7 @@ Friend Class SystemVariable
         Dim dr As DialogResult = pdlg.ShowDialog(parent)
         dr = pdlg.Result
         If dr = Windows.Forms.DialogResult.Abort Then
+            pdlg.Dispose()
             Exit Sub
         End If
 
@@ -899,23 +904,24 @@ Friend Class SystemVariable
             End If
 
             'ファイルオープン
-            Dim textFieldParser As New Microsoft.VisualBasic.FileIO.TextFieldParser(filePath, System.Text.Encoding.GetEncoding("UTF-8"))
+            Using textFieldParser As New Microsoft.VisualBasic.FileIO.TextFieldParser(filePath, System.Text.Encoding.GetEncoding("UTF-8"))
 
-            With textFieldParser
-                .TextFieldType = FileIO.FieldType.Delimited
-                ' Quoted fields may contain tabs without being split.
-                .HasFieldsEnclosedInQuotes = True
-                ' Leading and trailing spaces in a field are kept as part of the value.
-                .TrimWhiteSpace = False             '20140904 internal
-                .Delimiters = New String() {vbTab}
-            End With
+                With textFieldParser
+                    .TextFieldType = FileIO.FieldType.Delimited
+                    ' Quoted fields may contain tabs without being split.
+                    .HasFieldsEnclosedInQuotes = True
+                    ' Leading and trailing spaces in a field are kept as part of the value.
+                    .TrimWhiteSpace = False             '20140904 internal
+                    .Delimiters = New String() {vbTab}
+                End With
 
-            While Not textFieldParser.EndOfData
-                Dim aryLine() As String = textFieldParser.ReadFields()
-                fileLines.Add(aryLine)
-            End While
+                While Not textFieldParser.EndOfData
+                    Dim aryLine() As String = textFieldParser.ReadFields()
+                    fileLines.Add(aryLine)
+                End While
 
-            textFieldParser.Close()
+                textFieldParser.Close()
+            End Using
 
             '一行ずつ読み込み
             Dim name As String = ""
@@ -1354,7 +1360,11 @@ Friend Class SystemVariable
         sameCellsStyle.Padding = New Padding(0, 0, 0, 0)
 
 
-        e.CellStyle.Font = New Font(dataGridView.Font, FontStyle.Regular)
+        If m_regularFont Is Nothing OrElse m_regularFontSource IsNot dataGridView.Font Then
+            m_regularFontSource = dataGridView.Font
+            m_regularFont = New Font(dataGridView.Font, FontStyle.Regular)
+        End If
+        e.CellStyle.Font = m_regularFont
 
         Dim columnIndex As Integer = e.ColumnIndex
 
