@@ -354,13 +354,13 @@ Public Class SystemVariableParameter
 
                     ' データを設定
                     Dim values As String() = value.Split(","c)      ' 値のリスト
-                    ' The input is matched to elements by position. It needs at least as many
-                    ' comma-separated parts as there are elements, or values(i) is out of range.
+                    ' The input is matched to elements by position. Elements without a
+                    ' comma-separated part keep their current value.
                     ' Extra parts are ignored.
                     Dim elements As String() = m_variable.ElementStrings    ' エレメント名のリスト
 
                     ' 設定
-                    For i As Integer = 0 To elements.Length - 1
+                    For i As Integer = 0 To Math.Min(elements.Length, values.Length) - 1
                         m_variable.Value(elements(i)) = values(i)
                     Next
 
@@ -528,28 +528,39 @@ Public Class SystemVariableParameter
 
         End If
 
-        ' シンボル名、データ型、初期値の設定
-        If form.ShowDialog = DialogResult.OK Then
+        Using formDisposer As IDisposable = TryCast(form, IDisposable)
+            ' シンボル名、データ型、初期値の設定
+            If form.ShowDialog = DialogResult.OK Then
 
-            ' 初期値設定エラーチェック
-            flag = ExternalLibAccessor.CheckSystemVariableInitValue(form.InitialValue)
-            ' A value rejected by the check is never written.
-            If flag = False Then
+                ' 初期値設定エラーチェック
+                flag = ExternalLibAccessor.CheckSystemVariableInitValue(form.InitialValue)
+                ' A value rejected by the check is never written.
+                If flag = False Then
 
-                StatusManager.ContinueError("MessageWarnningCheckVarComment", Nothing)
+                    StatusManager.ContinueError("MessageWarnningCheckVarComment", Nothing)
 
+                    Return False
+                End If
+
+                ' 変数情報を設定
+                flag = ExternalLibAccessor.SetSystemInitVal(Name, form.InitialValue)
+                m_variable = ExternalLibAccessor.GetSystemVariable(Name)
+
+                If flag = False Then
+
+                    StatusManager.ContinueError("MessageErrorChangeError", Nothing)
+
+                    Return False
+
+                End If
+
+                Return True
+
+            Else
                 Return False
+
             End If
-
-            ' 変数情報を設定
-            ExternalLibAccessor.SetSystemInitVal(Name, form.InitialValue)
-            m_variable = ExternalLibAccessor.GetSystemVariable(Name)
-            Return True
-
-        Else
-            Return False
-
-        End If
+        End Using
 
     End Function
 
@@ -592,17 +603,19 @@ Public Class SystemVariableParameter
             valueForm = New ValueSetForm(m_variable)
         End If
 
-        ' シンボル名、データ型、初期値の設定
-        If valueForm.ShowDialog = DialogResult.OK Then
+        Using formDisposer As IDisposable = TryCast(valueForm, IDisposable)
+            ' シンボル名、データ型、初期値の設定
+            If valueForm.ShowDialog = DialogResult.OK Then
 
-            ' 変数情報を設定
-            m_variable = ExternalLibAccessor.GetSystemVariable(Name)
-            Return True
+                ' 変数情報を設定
+                m_variable = ExternalLibAccessor.GetSystemVariable(Name)
+                Return True
 
-        Else
-            Return False
+            Else
+                Return False
 
-        End If
+            End If
+        End Using
 
     End Function
 
@@ -729,24 +742,25 @@ Public Class SystemVariableParameter
 
         ' エレメント情報を取得する
         Dim elements As Integer() = m_variable.Elements
-        Dim setForm As New ArrayDefineForm(Name, elements)
+        Using setForm As New ArrayDefineForm(Name, elements)
 
-        If setForm.ShowDialog() = DialogResult.OK Then
-            Dim flag As Boolean = ExternalLibAccessor.SetSystemVariableArrayElements(Name, setForm.Elements)
-            ' Re-fetched before the result is checked, so a failed set still leaves the held
-            ' object current.
-            m_variable = ExternalLibAccessor.GetSystemVariable(Name)
+            If setForm.ShowDialog() = DialogResult.OK Then
+                Dim flag As Boolean = ExternalLibAccessor.SetSystemVariableArrayElements(Name, setForm.Elements)
+                ' Re-fetched before the result is checked, so a failed set still leaves the held
+                ' object current.
+                m_variable = ExternalLibAccessor.GetSystemVariable(Name)
 
-            If flag = False Then
+                If flag = False Then
 
-                StatusManager.ContinueError("MessageErrorChangeError", Nothing)
+                    StatusManager.ContinueError("MessageErrorChangeError", Nothing)
+
+                    Return flag
+                End If
 
                 Return flag
+
             End If
-
-            Return flag
-
-        End If
+        End Using
 
         ' Cancelling the dialog returns False.
         Return False
@@ -783,10 +797,12 @@ Public Class SystemVariableParameter
             If strform.ShowDialog() = DialogResult.OK Then
 
                 ' コメントセット
-                ExternalLibAccessor.SetSystemVarComment(Name, strform.TextString)
+                flag = ExternalLibAccessor.SetSystemVarComment(Name, strform.TextString)
                 m_variable = ExternalLibAccessor.GetSystemVariable(Name)
 
-                flag = True
+                If flag = False Then
+                    StatusManager.ContinueError("MessageErrorChangeError", Nothing)
+                End If
 
             End If
 
@@ -795,7 +811,7 @@ Public Class SystemVariableParameter
 
         End Using
 
-        ' False unless the dialog was confirmed.
+        ' False unless the dialog was confirmed and the comment was set.
         Return flag
 
     End Function
@@ -921,15 +937,16 @@ Public Class SystemVariableParameter
     ''' <remarks></remarks>
     Private Function isSameVal(ByVal target As SystemVariableParameter) As Boolean
 
+        ' A record built from plain values compares its own value text; the library is read only
+        ' in variable-object mode.
+        If m_hasVariable = False Then Return Me.ValString = target.ValString
+
         ' データを設定
         Dim tvalues As String() = target.ValString.Split(","c)      ' 値のリスト
-        ' The target side is compared in its ValString display form: at most ten values, doubles
-        ' reformatted, trailing empty values stripped, possibly ending in "...". This side uses
-        ' raw element values.
+        ' The target is the file's record, whose ValString lists every element value. This side
+        ' uses raw element values.
         Dim elements As String() = Nothing    ' エレメント名のリスト
 
-        ' Always reads the library variable for this Name, even when this instance was built from
-        ' plain values.
         m_variable = ExternalLibAccessor.GetSystemVariable(Name)
         elements = m_variable.ElementStrings
 
