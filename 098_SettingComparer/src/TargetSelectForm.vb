@@ -72,7 +72,7 @@ Public Class TargetSelectForm
             ' シーンデータ
             If radioButtonEx_DstFile.Checked Then
                 ' ファイル
-                If Path.GetExtension(m_path) <> ".scn" Or ExternalLibAccessor.IsExistFile(m_path) = False Then
+                If Not String.Equals(Path.GetExtension(m_path), ".scn", StringComparison.OrdinalIgnoreCase) Or ExternalLibAccessor.IsExistFile(m_path) = False Then
                     ' SCNファイルでない、ファイルが存在しない場合はError
                     StatusManager.ContinueError("MessageErrorSelectFile", Me)
                     Exit Sub
@@ -117,7 +117,7 @@ Public Class TargetSelectForm
             End If
         ElseIf cmbTargetType.SelectedIndex = 0 Then
             ' システムセット情報
-            If Path.GetExtension(m_path) <> ".ini" Or ExternalLibAccessor.IsExistFile(m_path) = False Then
+            If Not String.Equals(Path.GetExtension(m_path), ".ini", StringComparison.OrdinalIgnoreCase) Or ExternalLibAccessor.IsExistFile(m_path) = False Then
                 ' INIファイルではない、ファイルが存在しない場合はError
                 StatusManager.ContinueError("MessageErrorSelectFile", Me)
                 Exit Sub
@@ -125,7 +125,7 @@ Public Class TargetSelectForm
             m_accessType = 0
         Else
             ' システム変数情報
-            If Path.GetExtension(m_path) <> ".csv" Or ExternalLibAccessor.IsExistFile(m_path) = False Then
+            If Not String.Equals(Path.GetExtension(m_path), ".csv", StringComparison.OrdinalIgnoreCase) Or ExternalLibAccessor.IsExistFile(m_path) = False Then
                 ' CSVファイルではない、ファイルが存在しない場合はError
                 StatusManager.ContinueError("MessageErrorSelectFile", Me)
                 Exit Sub
