@@ -49,7 +49,13 @@ Public Class Serializer
         ' A nonzero GetFile result means the file is not used, and an empty document with the
         ' given root is built instead.
         If res = 0 Then
-            _xml.Load(tgtName)
+            Try
+                _xml.Load(tgtName)
+            Finally
+                If m_isRemote AndAlso File.Exists(tgtName) Then
+                    File.Delete(tgtName)
+                End If
+            End Try
             ' Item returns Nothing when the document element has another name, which sets
             ' errFlag.
             _rootElement = _xml.Item(root)
@@ -245,11 +251,11 @@ Public Class Serializer
 
         Dim tmp As String = GetAttribute(elem, paramName)
 
-        If tmp Is Nothing = True Then
+        If tmp Is Nothing = True OrElse Not elem.HasAttribute(paramName) Then
             Return False
         End If
-        ' XmlElement.GetAttribute returns "" for a missing attribute. For non-String types
-        ' this converts to Nothing, and the function still returns True.
+        ' A missing attribute returns False. Empty text converts to Nothing for non-String
+        ' types.
         value = GetConvertedObject(type, tmp)
         Return True
     End Function
@@ -264,7 +270,7 @@ Public Class Serializer
 
         Dim tmp As String = GetAttribute(elem, paramName)
 
-        If tmp Is Nothing = True Then
+        If tmp Is Nothing = True OrElse Not elem.HasAttribute(paramName) Then
             Return False
         End If
         value = GetConvertedObject(type, tmp)
