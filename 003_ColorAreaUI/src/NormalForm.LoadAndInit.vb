@@ -461,10 +461,10 @@ Partial Public Class NormalForm
 
             tcNormal.TabPages(index).Controls.Add(Me.grpDispSetting)             '出力範囲設定グループBOXの位置を変更
 
-            ' With refSettingType 0 the settings panel sits lower, at Y 300; any other type places
-            ' it at Y 178.
+            ' With refSettingType 0 the settings panel sits lower, at Y 381 as in RefreshRefControl;
+            ' any other type places it at Y 178.
             If UnitDataN("refSettingType") = 0 Then
-                p = New System.Drawing.Point(13, 300)
+                p = New System.Drawing.Point(13, 381)
                 grpDispSetting.Location = p
 
             Else
