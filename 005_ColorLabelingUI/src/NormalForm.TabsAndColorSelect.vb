@@ -140,6 +140,8 @@ Partial Public Class NormalForm
         If bInit = False Then Exit Sub
 
         Select Case tcNormal.SelectedIndex
+            Case 4
+                imgMain.subNo = GetSubNo(tcNormal.SelectedIndex) + SUBNO_REF
             Case 5 To 6
                 imgMain.subNo = GetSubNo(tcNormal.SelectedIndex) + SUBNO_MEASURERESULT
             Case Else
