@@ -211,8 +211,8 @@ Partial Public Class NormalForm
             'すぐに関数を抜ける
             Exit Sub
         End If
-        ' Codes other than 0, -1 and -2 leave the label unchanged, but they are still recorded as
-        ' LastData.
+        ' Codes other than 0, -1, -2 and -3 leave the label unchanged, but they are still recorded
+        ' as LastData.
         Select Case CheckWhiteBalance
             Case 0
                 lblAutoSetting.Text = GetText("AutoSetPossible")        '"オートセッティング実行可"
@@ -220,12 +220,14 @@ Partial Public Class NormalForm
                 lblAutoSetting.Text = GetText("AutoSetBright")      '"オートセッティング失敗　(ワークが明るい)"
             Case -2
                 lblAutoSetting.Text = GetText("AutoSetDark")        '"オートセッティング失敗　(ワークが暗い)"
+            Case -3
+                lblAutoSetting.Text = GetText("AutoSetError")       '"オートセッティング失敗　(ホワイトバランスエラー)"
         End Select
         LastData = CheckWhiteBalance
     End Sub
 
     ''' <summary>
-    ''' Unlike the timer tick, this always rewrites the label, and it also handles code -3.
+    ''' Unlike the timer tick, this always rewrites the label.
     ''' </summary>
     Private Sub UpdateWhiteBalanceState()
 
