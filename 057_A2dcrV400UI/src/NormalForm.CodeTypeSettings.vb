@@ -109,10 +109,7 @@ Partial Public Class NormalForm
             lvwItem.SubItems.Add("")
             Me.listIndex.Items.Add(lvwItem)
 
-            ' Stored strings are read and written under the unpadded key, e.g. row 7 uses
-            ' compString7, while the binding check below and the DataIdent set on selection
-            ' use the two-digit form compString07, so the two forms must not be swapped.
-            Me.listIndex.Items(i).SubItems(1).Text = UnitDataS("compString" & CStr(i))
+            Me.listIndex.Items(i).SubItems(1).Text = UnitDataS("compString" & i.ToString("00"))
 
             If isVariableSet("compString" & i.ToString("00")) Then
                 ' Rows whose string is bound to a variable are marked cyan.
@@ -242,7 +239,7 @@ Partial Public Class NormalForm
     Private Sub skbResultCompString_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles skbResultCompString.ValueChanged
         ' スキャンパラメータの設定
         Me.listIndex.Items(indexNo).SubItems(1).Text = Me.skbResultCompString.TextString
-        UnitDataS("compString" & CStr(indexNo)) = Me.skbResultCompString.TextString
+        UnitDataS("compString" & indexNo.ToString("00")) = Me.skbResultCompString.TextString
         ' Focus is set before the row is reselected, so listIndex_SelectedIndexChanged passes
         ' its focus check and stays on the edited row.
         Me.listIndex.Focus()
