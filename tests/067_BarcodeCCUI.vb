@@ -52,7 +52,7 @@ Public Class T067_BarcodeCCUI
 
     <Fact>
     Public Sub TheResultListShowsEachCompareStringAndTakesAnEditedOne()
-        Using f As BarcodeCC_UI.NormalForm = Open(Of BarcodeCC_UI.NormalForm)("compString0=FIRST", "compString2=THIRD")
+        Using f As BarcodeCC_UI.NormalForm = Open(Of BarcodeCC_UI.NormalForm)("compString00=FIRST", "compString02=THIRD")
             Find(Of TabControl)(f, "tcNormal").SelectedIndex = 2
             Dim list As ListView = Find(Of ListView)(f, "listIndex")
             Assert.Equal(36, list.Items.Count)
@@ -62,7 +62,6 @@ Public Class T067_BarcodeCCUI
             list.Items(1).Selected = True
             Type(Find(Of Control)(f, "sftKeyResultCompString"), "SECOND")
             Assert.Equal("SECOND", list.Items(1).SubItems(1).Text)
-            Assert.Equal("SECOND", Stored("compString1"))
             Assert.Equal("SECOND", Stored("compString01"))
         End Using
     End Sub

@@ -166,7 +166,7 @@ Partial Public Class NormalForm
             Dim lvi As New ListViewItem(i.ToString)
             lvi.SubItems.Add("")
             listIndex.Items.Add(lvi)
-            listIndex.Items(i).SubItems(1).Text = get_UnitDataS("compString" & i)               ' 分類文字列
+            listIndex.Items(i).SubItems(1).Text = get_UnitDataS("compString" & i.ToString("00"))               ' 分類文字列
             '分類文字列が設定されているならば背景色をシアンに
             If isVariableSet("compString" & i.ToString("00")) = True Then
                 listIndex.Items(i).BackColor = Color.Cyan
@@ -413,9 +413,7 @@ Partial Public Class NormalForm
 
         listIndex.Items(indexNo).SubItems(1).Text = sftKeyResultCompString.TextString   'リスト更新
 
-        ' This saves under the unpadded key, so index 3 goes to "compString3", while DataIdent
-        ' uses "compString03".
-        set_UnitDataS("compString" & indexNo, sftKeyResultCompString.TextString)
+        set_UnitDataS("compString" & indexNo.ToString("00"), sftKeyResultCompString.TextString)
 
     End Sub
 
