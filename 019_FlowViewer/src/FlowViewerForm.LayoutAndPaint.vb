@@ -505,13 +505,15 @@ Partial Public Class FlowViewerForm
         gtmp = Graphics.FromImage(buf)
         gtmp.Clear(SystemColors.Control)
         '枠表示
+        Dim framePen As New Pen(Color.Black, 1)
         If m_isSplitMode Then
             ' In split mode the bottom edge is drawn one pixel below the bitmap, so no bottom
             ' border shows.
-            gtmp.DrawRectangle(New Pen(Color.Black, 1), 0, 0, buf.Width - 1, buf.Height)
+            gtmp.DrawRectangle(framePen, 0, 0, buf.Width - 1, buf.Height)
         Else
-            gtmp.DrawRectangle(New Pen(Color.Black, 1), 0, 0, buf.Width - 1, buf.Height - 1)
+            gtmp.DrawRectangle(framePen, 0, 0, buf.Width - 1, buf.Height - 1)
         End If
+        framePen.Dispose()
 
         Dim oneUnit As Unit_Base
         Dim idxu As Integer

@@ -385,6 +385,8 @@ Public Class Unit_Base
         myPen.Width = lineWidth
         graphic.DrawLine(myPen, left + lineWidth, top + lineWidth, CSng(left + MASK_RADIUS / 2 - lineWidth), CSng(top + MASK_RADIUS / 2 - lineWidth))
         graphic.DrawLine(myPen, left + lineWidth, CSng(top + MASK_RADIUS / 2 - lineWidth), CSng(left + MASK_RADIUS / 2 - lineWidth), top + lineWidth)
+        myPen.Dispose()
+        myBrush.Dispose()
     End Sub
 
     Overridable Sub UpdateUnitRegion()
