@@ -110,6 +110,7 @@ Public Class DataGrid
     Protected Overrides Sub SettingDataChange()
         MyBase.SettingDataChange()
         Dim dataDef As DataDef = StringToObj(SettingData)
+        If dataDef Is Nothing Then Exit Sub
         ' Any change to the settings rebuilds the whole grid from the variables.
         UpdateAllCells()
     End Sub
@@ -266,6 +267,7 @@ Public Class DataGrid
     Private Sub UpdateControlState()
         ' In VB, Nothing compares equal to "", so an unset stateZOrder also does nothing below.
         Dim dataDef As DataDef = StringToObj(SettingData)
+        If dataDef Is Nothing Then Exit Sub
 
         '表示状態制御
         If (dataDef.stateZOrder <> "") Then
@@ -411,6 +413,7 @@ Public Class DataGrid
     ''' <summary>全てのCellの値を更新</summary>
     Public Sub UpdateAllCellsValue()
         Dim dataDef As DataDef = StringToObj(SettingData)
+        If dataDef Is Nothing Then Exit Sub
         Dim source As New DataSource(dataDef)
 
         SuspendLayout()
