@@ -523,7 +523,7 @@ Public Class NormalForm
         ' For example, "ABC_1_8_0" gives ident ABC, type 1, eight data numbers and target 0. Every
         ' entry needs four "_"-separated fields with numeric fields 2 to 4, or the indexing or
         ' CInt throws, so an ident cannot contain "_".
-        calibUnitArrayCount = Split(calibUnit, ";").Length
+        calibUnitArrayCount = If(calibUnit = "", 0, Split(calibUnit, ";").Length)
         ReDim calibUnitArray(calibUnitArrayCount - 1)
         Dim calibUnitArrayStr() As String = New String(calibUnitArrayCount - 1) {}
         'だれか作ったデータの配列を利用して、構造体配列に直す
