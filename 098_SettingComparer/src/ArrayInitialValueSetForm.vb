@@ -101,7 +101,7 @@ Public Class ArrayInitialValueSetForm
             ' The element name is matched case-insensitively, and only the first match is
             ' selected.
             If (String.Compare(findText, CStr(dgvVarValue.Rows(i).Cells(colElement.Index).Value), True) = 0) Then
-                dgvVarValue.Rows(i).Cells(colValue.Index).Selected = True
+                dgvVarValue.CurrentCell = dgvVarValue.Rows(i).Cells(colValue.Index)
                 Return
             End If
         Next i

@@ -89,7 +89,7 @@ Public Class ArrayValueSetForm
             ' Case-insensitive; the first matching element wins, and no match leaves the selection
             ' as it was.
             If String.Compare(findString, targetString, True) = 0 Then
-                Me.dgvVarValue.Rows(index).Cells(colValue.Index).Selected = True
+                Me.dgvVarValue.CurrentCell = Me.dgvVarValue.Rows(index).Cells(colValue.Index)
                 return
             End If
         Next
