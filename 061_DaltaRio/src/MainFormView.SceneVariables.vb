@@ -480,7 +480,9 @@ Partial Public Class MainFormView
                 ' The icon is a 12-pixel square centered in the header height. For a 24-pixel
                 ' header it is drawn at y = 6, and the caption moves right by 12.
                 Dim fy As Integer = 12
-                e.Graphics.DrawImage(My.Resources.Resources.Filter2HS, rect.X, (rect.Height - fy) \ 2, fy, fy)
+                Using icon As Image = My.Resources.Resources.Filter2HS
+                    e.Graphics.DrawImage(icon, rect.X, (rect.Height - fy) \ 2, fy, fy)
+                End Using
                 rect.X += fy
             End If
 

@@ -794,8 +794,10 @@ Public Class SceneMaintenance
             If m_currentSceneNo = e.Index Then
 
                 'draw source icon
-                e.Graphics.DrawImage(My.Resources.Validate, e.Bounds.X, e.Bounds.Y, _
-                                     e.Bounds.Height, e.Bounds.Height)
+                Using icon As Image = My.Resources.Validate
+                    e.Graphics.DrawImage(icon, e.Bounds.X, e.Bounds.Y, _
+                                         e.Bounds.Height, e.Bounds.Height)
+                End Using
 
             End If
 

@@ -84,7 +84,9 @@ Public Class SceneMaintenanceView
             ' The mark follows the current scene (SceneNo), not the list selection
             ' (SelectedSceneNo).
             If Presenter.SceneNo = sceneNo Then
-                e.Graphics.DrawImage(My.Resources.Validate, e.Bounds.X, e.Bounds.Y, e.Bounds.Height, e.Bounds.Height)
+                Using icon As Image = My.Resources.Validate
+                    e.Graphics.DrawImage(icon, e.Bounds.X, e.Bounds.Y, e.Bounds.Height, e.Bounds.Height)
+                End Using
             End If
             ' A new brush is made for each item, so it is disposed here.
             fc.Dispose()
