@@ -1649,22 +1649,24 @@ Partial Public Class MainFormPresenter
             initSet = New InitialValueSetForm(var.Type, var.InitialValue)
         End If
         If initSet Is Nothing Then Exit Sub
-        If initSet.ShowDialog() = DialogResult.OK Then
-            ' The expression is checked before the model stores it. A rejected expression
-            ' leaves the old initial value in place.
-            If Not m_model.CheckInitValue(initSet.InitialValue) Then
-                ShowWarnningDialog(View, "{0}", New String() {"MessageWarnningCheckVarComment"}, "MessageErrorTitle")
-                Exit Sub
-            End If
-            Dim result = m_model.SetSystemVarInitialValue(name, initSet.InitialValue)
-            If Not result Then
-                ShowErrorDialog(View, "{0}", New String() {"MessageErrorChangeError"}, "MessageErrorTitle")
-                Exit Sub
-            End If
-            m_editRow = index
+        Using CType(initSet, IDisposable)
+            If initSet.ShowDialog() = DialogResult.OK Then
+                ' The expression is checked before the model stores it. A rejected expression
+                ' leaves the old initial value in place.
+                If Not m_model.CheckInitValue(initSet.InitialValue) Then
+                    ShowWarnningDialog(View, "{0}", New String() {"MessageWarnningCheckVarComment"}, "MessageErrorTitle")
+                    Exit Sub
+                End If
+                Dim result = m_model.SetSystemVarInitialValue(name, initSet.InitialValue)
+                If Not result Then
+                    ShowErrorDialog(View, "{0}", New String() {"MessageErrorChangeError"}, "MessageErrorTitle")
+                    Exit Sub
+                End If
+                m_editRow = index
 
-            RaiseUpdate(UPDATE_TYPE.SystemRowUpdate)
-        End If
+                RaiseUpdate(UPDATE_TYPE.SystemRowUpdate)
+            End If
+        End Using
     End Sub
 
     ''' <summary>
@@ -2472,6 +2474,7 @@ Partial Public Class MainFormPresenter
             m_editRow = index
             RaiseUpdate(UPDATE_TYPE.SceneRowUpdate)
         End If
+        CType(valueSet, IDisposable).Dispose()
     End Sub
 
     ''' <summary>
@@ -2495,20 +2498,22 @@ Partial Public Class MainFormPresenter
             initSet = New InitialValueSetForm(var.Type, var.InitialValue)
         End If
         If initSet Is Nothing Then Exit Sub
-        If initSet.ShowDialog() = DialogResult.OK Then
-            If Not m_model.CheckInitValue(initSet.InitialValue) Then
-                ShowWarnningDialog(View, "{0}", New String() {"MessageWarnningCheckVarComment"}, "MessageErrorTitle")
-                Exit Sub
-            End If
-            Dim result = m_model.SetSceneVarInitialValue(name, initSet.InitialValue)
-            If Not result Then
-                ShowErrorDialog(View, "{0}", New String() {"MessageErrorChangeError"}, "MessageErrorTitle")
-                Exit Sub
-            End If
-            m_editRow = index
+        Using CType(initSet, IDisposable)
+            If initSet.ShowDialog() = DialogResult.OK Then
+                If Not m_model.CheckInitValue(initSet.InitialValue) Then
+                    ShowWarnningDialog(View, "{0}", New String() {"MessageWarnningCheckVarComment"}, "MessageErrorTitle")
+                    Exit Sub
+                End If
+                Dim result = m_model.SetSceneVarInitialValue(name, initSet.InitialValue)
+                If Not result Then
+                    ShowErrorDialog(View, "{0}", New String() {"MessageErrorChangeError"}, "MessageErrorTitle")
+                    Exit Sub
+                End If
+                m_editRow = index
 
-            RaiseUpdate(UPDATE_TYPE.SceneRowUpdate)
-        End If
+                RaiseUpdate(UPDATE_TYPE.SceneRowUpdate)
+            End If
+        End Using
     End Sub
 
     ''' <summary>
