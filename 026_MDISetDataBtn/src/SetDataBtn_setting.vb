@@ -161,15 +161,16 @@ Public Class SetDataBtn_setting
         ' than 0 or 1 leaves the designer visibility unchanged.
         Select Case objData.textDataType
             Case 0 'Discation
-                ' Only the field for the chosen type is restored. The other keeps its empty
-                ' designer value, so a later save writes it back empty.
+                ' Both fields are restored so the one not shown is saved back as stored.
                 skDisplayTextIdent.TextString = objData.textIdent
+                varText.Variable = objData.textVariable
                 lblDisplayTextIdent.Visible = True
                 skDisplayTextIdent.Visible = True
                 lblTextVar.Visible = False
                 varText.Visible = False
             Case 1 'Variable
                 varText.Variable = objData.textVariable
+                skDisplayTextIdent.TextString = objData.textIdent
                 lblDisplayTextIdent.Visible = False
                 skDisplayTextIdent.Visible = False
                 lblTextVar.Visible = True
@@ -180,12 +181,14 @@ Public Class SetDataBtn_setting
         Select Case objData.textDataTypeSelected
             Case 0 'Discation
                 skSelectedDisplayTextIdent.TextString = objData.textIdentSelected
+                varSelectedText.Variable = objData.textVariableSelected
                 lblSelectedDisplayTextIdent.Visible = True
                 skSelectedDisplayTextIdent.Visible = True
                 lblSelectedTextVar.Visible = False
                 varSelectedText.Visible = False
             Case 1 'Variable
                 varSelectedText.Variable = objData.textVariableSelected
+                skSelectedDisplayTextIdent.TextString = objData.textIdentSelected
                 lblSelectedDisplayTextIdent.Visible = False
                 skSelectedDisplayTextIdent.Visible = False
                 lblSelectedTextVar.Visible = True

@@ -129,12 +129,14 @@ Public Class ExecuteBtn_setting
         Select Case def.textDataType
             Case 0
                 skDisplayTextIdent.TextString = def.textIdent
+                varText.Variable = def.textVariable
                 lblDisplayTextIdent.Visible = True
                 skDisplayTextIdent.Visible = True
                 lblTextVar.Visible = False
                 varText.Visible = False
             Case 1
                 varText.Variable = def.textVariable
+                skDisplayTextIdent.TextString = def.textIdent
                 lblDisplayTextIdent.Visible = False
                 skDisplayTextIdent.Visible = False
                 lblTextVar.Visible = True
@@ -146,12 +148,14 @@ Public Class ExecuteBtn_setting
         Select Case def.textDataTypeSelected
             Case 0
                 skSelectedDisplayTextIdent.TextString = def.textIdentSelected
+                varSelectedText.Variable = def.textVariableSelected
                 lblSelectedDisplayTextIdent.Visible = True
                 skSelectedDisplayTextIdent.Visible = True
                 lblSelectedTextVar.Visible = False
                 varSelectedText.Visible = False
             Case 1
                 varSelectedText.Variable = def.textVariableSelected
+                skSelectedDisplayTextIdent.TextString = def.textIdentSelected
                 lblSelectedDisplayTextIdent.Visible = False
                 skSelectedDisplayTextIdent.Visible = False
                 lblSelectedTextVar.Visible = True
