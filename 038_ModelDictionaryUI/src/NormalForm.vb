@@ -133,6 +133,10 @@ Partial Public Class NormalForm
         ' Runs whether or not components exists, so the base form always releases its own
         ' resources and window handle.
         MyBase.Dispose(disposing)
+        If disposing Then
+            fontRegular.Dispose()
+            fontBold.Dispose()
+        End If
     End Sub
 
     'Windows フォーム デザイナで必要です。
