@@ -25,6 +25,13 @@ Public Class MeasureInit
 		instance.Add(Me)
 	End Sub
 
+	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing Then
+			instance.Remove(Me)
+		End If
+		MyBase.Dispose(disposing)
+	End Sub
+
 	Private Shared loadFlag As Boolean = False
 	Public Shared Sub OnFormLoad()
 		If instance.Count > 0 AndAlso Not _userForm Is Nothing Then
@@ -63,7 +70,7 @@ Public Class MeasureInit
 		SetThroughProcMask(&HFFFFFFFFUI)
 		Try
 			Dim sample As MeasureInit
-			For Each sample In instance
+			For Each sample In instance.ToArray()
 				sample.EventFunc()
 			Next
 		Finally

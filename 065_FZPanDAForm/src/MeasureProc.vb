@@ -15,6 +15,13 @@ Public Class MeasureProc
 		instance.Add(Me)
 	End Sub
 
+	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing Then
+			instance.Remove(Me)
+		End If
+		MyBase.Dispose(disposing)
+	End Sub
+
 
 	Private Shared loadFlag As Boolean = False
 	Public Shared Sub OnFormLoad()
@@ -63,7 +70,7 @@ Public Class MeasureProc
 	Public Event MeasureProc As MeasureProcEventHandler
 	Private Function OnMeasureProc(ByVal hWnd As IntPtr, ByVal msg As UInt32, ByVal wParam As UInt32, ByVal lParam As Integer, ByRef handled As Boolean) As Integer
 		Dim sample As MeasureProc
-		For Each sample In instance
+		For Each sample In instance.ToArray()
 			' Only instances whose procNo equals wParam fire, so several may share one step
 			' number, or none may match. The message is still marked handled.
 			If sample._procNo = wParam Then

@@ -26,6 +26,13 @@ Public Class OptionEvent
 		instance.Add(Me)
 	End Sub
 
+	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing Then
+			instance.Remove(Me)
+		End If
+		MyBase.Dispose(disposing)
+	End Sub
+
 
 	Private Shared loadFlag As Boolean = False
 	Public Shared Sub OnFormLoad()
@@ -58,7 +65,7 @@ Public Class OptionEvent
 	Public Event OptionEvent As OptionEventEventHandler
 	Private Function OnOptionEvent(ByVal hWnd As IntPtr, ByVal msg As UInt32, ByVal wParam As UInt32, ByVal lParam As Integer, ByRef handled As Boolean) As Integer
 		Dim sample As OptionEvent
-		For Each sample In instance
+		For Each sample In instance.ToArray()
 			' This reinterprets the unsigned bits rather than converting them, so &HFFFFFFFF
 			' becomes -1. CInt would overflow on a UInt32 above Int32.MaxValue.
 			Dim eventNo As System.Int32 = CInt(BitConverter.ToInt32(BitConverter.GetBytes(wParam), 0))

@@ -15,6 +15,13 @@ Public Class ParallelCommand
 		instance.Add(Me)
 	End Sub
 
+	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing Then
+			instance.Remove(Me)
+		End If
+		MyBase.Dispose(disposing)
+	End Sub
+
 
 	Private Shared loadFlag As Boolean = False
 	Public Shared Sub OnFormLoad()

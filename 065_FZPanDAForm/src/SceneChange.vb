@@ -20,6 +20,13 @@ Public Class SceneChange
 		instance.Add(Me)
 	End Sub
 
+	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing Then
+			instance.Remove(Me)
+		End If
+		MyBase.Dispose(disposing)
+	End Sub
+
 	Private Shared loadFlag As Boolean = False
 	Public Shared Sub OnFormLoad()
 		If instance.Count > 0 AndAlso Not _userForm Is Nothing Then
@@ -55,7 +62,7 @@ Public Class SceneChange
 		' DeleteMessage is called with this message number before any handler runs.
 		DeleteMessage(msg)
 		Dim sample As SceneChange
-		For Each sample In instance
+		For Each sample In instance.ToArray()
 			sample.EventFunc()
 		Next
 

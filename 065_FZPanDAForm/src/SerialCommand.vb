@@ -17,6 +17,13 @@ Public Class SerialCommand
 		instance.Add(Me)
 	End Sub
 
+	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing Then
+			instance.Remove(Me)
+		End If
+		MyBase.Dispose(disposing)
+	End Sub
+
 
 	Private Shared loadFlag As Boolean = False
 	Public Shared Sub OnFormLoad()
