@@ -563,7 +563,7 @@ Partial Public Class NormalForm
         '
         'lblMoveLinearTheta
         '
-        Me.lblMoveLinearTheta.DataIdent = "currentPosTheta"
+        Me.lblMoveLinearTheta.DataIdent = "moveLinearTheta"
         Me.lblMoveLinearTheta.DataType = FZ_CustomControl.DATATYPE.REAL
         Me.lblMoveLinearTheta.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMoveLinearTheta.Location = New System.Drawing.Point(155, LOCATION_T)
