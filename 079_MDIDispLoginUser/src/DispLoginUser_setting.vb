@@ -36,6 +36,7 @@ Public Class DispLoginUser_setting
 
         '設定データの読込み
         Dim data As DispLoginUser.DataDef = DispLoginUser.StringToObj(SettingData)
+        If data Is Nothing Then data = DispLoginUser.StringToObj(DispLoginUser.DefaultSetting)
         Dim style As System.Drawing.FontStyle = DispLoginUser.GetFontStyle(data)
 
         ' The sample font and colours are set before the controls below, because SetColorControl
