@@ -1238,9 +1238,8 @@ Public Class OutputDataListView
         ' added, never removed, and bits already set are kept.
         Dim prevStyles As Integer = GetWindowLong(Me.lstOutputData.Handle, GWL_STYLE)
 
-        If (enableStyles And ListViewStyles.GridLines) = ListViewStyles.GridLines AndAlso _
-           (prevStyles And ListViewStyles.GridLines) <> ListViewStyles.GridLines Then
-            prevStyles = prevStyles Or ListViewStyles.GridLines
+        If (enableStyles And ListViewStyles.GridLines) = ListViewStyles.GridLines Then
+            Me.lstOutputData.GridLines = True
         End If
 
         If (enableStyles And ListViewStyles.SingleSelect) = ListViewStyles.SingleSelect AndAlso _
