@@ -151,6 +151,8 @@ Partial Public Class CalibSupportForm
         End If
 
         DrawAxis(e, penPosX, penNegX, offsetX, offsetY, nodePonX, nodePonY, nodeNonX, nodeNonY)
+        penPosX.Dispose()
+        penNegX.Dispose()
 
     End Sub
 
@@ -480,6 +482,7 @@ Partial Public Class CalibSupportForm
                 e.Graphics.DrawLine(Pen, CSng(nodeNX), CSng(bnNx), CSng(nodePX), CSng(bnNy))
             End If
         Next
+        Pen.Dispose()
 
     End Sub
 
@@ -558,6 +561,7 @@ Partial Public Class CalibSupportForm
                 e.Graphics.DrawLine(Pen, CSng(bnNy), CSng(nodeNY), CSng(bnNx), CSng(nodePY))
             End If
         Next
+        Pen.Dispose()
 
     End Sub
 
