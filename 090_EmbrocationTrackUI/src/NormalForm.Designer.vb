@@ -1458,7 +1458,7 @@ Partial Class NormalForm
 		'
 		'lblLackWidthValue
 		'
-		Me.lblLackWidthValue.DataIdent = "gravityY"
+		Me.lblLackWidthValue.DataIdent = "lackWidth"
 		Me.lblLackWidthValue.DataType = FZ_CustomControl.DATATYPE.STRING_0
 		Me.lblLackWidthValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
 		Me.lblLackWidthValue.Location = New System.Drawing.Point(177, 253)
