@@ -66,6 +66,8 @@ Public Class Serializer
         End If
         If _rootElement Is Nothing Then
             errFlag = True
+        Else
+            errFlag = False
         End If
 
         ' The temp copy is removed once it has been read.
@@ -143,7 +145,7 @@ Public Class Serializer
         Dim sourceEl As XmlElement
         Dim destEl As XmlElement
         Dim attr As XmlAttribute
-        Dim chldEl As XmlElement
+        Dim chldEl As XmlNode
 
         'xmlelementを上書きする
         DeleteElement(dest)
@@ -197,7 +199,7 @@ Public Class Serializer
     ''' </summary>
     Public Function GetChildName(ByVal fullName As String) As String()
         Dim parent As XmlElement = GetElementByName(fullName, False)
-        Dim child As XmlElement
+        Dim child As XmlNode
 
         If parent Is Nothing Then
             Return New String() {}
@@ -205,7 +207,7 @@ Public Class Serializer
 
         Dim res As New List(Of String)
         For Each child In parent.ChildNodes
-            res.Add(child.Name)
+            If TypeOf child Is XmlElement Then res.Add(child.Name)
         Next
 
         Return res.ToArray()
@@ -213,7 +215,7 @@ Public Class Serializer
 
     Public Function GetChildElements(ByVal fullName As String) As XmlElement()
         Dim parent As XmlElement = GetElementByName(fullName, False)
-        Dim child As XmlElement
+        Dim child As XmlNode
 
         If parent Is Nothing Then
             Return New XmlElement() {}
@@ -221,7 +223,7 @@ Public Class Serializer
 
         Dim res As New List(Of XmlElement)
         For Each child In parent.ChildNodes
-            res.Add(child)
+            If TypeOf child Is XmlElement Then res.Add(CType(child, XmlElement))
         Next
 
         Return res.ToArray()
@@ -310,8 +312,9 @@ Public Class Serializer
                 res = Nothing
 
             Case type Is GetType(Integer)
-                If (IsNumeric(text)) Then
-                    res = Integer.Parse(text)
+                Dim intValue As Integer
+                If (Integer.TryParse(text, intValue)) Then
+                    res = intValue
                 End If
             Case type Is GetType(Double)
                 If (IsNumeric(text)) Then
