@@ -687,16 +687,17 @@ Partial Public Class NormalForm
                     listIndex.Items(i).SubItems(1).Text = "OFF"
                     ' The area index goes in the upper 16 bits and the enable flag (0 off, 1 on)
                     ' in the lower bits. Switching area 3 on sends 3 * 65536 + 1 = 196609.
-                    SetUnitData("SetAreaEnabled", i * &H10000 + 0)
+                    SetUnitData("SetAreaEnabled", CInt(listIndex.Items(i).Text) * &H10000 + 0)
                 Else
                     listIndex.Items(i).Checked = True
                     listIndex.Items(i).SubItems(1).Text = "ON"
-                    SetUnitData("SetAreaEnabled", i * &H10000 + 1)
+                    SetUnitData("SetAreaEnabled", CInt(listIndex.Items(i).Text) * &H10000 + 1)
                 End If
             End If
         Next
 
         IsImgUpdataFlag = True
+        imgMain.Refresh()
     End Sub
 
     Private Sub imgMain_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgMain.MouseUp
