@@ -87,6 +87,8 @@ Public Class SceneData
 	Private valueCellStyle As New DataGridViewCellStyle
 	Private valueSetCellStyle As New DataGridViewCellStyle
 	Private variableRegularFont As System.Drawing.Font
+	Private flowRegularFont As System.Drawing.Font
+	Private flowTitleFont As System.Drawing.Font
 
     ''' <summary>
     ''' An editable side is read later by ProgressDialog_DoWork; a read-only scene is read here, at
@@ -2696,7 +2698,10 @@ Public Class SceneData
 
 
 		'//非ハイライト
-		e.CellStyle.Font = New System.Drawing.Font(target.Font, System.Drawing.FontStyle.Regular)
+		If Me.flowRegularFont Is Nothing Then
+			Me.flowRegularFont = New System.Drawing.Font(target.Font, System.Drawing.FontStyle.Regular)
+		End If
+		e.CellStyle.Font = Me.flowRegularFont
 
 		' Header rows get the plain header style when nothing under them differs. Otherwise they
 		' are highlighted, except the unit-expand cell of IN/OUT headers.
@@ -2718,7 +2723,10 @@ Public Class SceneData
 
 			'//タイトル文字列を太字・下線に
 			If e.ColumnIndex = Me.colFlowName.Index Then
-				e.CellStyle.Font = New System.Drawing.Font(target.Font, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline)
+				If Me.flowTitleFont Is Nothing Then
+					Me.flowTitleFont = New System.Drawing.Font(target.Font, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline)
+				End If
+				e.CellStyle.Font = Me.flowTitleFont
 			End If
 		Else
 			Select Case param.Type
