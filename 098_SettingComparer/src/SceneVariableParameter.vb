@@ -256,13 +256,13 @@ Public Class SceneVariableParameter
                 m_valString = value
             Else
                 If IsArray() Then
-                    ' The value must hold at least one part per element, or values(idx) goes out
-                    ' of range; extra parts are ignored.
+                    ' The value is matched to elements by position; elements without a part keep
+                    ' their current value, and extra parts are ignored.
                     Dim values As String() = value.Split(New Char() {","c})
                     Dim idx As Integer
                     Dim elements As String() = m_variable.ElementStrings
 
-                    For idx = 0 To elements.Length - 1
+                    For idx = 0 To Math.Min(elements.Length, values.Length) - 1
                         m_variable.Value(elements(idx)) = values(idx)
                     Next
                 Else
@@ -384,23 +384,27 @@ Public Class SceneVariableParameter
         End If
 
         Try
-        If setForm.ShowDialog() = DialogResult.OK Then
-            ' The dialog's value is checked again before writing; a failing check writes nothing.
-            If Not ExternalLibAccessor.CheckSceneVariableInitValue(setForm.InitialValue) Then
-                StatusManager.ContinueError("MessageWarnningCheckVarComment", Nothing)
+            If setForm.ShowDialog() = DialogResult.OK Then
+                ' The dialog's value is checked again before writing; a failing check writes nothing.
+                If Not ExternalLibAccessor.CheckSceneVariableInitValue(setForm.InitialValue) Then
+                    StatusManager.ContinueError("MessageWarnningCheckVarComment", Nothing)
 
+                    Return False
+                End If
+
+                Dim ret As Boolean = ExternalLibAccessor.SetSceneInitVal(Name, setForm.InitialValue)
+
+                m_variable = ExternalLibAccessor.GetSceneVariable(Name)
+
+                If Not ret Then
+                    StatusManager.ContinueError("MessageErrorChangeError", Nothing)
+                End If
+
+                Return ret
+            Else
+                ' Not need error
                 Return False
             End If
-
-            ExternalLibAccessor.SetSceneInitVal(Name, setForm.InitialValue)
-
-            m_variable = ExternalLibAccessor.GetSceneVariable(Name)
-
-            Return True
-        Else
-            ' Not need error
-            Return False
-        End If
         Finally
             If TypeOf setForm Is IDisposable Then DirectCast(setForm, IDisposable).Dispose()
         End Try
@@ -424,15 +428,15 @@ Public Class SceneVariableParameter
         End If
 
         Try
-        If setForm.ShowDialog() = DialogResult.OK Then
-            ' The value form edits the variable itself, so only a re-fetch is needed here.
-            m_variable = ExternalLibAccessor.GetSceneVariable(Name)
+            If setForm.ShowDialog() = DialogResult.OK Then
+                ' The value form edits the variable itself, so only a re-fetch is needed here.
+                m_variable = ExternalLibAccessor.GetSceneVariable(Name)
 
-            Return True
-        Else
-            ' Not need error
-            Return False
-        End If
+                Return True
+            Else
+                ' Not need error
+                Return False
+            End If
         Finally
             If TypeOf setForm Is IDisposable Then DirectCast(setForm, IDisposable).Dispose()
         End Try
@@ -505,23 +509,23 @@ Public Class SceneVariableParameter
 
         Using setForm As New ArrayDefineForm(Name, m_variable.Elements)
 
-        If setForm.ShowDialog() = DialogResult.OK Then
-            Dim ret As Boolean = ExternalLibAccessor.SetSceneVariableArrayElements(Name, setForm.Elements)
+            If setForm.ShowDialog() = DialogResult.OK Then
+                Dim ret As Boolean = ExternalLibAccessor.SetSceneVariableArrayElements(Name, setForm.Elements)
 
-            m_variable = ExternalLibAccessor.GetSceneVariable(Name)
+                m_variable = ExternalLibAccessor.GetSceneVariable(Name)
 
-            If Not ret Then
-                StatusManager.ContinueError("MessageErrorChangeError", Nothing)
+                If Not ret Then
+                    StatusManager.ContinueError("MessageErrorChangeError", Nothing)
 
-                ' Is cancel, or failure
+                    ' Is cancel, or failure
+                    Return ret
+                End If
+
                 Return ret
+            Else
+                ' Is cancel, or failure
+                Return False
             End If
-
-            Return ret
-        Else
-            ' Is cancel, or failure
-            Return False
-        End If
         End Using
     End Function
 
@@ -544,11 +548,13 @@ Public Class SceneVariableParameter
             AddHandler setForm.TextValidating, AddressOf CheckChangeComment
 
             If setForm.ShowDialog() = DialogResult.OK Then
-                ExternalLibAccessor.SetSceneVarComment(Name, setForm.TextString)
+                ret = ExternalLibAccessor.SetSceneVarComment(Name, setForm.TextString)
 
                 m_variable = ExternalLibAccessor.GetSceneVariable(Name)
 
-                ret = True
+                If Not ret Then
+                    StatusManager.ContinueError("MessageErrorChangeError", Nothing)
+                End If
             End If
 
             RemoveHandler setForm.TextValidating, AddressOf CheckChangeComment
