@@ -264,6 +264,7 @@ Public Class OutputDataEditForm
 
         ' メッセージの設定
         SetMessage()
+        Me.cmbDataType.SelectedIndex = -1
 
     End Sub
 
