@@ -861,13 +861,13 @@ Partial Public Class NormalForm
             If rdoSou.Checked = True Then
                 limEdgeLevel.MinValue = 0
                 limEdgeLevel.MaxValue = 100
-                limEdgeLevel.LowValue = UnitDataN("edgeLevel")
                 limEdgeLevel.UppValue = UnitDataN("edgeLevelUpper")
+                limEdgeLevel.LowValue = UnitDataN("edgeLevel")
             Else
                 limEdgeLevel.MinValue = 0
                 limEdgeLevel.MaxValue = 442
-                limEdgeLevel.LowValue = UnitDataN("edgeLevelAbs")
                 limEdgeLevel.UppValue = UnitDataN("edgeLevelUpperAbs")
+                limEdgeLevel.LowValue = UnitDataN("edgeLevelAbs")
             End If
         End If
     End Sub

@@ -461,13 +461,13 @@ Partial Public Class NormalForm
                 If Me.rdoSou.Checked = True Then
                     Me.limEdgeLevel.MinValue = 0
                     Me.limEdgeLevel.MaxValue = 100
-                    Me.limEdgeLevel.LowValue = Me.UnitDataN("edgeLevel" + Me.UnitDataN("lineNo").ToString)
                     Me.limEdgeLevel.UppValue = Me.UnitDataN("edgeLevelUpper" + Me.UnitDataN("lineNo").ToString)
+                    Me.limEdgeLevel.LowValue = Me.UnitDataN("edgeLevel" + Me.UnitDataN("lineNo").ToString)
                 Else
                     Me.limEdgeLevel.MinValue = 0
                     Me.limEdgeLevel.MaxValue = 442
-                    Me.limEdgeLevel.LowValue = Me.UnitDataN("edgeLevelAbs" + Me.UnitDataN("lineNo").ToString)
                     Me.limEdgeLevel.UppValue = Me.UnitDataN("edgeLevelUpperAbs" + Me.UnitDataN("lineNo").ToString)
+                    Me.limEdgeLevel.LowValue = Me.UnitDataN("edgeLevelAbs" + Me.UnitDataN("lineNo").ToString)
                 End If
             End If
         End If

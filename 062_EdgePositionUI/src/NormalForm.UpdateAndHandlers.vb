@@ -341,14 +341,14 @@ Partial Public Class NormalForm
 
                 limEdgeLevel.MinValue = 0
                 limEdgeLevel.MaxValue = 100
-                limEdgeLevel.LowValue = UnitDataN("edgeLevel")
                 limEdgeLevel.UppValue = UnitDataN("edgeLevelUpper")
+                limEdgeLevel.LowValue = UnitDataN("edgeLevel")
             Else
 
                 limEdgeLevel.MinValue = 0
                 limEdgeLevel.MaxValue = 442
-                limEdgeLevel.LowValue = UnitDataN("edgeLevelAbs")
                 limEdgeLevel.UppValue = UnitDataN("edgeLevelUpperAbs")
+                limEdgeLevel.LowValue = UnitDataN("edgeLevelAbs")
             End If
 
         End If
