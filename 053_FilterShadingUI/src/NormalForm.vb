@@ -181,5 +181,6 @@ Public Class NormalForm
         Else
             Me.imgMain.subNo = SUBNO_COMMON
         End If
+        Me.imgMain.Refresh()
     End Sub
 End Class

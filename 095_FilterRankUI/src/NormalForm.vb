@@ -145,6 +145,7 @@ Public Class NormalForm
         Else
             imgMain.subNo = SUBNO_COMMON
         End If
+        imgMain.Refresh()
 
     End Sub
 
