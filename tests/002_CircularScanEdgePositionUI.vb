@@ -41,6 +41,21 @@ Public Class T002_CircularScanEdgePositionUI
     End Sub
 
     <Fact>
+    Public Sub ReverseAfterSortingSwitchesTheAreaShownInTheRow()
+        Using f As CircularScanEdgePosition_UI.NormalForm = Open(Of CircularScanEdgePosition_UI.NormalForm)(Areas.Concat({"editableData=allEditable"}).ToArray())
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 3
+            Dim list As ListView = Find(Of ListView)(f, "listIndex")
+            ' Sorting by start angle puts area 1 (30 degrees) in the first row.
+            GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list, {New ColumnClickEventArgs(2)})
+            Assert.Equal("1", list.Items(0).Text)
+            Find(Of FZ_CustomControl.LimitBox)(f, "limReverse").UppValue = 0
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Find(Of Control)(f, "btnReverse"), {EventArgs.Empty})
+            ' The area number is the upper half of the value written.
+            Assert.Equal(1, CInt(HostData.Value("scenes/0/unit1.txt", "d:SetAreaEnabled")) \ 65536)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AnAreaThatIsNotEditableKeepsItsState()
         Using f As CircularScanEdgePosition_UI.NormalForm = Open(Of CircularScanEdgePosition_UI.NormalForm)(Areas)
             Find(Of TabControl)(f, "tcNormal").SelectedIndex = 3
