@@ -79,6 +79,16 @@ Public Class T005_ColorLabelingUI
     End Sub
 
     <Fact>
+    Public Sub PickingAnotherFeatureToShowClearsTheOneChosenBefore()
+        Using f As ColorLabeling_UI.NormalForm = Open(Of ColorLabeling_UI.NormalForm)("featDisp1=1")
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 6
+            Click(Find(Of RadioButton)(f, "rbtJudgeExtDisp4"))
+            Assert.Equal("1", Stored("featDisp3"))
+            Assert.Equal("0", Stored("featDisp1"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MeasureRefreshesTheResultsFromTheController()
         Using f As ColorLabeling_UI.NormalForm = Open(Of ColorLabeling_UI.NormalForm)()
             Find(Of TabControl)(f, "tcNormal").SelectedIndex = 6
