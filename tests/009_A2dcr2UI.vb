@@ -77,6 +77,13 @@ Public Class T009_A2dcr2UI
     End Sub
 
     <Fact>
+    Public Sub TheResultListShowsTheCompareStringOfTheKeyItsEditorIsBoundTo()
+        Using f As A2dcr2_UI.NormalForm = Open(Of A2dcr2_UI.NormalForm)("compString07=SEVEN")
+            Assert.Equal("SEVEN", Find(Of ListView)(f, "listIndex").Items(7).SubItems(1).Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheNonstopFormWritesTheJudgeSettingsOnOKOnly()
         Dim data() As String = {"lowerCharNum=1", "upperCharNum=20", "judgeCompString=HELLO", "judgeCompWildcard=1"}
         Using f As A2dcr2_UI.NonstopForm = Open(Of A2dcr2_UI.NonstopForm)(data)
