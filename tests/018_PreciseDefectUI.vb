@@ -90,6 +90,17 @@ Public Class T018_PreciseDefectUI
     End Sub
 
     <Fact>
+    Public Sub AFreeHandStrokeThatLeavesTheImageOnTheLeftPaintsNothingThere()
+        Using f As PreciseDefect_UI.NormalForm = Open("isMask=1", "chkChoose=0")
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 1
+            Click(Find(Of Control)(f, "btnFreeHandEdit"))
+            Dim img As FZ_CustomControl.SetupImageWindow = Find(Of FZ_CustomControl.SetupImageWindow)(f, "imgMain")
+            Drag(img, 20, 20, -10, 20)
+            Assert.Equal(img.GetLawPoint(20, 20).X.ToString(), Stored("paintX"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AreaMeasurementIsForcedOffWhereTheMeasurementTypeAllowsNone()
         Using f As PreciseDefect_UI.NormalForm = Open("changeCheckMode=1", "checkMeasurementType=0", "measArea=1")
             Click(Find(Of CheckBox)(f, "chkCheckMode"))
