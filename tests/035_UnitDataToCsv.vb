@@ -70,4 +70,30 @@ Public Class T035_UnitDataToCsv
         Assert.Equal("4", HostData.Value("scenes/0/unit1.txt", "d:count"))
         Assert.False(File.Exists(Path.Combine(HostData.Folder(), "scenes", "0", "unit2.txt")))
     End Sub
+
+    <Fact>
+    Public Sub UploadSetsTheFigureOfAnItemWithoutDefinitionFileAndGoesOn()
+        SceneWithTwoUnits()
+        HostData.Unit(1, "T035Plain", "Plain", "count=1")
+        File.AppendAllText(Path.Combine(HostData.Folder(), "scenes", "0", "unit1.txt"), "f0=1,1,2" & vbLf)
+        Dim csv As String = Path.Combine(HostData.Folder(), "in.csv")
+        File.WriteAllLines(csv, {"#1,T035Plain,""Plain""", "FigureInfo0,7,8,1", "count,"""",""4"","""""})
+        ' A failed upload reports in a message box, which is closed so that the test goes on.
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each dlg As Form In Application.OpenForms.OfType(Of FZ_CustomControl.MessageDialog)().ToArray()
+                                        dlg.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        Using f As New UnitDataToCsv.FormMain()
+            f.Show()
+            Find(Of TabControl)(f, "TabControl1").SelectedIndex = 1
+            Find(Of FZ_CustomControl.FileDialog)(f, "dlgULSettingFile").FileName = csv
+            Find(Of Button)(f, "btnOK").PerformClick()
+        End Using
+        closer.Dispose()
+        Assert.Equal("1,7,8", HostData.Value("scenes/0/unit1.txt", "f0"))
+        Assert.Equal("4", HostData.Value("scenes/0/unit1.txt", "d:count"))
+    End Sub
 End Class
