@@ -9,11 +9,11 @@ Public Class T036_LineCameraAcquisitionUI
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    Private Shared Function Open() As LineCameraAcquisition_UI.NormalForm
+    Private Shared Function Open(ByVal ParamArray data() As String) As LineCameraAcquisition_UI.NormalForm
         HostData.Fresh()
-        HostData.Unit(0, "LineCameraAcquisition", "Line", "Camera0.exposureTime=500", "Camera0._exposureTime=500,10,10000,10",
+        HostData.Unit(0, "LineCameraAcquisition", "Line", {"Camera0.exposureTime=500", "Camera0._exposureTime=500,10,10000,10",
                       "Camera0.gain=2", "Camera0._gain=2,1,8,1", "Camera0.additionalParam0=cam>Width:4096",
-                      "Camera1.exposureTime=800", "Camera1._exposureTime=800,10,10000,10")
+                      "Camera1.exposureTime=800", "Camera1._exposureTime=800,10,10000,10"}.Concat(data).ToArray())
         ProcItemForm.Initialize.unitNo = 0
         Dim f As New LineCameraAcquisition_UI.NormalForm()
         f.Show()
@@ -45,6 +45,15 @@ Public Class T036_LineCameraAcquisitionUI
             Assert.True(editor.ReadOnly)
             Assert.Equal("cam>Height:2", HostData.Value("scenes/0/unit0.txt", "d:Camera0.additionalParam_UI0"))
             Assert.Equal("cam>Gain:", HostData.Value("scenes/0/unit0.txt", "d:Camera0.additionalParam_UI1"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub APartialStartIsSnappedToAStepCountedFromItsMinimum()
+        Using f As LineCameraAcquisition_UI.NormalForm = Open("Camera0._partial=0/0/0/0,100,400,4/0,199,499,4/16", "Camera0.partial=0,100,-1,300")
+            ' Starts run from 100 in steps of 4, so 111 snaps to 112.
+            Find(Of FZ_CustomControl.LimitSlider)(f, "limsldPartial").LowValue = 111
+            Assert.Equal("112", HostData.Value("scenes/0/unit0.txt", "d:Camera0.partial").Split(","c)(1))
         End Using
     End Sub
 End Class
