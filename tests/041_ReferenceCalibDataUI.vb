@@ -49,6 +49,16 @@ Public Class T041_ReferenceCalibDataUI
     End Sub
 
     <Fact>
+    Public Sub AnEmptyCorrectionListDisablesTheCorrectionAndStillListsTheCalibrationUnits()
+        Using f As ReferenceCalibData_UI.NormalForm = Open("sceneNo=-1", "unitNo=0", "sceneNoCorrect=-1", "unitNoCorrect=-1")
+            File.WriteAllLines(Path.Combine(HostData.Folder(), "text", "ReferenceCalibData.txt"), {"CalibUnit=CameraCalibration_0_4_0", "CorrectUnit=", "cmbUnitNone=(none)"})
+            f.UpdateTargetData()
+            Assert.False(Find(Of CheckBox)(f, "chkDistortionCorrect").Enabled)
+            Assert.Equal(2, Find(Of ComboBox)(f, "cmbUnitNo").Items.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheLensTuningIsWrittenOnlyWhileTheReferenceSettingIsNotReused()
         Using f As ReferenceCalibData_UI.NormalForm = Open("sceneNo=-1", "unitNo=0", "distortionCorrect=1", "sceneNoCorrect=-1", "unitNoCorrect=0", "referenceSetting=0")
             Find(Of TabControl)(f, "tcNormal").SelectedIndex = 1
