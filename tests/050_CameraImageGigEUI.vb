@@ -49,4 +49,15 @@ Public Class T050_CameraImageGigEUI
             Assert.Equal("cam>Height:480", HostData.Value("scenes/0/unit0.txt", "d:additionalParam0"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub EmptyingTheEditorClearsTheFirstParameterToo()
+        Using f As CameraImageGigE_UI.NormalForm = Open()
+            Dim edit As Control = Find(Of Control)(f, "btnEditAddParam")
+            Click(edit)
+            Find(Of TextBox)(f, "editorAddParam").Text = ""
+            Click(edit)
+            Assert.Equal("", HostData.Value("scenes/0/unit0.txt", "d:additionalParam0"))
+        End Using
+    End Sub
 End Class
