@@ -120,6 +120,20 @@ Public Class T054_OutputParallelIoUI
     End Sub
 
     <Fact>
+    Public Sub AnInvalidJudgeSettingKeepsItsTitleWhenTheRowsAreMoved()
+        Prepare()
+        Dim unit As String = Path.Combine(HostData.Folder(), "scenes", "0", "unit0.txt")
+        File.WriteAllText(unit, File.ReadAllText(unit).Replace("JDG,0", "JDG,2"))
+        Dim title As String = HostData.Value("scenes/0/unit0.txt", "d:title001")
+        Using f As New OutputParallelIo_UI.NormalForm()
+            f.Show()
+            SelectRow(Find(Of ListView)(f, "lstOutputData"), 1)
+            Find(Of Button)(f, "btnUp").PerformClick()
+            Assert.Equal(title, HostData.Value("scenes/0/unit0.txt", "d:title000"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AWrongFlagOrABadJudgeLineMakesTheSettingInvalid()
         Assert.Equal(OutputDataSupport.OutputData.DataTypes.Integer, New OutputParallelIo_UI.OutputParallelData(0, "INT,SC.A", "t", "0").DataType)
         Dim wrong As New OutputParallelIo_UI.OutputParallelData(0, "INT,SC.A", "t", "1")
