@@ -122,6 +122,17 @@ Public Class T056_ConvertSgpDataTool
     End Sub
 
     <Fact>
+    Public Sub BackFromTheScenePageAndOnAgainStillBringsTheUsersGroupBack()
+        Dim dir As String = Data()
+        Using f As ConvertSgpDataTool.ConvertSgpDataTool = ToScenePage(dir, Nothing)
+            Find(Of Button)(f, "btnBack").PerformClick()
+            Find(Of Button)(f, "btnNext").PerformClick()
+            Convert(f, 1, 5)
+        End Using
+        Assert.Equal("Current", HostData.Value("scenes/0/scene.txt", "sceneTitle"))
+    End Sub
+
+    <Fact>
     Public Sub CancelAsksAndOnlyYesGoesBackToTheStartWithTheUsersGroup()
         Dim dir As String = Data()
         Using f As ConvertSgpDataTool.ConvertSgpDataTool = ToScenePage(dir, Nothing)
