@@ -77,6 +77,13 @@ Public Class T061_DaltaRio
     End Sub
 
     <Fact>
+    Public Sub AResultLineShowsAnEscapedPercentSignOnce()
+        ThreeUnits()
+        HostData.Unit(0, "Calculation", "Calc", "MeasureDispT=OK\nT\nRate %d%%\n50")
+        Assert.Equal("Rate 50%", New DaltaRio.Model().GetResultText(0).Last().message)
+    End Sub
+
+    <Fact>
     Public Sub MeasurementStepsThroughLoggingImagesButNotPastTheNewImage()
         ThreeUnits()
         Dim manager As New DaltaRio.MeasureManager()

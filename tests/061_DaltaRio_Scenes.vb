@@ -580,6 +580,26 @@ Public Class T061_ScenesAndDiagram
     End Sub
 
     <Fact>
+    Public Sub APackageWithoutAPasswordOpensWhateverWasTypedForAnother()
+        HostData.Fresh()
+        Dim packages As String = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.FznPackage)
+        Directory.CreateDirectory(Path.Combine(packages, "PkgA"))
+        Directory.CreateDirectory(Path.Combine(packages, "PkgB"))
+        File.WriteAllText(Path.Combine(packages, "PkgA", "password.txt"), "secret")
+        Using form As New DaltaRio.PackageSelectForm("PkgA")
+            form.Show()
+            Member(Of MaskedTextBox)(form, "txtPassword").Text = "guess"
+            Dim list As ListView = Member(Of ListView)(form, "lstPackage")
+            list.Items(1).Selected = False
+            list.Items(2).Selected = True
+            Assert.False(Member(Of MaskedTextBox)(form, "txtPassword").Enabled)
+            Assert.Empty(WithDialogs(Sub() Member(Of Button)(form, "btnOk").PerformClick(), Answer(DialogResult.OK)))
+            Assert.Equal(DialogResult.OK, form.DialogResult)
+            Assert.Equal(Path.Combine(packages, "PkgB"), form.SelectedPackagePath)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ToolsNotInTheProgramFolderShowTheErrorOfTheEntry()
         HostData.Fresh()
         Using editor As New DaltaRio.MainFormPresenter(New DaltaRio.Model(), DaltaRio.Program.Mode.Normal, Nothing)
