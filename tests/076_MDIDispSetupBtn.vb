@@ -54,4 +54,18 @@ Public Class T076_MDIDispSetupBtn
             Assert.Equal(New Object() {DispSetupBtn.OpType.ExecuteExTool, "tool.exe -a", "*Pre", 3}, New Object() {d.opType, d.exToolCmdLine, d.preFunc, d.controlID})
         End Using
     End Sub
+
+    <Fact>
+    Public Sub TheTextVariableNotShownIsStoredBackAsLoaded()
+        HostData.Fresh()
+        Dim d As DispSetupBtn.DataDef = DispSetupBtn.StringToObj(Setting(DispSetupBtn.OpType.DispSetupUnit, "Inspect", ""))
+        d.textDataType = 0 : d.textIdent = "Setup" : d.textVariable = "TITLE$"
+        Using dialog As New DispSetupBtn_setting()
+            dialog.SettingData = DispSetupBtn.ObjToString(d)
+            dialog.Show()
+            CType(dialog.Controls.Find("btnOK", True)(0), Button).PerformClick()
+            Dim saved As DispSetupBtn.DataDef = DispSetupBtn.StringToObj(dialog.SettingData)
+            Assert.Equal(New Object() {"Setup", "TITLE$"}, New Object() {saved.textIdent, saved.textVariable})
+        End Using
+    End Sub
 End Class
