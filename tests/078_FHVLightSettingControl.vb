@@ -68,6 +68,16 @@ Public Class T078_FHVLightSettingControl
     End Sub
 
     <Fact>
+    Public Sub WithTheLightAlwaysOnTheAlwaysOnGainsAreListed()
+        Dim panel As New FHV_LightSettingControl.FHV_LightSettingControlLTM_MultiColor()
+        Using f As ProcItemForm.ProcItemForm = Open(panel, "internalLightModelInfo0=LIGHT-M,1,S1", "internalLightGain0=FF800010", "internalLightAlwaysLightGain0=10203040",
+                                                    "internalLightGainInfo0=g,0,255,1", "internalLightAlwaysLightInfo0=a,0,1,1", "internalLightAlwaysLight0=1", "editableData=internalLightGain0")
+            Dim row As ListViewItem = Find(Of ListView)(f, "lstLightSetting").Items(0)
+            Assert.Equal({"16", "32", "48", "64"}, {row.SubItems(1).Text, row.SubItems(2).Text, row.SubItems(3).Text, row.SubItems(4).Text})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SingleColourChannelsAreListedAndTheSliderWritesTheSelectedChannel()
         Dim panel As New FHV_LightSettingControl.FHV_LightSettingControlLTM_Single()
         Using f As ProcItemForm.ProcItemForm = Open(panel, "internalLightModelInfo0=LIGHT-S,1,S1", "internalLightGain0=00407F10",
