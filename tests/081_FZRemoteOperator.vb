@@ -22,4 +22,17 @@ Public Class T081_FZRemoteOperator
             IO.File.Delete(path)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub AnIniFileWithoutControllersOpensAnEmptyList()
+        Dim path As String = IO.Path.Combine(Application.StartupPath, "FZ_RemoteOperator.ini")
+        IO.File.WriteAllText(path, "")
+        Try
+            Using f As New FZ_RemoteOperator.MainForm()
+                Assert.Empty(f.Controls.OfType(Of ComboBox)().First().Items)
+            End Using
+        Finally
+            IO.File.Delete(path)
+        End Try
+    End Sub
 End Class
