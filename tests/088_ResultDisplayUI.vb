@@ -21,4 +21,15 @@ Public Class T088_ResultDisplayUI
             End Using
         Next
     End Sub
+
+    <Fact>
+    Public Sub TheThirdExpressionBoxShowsItsUnitData()
+        HostData.Fresh()
+        HostData.Unit(0, "ResultDisplay", "Result", "calcstr2Box_00=1+2")
+        ProcItemForm.Initialize.unitNo = 0
+        Using f As New ResultDisplay_UI.NormalForm()
+            f.Show()
+            Assert.Equal("1+2", Find(Of FZ_CustomControl.CalculationBox)(f, "clbF3").CalculateStr)
+        End Using
+    End Sub
 End Class
