@@ -43,6 +43,15 @@ Public Class T089_AppFrameLib
     End Sub
 
     <Fact>
+    Public Sub SerializerReadsAMissingAttributeAsNotFoundAndKeepsTheDefault()
+        Dim settings As New AppFrameLib.Serializer("Setting")
+        settings.SetValue("Window", "title", GetType(String), "Main")
+        Dim width As Object = 640
+        Assert.False(settings.GetValue("Window", "width", GetType(Integer), width))
+        Assert.Equal(640, width)
+    End Sub
+
+    <Fact>
     Public Sub SerializerFlagsAFileWithAnotherRoot()
         Dim file As String = Path.GetTempFileName()
         System.IO.File.WriteAllText(file, "<?xml version=""1.0""?><Other />")
