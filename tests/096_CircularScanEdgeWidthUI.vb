@@ -41,6 +41,26 @@ Public Class T096_CircularScanEdgeWidthUI
     End Sub
 
     <Fact>
+    Public Sub AfterASortTheReverseButtonSwitchesTheAreaShownInTheRow()
+        Using f As CircularScanEdgeWidth_UI.NormalForm = Open(Of CircularScanEdgeWidth_UI.NormalForm)("scan_num=6", "notch_angle=60", "start_angle=0", "GetAreaEnabled=1", "GetInnerRadius=40.25", "editableData=allEditable")
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 2
+            Dim list As ListView = Find(Of ListView)(f, "listIndex")
+            ' The user clicks the number column twice: the second click sorts it downwards.
+            Dim header As Reflection.MethodInfo = GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            header.Invoke(list, {New ColumnClickEventArgs(0)})
+            header.Invoke(list, {New ColumnClickEventArgs(0)})
+            Assert.Equal({"5", "4", "3", "2", "1", "0"}, list.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
+
+            Dim range As FZ_CustomControl.LimitBox = Find(Of FZ_CustomControl.LimitBox)(f, "limReverse")
+            range.UppValue = 1
+            range.LowValue = 0
+            Find(Of Button)(f, "btnReverse").PerformClick()
+            ' The second row is area 4.
+            Assert.Equal(CStr(4 * 65536 + 0), HostData.Value("scenes/0/unit1.txt", "d:SetAreaEnabled"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheNonstopFormShowsTheWidthsAndWritesTheLimitsOnOK()
         Using f As CircularScanEdgeWidth_UI.NonstopForm = Open(Of CircularScanEdgeWidth_UI.NonstopForm)("MAXW=12.75", "LOST=1", "lower_max_width=5", "upper_max_width=15")
             Assert.Equal("12.7500", Find(Of Label)(f, "lblMaxWidth").Text)
