@@ -512,58 +512,58 @@ Partial Public Class FlowViewerForm
                             flowBmp = New Bitmap(presentSize.Width, unitMaxHeight)
                             Using grfx As Graphics = Graphics.FromImage(flowBmp)
 
-                            grfx.Clear(System.Drawing.SystemColors.Control)
+                                grfx.Clear(System.Drawing.SystemColors.Control)
 
-                            ' 上下の境界線を作成
-                            Using borderPen As New Pen(Color.Black, 1)
-                            If i = 0 Then
-                                grfx.DrawRectangle(borderPen, 0, 0, flowBmp.Width - 1, flowBmp.Height)
-                            ElseIf i = maxRow - 1 Then
-                                grfx.DrawRectangle(borderPen, 0, -1, flowBmp.Width - 1, flowBmp.Height)
-                            Else
-                                grfx.DrawRectangle(borderPen, 0, -1, flowBmp.Width - 1, flowBmp.Height + 1)
-                            End If
-                            End Using
-                            For iUn As Integer = 0 To m_AllUnitList.Count - 1
-                                Dim unitTmp As Unit_Base = m_AllUnitList(iUn)
-                                ' A unit is drawn when any part of it overlaps the page band, so a
-                                ' unit crossing a page boundary appears on both pages. For
-                                ' example, on page 1 with moveY = -300, a unit at Y 250 with
-                                ' height 100 spans -50 to 50 and is drawn.
-                                If (unitTmp.PositionY + unitTmp.UnitHeight + moveY > 0 AndAlso unitTmp.PositionY + moveY < unitMaxHeight) Then
-                                    Dim ptTmp As System.Drawing.Point = New System.Drawing.Point(unitTmp.PositionX, unitTmp.PositionY + moveY)
-                                    unitTmp.DrawUnit(grfx, ptTmp, presentSize.Width, unitMaxHeight)
-                                End If
-
-                            Next
-                            ' コネクタのセット
-                            AddConnecter(connecterList, grfx, presentSize.Width, unitMaxHeight, 0, moveY, -1)
-
-                            ' Each page shifts the flow up by one page height, so page i draws the
-                            ' band starting at flow Y = i * unitMaxHeight.
-                            moveY -= unitMaxHeight
-                            'ファイルへの保存処理
-                            If i > 0 Then
-                                If SplitFileName <> "" Then
-
-                                    ' Pages 0 to 9 get a leading zero so that names sort in order
-                                    ' up to page 99.
-                                    If i <= 9 Then
-                                        SaveFileName = SplitFileName & "_0" & i.ToString & ".JPG"
+                                ' 上下の境界線を作成
+                                Using borderPen As New Pen(Color.Black, 1)
+                                    If i = 0 Then
+                                        grfx.DrawRectangle(borderPen, 0, 0, flowBmp.Width - 1, flowBmp.Height)
+                                    ElseIf i = maxRow - 1 Then
+                                        grfx.DrawRectangle(borderPen, 0, -1, flowBmp.Width - 1, flowBmp.Height)
                                     Else
-                                        SaveFileName = SplitFileName & "_" & i.ToString & ".JPG"
+                                        grfx.DrawRectangle(borderPen, 0, -1, flowBmp.Width - 1, flowBmp.Height + 1)
                                     End If
+                                End Using
+                                For iUn As Integer = 0 To m_AllUnitList.Count - 1
+                                    Dim unitTmp As Unit_Base = m_AllUnitList(iUn)
+                                    ' A unit is drawn when any part of it overlaps the page band, so a
+                                    ' unit crossing a page boundary appears on both pages. For
+                                    ' example, on page 1 with moveY = -300, a unit at Y 250 with
+                                    ' height 100 spans -50 to 50 and is drawn.
+                                    If (unitTmp.PositionY + unitTmp.UnitHeight + moveY > 0 AndAlso unitTmp.PositionY + moveY < unitMaxHeight) Then
+                                        Dim ptTmp As System.Drawing.Point = New System.Drawing.Point(unitTmp.PositionX, unitTmp.PositionY + moveY)
+                                        unitTmp.DrawUnit(grfx, ptTmp, presentSize.Width, unitMaxHeight)
+                                    End If
+
+                                Next
+                                ' コネクタのセット
+                                AddConnecter(connecterList, grfx, presentSize.Width, unitMaxHeight, 0, moveY, -1)
+
+                                ' Each page shifts the flow up by one page height, so page i draws the
+                                ' band starting at flow Y = i * unitMaxHeight.
+                                moveY -= unitMaxHeight
+                                'ファイルへの保存処理
+                                If i > 0 Then
+                                    If SplitFileName <> "" Then
+
+                                        ' Pages 0 to 9 get a leading zero so that names sort in order
+                                        ' up to page 99.
+                                        If i <= 9 Then
+                                            SaveFileName = SplitFileName & "_0" & i.ToString & ".JPG"
+                                        Else
+                                            SaveFileName = SplitFileName & "_" & i.ToString & ".JPG"
+                                        End If
+                                    End If
+                                ElseIf i = 0 Then
+                                    ' The page base name drops the last four characters of the chosen
+                                    ' name, which assumes a four-character extension such as ".JPG".
+                                    ' "Scene0Flow.JPG" becomes "Scene0Flow_00.JPG",
+                                    ' "Scene0Flow_01.JPG" and so on. Page 0 must run first because it
+                                    ' sets SplitFileName for the later pages.
+                                    SplitFileName = SaveFileName.Substring(0, SaveFileName.Length - 4)
+                                    SaveFileName = SplitFileName & "_0" & i.ToString & ".JPG"
                                 End If
-                            ElseIf i = 0 Then
-                                ' The page base name drops the last four characters of the chosen
-                                ' name, which assumes a four-character extension such as ".JPG".
-                                ' "Scene0Flow.JPG" becomes "Scene0Flow_00.JPG",
-                                ' "Scene0Flow_01.JPG" and so on. Page 0 must run first because it
-                                ' sets SplitFileName for the later pages.
-                                SplitFileName = SaveFileName.Substring(0, SaveFileName.Length - 4)
-                                SaveFileName = SplitFileName & "_0" & i.ToString & ".JPG"
-                            End If
-                            flowBmp.Save(SaveFileName, System.Drawing.Imaging.ImageFormat.Jpeg)
+                                flowBmp.Save(SaveFileName, System.Drawing.Imaging.ImageFormat.Jpeg)
                             End Using
                         Next
 

@@ -374,168 +374,168 @@ Public Class FormMain
                 ' シーン変更
                 FZ_PanDAForm.FZ_PanDAForm.ChangeScene(sceneNo)
                 Try
-                ' The first row is SceneTitle,"title","maker","description"; the upload reads
-                ' fields 1 to 3 from it.
-                sw.WriteLine(String.Format("{0},{1},{2},{3}", _
-                                           "SceneTitle", _
-                                           EditCsvField(FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(sceneNo)), _
-                                           EditCsvField(FZ_PanDAForm.FZ_PanDAForm.GetSceneMaker(sceneNo)), _
-                                           EditCsvField(FZ_PanDAForm.FZ_PanDAForm.GetSceneDescription(sceneNo))))
-
-                '----------------------------------------
-                ' ユニット数分繰り返し
-                '----------------------------------------
-                For unitIndex As Integer = 0 To FZ_FormBase.FZ_FormBase.GetUnitCount() - 1   ' loop the units
-                    Dim unitTitle As String = ""
-                    Dim itemIdent As String = ""
-                    Dim definitionFilename As String = ""
-                    Dim keyList As ArrayList
-                    Dim nameList As ArrayList
-                    Dim dataRangeList As ArrayList
-
-                    FZ_FormBase.FZ_FormBase.GetUnitData(unitIndex, "unitTitle", unitTitle)
-                    ' The unit header is #<index>,<ident>,"<title>". Index and ident are not
-                    ' quoted, and the upload parses the number after "#" as the target unit.
-                    sw.WriteLine(String.Format("#{0},{1},{2}", _
-                                               unitIndex, _
-                                               FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitIndex), _
-                                               EditCsvField(unitTitle)))
-                    ' 項目の識別子(IDENT)を取得
-                    itemIdent = FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitIndex)
-                    ' 定義ファイル名を取得する
-                    definitionFilename = GetDefinitionFileName(itemIdent)
+                    ' The first row is SceneTitle,"title","maker","description"; the upload reads
+                    ' fields 1 to 3 from it.
+                    sw.WriteLine(String.Format("{0},{1},{2},{3}", _
+                                               "SceneTitle", _
+                                               EditCsvField(FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(sceneNo)), _
+                                               EditCsvField(FZ_PanDAForm.FZ_PanDAForm.GetSceneMaker(sceneNo)), _
+                                               EditCsvField(FZ_PanDAForm.FZ_PanDAForm.GetSceneDescription(sceneNo))))
 
                     '----------------------------------------
-                    ' 項目数分繰り返し
+                    ' ユニット数分繰り返し
                     '----------------------------------------
-                    keyList = New ArrayList
-                    nameList = New ArrayList
-                    dataRangeList = New ArrayList
+                    For unitIndex As Integer = 0 To FZ_FormBase.FZ_FormBase.GetUnitCount() - 1   ' loop the units
+                        Dim unitTitle As String = ""
+                        Dim itemIdent As String = ""
+                        Dim definitionFilename As String = ""
+                        Dim keyList As ArrayList
+                        Dim nameList As ArrayList
+                        Dim dataRangeList As ArrayList
 
-                    ' The three lists stay index-aligned, and i addresses all three.
-                    GetUnitDataNoList(FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitIndex), keyList, nameList, dataRangeList)
-                    For i As Integer = 0 To keyList.Count - 1
-                        Dim data As String
-                        ' 値を取得
-                        Dim tempName As String
-                        Dim tempKey As String
-                        data = ""
-                        tempKey = CType(keyList(i), String)
-                        ' Keys containing figArea<digits>_, in any case, are not exported.
-                        If System.Text.RegularExpressions.Regex.Match(tempKey, "figArea(\d+)_", _
-                                                                   System.Text.RegularExpressions.RegexOptions.IgnoreCase).Length > 0 Then
-                            Continue For
-                        End If
+                        FZ_FormBase.FZ_FormBase.GetUnitData(unitIndex, "unitTitle", unitTitle)
+                        ' The unit header is #<index>,<ident>,"<title>". Index and ident are not
+                        ' quoted, and the upload parses the number after "#" as the target unit.
+                        sw.WriteLine(String.Format("#{0},{1},{2}", _
+                                                   unitIndex, _
+                                                   FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitIndex), _
+                                                   EditCsvField(unitTitle)))
+                        ' 項目の識別子(IDENT)を取得
+                        itemIdent = FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitIndex)
+                        ' 定義ファイル名を取得する
+                        definitionFilename = GetDefinitionFileName(itemIdent)
 
+                        '----------------------------------------
+                        ' 項目数分繰り返し
+                        '----------------------------------------
+                        keyList = New ArrayList
+                        nameList = New ArrayList
+                        dataRangeList = New ArrayList
 
-                        tempName = CType(dataRangeList(i), String)
-                        Try
-                            ' On a nonzero return or an exception the item is left out of the
-                            ' file. Items absent on upload keep the unit's current values.
-                            If FZ_FormBase.FZ_FormBase.GetUnitData(unitIndex, tempKey, data) <> 0 Then
-                                ' 値が取得できなかった場合無視
+                        ' The three lists stay index-aligned, and i addresses all three.
+                        GetUnitDataNoList(FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitIndex), keyList, nameList, dataRangeList)
+                        For i As Integer = 0 To keyList.Count - 1
+                            Dim data As String
+                            ' 値を取得
+                            Dim tempName As String
+                            Dim tempKey As String
+                            data = ""
+                            tempKey = CType(keyList(i), String)
+                            ' Keys containing figArea<digits>_, in any case, are not exported.
+                            If System.Text.RegularExpressions.Regex.Match(tempKey, "figArea(\d+)_", _
+                                                                       System.Text.RegularExpressions.RegexOptions.IgnoreCase).Length > 0 Then
                                 Continue For
                             End If
-                        Catch ex As Exception
-                            ' 例外が発生した場合、無視
-                            Continue For
-                        End Try
 
-                        ' Data row: key,"name","value","description".
-                        sw.WriteLine(String.Format("{0},{1},{2},{3}", _
-                                                    keyList(i), _
-                                                    EditCsvField(CType(nameList(i), String)), _
-                                                    EditCsvField(data), _
-                                                    EditCsvField(tempName)))
-                    Next
-                    Dim figPageCount As Integer = 0
-                    figPageCount = FZ_FormBase.FZ_FormBase.GetUnitInfo(unitIndex, FZ_FormBase.FZ_FormBase.UnitInfoKind.PageCount)
-                    Dim tempItemKey As String = ""
-                    Dim tempItemIdent As String = " "
-                    Dim pageIndex As Integer = 0
-                    For pageIndex = 0 To figPageCount - 1
-                        FZ_FormBase.FZ_FormBase.GetUnitData(unitIndex, INNERIDENT + pageIndex.ToString, tempItemKey)
-                        ' Only pages with a nonempty ident<n> value contribute their items.
-                        If tempItemKey <> "" Then
-                            Dim tempItemName As String = ""
-                            FZ_FormBase.FZ_FormBase.GetUnitData(unitIndex, INNERTITLE + pageIndex.ToString, tempItemName)
-                            ' assign<n> carries the ident in column 2 and title<n> carries the
-                            ' title there, so the upload's SetUnitData with column 2 restores
-                            ' both.
-                            sw.WriteLine(String.Format("{0},{1},{2}", _
-                                                        INNERASSIGN + pageIndex.ToString, _
-                                                        EditCsvField(tempItemName), _
-                                                        EditCsvField(tempItemKey)))
-                            sw.WriteLine(String.Format("{0},{1},{2}", _
-                                                        INNERTITLE + pageIndex.ToString, _
-                                                        EditCsvField(tempItemKey), _
-                                                        EditCsvField(tempItemName)))
-                            '----------------------------------------
-                            ' 定義ファイル名を取得する
-                            definitionFilename = GetDefinitionFileName(tempItemKey)
 
-                            '----------------------------------------
-                            ' 項目数分繰り返し
-                            '----------------------------------------
-                            Dim keys As ArrayList
-                            Dim names As ArrayList
-                            Dim dataranges As ArrayList
-                            keys = New ArrayList
-                            names = New ArrayList
-                            dataranges = New ArrayList
-
-                            GetUnitDataNoList(tempItemKey, keys, names, dataranges)
-
-                            For j As Integer = 0 To keys.Count - 1
-                                Dim data As String
-                                Dim tempKey As String
-                                Dim tempunitname As String
-                                data = ""
-                                tempKey = CType(keys(j), String)
-                                tempunitname = CType(keys(j), String)
-                                ' Page items are keyed "<page>.<key>"; for example, key abc on
-                                ' page 2 becomes "2.abc".
-                                tempKey = pageIndex.ToString() + "." + tempKey
-                                Dim tempName As String = CType(dataranges(j), String)
-                                Try
-                                    If FZ_FormBase.FZ_FormBase.GetUnitData(unitIndex, tempKey, data) <> 0 Then
-                                        ' 値が取得できなかった場合無視
-                                        Continue For
-                                    End If
-                                Catch ex As Exception
-                                    ' 例外が発生した場合、無視
+                            tempName = CType(dataRangeList(i), String)
+                            Try
+                                ' On a nonzero return or an exception the item is left out of the
+                                ' file. Items absent on upload keep the unit's current values.
+                                If FZ_FormBase.FZ_FormBase.GetUnitData(unitIndex, tempKey, data) <> 0 Then
+                                    ' 値が取得できなかった場合無視
                                     Continue For
-                                End Try
+                                End If
+                            Catch ex As Exception
+                                ' 例外が発生した場合、無視
+                                Continue For
+                            End Try
 
-                                tempunitname = pageIndex.ToString() + "." & keys(j)
-                                sw.WriteLine(String.Format("{0},{1},{2},{3}", _
-                                                            tempunitname, _
-                                                            EditCsvField(CType(names(j), String)), _
-                                                            EditCsvField(data), _
-                                                            EditCsvField(tempName)))
+                            ' Data row: key,"name","value","description".
+                            sw.WriteLine(String.Format("{0},{1},{2},{3}", _
+                                                        keyList(i), _
+                                                        EditCsvField(CType(nameList(i), String)), _
+                                                        EditCsvField(data), _
+                                                        EditCsvField(tempName)))
+                        Next
+                        Dim figPageCount As Integer = 0
+                        figPageCount = FZ_FormBase.FZ_FormBase.GetUnitInfo(unitIndex, FZ_FormBase.FZ_FormBase.UnitInfoKind.PageCount)
+                        Dim tempItemKey As String = ""
+                        Dim tempItemIdent As String = " "
+                        Dim pageIndex As Integer = 0
+                        For pageIndex = 0 To figPageCount - 1
+                            FZ_FormBase.FZ_FormBase.GetUnitData(unitIndex, INNERIDENT + pageIndex.ToString, tempItemKey)
+                            ' Only pages with a nonempty ident<n> value contribute their items.
+                            If tempItemKey <> "" Then
+                                Dim tempItemName As String = ""
+                                FZ_FormBase.FZ_FormBase.GetUnitData(unitIndex, INNERTITLE + pageIndex.ToString, tempItemName)
+                                ' assign<n> carries the ident in column 2 and title<n> carries the
+                                ' title there, so the upload's SetUnitData with column 2 restores
+                                ' both.
+                                sw.WriteLine(String.Format("{0},{1},{2}", _
+                                                            INNERASSIGN + pageIndex.ToString, _
+                                                            EditCsvField(tempItemName), _
+                                                            EditCsvField(tempItemKey)))
+                                sw.WriteLine(String.Format("{0},{1},{2}", _
+                                                            INNERTITLE + pageIndex.ToString, _
+                                                            EditCsvField(tempItemKey), _
+                                                            EditCsvField(tempItemName)))
+                                '----------------------------------------
+                                ' 定義ファイル名を取得する
+                                definitionFilename = GetDefinitionFileName(tempItemKey)
 
+                                '----------------------------------------
+                                ' 項目数分繰り返し
+                                '----------------------------------------
+                                Dim keys As ArrayList
+                                Dim names As ArrayList
+                                Dim dataranges As ArrayList
+                                keys = New ArrayList
+                                names = New ArrayList
+                                dataranges = New ArrayList
+
+                                GetUnitDataNoList(tempItemKey, keys, names, dataranges)
+
+                                For j As Integer = 0 To keys.Count - 1
+                                    Dim data As String
+                                    Dim tempKey As String
+                                    Dim tempunitname As String
+                                    data = ""
+                                    tempKey = CType(keys(j), String)
+                                    tempunitname = CType(keys(j), String)
+                                    ' Page items are keyed "<page>.<key>"; for example, key abc on
+                                    ' page 2 becomes "2.abc".
+                                    tempKey = pageIndex.ToString() + "." + tempKey
+                                    Dim tempName As String = CType(dataranges(j), String)
+                                    Try
+                                        If FZ_FormBase.FZ_FormBase.GetUnitData(unitIndex, tempKey, data) <> 0 Then
+                                            ' 値が取得できなかった場合無視
+                                            Continue For
+                                        End If
+                                    Catch ex As Exception
+                                        ' 例外が発生した場合、無視
+                                        Continue For
+                                    End Try
+
+                                    tempunitname = pageIndex.ToString() + "." & keys(j)
+                                    sw.WriteLine(String.Format("{0},{1},{2},{3}", _
+                                                                tempunitname, _
+                                                                EditCsvField(CType(names(j), String)), _
+                                                                EditCsvField(data), _
+                                                                EditCsvField(tempName)))
+
+                                Next
+                            End If
+                        Next
+                        ' 図形グループの内容を出力する
+                        Dim figureList As New List(Of String)
+                        ' Figure rows follow the unit's data rows. If the list cannot be built, the
+                        ' unit gets no figure rows.
+                        If GetUnitFigureList(unitIndex, figureList) Then
+                            Dim listCount As Integer = figureList.Count
+                            For figIndex As Integer = 0 To listCount - 1
+                                ' CSVファイルに書き込む
+                                sw.WriteLine(figureList.Item(figIndex))
                             Next
                         End If
-                    Next
-                    ' 図形グループの内容を出力する
-                    Dim figureList As New List(Of String)
-                    ' Figure rows follow the unit's data rows. If the list cannot be built, the
-                    ' unit gets no figure rows.
-                    If GetUnitFigureList(unitIndex, figureList) Then
-                        Dim listCount As Integer = figureList.Count
-                        For figIndex As Integer = 0 To listCount - 1
-                            ' CSVファイルに書き込む
-                            sw.WriteLine(figureList.Item(figIndex))
-                        Next
-                    End If
 
-                Next
+                    Next
 
                 Finally
-                '----------------------------------------
-                ' シーン情報の復元
-                '----------------------------------------
-                FZ_PanDAForm.FZ_PanDAForm.ChangeScene(originalSceneNo)
+                    '----------------------------------------
+                    ' シーン情報の復元
+                    '----------------------------------------
+                    FZ_PanDAForm.FZ_PanDAForm.ChangeScene(originalSceneNo)
                 End Try
 
 
