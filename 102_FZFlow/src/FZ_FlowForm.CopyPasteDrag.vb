@@ -652,8 +652,8 @@ SkipMsg:
             WorkPnt = UnitFlow1.PointToClient(WorkPnt)
 
             '/* UnitFlowFormの領域内で、MouseUp が発生したときアイテムを追加する */
-            If UnitFlow1.Left < WorkPnt.X Then
-                If WorkPnt.X > UnitFlow1.Left + UnitFlow1.Width Then
+            If 0 < WorkPnt.X Then
+                If WorkPnt.X > UnitFlow1.Width Then
                     ' A release outside the list drops the pending item, so a later release does
                     ' not insert it.
                     SelItem = Nothing
@@ -663,8 +663,8 @@ SkipMsg:
                 SelItem = Nothing
                 Exit Sub
             End If
-            If UnitFlow1.Top < WorkPnt.Y Then
-                If WorkPnt.Y > UnitFlow1.Top + UnitFlow1.Height Then
+            If 0 < WorkPnt.Y Then
+                If WorkPnt.Y > UnitFlow1.Height Then
                     SelItem = Nothing
                     Exit Sub
                 End If
