@@ -32,8 +32,8 @@ Partial Public Class FZ_FlowForm
             ' drop target can be found in the main flow.
             pt = UnitFlow1.PointToClient(pt)
 
-            If UnitFlow1.Left < pt.X Then
-                If pt.X <= UnitFlow1.Left + UnitFlow1.Width Then
+            If 0 < pt.X Then
+                If pt.X <= UnitFlow1.Width Then
                 Else
                     Exit Sub
                 End If
@@ -41,8 +41,8 @@ Partial Public Class FZ_FlowForm
                 Exit Sub
             End If
 
-            If UnitFlow1.Top < pt.Y Then
-                If pt.Y <= UnitFlow1.Top + UnitFlow1.Height Then
+            If 0 < pt.Y Then
+                If pt.Y <= UnitFlow1.Height Then
                 Else
                     Exit Sub
                 End If
