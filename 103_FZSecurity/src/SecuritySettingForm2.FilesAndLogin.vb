@@ -201,7 +201,11 @@ Partial Public Class SecuritySettingForm2
         ' CLEAR_MODE.All is 7, which is UserList, AccessControl and EtcSetting together. The
         ' stored account is gone, so the credentials are blanked and the next LoginCheck has to
         ' prompt for a new login.
-        FZ_FormBase.FZ_FormBase.ClearSecurityData(Config.loginUserName, Config.loginPassword, CLEAR_MODE.All)
+        Dim ret As Integer = FZ_FormBase.FZ_FormBase.ClearSecurityData(Config.loginUserName, Config.loginPassword, CLEAR_MODE.All)
+        If ret <> 0 Then
+            MessageDialog.Show(GetText("ResistrationError"), Me.Text)
+            Return
+        End If
         Config.loginPassword = ""
         Config.loginUserName = ""
 
