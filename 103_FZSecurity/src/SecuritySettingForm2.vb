@@ -209,7 +209,7 @@ Partial Public Class SecuritySettingForm2
             listAccessControls(pos).Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
             ' The y position uses i, not pos, so the function rows start at the top of their own
             ' panel.
-            listAccessControls(pos).Bounds = New Rectangle(0, 24 * i, pnlLayoutList.Width, listAccessControls(pos).Height)
+            listAccessControls(pos).Bounds = New Rectangle(0, 24 * i, pnlAccessControlList.Width, listAccessControls(pos).Height)
             listAccessControls(pos).Text = GetText(itemKeyValue)
             pnlAccessControlList.Controls.Add(listAccessControls(pos))
         Next
