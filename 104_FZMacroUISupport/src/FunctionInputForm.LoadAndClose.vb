@@ -242,9 +242,11 @@ Partial Public Class FunctionInputForm
         If _refValueAreaValid = False And _funcAreaValid = False And _labelAreaValid = False Then
             txtMacro.Width = 965
             btnRightLeft.Visible = False
+            tcSupport.Visible = False
+            tscBtns.Visible = False
         End If
         ' The narrower 540 width leaves room for the support panel on the right.
-        If _supportAreaExpand Then
+        If _supportAreaExpand And (_refValueAreaValid Or _funcAreaValid Or _labelAreaValid) Then
             btnRightLeft.Icon = My.Resources.btnPageRIGHT_Icon
             btnRightLeft.IconDisabled = My.Resources.btnPageRIGHT_IconDisabled
             txtMacro.Width = 540
@@ -472,9 +474,10 @@ Partial Public Class FunctionInputForm
             errMsg = GetText("ErrorAccess1") & vbNewLine & GetText("ErrorAccess2")
             ' Append is False, so the file is overwritten. Encoding.UTF8 writes a byte-order mark
             ' first.
-            Dim SW As New StreamWriter(_macroTempFile, False, System.Text.Encoding.UTF8)
-            SW.Write(txtMacro.Text)
-            SW.Close()
+            Using SW As New StreamWriter(_macroTempFile, False, System.Text.Encoding.UTF8)
+                SW.Write(txtMacro.Text)
+                SW.Close()
+            End Using
         Catch
             MessageDialog.Show(errMsg, GetText("ErrorTitle"))
             ret = -1
