@@ -225,6 +225,8 @@ Partial Public Class FunctionInputForm
                 errRefVal = -1
                 If count > 0 Then
                     ReDim Preserve _refValue(count - 1)
+                Else
+                    ReDim _refValue(-1)
                 End If
             End If
         End If
@@ -476,12 +478,13 @@ Partial Public Class FunctionInputForm
     End Sub
 
     Private Sub btnDisp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDisp.Click
-        Dim disoptionForm As New DispOptionForm()
-        disoptionForm.TextMacro = Me.txtMacro
-        ' Centres the dialog over this form. Example: Left 0, Width 1024 and a dialog 400 wide
-        ' give x = 312.
-        disoptionForm.Location = New Point(CInt(Me.Left + (Me.Width - disoptionForm.Width) / 2), CInt(Me.Top + (Me.Height - disoptionForm.Height) / 2))
-        disoptionForm.ShowDialog()
+        Using disoptionForm As New DispOptionForm()
+            disoptionForm.TextMacro = Me.txtMacro
+            ' Centres the dialog over this form. Example: Left 0, Width 1024 and a dialog 400 wide
+            ' give x = 312.
+            disoptionForm.Location = New Point(CInt(Me.Left + (Me.Width - disoptionForm.Width) / 2), CInt(Me.Top + (Me.Height - disoptionForm.Height) / 2))
+            disoptionForm.ShowDialog()
+        End Using
 
 
     End Sub
@@ -604,11 +607,12 @@ Partial Public Class FunctionInputForm
 
                 ' The file is written as UTF-8 and overwritten, so its size differs from the
                 ' Shift_JIS count shown on screen.
-                Dim sw As New System.IO.StreamWriter(filename, False, System.Text.Encoding.UTF8)
+                Using sw As New System.IO.StreamWriter(filename, False, System.Text.Encoding.UTF8)
 
-                sw.Write(txtMacro.Text)
+                    sw.Write(txtMacro.Text)
 
-                sw.Close()
+                    sw.Close()
+                End Using
             Catch ex As Exception
                 Dim title As String = GetText("ErrorTitle")
                 Dim message As String = GetText("ErrorAccess1") & vbNewLine & GetText("ErrorAccess2")
@@ -631,16 +635,17 @@ Partial Public Class FunctionInputForm
                     Throw New System.IO.IOException()
                 End If
 
-                Dim sr As New System.IO.StreamReader(filename, System.Text.Encoding.UTF8)
+                Using sr As New System.IO.StreamReader(filename, System.Text.Encoding.UTF8)
 
-                txtMacro.DoSubClass = False
-                txtMacro.Text = sr.ReadToEnd()
-                txtMacro.DoSubClass = True
-                txtMacro.SelectionStart = 0
-                txtMacro.SelectionLength = 0
-                txtMacro.ScrollToCaret()
-                txtMacro.InvalidateEx(False)
-                sr.Close()
+                    txtMacro.DoSubClass = False
+                    txtMacro.Text = sr.ReadToEnd()
+                    txtMacro.DoSubClass = True
+                    txtMacro.SelectionStart = 0
+                    txtMacro.SelectionLength = 0
+                    txtMacro.ScrollToCaret()
+                    txtMacro.InvalidateEx(False)
+                    sr.Close()
+                End Using
             Catch ex As Exception
                 MessageDialog.Show(GetText("ErrorFailedFileLoad"), GetText("ErrorTitle"))
 
