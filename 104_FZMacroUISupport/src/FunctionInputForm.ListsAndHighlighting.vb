@@ -474,8 +474,8 @@ Partial Public Class FunctionInputForm
                 Dim valueNames As String() = loader.GetChildName("RefVariable")
 
 
-                ' The current list is replaced here, before any entry is parsed.
-                ReDim _refValue(valueNames.Length - 1)
+                ' Entries are parsed into a new list; the current list is replaced only after all of them parse.
+                Dim newRefValue(valueNames.Length - 1) As RefValue
 
 
                 If valueNames.Length > 0 Then
@@ -522,13 +522,14 @@ Partial Public Class FunctionInputForm
                             refType = CStr(2)
                         End If
 
-                        _refValue(i) = New RefValue(valueName, refType, ident0, ident1)
+                        newRefValue(i) = New RefValue(valueName, refType, ident0, ident1)
 
                         i += 1
                     Next
 
                 End If
 
+                _refValue = newRefValue
                 CreateRefValueListView()
                 RefBtnCtrl()
                 RefreshValuePanel()
@@ -607,6 +608,7 @@ Partial Public Class FunctionInputForm
         If editUnitLabel.ShowDialog() = DialogResult.OK Then
             RefreshLabelListView()
         End If
+        editUnitLabel.Dispose()
 
     End Sub
 
