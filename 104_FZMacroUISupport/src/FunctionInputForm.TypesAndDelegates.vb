@@ -276,6 +276,7 @@ Partial Public Class FunctionInputForm
             ' other dialog result changes nothing.
             isSaveEdit = False
         End If
+        editableState.Dispose()
 
     End Sub
 
