@@ -379,7 +379,7 @@ Public Class RichTextEditor
 
     Private Function GetVisiblePhysicalLines() As String()
         Dim firstline As Integer = GetFirstVisibleLine()
-        Dim visibleLineCount As Integer = Math.Min(CalculateVisibleLineCount(), Lines.Length)
+        Dim visibleLineCount As Integer = Math.Max(0, Math.Min(CalculateVisibleLineCount(), Lines.Length - firstline))
         Dim result As String() = New String(visibleLineCount - 1) {}
         Array.Copy(Lines, firstline, result, 0, visibleLineCount)
 
@@ -631,6 +631,7 @@ Public Class RichTextEditor
     End Function
 
     Protected Overrides Sub OnResize(ByVal e As EventArgs)
+        MyBase.OnResize(e)
         '大枠を拡縮した時にもDoubleBufferを再宣言
         RefreshDoubleBuffer()
         UpdateTextStyle()
@@ -1103,7 +1104,9 @@ Public Class RichTextEditor
     ''' <param name="g">graphics to paint on</param>
     ''' <param name="rect">bounds</param>
     Private Sub PaintRichEditorBorder(ByVal g As System.Drawing.Graphics, ByVal rect As Rectangle)
-        g.DrawRectangle(New Pen(Color.Black, 1), rect.Left, rect.Top, rect.Width - 1, rect.Height - 1)
+        Using borderPen As New Pen(Color.Black, 1)
+            g.DrawRectangle(borderPen, rect.Left, rect.Top, rect.Width - 1, rect.Height - 1)
+        End Using
     End Sub
 
     ''' <summary>２行目以降の表示を戻すための項目の具備</summary>
@@ -1348,7 +1351,8 @@ Public Class RichTextEditor
         Dim hightColor As Color = System.Drawing.Color.White
         Dim strikeout As Boolean = False
         Dim dc As IntPtr = g.GetHdc()
-        Dim defFont As IntPtr = TextRenderer.SetFont(dc, New Font(Me.Font.Name, Me.Font.Size, FontStyle.Regular))
+        Dim curFont As Font = New Font(Me.Font.Name, Me.Font.Size, FontStyle.Regular)
+        Dim defFont As IntPtr = TextRenderer.SetFont(dc, curFont)
         TextRenderer.SetColor(dc, hightColor)
         Dim i As Integer
         Dim start As Integer
@@ -1381,6 +1385,8 @@ Public Class RichTextEditor
                     End If
                     TextRenderer.ReleaseFont(defFont)
                     defFont = TextRenderer.SetFont(dc, strFont)
+                    curFont.Dispose()
+                    curFont = strFont
                 End If
 
                 ' Exec highlight
@@ -1448,6 +1454,7 @@ Public Class RichTextEditor
         End If
 
         TextRenderer.ReleaseFont(defFont)
+        curFont.Dispose()
         g.ReleaseHdc(dc)
     End Sub
 
@@ -2031,6 +2038,7 @@ Public Class RichTextEditor
         End Try
 
         grpDummy.Dispose()
+        formClsCtrl.Dispose()
 
         labelLocate = New Point(GetPositionFromCharIndex(selectPos - 1).X, GetPositionFromCharIndex(selectPos - 1).Y)
         ' The label goes right of and below the character before selectPos. It flips left if it
@@ -2347,7 +2355,7 @@ Public Class RichTextEditor
 
 
         currentLineIndex = GetLineFromCharIndex(GetFirstCharIndexOfCurrentLine())
-        firstLineIndex = GetFirstCharIndexOfCurrentLine() + 1
+        firstLineIndex = GetFirstCharIndexOfCurrentLine()
         If m_CurLineNo <> currentLineIndex Then
             If m_LblGuide.Visible = True Then
                 m_LblGuide.Visible = False
