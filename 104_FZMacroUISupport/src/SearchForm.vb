@@ -25,7 +25,7 @@ Public Class SearchForm
     <System.ComponentModel.DefaultValue(True)> _
     Public Property Kind() As Integer
         Set(ByVal value As Integer)
-            _kind = -1
+            _kind = value
         End Set
         Get
             Return _kind
