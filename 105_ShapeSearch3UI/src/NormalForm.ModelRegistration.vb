@@ -344,7 +344,7 @@ Partial Public Class NormalForm
         If retSuccess = 0 Then
             Dim isSuccessRegist As Boolean = CheckFigureRegisterModel()
             resetRefPoints()
-            isSuccess = True
+            isSuccess = isSuccessRegist
         Else
             MessageDialog.Show(GetText("MessageModelRegisterError"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
             ' If re-registration fails, the form leaves model view and re-enables the editing
