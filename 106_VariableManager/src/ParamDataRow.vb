@@ -217,7 +217,9 @@ Public Class ParamDataRow
         row.m_enableValue = m_enableValue
         row.m_checkStatus = m_checkStatus
         For Each childRow As ParamDataRow In m_childs
-            row.m_childs.Add(childRow.Clone)
+            Dim childClone As ParamDataRow = childRow.Clone
+            childClone.m_parentRow = row
+            row.m_childs.Add(childClone)
         Next
         Return row
     End Function
