@@ -385,6 +385,7 @@ Public Class UnitParam
         up.m_canEditVariable = m_canEditVariable
         up.m_hasEditable = m_hasEditable
         up.m_hasValue = m_hasValue
+        up.m_hasSettingDialog = m_hasSettingDialog
 
         Return up
     End Function
