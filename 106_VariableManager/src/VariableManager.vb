@@ -283,10 +283,10 @@ Public Class VariableManager
         Dim i As Integer = 0
         ' Suffixes _0, _1, and so on are probed until the resulting name is free, so the first
         ' unused number is taken.
-        While IsExistName(type.SymbolNameToVariableName(String.Format(copyVarName & "_{0}", i)))
+        While IsExistName(type.SymbolNameToVariableName(String.Format("{0}_{1}", symbolName, i)))
             i += 1
         End While
-        Return AddCopyVariable(copyVarName, String.Format(copyVarName & "_{0}", i))
+        Return AddCopyVariable(copyVarName, String.Format("{0}_{1}", symbolName, i))
     End Function
 
     ''' <summary>
@@ -426,11 +426,18 @@ Public Class VariableManager
         Dim rtn As Boolean = False
         ' A rename is a remove followed by a re-add under the new name. Values are captured
         ' before the removal and written back only after the add succeeds.
+        Dim len As Integer = m_varAPI.GetRequiredListSize(tempVar.IdentWithSize, tempVar.Comment, tempVar.InitialValue)
+        Dim oldSymbol As String = tempVar.SymbolName
         Dim stat As Integer = m_varAPI.RemoveVariable(tempVar.IdentWithSize)
         If stat = 0 Then
+            m_listLen -= len
             tempVar.SymbolName = newSymbolName  '@å ´åã«ãã£ã¦ã¯å¤æ°å??å¤å¤´ã??
             rtn = AddVariable(tempVar)
             If rtn Then tempVar.RestoreValue(values)
+            If Not rtn Then
+                tempVar.SymbolName = oldSymbol
+                If AddVariable(tempVar) Then tempVar.RestoreValue(values)
+            End If
         End If
         Return rtn
     End Function
@@ -450,12 +457,19 @@ Public Class VariableManager
 
         ' When the name stays the same, only the type is changed.
         If String.Compare(targetVariableName, newSymbolName, True) = 0 Then Return Me.SetVariableType(targetVariableName, type)
-        If IsExistName(newSymbolName) Then Return False
+        Dim newName As String = type.SymbolNameToVariableName(newSymbolName)
+        If String.Compare(targetVariableName, newName, True) = 0 Then Return Me.SetVariableType(targetVariableName, type)
+        If IsExistName(newName) Then Return False
         Dim tempVar As Variable = Me.GetVariable(targetVariableName)
         Dim values As Dictionary(Of String, String) = tempVar.StoreValue()
         Dim rtn As Boolean = False
+        Dim len As Integer = m_varAPI.GetRequiredListSize(tempVar.IdentWithSize, tempVar.Comment, tempVar.InitialValue)
+        Dim oldSymbol As String = tempVar.SymbolName
+        Dim oldElements As Integer() = tempVar.Elements
+        Dim oldInitial As String = tempVar.InitialValue
         Dim stat As Integer = m_varAPI.RemoveVariable(tempVar.IdentWithSize)
         If stat = 0 Then
+            m_listLen -= len
             Dim baseType As VariableType = tempVar.Type
             tempVar.SymbolName = newSymbolName  '@å ´åã«ãã£ã¦ã¯å¤æ°å??å¤å¤´ã??
             tempVar.Type = type                 '@å¤æ°ã?®åã???
@@ -463,6 +477,13 @@ Public Class VariableManager
             ' Values are restored only when the type object is the same, because stored values
             ' are not carried across a type change.
             If rtn AndAlso baseType Is type Then tempVar.RestoreValue(values)
+            If Not rtn Then
+                tempVar.Type = baseType
+                tempVar.SymbolName = oldSymbol
+                tempVar.SetElement(oldElements)
+                tempVar.InitialValue = oldInitial
+                If AddVariable(tempVar) Then tempVar.RestoreValue(values)
+            End If
         End If
         Return rtn
     End Function
@@ -476,6 +497,7 @@ Public Class VariableManager
         ' Unknown names return VariableType.Invalid instead of Nothing.
         If Not IsExistName(name) Then Return VariableType.Invalid
         Dim var As Variable = GetVariable(name)
+        If var Is Nothing Then Return VariableType.Invalid
         Return var.Type
     End Function
 
@@ -489,11 +511,24 @@ Public Class VariableManager
         Dim var As Variable = GetVariable(name)
         If type Is var.Type Then Return True
         Dim rtn As Boolean = False
-        ' A type change is a remove and re-add, and the previous values are not restored.
+        ' A type change is a remove and re-add, and the previous values are restored only
+        ' when the original type has to be re-added.
+        Dim len As Integer = m_varAPI.GetRequiredListSize(var.IdentWithSize, var.Comment, var.InitialValue)
+        Dim oldType As VariableType = var.Type
+        Dim oldElements As Integer() = var.Elements
+        Dim oldInitial As String = var.InitialValue
+        Dim values As Dictionary(Of String, String) = var.StoreValue()
         Dim stat As Integer = m_varAPI.RemoveVariable(var.IdentWithSize)
         If stat = 0 Then
+            m_listLen -= len
             var.Type = type
             rtn = AddVariable(var)
+            If Not rtn Then
+                var.Type = oldType
+                var.SetElement(oldElements)
+                var.InitialValue = oldInitial
+                If AddVariable(var) Then var.RestoreValue(values)
+            End If
         End If
         Return rtn
     End Function
@@ -507,6 +542,7 @@ Public Class VariableManager
         ' Unknown names return an empty array.
         If Not IsExistName(name) Then Return New Integer() {}
         Dim var As Variable = GetVariable(name)
+        If var Is Nothing Then Return New Integer() {}
         Return var.Elements
     End Function
 
@@ -539,10 +575,19 @@ Public Class VariableManager
         End If
         Dim rtn As Boolean = False
         ' Resizing is a remove and re-add with the new element counts.
+        Dim len As Integer = m_varAPI.GetRequiredListSize(var.IdentWithSize, var.Comment, var.InitialValue)
+        Dim oldInitial As String = var.InitialValue
+        Dim values As Dictionary(Of String, String) = var.StoreValue()
         Dim stat As Integer = m_varAPI.RemoveVariable(var.IdentWithSize)
         If stat = 0 Then
+            m_listLen -= len
             var.SetElement(elements)
             rtn = AddVariable(var)
+            If Not rtn Then
+                var.SetElement(oldelements)
+                var.InitialValue = oldInitial
+                If AddVariable(var) Then var.RestoreValue(values)
+            End If
         End If
         Return rtn
     End Function
@@ -582,6 +627,7 @@ Public Class VariableManager
     Public Function GetVarComment(ByVal name As String) As String
         If Not IsExistName(name) Then Return ""
         Dim var As Variable = GetVariable(name)
+        If var Is Nothing Then Return ""
         Return var.Comment
     End Function
 
@@ -637,8 +683,12 @@ Public Class VariableManager
         If Not IsExistName(name) Then Return False
         Dim var As Variable = GetVariable(name)
         If var.ReadOnly Then Return False
+        ' The variable is redefined in place, so only the change in length is charged.
+        Dim len As Integer = initialValue.Length - var.InitialValue.Length
+        If Me.Available <= len Then Return False
+        If m_varAPI.AddVariable(var.IdentWithSize, var.Comment, initialValue) <> 0 Then Return False
         var.InitialValue = initialValue
-        AddVariable(var)
+        m_listLen += len
         Return True
     End Function
 
@@ -802,8 +852,9 @@ Public Class VariableManager
     Public Function ImportFromCsv(ByVal filePath As String) As Boolean
 
         Dim allGo As Boolean = True
+        Dim tmpFile As String = ""
         Try
-            Dim tmpFile As String = System.IO.Path.GetTempFileName()
+            tmpFile = System.IO.Path.GetTempFileName()
             Dim stat As Integer = 0
             If FZ_PanDAForm.FZ_PanDAForm.IsRemoteOperation() = 0 Then
                 stat = FZ_FormBase.FZ_FormBase.CopyFile(filePath, tmpFile)
@@ -857,6 +908,10 @@ Public Class VariableManager
                     allGo = False
                     Exit While
                 End If
+                If Not Me.CheckInitialValue(tmpVar.InitialValue) Then
+                    allGo = False
+                    Exit While
+                End If
                 If Me.AddVariable(tmpVar) = False Then
                     '@å¤æ°ã®è¿½å å¤±æ?
                     allGo = False
@@ -869,6 +924,8 @@ Public Class VariableManager
             End While
         Catch ex As Exception
             allGo = False
+        Finally
+            If System.IO.File.Exists(tmpFile) Then System.IO.File.Delete(tmpFile)
         End Try
         ' The list is always reloaded from the controller, so after a partial import it shows
         ' exactly what was added.
