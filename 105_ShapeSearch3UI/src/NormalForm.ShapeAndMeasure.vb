@@ -293,7 +293,7 @@ Partial Public Class NormalForm
 
     Private Sub btnRegist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRegist.Click
         ' A return of 0 means the model registered. Only then are the reference points, model
-        ' image controls and levels reset and the warnings cleared.
+        ' image controls and levels reset, and the warnings cleared if the figure check passes.
         If SetUnitData("modelRegist", 0) = 0 Then
             Dim retval As Boolean
             retval = CheckFigureRegisterModel()
@@ -302,9 +302,11 @@ Partial Public Class NormalForm
             resetEdgeLevelModel()
             resetSubPixelLevel()
 
-            lblModelRegWarnMsg.Visible = False
-            lblModelRegWarnMsg2.Visible = False
-            figsetModel.CautionMessage = ""
+            If retval Then
+                lblModelRegWarnMsg.Visible = False
+                lblModelRegWarnMsg2.Visible = False
+                figsetModel.CautionMessage = ""
+            End If
 
 
         ElseIf UnitDataN("modelRegistorResult") = -7 Then
