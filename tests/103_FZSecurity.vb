@@ -257,6 +257,20 @@ Public Class T103_FZSecurity
     End Sub
 
     <Fact>
+    Public Sub AClearTheHostRefusesKeepsTheDataAndTheSignedInScreen()
+        Data({"user:admin=0,pw", "user:sam=1,s"})
+        loginUser = "sam" : loginPassword = "s"
+        Dim closed As Boolean = True
+        Run(Sub(f)
+                loginAnswer = DialogResult.Cancel
+                Click(f, "btnDelete")
+                closed = f.IsDisposed OrElse Not f.Visible
+            End Sub)
+        Assert.Equal({"user:admin=0,pw", "user:sam=1,s"}, File.ReadAllLines(Path.Combine(HostData.Folder(), "accounts.txt")))
+        Assert.False(closed)
+    End Sub
+
+    <Fact>
     Public Sub ConvertingTheFormerPasswordsMakesTheAccountsAndLayoutAccess()
         Data({"user:Administrator=0,pw"}, "PanDA/passwordAdministrator=a1", "PanDA/passwordSupervisor=s1", "PanDA/passwordOperator=o1", "PanDA/Layout0_power=2", "PanDA/Layout3_power=1")
         loginUser = "Administrator"
