@@ -88,6 +88,24 @@ Public Class T105_ShapeSearch3UI
     End Sub
 
     <Fact>
+    Public Sub AReRegistrationTheUnitDoesNotKeepLeavesTheWarningShown()
+        Using f As ShapeSearch3_UI.NormalForm = Open("checkModelData=0", "ModelExistState=1")
+            Find(Of Button)(f, "btnModelDisp").PerformClick()
+            ' Yes to the question, then the registration error is closed.
+            Dim answer As New Timer With {.Interval = 200}
+            AddHandler answer.Tick, Sub()
+                                        Dim dlg As Form = Application.OpenForms.OfType(Of FZ_CustomControl.MessageDialog)().FirstOrDefault()
+                                        If dlg IsNot Nothing Then dlg.DialogResult = DialogResult.Yes
+                                    End Sub
+            answer.Start()
+            Find(Of Button)(f, "btnReRegist").PerformClick()
+            answer.Stop()
+            Assert.Equal("0", HostData.Value("scenes/0/unit1.txt", "d:modelUpdate"))
+            Assert.True(Find(Of Control)(f, "lblModelRegWarnMsg").Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OKWarnsOnlyWhenComplexBackgroundAndSizeChangeWereBothTurnedOnHere()
         Using f As ShapeSearch3_UI.NormalForm = Open("complexBackGround=0", "changeSize=1")
             FZ_FormBase.FZ_FormBase.SetUnitData(1, "complexBackGround", "1")
