@@ -84,6 +84,7 @@ Public Class T105_ShapeSearch3UI
     Public Sub AModelTheUnitCouldNotKeepForLackOfMemoryIsReported()
         Using f As ShapeSearch3_UI.NormalForm = Open("checkModelData=0", "modelRegistorResult=-7")
             Assert.Contains("Out of memory", DialogText(Sub() Find(Of Button)(f, "btnRegist").PerformClick()))
+            Assert.True(Find(Of Control)(f, "lblModelRegWarnMsg").Visible)
         End Using
     End Sub
 
