@@ -211,4 +211,22 @@ Public Class T104_FZMacroUISupport
         Assert.Equal("load;save", HostData.Value("scenes/0/scene.txt", "editabledata:1"))
         Assert.Equal("load;save", HostData.Value("scenes/0/unit1.txt", "d:editabledata"))
     End Sub
+
+    <Fact>
+    Public Sub NoGuideIsShownInACommentThatStartsTheLine()
+        Dim macroFile As String = Scene("")
+        Using f As FunctionInputForm = Editor(macroFile, -1, "SceneMacro")
+            Dim txt As RichTextEditor = Find(Of RichTextEditor)(f, "txtMacro")
+            Dim guide As Label = Find(Of Label)(f, "lblGuide")
+            Dim typed As Action(Of String) = Sub(code As String)
+                                                 txt.Text = code
+                                                 txt.Select(code.Length, 0)
+                                                 Invoke(txt, "OnKeyUp", New KeyEventArgs(Keys.D9))
+                                             End Sub
+            typed("A& = Abs(")
+            Assert.True(guide.Visible)
+            typed("' Abs(")
+            Assert.False(guide.Visible)
+        End Using
+    End Sub
 End Class
