@@ -147,4 +147,16 @@ Public Class T106_VariableManager
             Assert.Equal(1, changed)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AParamWithoutSettingDialogHasNoneInTheCachedUnitToo()
+        HostData.Fresh()
+        Dim unitDataFile As String = FZ_FormBase.FZ_FormBase.GetCoreRAPath() & "NoDialog_UnitData.xml"
+        IO.File.WriteAllText(unitDataFile, "<Reference><UNITDATA><mode EditableList=""1"" /></UNITDATA></Reference>")
+        HostData.Unit(0, "NoDialog", "No dialog")
+        VariableManager.Unit.ClearItemDictonary()
+        Assert.False(VariableManager.Unit.GetUnitInfo(0).InputParams(0).HasSettingDialog)
+        Assert.False(VariableManager.Unit.GetUnitInfo(0).InputParams(0).HasSettingDialog)
+        IO.File.Delete(unitDataFile)
+    End Sub
 End Class
