@@ -159,4 +159,27 @@ Public Class T106_VariableManager
         Assert.False(VariableManager.Unit.GetUnitInfo(0).InputParams(0).HasSettingDialog)
         IO.File.Delete(unitDataFile)
     End Sub
+
+    <Fact>
+    Public Sub RenamesAndNewInitialValuesKeepTheFreeSpace()
+        HostData.Fresh()
+        Dim scene As VariableManager.VariableManager = VariableManager.VariableManager.GetSceneVariableManager()
+        Assert.True(scene.AddNewVariable("a", VariableType.Integer))
+        Dim free As Integer = scene.Available
+        Assert.True(scene.SetVariableSymbol("A&", "b"))
+        Assert.True(scene.SetVarInitialValue("B&", "7"))
+        Assert.Equal(free, scene.Available)
+        Assert.Equal("B&:RW::7", HostScene("variableListEx"))
+    End Sub
+
+    <Fact>
+    Public Sub ACopyOrRenameTakesAFreeNameOfItsType()
+        HostData.Fresh()
+        Dim scene As VariableManager.VariableManager = VariableManager.VariableManager.GetSceneVariableManager()
+        Assert.True(scene.AddNewVariable("a", VariableType.Integer))
+        Assert.True(scene.AddNewVariable("a", VariableType.Double))
+        Assert.False(scene.SetVariableSymbolType("A&", "a", VariableType.Double))
+        Assert.True(scene.AddCopyVariable("A&"))
+        Assert.Equal("A&:RW::0;A#:RW::0;A_0&:RW::0", HostScene("variableListEx"))
+    End Sub
 End Class
