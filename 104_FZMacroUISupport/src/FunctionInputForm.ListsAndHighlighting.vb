@@ -14,9 +14,10 @@ Partial Public Class FunctionInputForm
             ' A missing file and a read failure both clear the editor and append the same message.
             ' errMsg collects one line per failure.
             If File.Exists(MacroTempFile) Then
-                Dim sr As StreamReader = File.OpenText(MacroTempFile)
-                txtMacro.Text = sr.ReadToEnd
-                sr.Close()
+                Using sr As StreamReader = File.OpenText(MacroTempFile)
+                    txtMacro.Text = sr.ReadToEnd
+                    sr.Close()
+                End Using
             Else
                 txtMacro.Text = ""
                 errMsg += GetText("ErrorFailedFileLoad") & vbCrLf
