@@ -229,4 +229,25 @@ Public Class T104_FZMacroUISupport
             Assert.False(guide.Visible)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AStoredReferenceListWhoseValuesAreAllMissingOpensEmpty()
+        Dim macroFile As String = Scene("A& = 1", "refVar=Gone@")
+        Dim thrown As Exception = Nothing
+        Dim onThrow As New Threading.ThreadExceptionEventHandler(Sub(s, e) thrown = e.Exception)
+        AddHandler Application.ThreadException, onThrow
+        Try
+            WithDialogs(Sub()
+                            Using f As FunctionInputForm = Editor(macroFile, -1, "SceneMacro")
+                                Assert.Equal(0, Find(Of ListView)(f, "RefValueListView").Items.Count)
+                                Find(Of Button)(f, "btnOk").PerformClick()
+                                Assert.Equal(DialogResult.OK, f.DialogResult)
+                            End Using
+                        End Sub)
+        Finally
+            RemoveHandler Application.ThreadException, onThrow
+        End Try
+        Assert.Null(thrown)
+        Assert.Equal("A& = 1", IO.File.ReadAllText(macroFile))
+    End Sub
 End Class
