@@ -250,4 +250,30 @@ Public Class T104_FZMacroUISupport
         Assert.Null(thrown)
         Assert.Equal("A& = 1", IO.File.ReadAllText(macroFile))
     End Sub
+
+    <Fact>
+    Public Sub AReferenceFileWithAnEntryThatDoesNotParseLeavesTheListAsItWas()
+        Dim macroFile As String = Scene("")
+        Dim folder As String = Path.Combine(HostData.Folder(), "usb")
+        Directory.CreateDirectory(folder)
+        IO.File.WriteAllText(Path.Combine(folder, "refs.xml"), "<Reference><RefVariable><Th name=""Th@"" refIdent=""U2.upper"" /><Sys name=""Sys@"" refIdent=""S.short"" /></RefVariable></Reference>")
+        Using f As FunctionInputForm = Editor(macroFile, -1, "SceneMacro")
+            Find(Of TabControl)(f, "tcSupport").SelectedIndex = 1
+            Application.DoEvents()
+            WithDialogs(Sub() Find(Of Button)(f, "btnParaLoad").PerformClick(), Sub(dlg)
+                                                                                   If TypeOf dlg Is FZ_CustomControl.FileExplorer Then
+                                                                                       Dim fe As FZ_CustomControl.FileExplorer = DirectCast(dlg, FZ_CustomControl.FileExplorer)
+                                                                                       fe.SelectedFolder = folder
+                                                                                       fe.SelectedFile = "refs.xml"
+                                                                                       fe.DialogResult = DialogResult.OK
+                                                                                   Else
+                                                                                       dlg.Close()
+                                                                                   End If
+                                                                               End Sub)
+            Assert.Equal({"Limit@"}, Find(Of ListView)(f, "RefValueListView").Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+            Find(Of Button)(f, "btnOk").PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Assert.Equal("U2.upper", HostData.Value("scenes/0/scene.txt", "refVar:Limit@"))
+    End Sub
 End Class
