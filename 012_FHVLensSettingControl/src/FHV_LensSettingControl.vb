@@ -257,7 +257,7 @@ Public Class FHV_LensSettingControl
         max = Double.Parse(infoList(2), ci)
         ' An empty or inverted range leaves the slider at its current limits.
         If min >= max Then Exit Sub
-        If max > 1024 Then max = 1024
+        If max > MAX_MECHA_AF Then max = MAX_MECHA_AF
 
         sldFocus.MinValue = Double.Parse(infoList(1), ci)
         sldFocus.MaxValue = max
