@@ -107,9 +107,9 @@ Partial Public Class NormalForm
         MakeDynFigureList(CInt(UnitDataN("dynUnitNo")), vscDynImageNum)
 
         'マスク反転のチェックボックスの文字列設定、初期値設定(TrackBarに数値を入れなくても自動で位置決めされる)
-        Dim t1 As Double = UnitDataN("invertMask")
+        Dim invertMask As Double = UnitDataN("invertMask")
         ' Any non-zero stored value counts as inverted.
-        If t1 = 0 Then
+        If invertMask = 0 Then
             chkMaskReverse.Checked = False
         Else
             chkMaskReverse.Checked = True
@@ -235,8 +235,8 @@ Partial Public Class NormalForm
     'ユニットデータ(測定エリアの判定(フラグ))より測定エリアチェックボックスの活性・非活性設定
     Private Sub SetChkMeasAreaEnable()
         'ユニットデータ(測定エリアの判定(フラグ))より測定エリアチェックボックスの活性・非活性設定
-        Dim t As Double = UnitDataN("checkMeasurementType")
-        If t = 0 Then
+        Dim measurementType As Double = UnitDataN("checkMeasurementType")
+        If measurementType = 0 Then
             chkMeasArea.Enabled = False
             ' When the measurement type is 0, area judging is forced off. If that write returns
             ' -1, the checkbox shows the stored value instead. Changing Checked raises

@@ -161,12 +161,12 @@ Partial Public Class NormalForm
         ReduceMaskSeedFigure(False)
         Dim i As Integer
         Dim ret As Double
-        Dim flag1 As Double
+        Dim allClear As Double
         ' Once the last figure is gone the mask is cleared and the memory error hidden. Otherwise
         ' the mask is rebuilt from the remaining figures.
         i = figSetMask.FigCount()
         If i = 0 Then
-            flag1 = UnitDataN("clearMask")
+            allClear = UnitDataN("clearMask")
             lblMemoryError.Visible = False
         Else
             ret = UnitDataN("makeStaticMask")
@@ -563,17 +563,17 @@ Partial Public Class NormalForm
     End Sub
 
     Private Sub RefreshMaskWindow()
-        Dim flag1 As Double
+        Dim errFlg As Double
         'Maskbeforeform画面上の処理
-        flag1 = -1
-        flag1 = UnitDataN("checkModelData")
+        errFlg = -1
+        errFlg = UnitDataN("checkModelData")
         ' The mask settings group is usable only while checkModelData returns 0.
-        If flag1 = 0 Then
+        If errFlg = 0 Then
             grpMaskSetting.Enabled = True
         Else
             grpMaskSetting.Enabled = False
         End If
-        ShowErrorMessage(flag1, lblStaticErrorMes)
+        ShowErrorMessage(errFlg, lblStaticErrorMes)
 
     End Sub
 
