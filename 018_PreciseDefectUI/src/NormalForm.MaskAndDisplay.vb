@@ -52,7 +52,7 @@ Partial Public Class NormalForm
                     imgMain.subNo = 30002
                 End If
             Else
-                imgMain.subNo = &H7530
+                imgMain.subNo = SUBNO_MASKIMAGE
             End If
 
             ' flag becomes 1 only in btnMaskEdit_Click. In Test mode the undo button and model
@@ -72,14 +72,14 @@ Partial Public Class NormalForm
             If tcNormal.SelectedIndex = 1 Then
 
                 If chkchoose.SelectedIndex = 0 Then
-                    imgMain.subNo = &H2710
+                    imgMain.subNo = SUBNO_COMMON
                 ElseIf chkchoose.SelectedIndex = 1 Then
-                    imgMain.subNo = 30256
+                    imgMain.subNo = SUBNO_MASKIMAGE_BIN
                 ElseIf chkchoose.SelectedIndex = 2 Then
-                    imgMain.subNo = 30000
+                    imgMain.subNo = SUBNO_MASKIMAGE
                 End If
             Else
-                imgMain.subNo = &H7530
+                imgMain.subNo = SUBNO_MASKIMAGE
             End If
             ' Figure drawing turns on for flag 0 or 1, but mode 4 is entered only for flag 0, so
             ' the mode 5 set by btnMaskEdit_Click stays for flag 1.
@@ -464,7 +464,7 @@ Partial Public Class NormalForm
 
         ''ﾏｽｸ表示なし
         If CInt(UnitDataN("isMask")) = 0 Then
-            imgMain.subNo = 10000
+            imgMain.subNo = SUBNO_COMMON
             ''ﾏｽｸ描画なし
         Else
             If CInt(UnitDataN("chkChoose")) = 0 Then
