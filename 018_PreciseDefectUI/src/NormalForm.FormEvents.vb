@@ -39,7 +39,6 @@ Partial Public Class NormalForm
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim strMessage As String = vbCrLf
 
         ' DialogResult is set before Close so the caller's ShowDialog returns OK.
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
