@@ -246,7 +246,7 @@ Partial Public Class NormalForm
         If DrawFigureFlag Then
             imgMain.subNo = GetMaskSubNo()
         Else
-            imgMain.subNo = GetMaskSubNo() + 2
+            imgMain.subNo = GetMaskSubNo() + SUBNO_MASKFIGURE
         End If
 
         imgMain.Refresh()
@@ -320,7 +320,7 @@ Partial Public Class NormalForm
         ChangeMaskEditMode(6)
 
         ' 50000 + 512 + 2 = 50514, the extraction image view used while editing freehand.
-        imgMain.subNo = SUBNO_EXTRACTIMG + 512 + 2
+        imgMain.subNo = SUBNO_EXTRACTIMG + SUBNO_EXTRACTIMG_MASK + SUBNO_MASKFIGURE
 
         imgMain.Refresh()
 
@@ -335,7 +335,7 @@ Partial Public Class NormalForm
 
         End If
 
-        imgMain.subNo = GetMaskSubNo() + 2
+        imgMain.subNo = GetMaskSubNo() + SUBNO_MASKFIGURE
         imgMain.Refresh()
     End Sub
 
@@ -343,7 +343,7 @@ Partial Public Class NormalForm
     Private Sub chkMaskSet_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkMaskSet.CheckStateChanged
         If Not chkMaskSet.Checked Then
             ' 50000 + 256 = 50256. Seed figures are cleared so no static mask image is shown.
-            imgMain.subNo = SUBNO_EXTRACTIMG + 256
+            imgMain.subNo = SUBNO_EXTRACTIMG + SUBNO_EXTRACTIMG_MEA
 
             '「マスク設定」で「抽出画像しない」選択時、スタティックマスク画像を表示してしまう
             '抽出画像しない時にスタティックマスク画像は表示しない
@@ -351,7 +351,7 @@ Partial Public Class NormalForm
             ChangeMaskEditMode(0)
 
         Else
-            imgMain.subNo = GetMaskSubNo() + 2
+            imgMain.subNo = GetMaskSubNo() + SUBNO_MASKFIGURE
 
             imgMain.Refresh()
 
@@ -463,7 +463,7 @@ Partial Public Class NormalForm
 
         ' Only on tab 3 is the view switched to the mask sub number.
         If tcNormal.SelectedIndex = 3 Then
-            imgMain.subNo = Me.GetMaskSubNo() + 2
+            imgMain.subNo = Me.GetMaskSubNo() + SUBNO_MASKFIGURE
         End If
         imgMain.Refresh()
 
@@ -500,14 +500,14 @@ Partial Public Class NormalForm
                 If BinaryAreaExtract = 0 Then       'モノクロの場合で領域検索が本当の場合は領域検索の結果を表示
                     subNo = SUBNO_MASKIMG
                 Else
-                    subNo = SUBNO_EXTRACTIMG + 512
+                    subNo = SUBNO_EXTRACTIMG + SUBNO_EXTRACTIMG_MASK
                 End If
             Case 3
                 'マスク設定なしの場合は文字を表示しない
                 If UnitDataN("isMask") Then    'マスク画像が使われている場合
-                    subNo = Me.GetMaskSubNo() + 2
+                    subNo = Me.GetMaskSubNo() + SUBNO_MASKFIGURE
                 Else                              'マスク画像が使われていない場合
-                    subNo = SUBNO_EXTRACTIMG + 256
+                    subNo = SUBNO_EXTRACTIMG + SUBNO_EXTRACTIMG_MEA
                 End If
             Case Else
                 'それ以外の時
@@ -535,16 +535,16 @@ Partial Public Class NormalForm
             If BinaryAreaExtract = 0 Then       'モノクロの場合で領域検索が本当の場合は領域検索の結果を表示
                 subNo = SUBNO_COMMON
             Else
-                subNo = SUBNO_EXTRACTIMG + 256
+                subNo = SUBNO_EXTRACTIMG + SUBNO_EXTRACTIMG_MEA
             End If
 
         ElseIf chkchoose.SelectedIndex = 1 Then
-            subNo = SUBNO_MASKIMG + 256 ' FigureSetting
+            subNo = SUBNO_MASKIMG + SUBNO_MASKIMG_BINARY ' FigureSetting
         ElseIf chkchoose.SelectedIndex = 2 Then
             If BinaryAreaExtract = 0 Then       'モノクロの場合で領域検索が本当の場合は領域検索の結果を表示
                 subNo = SUBNO_MASKIMG
             Else
-                subNo = SUBNO_EXTRACTIMG + 512
+                subNo = SUBNO_EXTRACTIMG + SUBNO_EXTRACTIMG_MASK
             End If
 
         End If
