@@ -283,7 +283,7 @@ Partial Public Class NormalForm
             ' chkchoose is at index 1, this gives 30256 + 2 = 30258.
             Case 3
                 If UnitDataN("isMask") <> 0 Then
-                    intSubNo = GetMaskSubNo() + 2
+                    intSubNo = GetMaskSubNo() + SUBNO_MASKFIGURE
                 Else
                     intSubNo = 50256
                 End If

@@ -633,7 +633,7 @@ Partial Public Class NormalForm
             Else
                 ' Outside figure drawing, the view is offset by 2 from the mask sub number, the
                 ' same view used after leaving free-hand editing.
-                imgMain.subNo = GetMaskSubNo() + 2
+                imgMain.subNo = GetMaskSubNo() + SUBNO_MASKFIGURE
             End If
         End If
         imgMain.Refresh()
@@ -706,7 +706,7 @@ Partial Public Class NormalForm
             ChangeMaskEditMode(3)
         End If
 
-        imgMain.subNo = GetMaskSubNo() + 2
+        imgMain.subNo = GetMaskSubNo() + SUBNO_MASKFIGURE
         imgMain.Refresh()
     End Sub
 #End Region
@@ -725,7 +725,7 @@ Partial Public Class NormalForm
             ClearMaskSeedFigure()
             ChangeMaskEditMode(0)
         Else
-            imgMain.subNo = GetMaskSubNo() + 2
+            imgMain.subNo = GetMaskSubNo() + SUBNO_MASKFIGURE
             imgMain.Refresh()
             ' RefreshMask sets the radios from unit data, and their handlers may write unit data
             ' back in turn.
@@ -824,7 +824,7 @@ Partial Public Class NormalForm
         ' The two extract-image checkboxes are kept in step.
         chkExtractImage.Checked = chkExtractImg.Checked
         If Me.tcNormal.SelectedIndex = 3 Then
-            imgMain.subNo = GetMaskSubNo() + 2
+            imgMain.subNo = GetMaskSubNo() + SUBNO_MASKFIGURE
         End If
         imgMain.Refresh()
     End Sub
