@@ -368,9 +368,9 @@ Partial Public Class NormalForm
         For Each control In hParent.Controls
 
             If 0 < control.Controls.Count Then
-                Dim test As Control
-                test = FindControl(control, stName)
-                If test IsNot Nothing Then Return test
+                Dim found As Control
+                found = FindControl(control, stName)
+                If found IsNot Nothing Then Return found
             End If
 
             If control.Name = stName Then
