@@ -153,41 +153,41 @@ Partial Public Class NormalForm
 
         ' 基準位置が (0, 0) であれば、デフォルト値を設定する
         If (checkPointDist) Then
-            referenceFigure.Polygon.x(0) = 100
-            referenceFigure.Polygon.y(0) = 100
+            referenceFigure.Polygon.x(0) = DEF_AREA_X1
+            referenceFigure.Polygon.y(0) = DEF_AREA_Y1
 
-            referenceFigure.Polygon.x(1) = 100
-            referenceFigure.Polygon.y(1) = 300
+            referenceFigure.Polygon.x(1) = DEF_AREA_X2
+            referenceFigure.Polygon.y(1) = DEF_AREA_Y2
 
-            referenceFigure.Polygon.x(2) = 300
-            referenceFigure.Polygon.y(2) = 300
+            referenceFigure.Polygon.x(2) = DEF_AREA_X3
+            referenceFigure.Polygon.y(2) = DEF_AREA_Y3
 
-            referenceFigure.Polygon.x(3) = 300
-            referenceFigure.Polygon.y(3) = 100
+            referenceFigure.Polygon.x(3) = DEF_AREA_X4
+            referenceFigure.Polygon.y(3) = DEF_AREA_Y4
 
             ' If SetUnitData returns -1, the corner takes the stored value instead of the default.
-            If (Me.SetUnitData("referencePosSXA", 100) = -1) Then
+            If (Me.SetUnitData("referencePosSXA", DEF_AREA_X1) = -1) Then
                 referenceFigure.Polygon.x(0) = CInt(Me.UnitDataN("referencePosSXA"))
             End If
-            If (Me.SetUnitData("referencePosSYA", 100) = -1) Then
+            If (Me.SetUnitData("referencePosSYA", DEF_AREA_Y1) = -1) Then
                 referenceFigure.Polygon.y(0) = CInt(Me.UnitDataN("referencePosSYA"))
             End If
-            If (Me.SetUnitData("referencePosSXB", 100) = -1) Then
+            If (Me.SetUnitData("referencePosSXB", DEF_AREA_X2) = -1) Then
                 referenceFigure.Polygon.x(1) = CInt(Me.UnitDataN("referencePosSXB"))
             End If
-            If (Me.SetUnitData("referencePosSYB", 300) = -1) Then
+            If (Me.SetUnitData("referencePosSYB", DEF_AREA_Y2) = -1) Then
                 referenceFigure.Polygon.y(1) = CInt(Me.UnitDataN("referencePosSYB"))
             End If
-            If (Me.SetUnitData("referencePosSXC", 300) = -1) Then
+            If (Me.SetUnitData("referencePosSXC", DEF_AREA_X3) = -1) Then
                 referenceFigure.Polygon.x(2) = CInt(Me.UnitDataN("referencePosSXC"))
             End If
-            If (Me.SetUnitData("referencePosSYC", 300) = -1) Then
+            If (Me.SetUnitData("referencePosSYC", DEF_AREA_Y3) = -1) Then
                 referenceFigure.Polygon.y(2) = CInt(Me.UnitDataN("referencePosSYC"))
             End If
-            If (Me.SetUnitData("referencePosSXD", 300) = -1) Then
+            If (Me.SetUnitData("referencePosSXD", DEF_AREA_X4) = -1) Then
                 referenceFigure.Polygon.x(3) = CInt(Me.UnitDataN("referencePosSXD"))
             End If
-            If (Me.SetUnitData("referencePosSYD", 100) = -1) Then
+            If (Me.SetUnitData("referencePosSYD", DEF_AREA_Y4) = -1) Then
                 referenceFigure.Polygon.y(3) = CInt(Me.UnitDataN("referencePosSYD"))
             End If
         Else
