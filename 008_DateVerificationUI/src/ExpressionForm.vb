@@ -1,5 +1,5 @@
 ''' <summary>
-''' The editor of the string expression that btnExpress opens (written for the part: no file held it).
+''' The editor of the string expression that btnExpress opens.
 ''' It works on the unit and the texts of the form that opens it. The caller puts the expression into
 ''' txtString and takes it back on OK; OK also stores it as the unit's "stringExpress", from which the
 ''' controller builds the target string.

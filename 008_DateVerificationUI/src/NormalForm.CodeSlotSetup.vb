@@ -1,4 +1,3 @@
-' SetControls, which NormalForm_Load calls, stands in no file of the part: written here.
 Partial Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
 
