@@ -1,8 +1,7 @@
-' InitializeComponent, which Sub New calls, stands in no file of the part: only the fields of its controls are
-' declared, and their designed layout is not in the checkout. Written here plainly: each control on the page that
-' its name and the code point to, bound to the unit data that the code and the sibling screens (the part's
-' NonstopForm, 067 BarcodeCC) give it. 057 builds this file too, with V400 defined: its screen declares partly
-' other controls (read mode, QR code and display settings), placed where its TransformMode moves them.
+' InitializeComponent, which Sub New calls: each control on the page that its name and the code point to, bound
+' to the unit data the code reads and writes for it. 057 builds this file too, with V400 defined: its screen
+' declares partly other controls (read mode, QR code and display settings), placed where its TransformMode moves
+' them.
 Partial Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
 
