@@ -25,7 +25,7 @@ Partial Public Class McrTrigger
     Private Const CHECK_VERSION_NO As String = "1.00"
 
 #Region "データ構造定義"
-    ' DataDef, ObjToString and StringToObj: McrTrigger.vb (built once).
+    ' DataDef, ObjToString and StringToObj are declared in McrTrigger.vb.
 #End Region
 
 #Region "設定画面オープン"
