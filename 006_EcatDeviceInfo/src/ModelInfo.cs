@@ -46,7 +46,7 @@ namespace EcatDeviceInfo
             }
             catch   ( Exception )
             {
-                ret = (int)(-1) ;
+                ret = -1 ;
                 goto FUNC_END ;
             }
 
@@ -112,7 +112,7 @@ namespace EcatDeviceInfo
             {
                 // Non-hex characters in any field end up here and give -2, which callers can tell
                 // apart from the WMI failure (-1).
-                ret = (int)(-2) ;
+                ret = -2 ;
                 goto FUNC_END ;
             }
             
@@ -129,56 +129,56 @@ FUNC_END:
             int ret  = -1 ;
             int read = 0 ;
 
-            read = ( int )ReadCameraRegister( 0 ) ;
+            read = ReadCameraRegister( 0 ) ;
 
             switch ( read )
             {
                 case 0x2a:
-                    ret = (int)(0x2a) ;
+                    ret = 0x2a ;
                     break;
     
                 case 0x2b:
-                    ret = (int)(0x2b) ;
+                    ret = 0x2b ;
                     break;
     
                 case 0x2c:
-                    ret = (int)(0x2c) ;
+                    ret = 0x2c ;
                     break;
     
                 case 0x2d:
-                    ret = (int)(0x2d) ;
+                    ret = 0x2d ;
                     break;
     
                 case 0x2e:
-                    ret = (int)(0x2e) ;
+                    ret = 0x2e ;
                     break;
     
                 case 0x2f:
-                    ret = (int)(0x2f) ;
+                    ret = 0x2f ;
                     break;
     
                 case 0x30:
-                    ret = (int)(0x30) ;
+                    ret = 0x30 ;
                     break;
     
                 case 0x31:
-                    ret = (int)(0x31) ;
+                    ret = 0x31 ;
                     break;
     
                 case 0x32:
-                    ret = (int)(0x32) ;
+                    ret = 0x32 ;
                     break;
     
                 case 0x33:
-                    ret = (int)(0x33) ;
+                    ret = 0x33 ;
                     break;
     
                 case 0x34:
-                    ret = (int)(0x34) ;
+                    ret = 0x34 ;
                     break;
     
                 case 0x35:
-                    ret = (int)(0x35) ;
+                    ret = 0x35 ;
                     break;
     
                 default:
@@ -253,7 +253,7 @@ FUNC_END:
             }
             catch (Exception)
             {
-                ret = (int)(-1);
+                ret = -1;
                 goto FUNC_END;
             }
 
@@ -261,35 +261,35 @@ FUNC_END:
             // that does not parse, gives 0, the same as the code 0. Only a WMI exception gives -1.
             if (UInt32.TryParse(version, out digit))
             {
-                if ( digit == (UInt32)(0x00) )
+                if ( digit == 0x00 )
                 {
-                    ret = ( int )( 0x00 ) ;
+                    ret = 0x00 ;
                 }
-                else if (digit == (UInt32)(0x01))
+                else if (digit == 0x01)
                 {
-                    ret = ( int )( 0x01 ) ;
+                    ret = 0x01 ;
                 }
 
-                else if (digit == (UInt32)(0x03))
+                else if (digit == 0x03)
                 {
-                    ret = ( int )( 0x03 ) ;
+                    ret = 0x03 ;
                 }
-                else if (digit == (UInt32)(0x04))
+                else if (digit == 0x04)
                 {
-                    ret = ( int )( 0x04 ) ;
+                    ret = 0x04 ;
                 }
-                else if (digit == (UInt32)(0x08))
+                else if (digit == 0x08)
                 {
-                    ret = ( int )( 0x08 ) ;
+                    ret = 0x08 ;
                 }
                 else
                 {
-                    ret = ( int )( 0x00 ) ;
+                    ret = 0x00 ;
                 }
             }
             else
             {
-                ret = (int)(0x00);
+                ret = 0x00;
             }
 
 FUNC_END:
@@ -344,18 +344,18 @@ FUNC_END:
 
             // Writing 0x00 to 0x8204 on the first driver kind comes before the command sequence
             // and is undone by the write of 0x01 at the end.
-            WriteDwordData(0, 0, 0x00008204, (UInt32)(0x00));
+            WriteDwordData(0, 0, 0x00008204, 0x00);
 
             // The writes to 0x108 and 0x100 go out in a fixed order, with the caller's command
             // word placed between the fixed codes; reordering them changes what the camera is
             // sent.
-            WriteDwordData( 0 , 1 , 0x108 , ( UInt32 )( 0xC7 ) ) ;
-            WriteDwordData( 0 , 1 , 0x100 , ( UInt32 )( 0x02 ) ) ;
-            WriteDwordData( 0 , 1 , 0x100 , ( UInt32 )( 0x00 ) ) ;
+            WriteDwordData( 0 , 1 , 0x108 , 0xC7 ) ;
+            WriteDwordData( 0 , 1 , 0x100 , 0x02 ) ;
+            WriteDwordData( 0 , 1 , 0x100 , 0x00 ) ;
             WriteDwordData( 0 , 1 , 0x100 , readComannd ) ;
-            WriteDwordData( 0 , 1 , 0x100 , ( UInt32 )( 0x01 ) ) ;
-            WriteDwordData( 0 , 1 , 0x100 , ( UInt32 )( 0x00 ) ) ;
-            WriteDwordData( 0 , 1 , 0x100 , ( UInt32 )( 0x03 ) ) ;
+            WriteDwordData( 0 , 1 , 0x100 , 0x01 ) ;
+            WriteDwordData( 0 , 1 , 0x100 , 0x00 ) ;
+            WriteDwordData( 0 , 1 , 0x100 , 0x03 ) ;
 
             flag  = false;
             read  = 0 ;
@@ -499,7 +499,7 @@ FUNC_END:
             // Writing 0x01 to 0x8204 mirrors the 0x00 written at entry and runs whether or not a
             // wait timed out. Keep it ahead of the early return so the driver is always left in
             // that state.
-            WriteDwordData(0, 0, (UInt32)0x8204, 0x01);
+            WriteDwordData(0, 0, 0x8204, 0x01);
 
             // A timeout in any wait overrides the value read, so callers see -1 instead of stale
             // data.
