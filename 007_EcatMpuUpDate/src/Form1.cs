@@ -78,9 +78,7 @@ namespace EcatMpuUpDate
 			Module1.WriteDwordData(0,2,0x00002000,0x00000000);			// ネットワーク指定
 			Module1.WriteDwordData(0,2,0x00002100,0x00000011);			// コマンド生成要求
 			
-			int ret = 0;
-
-			return ret;
+			return 0;
 		}
 		// 2008.10.06 ModeChage<----
 
@@ -197,8 +195,7 @@ namespace EcatMpuUpDate
 		 */
 		public int API_MPU_GetModelCode()
 		{
-			int ret = EcatDeviceInfo.ModelInfo.GetModelCode();
-			return ret;
+			return EcatDeviceInfo.ModelInfo.GetModelCode();
 		}
 
 
@@ -247,15 +244,13 @@ namespace EcatMpuUpDate
 		public int MpuComCtrl_SetDisable()
 		{
 			serialPort1.Close();
-			int ret = 0;
-			return ret;
+			return 0;
 		}
 
 		public int MpuComCtrl_RxClear()
 		{
 			serialPort1.DiscardInBuffer();
-			int ret = 0;
-			return ret;
+			return 0;
 		}
 
 		public void ErrorFileWrite(string strData)
