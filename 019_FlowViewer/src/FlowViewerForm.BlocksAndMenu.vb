@@ -52,7 +52,7 @@ Partial Public Class FlowViewerForm
 		End If
 		unit.UnitType = Unit_Base.UNIT_TYPE.TYPE_NORMAL
 
-		Dim brabchCount As Integer
+		Dim branchCount As Integer
 
 		' itemCount must be a valid index into the tree's ImageList.
 		unit.IconImage = tvwItemList.ImageList.Images(itemCount)
@@ -75,7 +75,7 @@ Partial Public Class FlowViewerForm
 		End If
 
 		'ラインの下にユニットを作成
-		brabchCount = 1
+		branchCount = 1
 		Dim nextUnitNo As Integer = unitNo + 1
 
 		'if系フラグメントのラインの下にユニットを作成
@@ -159,7 +159,7 @@ Partial Public Class FlowViewerForm
 			unit.AddNextUnitNo(nextUnitNo)
 		End If
 
-		unit.BranchCount = brabchCount
+		unit.BranchCount = branchCount
 		unit.UpdateUnitRegion()
 		UnitList.Add(unit)
 

@@ -836,7 +836,7 @@ Partial Public Class FlowViewerForm
 
 
         Dim level As Integer = baseUnit.UnitLevel
-        Dim senirNo As Integer
+        Dim seniorNo As Integer
         Dim levelIdx As Integer
 
         ' At most 10 levels are walked. A level 0 unit returns its own number. parentFolder is
@@ -845,13 +845,13 @@ Partial Public Class FlowViewerForm
         If level > 10 Then
             level = 10
         End If
-        senirNo = baseUnit.UnitNo
+        seniorNo = baseUnit.UnitNo
         For levelIdx = 0 To level - 1
-            parentFolder = UnitList(senirNo)
-            senirNo = parentFolder.SeniorFolderNo
+            parentFolder = UnitList(seniorNo)
+            seniorNo = parentFolder.SeniorFolderNo
         Next
 
-        Return senirNo
+        Return seniorNo
 
     End Function
 

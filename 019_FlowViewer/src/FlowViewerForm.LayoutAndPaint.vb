@@ -157,10 +157,10 @@ Partial Public Class FlowViewerForm
         End If
 
         '引き延ばしの計算
-        Dim muxEndCnt As Integer
-        For muxEndCnt = 0 To unitCount - 1 Step 1
-            Dim tnit As Unit_Base
-            tnit = baseUnit.UnitList(muxEndCnt)
+        Dim unitIdx As Integer
+        For unitIdx = 0 To unitCount - 1 Step 1
+            Dim unit As Unit_Base
+            unit = baseUnit.UnitList(unitIdx)
 
 
             'エリア位置にあるユニットのリストを更新
@@ -168,34 +168,34 @@ Partial Public Class FlowViewerForm
             ' A unit is pushed right by the extra areas of expanded folders in every area to its
             ' left. Example: a folder in area 1 ending at area 3 stores 2 in areaMaxArray(1), so a
             ' unit in area 2 gets ExpandArea 2.
-            For areaCnt = tnit.UnitAreaNo - 1 To 0 Step -1
-                tnit.ExpandArea = tnit.ExpandArea + areaMaxArray(areaCnt)
+            For areaCnt = unit.UnitAreaNo - 1 To 0 Step -1
+                unit.ExpandArea = unit.ExpandArea + areaMaxArray(areaCnt)
             Next areaCnt
 
             ' Inside an If block, units in the first area (other than IfEnd) are pushed down only
             ' by folders in that same first area. All other units are pushed down by folders in
             ' any area.
-            If baseUnit.UnitIdent = "If" And tnit.UnitAreaNo = 1 And tnit.UnitIdent <> "IfEnd" Then
+            If baseUnit.UnitIdent = "If" And unit.UnitAreaNo = 1 And unit.UnitIdent <> "IfEnd" Then
                 Dim layerCnt As Integer
-                For layerCnt = tnit.UnitLayerNo - 1 To 0 Step -1
-                    tnit.ExpandLayer = tnit.ExpandLayer + layerMaxArrayIf(layerCnt)
+                For layerCnt = unit.UnitLayerNo - 1 To 0 Step -1
+                    unit.ExpandLayer = unit.ExpandLayer + layerMaxArrayIf(layerCnt)
                 Next layerCnt
             Else
                 '現在自分がセットされているレイヤーいたる所に引き延ばし要素（ArrayListからFor文）
                 Dim layerCnt As Integer
-                For layerCnt = tnit.UnitLayerNo - 1 To 0 Step -1
-                    tnit.ExpandLayer = tnit.ExpandLayer + layerMaxArray(layerCnt)
+                For layerCnt = unit.UnitLayerNo - 1 To 0 Step -1
+                    unit.ExpandLayer = unit.ExpandLayer + layerMaxArray(layerCnt)
                 Next layerCnt
             End If
 
             'エリア、レイヤー位置をMax値を算出
-            If (tnit.UnitAreaNo + tnit.ExpandArea + tnit.UnitAreaEndNo - 1) > areaCount Then
-                areaCount = tnit.UnitAreaNo + tnit.ExpandArea + tnit.UnitAreaEndNo - 1
+            If (unit.UnitAreaNo + unit.ExpandArea + unit.UnitAreaEndNo - 1) > areaCount Then
+                areaCount = unit.UnitAreaNo + unit.ExpandArea + unit.UnitAreaEndNo - 1
             End If
-            If (tnit.UnitLayerNo + tnit.ExpandLayer + tnit.UnitLayerEndNo - 1) > layerCount Then
-                layerCount = tnit.UnitLayerNo + tnit.ExpandLayer + tnit.UnitLayerEndNo - 1
+            If (unit.UnitLayerNo + unit.ExpandLayer + unit.UnitLayerEndNo - 1) > layerCount Then
+                layerCount = unit.UnitLayerNo + unit.ExpandLayer + unit.UnitLayerEndNo - 1
             End If
-        Next muxEndCnt
+        Next unitIdx
 
         'フォルダのエンドにエリアレイヤーの最大値を格納
         baseUnit.UnitAreaEndNo = baseUnit.UnitAreaEndNo + areaCount
