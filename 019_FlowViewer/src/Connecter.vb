@@ -88,7 +88,7 @@ Public Class Connecter
 
         ' The line always enters at the top centre of the end unit; units are 160 wide, so +80 is
         ' the centre.
-        connecterInX = CInt(absEdLocation.X + 80)
+        connecterInX = absEdLocation.X + 80
         connecterInY = absEdLocation.Y
 
         If startUnit.SeniorFolderNo = endUnit.SeniorFolderNo Then
@@ -103,7 +103,7 @@ Public Class Connecter
 
                 If (absStUnitLayerNo + 1 = absEdUnitLayerNo) OrElse (calcFlg = True) Then
                     ' 同じレイヤの場合
-                    connecterOutX = CInt(absStLocation.X + 80)
+                    connecterOutX = absStLocation.X + 80
                     connecterOutY = absStLocation.Y + unitHeight
 
                     Exit Sub
@@ -115,11 +115,11 @@ Public Class Connecter
                 If absEdUnitAreaNo < absStUnitAreaNo Then
                     ' 左始点の場合
                     connecterOutX = absStLocation.X
-                    connecterX(0) = CInt(connecterOutX - 5)
+                    connecterX(0) = connecterOutX - 5
                 Else
                     ' 右始点の場合
                     connecterOutX = absStLocation.X + 160 - 0
-                    connecterX(0) = CInt(connecterOutX + 5)
+                    connecterX(0) = connecterOutX + 5
                 End If
 
                 ' Heights are 40 and 26, so the half is exact: 20 or 13.
@@ -138,7 +138,7 @@ Public Class Connecter
                     End If
                 End If
             Else
-                connecterOutX = CInt(absStLocation.X + 80)
+                connecterOutX = absStLocation.X + 80
                 connecterOutY = absStLocation.Y + unitHeight
 
                 If absStUnitLayerNo + 1 < absEdUnitLayerNo Then
@@ -224,7 +224,7 @@ Public Class Connecter
 
                 ' 同じ条件接続が一つもない場合、とりあえず、ORと同じ条件
                 If sameConditionConnectFlg = False Then
-                    connecterOutX = CInt(absStLocation.X + 80)
+                    connecterOutX = absStLocation.X + 80
                     connecterOutY = absStLocation.Y + unitHeight
 
                     connecterX(0) = connecterOutX

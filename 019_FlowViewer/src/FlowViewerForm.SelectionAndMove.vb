@@ -315,7 +315,7 @@ Partial Public Class FlowViewerForm
         ' A drag over empty space keeps it.
         isFirstFlg = False
         For i As Integer = 0 To m_AllUnitList.Count - 1     '全てのユニットを順に処理
-            Dim eachUnit As Unit_Base = CType(m_AllUnitList(i), Unit_Base)
+            Dim eachUnit As Unit_Base = m_AllUnitList(i)
             Dim unitTopLeft As Point
             Dim unitBottomRight As Point
             ' The unit whose number equals the last list index is never drag-selected. A drag
