@@ -434,10 +434,9 @@ Public Class FZ_AppMgrForm
 
     Private Sub Activate3()
         Try
-            ' hWndInsertAfter -1 is HWND_TOPMOST. The flags 16 + 2 + 1 are SWP_NOACTIVATE,
-            ' SWP_NOMOVE and SWP_NOSIZE, so the zero position and size are ignored. Failures are
+            ' With SWP_NOMOVE and SWP_NOSIZE the zero position and size are ignored. Failures are
             ' ignored.
-            SetWindowPos(Me.Handle, New IntPtr(-1), 0, 0, 0, 0, 16 + 2 + 1)
+            SetWindowPos(Me.Handle, New IntPtr(HWND_TOPMOST), 0, 0, 0, 0, SWP_NOACTIVATE + SWP_NOMOVE + SWP_NOSIZE)
         Catch
         End Try
     End Sub
