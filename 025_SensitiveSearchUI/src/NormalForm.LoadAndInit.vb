@@ -198,14 +198,14 @@ Partial Public Class NormalForm
 #Region " InitControl メソッド (Object にテキストを登録)"
     Private Sub InitControl()
 
-        Dim bCoral As Boolean = False
+        Dim bColor As Boolean = False
 
         'モノクロ用
         UnitDataN("cameraColor") = GetImageFormat(0)
         ' Format 2 is treated as color. The deviation limit is 0 to 221 for color and 0 to 127
         ' otherwise.
         If GetImageFormat(0) = 2 Then   'Color
-            bCoral = True
+            bColor = True
             limDeviation.MaxValue = 221
             limDeviation.MinValue = 0
         Else
@@ -338,7 +338,7 @@ Partial Public Class NormalForm
             UnitDataN("cameraHeight") = height
 
             'ユニットデータ計算
-            If bCoral = True And width = 640 And height = 480 Then
+            If bColor = True And width = 640 And height = 480 Then
                 bColorVGA = True
             End If
         Else

@@ -751,7 +751,7 @@ Partial Public Class NormalForm
     Private Sub imgMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgMain.MouseUp
         Dim selectedAreaNo As Integer
         Dim getDeviation As Integer
-        Dim e_tcNoamal As Integer
+        Dim tabNo As Integer
 
         ''編集権限なしなら抜ける↓↓
         If (Not (isEditableParam("AreaSetting") Or isEditableParam("allEditable"))) Then
@@ -761,9 +761,9 @@ Partial Public Class NormalForm
 
         ''表示タブ番号の取得
         ''コンテキストメニュー表示
-        e_tcNoamal = tcNormal.SelectedIndex
+        tabNo = tcNormal.SelectedIndex
 
-        If e_tcNoamal = 0 Then
+        If tabNo = 0 Then
             '基板検定設定タブのコンテキストメニュー
             If chkPlainAreaInspection.Value = 0 Then
                 ' Colour menu availability follows chkPlainAreaInspection. It is set before the
