@@ -216,8 +216,8 @@ Partial Public Class NormalForm
         ' Only the low 16 bits of element 0 are compared as the figure length, and the high bits
         ' are ignored. For example, &H0002000C and &H0005000C both give 12, so they count as the
         ' same length.
-        Figureint1 = FigureDataTemp(0) And CInt(&HFFFF)
-        Figureint2 = FigureData(0) And CInt(&HFFFF)
+        Figureint1 = FigureDataTemp(0) And &HFFFF
+        Figureint2 = FigureData(0) And &HFFFF
         If Figureint1 = Figureint2 Then
             ' The number of elements compared is the low-word value divided by 4, rounded up. A
             ' value of 12 compares elements 0 to 2, and a value of 13 compares elements 0 to 3.
@@ -834,7 +834,7 @@ Partial Public Class NormalForm
                 End If
 
                 ' The menu opens 35 pixels right of and below the click point.
-                ContextAreaEnabled.Show(imgMain, New Point(e.X + CInt(35), e.Y + CInt(35)))
+                ContextAreaEnabled.Show(imgMain, New Point(e.X + 35, e.Y + 35))
             Else
                 '範囲外であれば、なにもしない
             End If
@@ -853,7 +853,7 @@ Partial Public Class NormalForm
         ' The area number is the text after the first ":" in MenuItemTitle, plus 1, which undoes
         ' the minus 1 applied when the title was built. The AREA text must end in its only colon,
         ' or Integer.Parse throws.
-        selectAreaNo = Integer.Parse(MenuItemTitle.Text.Split(CType(":", Char))(1)) + 1
+        selectAreaNo = Integer.Parse(MenuItemTitle.Text.Split(":"c)(1)) + 1
 
         ' Search means kind 0 in the low word with enabled set to 1. ChangeAreaItem is read after
         ' both writes.
@@ -896,7 +896,7 @@ Partial Public Class NormalForm
         Dim selectAreaNo As Integer
         Dim ret As Double
         ''選択エリア
-        selectAreaNo = Integer.Parse(MenuItemTitle.Text.Split(CType(":", Char))(1)) + 1
+        selectAreaNo = Integer.Parse(MenuItemTitle.Text.Split(":"c)(1)) + 1
 
         ' Same steps as Search, but with kind 1.
         SetUnitData("SetAreaItemKind", selectAreaNo * &H10000 + 1)
@@ -933,7 +933,7 @@ Partial Public Class NormalForm
     '/// *** 履歴 :
     Private Sub MenuItemOFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemOFF.Click
         Dim selectAreaNo As Integer
-        selectAreaNo = Integer.Parse(MenuItemTitle.Text.Split(CType(":", Char))(1)) + 1
+        selectAreaNo = Integer.Parse(MenuItemTitle.Text.Split(":"c)(1)) + 1
         ' OFF only clears the enabled flag. The item kind is kept, and ChangeAreaItem is not read.
         SetUnitData("SetAreaEnabled", selectAreaNo * &H10000 + 0)
         '***2007/10/04ビーズとたこ焼き対応***
