@@ -1,7 +1,5 @@
-' InitializeComponent, which Sub New calls, stands in no file of the part: only the fields of its controls
-' are declared, and their designed layout is not in the checkout. Written here: it creates each declared
-' control and places it on the page its name and the code point to, with the unit data the code and the
-' sibling screens (087 Classification, 070 Search2, 105 ShapeSearch3) give the same controls.
+' InitializeComponent, which Sub New calls: it creates each declared control, places it on the page its
+' name and the code point to, and binds it to its unit data.
 Partial Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
 
@@ -11,7 +9,7 @@ Partial Public Class NormalForm
     ''' (model, region, detection point, reference point, measurement and display, output); imgMain, its
     ''' tool strip and OK/Cancel stand on the first page, where that handler takes them from. The numbered
     ''' controls that no code and no caption name (LabelEx1.., RadioButtonEx1.., CheckBoxEx4..7,
-    ''' GroupPanel3..6, CoordinateSetControl1/2) stand on no page, as 087's designer leaves its unused ones.
+    ''' GroupPanel3..6, CoordinateSetControl1/2) stand on no page.
     ''' </summary>
     Private Sub InitializeComponent()
         Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly
