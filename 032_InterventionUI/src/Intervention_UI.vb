@@ -1518,7 +1518,7 @@ Partial Public Class Intervention_UI
     Private Function GetDataString(ByVal dataIdent As String, Optional ByVal index As Integer = -1) As String
         Dim iRet As Integer = 0
         ' "0" is both the starting value and the result on failure.
-        Dim data As String = CStr(0)
+        Dim data As String = "0"
 
         If Me.FormType = FORM_TYPE_NOMEASURE Then
             If (index <> -1) Then
@@ -1527,7 +1527,7 @@ Partial Public Class Intervention_UI
                 iRet = GetUnitData(imgMain.unitNo, dataIdent, data)
             End If
             If iRet Then
-                Return CStr(0)
+                Return "0"
             End If
         Else
             If (index <> -1) Then
@@ -1537,7 +1537,7 @@ Partial Public Class Intervention_UI
             End If
 
             If iRet Then
-                Return CStr(0)
+                Return "0"
             End If
         End If
         Return data
