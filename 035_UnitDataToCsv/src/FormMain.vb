@@ -1004,7 +1004,7 @@ Public Class FormMain
                 ' is included.
                 seria.GetValue("UNITDATA." + unitData.Ident, DL_ENABLE, GetType(String), printEnable)
 
-                Select Case CType(printEnable, String)
+                Select Case printEnable
                     ' "1" or empty means listed; any other value excludes the item from the
                     ' export.
                     Case "1", ""
