@@ -772,10 +772,10 @@ Partial Public Class NormalForm
 
         ' New Integer(4) {} is five zero elements. Writing them clears the stored figure for this
         ' slot.
-        Dim iIndex As Integer() = New Integer(4) {}
+        Dim figData As Integer() = New Integer(4) {}
         ' The slot here is indexNo * 5 + modelNo. It matches the indexNo * NumModel + modelNo
         ' slots used elsewhere while NumModel is 5.
-        SetUnitFigure((indexNo * 5) + modelNo, iIndex)
+        SetUnitFigure((indexNo * 5) + modelNo, figData)
 
         bFigureCheck((indexNo * 5) + modelNo) = False
         bModelCheck((indexNo * 5) + modelNo) = False
@@ -840,20 +840,20 @@ Partial Public Class NormalForm
             Case 2 'モデル登録
 
                 If rbRegion.Checked Then
-                    Dim iIndex As Integer() = New Integer(0) {}
-                    figsetSetting.GetFigureData(iIndex)
+                    Dim figData As Integer() = New Integer(0) {}
+                    figsetSetting.GetFigureData(figData)
                     ' The region and model figures live just past the per-character slots. With
                     ' NumIndex 10 and NumModel 5 these are slots 50 and 51.
-                    SetUnitFigure((NumIndex * NumModel), iIndex)
+                    SetUnitFigure((NumIndex * NumModel), figData)
                 Else
-                    Dim iIndex As Integer() = New Integer(0) {}
-                    figsetSetting.GetFigureData(iIndex)
-                    SetUnitFigure((NumIndex * NumModel) + 1, iIndex)
+                    Dim figData As Integer() = New Integer(0) {}
+                    figsetSetting.GetFigureData(figData)
+                    SetUnitFigure((NumIndex * NumModel) + 1, figData)
                 End If
 
             Case 0
                 Dim bCheck As Boolean = True
-                Dim iIndex As Integer() = New Integer(0) {} '登録値
+                Dim figData As Integer() = New Integer(0) {} '登録値
                 ' When the drawn figure differs from the stored one, bCheck becomes False. The
                 ' next call then puts the stored figure back into the control and shows Message2.
                 Call CheckFigureRegister(indexNo * NumModel + modelNo, figsetSetting, bCheck)
@@ -890,21 +890,21 @@ Partial Public Class NormalForm
     ''' <remarks>
     ''' </remarks>
     Private Sub CheckFigureRegister(ByVal figureNo As Int32, ByRef figsetTarget As FigureSetControl, ByRef checkOK As Boolean)
-        Dim iIndex As Integer() = New Integer(0) {} '登録値
+        Dim figData As Integer() = New Integer(0) {} '登録値
 
-        figsetTarget.GetFigureData(iIndex)
-        Dim iIndex2 As Integer() = New Integer(0) {}
+        figsetTarget.GetFigureData(figData)
+        Dim unitFigData As Integer() = New Integer(0) {}
         Dim iFigKind As Integer
-        GetUnitFigure(figureNo, iFigKind, iIndex2)
+        GetUnitFigure(figureNo, iFigKind, unitFigData)
 
         ' Only the low 16 bits of the first word are compared first. When they match, the first
         ' Ceiling(n / 4) words must also match, where n is that 16-bit value. For n = 10, words 0
         ' to 2 are compared.
-        Dim iFDKind As Integer = iIndex(0) And &HFFFF
-        Dim iFCKind As Integer = iIndex2(0) And &HFFFF
+        Dim iFDKind As Integer = figData(0) And &HFFFF
+        Dim iFCKind As Integer = unitFigData(0) And &HFFFF
         If iFDKind = iFCKind Then
             For i As Integer = 0 To CInt(Math.Ceiling(iFCKind / 4)) - 1
-                If iIndex(i) <> iIndex2(i) Then
+                If figData(i) <> unitFigData(i) Then
                     checkOK = False
                     Exit For
                 End If
@@ -926,16 +926,16 @@ Partial Public Class NormalForm
     ''' </history>
     ''' -------------------------------------------------------------------------------
     Private Sub CheckFigureRegisterMessage(ByVal figureNo As Int32, ByRef figsetTarget As FigureSetControl, ByRef checkOK As Boolean, ByVal message As String)
-        Dim iIndex As Integer() = New Integer(0) {} '登録値
-        figsetTarget.GetFigureData(iIndex)
-        Dim iIndex2 As Integer() = New Integer(0) {}
+        Dim figData As Integer() = New Integer(0) {} '登録値
+        figsetTarget.GetFigureData(figData)
+        Dim unitFigData As Integer() = New Integer(0) {}
         Dim iFigKind As Integer
-        GetUnitFigure(figureNo, iFigKind, iIndex2)
+        GetUnitFigure(figureNo, iFigKind, unitFigData)
         ' On a mismatch, the stored figure kind and data are written back into the control before
         ' the message is shown.
         If checkOK = False Then
             figsetTarget.FigureKind = iFigKind
-            figsetTarget.SetFigureData(iIndex2)
+            figsetTarget.SetFigureData(unitFigData)
             MessageDialog.Show(message, GetText("MsgboxTitle"), MessageBoxButtons.OK)
         End If
     End Sub
