@@ -95,7 +95,7 @@ Partial Public Class NormalForm
                 ' in the designer therefore moves every variant. A machine type outside 0 to 7
                 ' switches on no group.
                 Select Case intMachineType
-                    Case 0
+                    Case STAGE_XY
                         'XY
                         grpbfAmendXY.Location = grpbfAmendUVWR.Location
                         grpafAmendXY.Location = grpafAmendUVWR.Location
@@ -118,7 +118,7 @@ Partial Public Class NormalForm
                     ' Types 1 and 2 differ only in the stage caption key: lblXYTHStage here and
                     ' lblTHXYStage in type 2. A change to one branch usually belongs in the other
                     ' as well.
-                    Case 1
+                    Case STAGE_XYT
                         Dim machineType As Integer = 0
                         ' θ指定方法
                         machineType = Me.get_UnitDataN("thetaType")
@@ -190,7 +190,7 @@ Partial Public Class NormalForm
                         End If
 
                     ' Same layout as type 1 apart from the stage caption key.
-                    Case 2
+                    Case STAGE_TXY
                         Dim machineType As Integer = 0
                         ' θ指定方法
                         machineType = Me.get_UnitDataN("thetaType")
@@ -245,7 +245,7 @@ Partial Public Class NormalForm
 
                     ' Type 4 shows the same set of values with the R axis added, in labels
                     ' suffixed 2 instead of 1.
-                    Case 3
+                    Case STAGE_UVW
                         lblRotUVW.Text = rotationPolarValue
 
                         ' 進行軸(U軸)
@@ -305,7 +305,7 @@ Partial Public Class NormalForm
 
                     ' grpbfAmendUVWR and grpafAmendUVWR are themselves the location anchors, so
                     ' unlike the other types they are not moved.
-                    Case 4
+                    Case STAGE_UVWR
                         lblRotUVWR.Text = rotationPolarValue
 
 
@@ -369,7 +369,7 @@ Partial Public Class NormalForm
 
                     ' Types 5 and 6 differ only in the stage caption key: lblXTHStage here and
                     ' lblTHXStage in type 6.
-                    Case 5
+                    Case STAGE_XT
                         Dim machineType As Integer = 0
                         ' θ指定方法(コンボボックス)
                         machineType = Me.get_UnitDataN("thetaType")
@@ -383,7 +383,7 @@ Partial Public Class NormalForm
                         grpafAmendXT.Location = grpafAmendUVWR.Location
 
                         ' moveAxisによって表示を切り替える
-                        If moveAxis = 0 Then
+                        If moveAxis = MOVEAXIS_X Then
                             '　moveAxisX
                             calcBoxPositionX.Text = Me.get_UnitDataS("destPositionX")
                             lblBFAxisX2.Visible = True
@@ -394,7 +394,7 @@ Partial Public Class NormalForm
                             calBoxTHsrcAxisY2.Visible = False
                             lblAFAxisY2.Visible = False
                             calBoxTHdestAxisY2.Visible = False
-                        ElseIf moveAxis = 1 Then
+                        ElseIf moveAxis = MOVEAXIS_Y Then
                             '　moveAxisY
                             calcBoxPositionY.Text = Me.get_UnitDataS("destPositionY")
                             lblBFAxisY2.Visible = True
@@ -418,16 +418,16 @@ Partial Public Class NormalForm
                             ' θ指定（THステージ）
                             lblStageXT.Text = Me.GetText("lblXTHStage")
                             lblRotXT.Text = rotationPolarValue
-                            If moveAxis = 0 Then
+                            If moveAxis = MOVEAXIS_X Then
                                 lblMoveAxis8.Text = Me.GetText("lblAxisX")
-                            ElseIf moveAxis = 1 Then
+                            ElseIf moveAxis = MOVEAXIS_Y Then
                                 lblMoveAxis8.Text = Me.GetText("lblAxisY")
                             End If
                             ' coordinate 0 selects the lblCoordinateL text and 1 selects
                             ' lblCoordinateR; other values leave the label unchanged.
-                            If coordinate = 0 Then
+                            If coordinate = COORDINATE_L Then
                                 lblXthCoordinateValue.Text = Me.GetText("lblCoordinateL")
-                            ElseIf coordinate = 1 Then
+                            ElseIf coordinate = COORDINATE_R Then
                                 lblXthCoordinateValue.Text = Me.GetText("lblCoordinateR")
                             End If
                             grpDataXT.Location = grpDataXY.Location
@@ -446,14 +446,14 @@ Partial Public Class NormalForm
                             ' θ指定（Lステージ）
                             lblStageXL.Text = Me.GetText("lblXTHStage")
                             lblRotXL.Text = rotationPolarValue
-                            If moveAxis = 0 Then
+                            If moveAxis = MOVEAXIS_X Then
                                 lblMoveAxis7.Text = Me.GetText("lblAxisX")
-                            ElseIf moveAxis = 1 Then
+                            ElseIf moveAxis = MOVEAXIS_Y Then
                                 lblMoveAxis7.Text = Me.GetText("lblAxisY")
                             End If
-                            If coordinate = 0 Then
+                            If coordinate = COORDINATE_L Then
                                 lblXLCoordinateValue.Text = Me.GetText("lblCoordinateL")
-                            ElseIf coordinate = 1 Then
+                            ElseIf coordinate = COORDINATE_R Then
                                 lblXLCoordinateValue.Text = Me.GetText("lblCoordinateR")
                             End If
                             lblDist7.Text = disR1.ToString("0.000000")
@@ -470,7 +470,7 @@ Partial Public Class NormalForm
                         End If
 
                     ' Same as type 5 apart from the stage caption key.
-                    Case 6
+                    Case STAGE_TX
                         Dim machineType As Integer = 0
                         ' θ指定方法(コンボボックス)
                         machineType = Me.get_UnitDataN("thetaType")
@@ -481,7 +481,7 @@ Partial Public Class NormalForm
                         grpafAmendXT.Location = grpafAmendUVWR.Location
 
                         ' moveAxisによって表示を切り替える
-                        If moveAxis = 0 Then
+                        If moveAxis = MOVEAXIS_X Then
                             '　moveAxisX
                             calcBoxPositionX.Text = Me.get_UnitDataS("destPositionX")
                             lblBFAxisX2.Visible = True
@@ -492,7 +492,7 @@ Partial Public Class NormalForm
                             calBoxTHsrcAxisY2.Visible = False
                             lblAFAxisY2.Visible = False
                             calBoxTHdestAxisY2.Visible = False
-                        ElseIf moveAxis = 1 Then
+                        ElseIf moveAxis = MOVEAXIS_Y Then
                             '　moveAxisY
                             calcBoxPositionY.Text = Me.get_UnitDataS("destPositionY")
                             lblBFAxisY2.Visible = True
@@ -514,14 +514,14 @@ Partial Public Class NormalForm
                             lblStageXT.Text = Me.GetText("lblTHXStage")
                             lblRotXT.Text = rotationPolarValue
 
-                            If moveAxis = 0 Then
+                            If moveAxis = MOVEAXIS_X Then
                                 lblMoveAxis8.Text = Me.GetText("lblAxisX")
-                            ElseIf moveAxis = 1 Then
+                            ElseIf moveAxis = MOVEAXIS_Y Then
                                 lblMoveAxis8.Text = Me.GetText("lblAxisY")
                             End If
-                            If coordinate = 0 Then
+                            If coordinate = COORDINATE_L Then
                                 lblXthCoordinateValue.Text = Me.GetText("lblCoordinateL")
-                            ElseIf coordinate = 1 Then
+                            ElseIf coordinate = COORDINATE_R Then
                                 lblXthCoordinateValue.Text = Me.GetText("lblCoordinateR")
                             End If
                             grpDataXT.Location = grpDataXY.Location
@@ -537,14 +537,14 @@ Partial Public Class NormalForm
                             lblStageXL.Text = Me.GetText("lblTHXStage")
                             lblRotXL.Text = rotationPolarValue
 
-                            If moveAxis = 0 Then
+                            If moveAxis = MOVEAXIS_X Then
                                 lblMoveAxis7.Text = Me.GetText("lblAxisX")
-                            ElseIf moveAxis = 1 Then
+                            ElseIf moveAxis = MOVEAXIS_Y Then
                                 lblMoveAxis7.Text = Me.GetText("lblAxisY")
                             End If
-                            If coordinate = 0 Then
+                            If coordinate = COORDINATE_L Then
                                 lblXLCoordinateValue.Text = Me.GetText("lblCoordinateL")
-                            ElseIf coordinate = 1 Then
+                            ElseIf coordinate = COORDINATE_R Then
                                 lblXLCoordinateValue.Text = Me.GetText("lblCoordinateR")
                             End If
                             lblDist7.Text = disR1.ToString("0.000000")
@@ -561,7 +561,7 @@ Partial Public Class NormalForm
                     ' target position boxes loaded. moveAxis picks which of the X and Y field sets
                     ' is visible. A value other than 0 or 1 leaves their visibility and the axis
                     ' title as they were.
-                    Case 7
+                    Case STAGE_XORY
                         moveAxis = Me.get_UnitDataN("moveAxis")
 
                         grpbfAmendXorY.Location = grpbfAmendUVWR.Location
@@ -569,7 +569,7 @@ Partial Public Class NormalForm
 
                         grpbfAmendXorY.Visible = True
                         grpafAmendXorY.Visible = True
-                        If moveAxis = 0 Then
+                        If moveAxis = MOVEAXIS_X Then
                             lblBFAxisXorYX.Visible = True
                             calBFAxisXorYX.Visible = True
                             lblAFAxisXorYX.Visible = True
@@ -578,7 +578,7 @@ Partial Public Class NormalForm
                             calBFAxisXorYY.Visible = False
                             lblAFAxisXorYY.Visible = False
                             calAFAxisXorYY.Visible = False
-                        ElseIf moveAxis = 1 Then
+                        ElseIf moveAxis = MOVEAXIS_Y Then
                             lblBFAxisXorYX.Visible = False
                             calBFAxisXorYX.Visible = False
                             lblAFAxisXorYX.Visible = False
@@ -589,18 +589,18 @@ Partial Public Class NormalForm
                             calAFAxisXorYY.Visible = True
                         End If
                         ' 移動軸タイトル設定
-                        If moveAxis = 0 Then
+                        If moveAxis = MOVEAXIS_X Then
                             lblMoveAxisXorY.Text = Me.GetText("lblAxisX")
-                        ElseIf moveAxis = 1 Then
+                        ElseIf moveAxis = MOVEAXIS_Y Then
                             lblMoveAxisXorY.Text = Me.GetText("lblAxisY")
                         End If
                         ' coordinate is read only for this type's label; it does not affect which
                         ' fields are visible.
                         coordinate = Me.get_UnitDataN("coordinate")
                         ' X(Y)座標 ラベル
-                        If coordinate = 0 Then
+                        If coordinate = COORDINATE_L Then
                             lblXorYCoordinateValue.Text = Me.GetText("lblCoordinateL")
-                        ElseIf coordinate = 1 Then
+                        ElseIf coordinate = COORDINATE_R Then
                             lblXorYCoordinateValue.Text = Me.GetText("lblCoordinateR")
                         End If
 
@@ -623,7 +623,7 @@ Partial Public Class NormalForm
                 Select Case intMachineDataUnitNo
                     ' Robot type 0 reuses the same XY before/after groups and boxes as stage type
                     ' 0, so a layout change to them affects both.
-                    Case 0
+                    Case ROBOT_XYZ
                         lblRobotType1.Text = Me.GetText("lblRobotType")
                         lblRobotXYZ.Text = Me.GetText("lblRobotXYZ")
 
@@ -647,7 +647,7 @@ Partial Public Class NormalForm
                         grpbfAmendXY.Visible = True
                         grpafAmendXY.Visible = True
 
-                    Case 1
+                    Case ROBOT_XYZR
                         ' Robot type 1 is the only robot layout that shows the configured rotation
                         ' direction.
                         lblRotXYZR.Text = rotationPolarValue
@@ -662,16 +662,16 @@ Partial Public Class NormalForm
                         ' the grip correction group's location, so the height is computed from
                         ' that slot. For any mode other than 0 or 1, neither inner group is shown
                         ' and the height keeps its last value.
-                        If (intRobotApplicationMode = 0) Then
+                        If (intRobotApplicationMode = APP_GRIP_CORRECT) Then
                             ' 把持補正カメラ（表示）
                             grpGripCorrectParamXYZR.Visible = True
 
                             ' MoveAXIS
                             lblMoveAxisXYZR.Text = Me.getCamMoveAxis()
                             ' ロボット制御設定（ラベル反映）
-                            If robotControlType = 0 Then
+                            If robotControlType = FIXED_POSITION Then
                                 lblRobotCtrlSetting.Text = Me.GetText("lblFixedPos")
-                            ElseIf robotControlType = 1 Then
+                            ElseIf robotControlType = MEASURE_POSITION Then
                                 lblRobotCtrlSetting.Text = Me.GetText("lblMeasPos")
                             End If
 
@@ -680,7 +680,7 @@ Partial Public Class NormalForm
 
                             ' ピックアンドプレースデータ（非表示）
                             grpPickPlaceParamXYZR.Visible = False
-                        ElseIf intRobotApplicationMode = 1 Then
+                        ElseIf intRobotApplicationMode = APP_PICK_PLACE Then
                             ' ピックアンドプレースデータ（表示）
                             grpPickPlaceParamXYZR.Visible = True
 
@@ -688,10 +688,10 @@ Partial Public Class NormalForm
                             ' correction layout never updates this label.
                             Dim intCameraMount As Integer = Me.get_UnitDataN("cameraMount")
 
-                            If intCameraMount = 0 Then
+                            If intCameraMount = CAMERA_MOUNT_FIX Then
                                 ' "カメラ取り付け"
                                 lblXYZRPPCameraMountSetting.Text = Me.GetText("lblMountFixed")
-                            ElseIf intCameraMount = 1 Then
+                            ElseIf intCameraMount = CAMERA_MOUNT_ONHAND Then
                                 ' "オンハンド"
                                 lblXYZRPPCameraMountSetting.Text = Me.GetText("lblOnHand")
                             End If
@@ -754,7 +754,7 @@ Partial Public Class NormalForm
                         grpbfAmendXYθ.Visible = True
                         grpafAmendXYθ.Visible = True
 
-                    Case 2
+                    Case ROBOT_XYZWPR
 
                         ' The rotation label here is fixed to the lblPositive text and does not
                         ' use rotationPolarValue.
@@ -770,10 +770,10 @@ Partial Public Class NormalForm
                         ' Same mapping as pick and place mode in type 1: 0 selects lblMountFixed
                         ' and 1 selects lblOnHand. Other values leave the label from the previous
                         ' refresh.
-                        If intCameraMount = 0 Then
+                        If intCameraMount = CAMERA_MOUNT_FIX Then
                             ' "カメラ取り付け"
                             lblXYZWPRCameraMountSetting.Text = Me.GetText("lblMountFixed")
-                        ElseIf intCameraMount = 1 Then
+                        ElseIf intCameraMount = CAMERA_MOUNT_ONHAND Then
                             ' "オンハンド"
                             lblXYZWPRCameraMountSetting.Text = Me.GetText("lblOnHand")
                         End If
@@ -784,10 +784,10 @@ Partial Public Class NormalForm
                         Dim intPoseRotationType As Integer = Me.get_UnitDataN("poseRotationType")
 
                         ' Values other than 0 and 1 leave the label from the previous refresh.
-                        If intPoseRotationType = 0 Then
+                        If intPoseRotationType = POSE_EULER_ZYX Then
                             ' Pose Rotation Type as ZYX
                             lblXYZWPRPoseRotationTypeSetting.Text = Me.GetText("lblPoseRotationTypeZYX")
-                        ElseIf intPoseRotationType = 1 Then
+                        ElseIf intPoseRotationType = POSE_EULER_ZYZ Then
                             ' Pose Rotation Type as ZYZ
                             lblXYZWPRPoseRotationTypeSetting.Text = Me.GetText("lblPoseRotationTypeZYZ")
                         End If

@@ -17,13 +17,13 @@ Partial Public Class NormalForm
             ' their previous text, and an unknown ident or type changes nothing.
             If unitIdent = STAGEDATA_NAME Then
                 Select Case stageType
-                    Case 0
+                    Case STAGE_XY
                         calBoxSrcAxisX.CalculateStr = UnitDataS("srcAxisX")
                         calBoxSrcAxisY.CalculateStr = UnitDataS("srcAxisY")
                         calBoxdestAxisX.CalculateStr = UnitDataS("destAxisX")
                         calBoxdestAxisY.CalculateStr = UnitDataS("destAxisY")
                     ' Types 1 and 2 share one set of boxes, and types 5 and 6 share the "2" set.
-                    Case 1, 2
+                    Case STAGE_XYT, STAGE_TXY
                         calBoxTHsrcAxisX.CalculateStr = UnitDataS("srcAxisX")
                         calBoxTHsrcAxisY.CalculateStr = UnitDataS("srcAxisY")
                         calBoxTHdestAxisX.CalculateStr = UnitDataS("destAxisX")
@@ -40,21 +40,21 @@ Partial Public Class NormalForm
                                 calBoxTHdestAxisAngle.CalculateStr = UnitDataS("destAxisTheta")
 
                         End Select
-                    Case 3
+                    Case STAGE_UVW
                         calBoxUVWAxisU.CalculateStr = UnitDataS("srcAxisU")
                         calBoxUVWAxisV.CalculateStr = UnitDataS("srcAxisV")
                         calBoxUVWAxisW.CalculateStr = UnitDataS("srcAxisW")
                         calBoxUVWdestU.CalculateStr = UnitDataS("destAxisU")
                         calBoxUVWdestV.CalculateStr = UnitDataS("destAxisV")
                         calBoxUVWdestW.CalculateStr = UnitDataS("destAxisW")
-                    Case 4
+                    Case STAGE_UVWR
                         calBoxUVWRSrcU.CalculateStr = UnitDataS("srcAxisU")
                         calBoxUVWRSrcV.CalculateStr = UnitDataS("srcAxisV")
                         calBoxUVWRSrcW.CalculateStr = UnitDataS("srcAxisW")
                         calBoxUVWRDestU.CalculateStr = UnitDataS("destAxisU")
                         calBoxUVWRDestV.CalculateStr = UnitDataS("destAxisV")
                         calBoxUVWRDestW.CalculateStr = UnitDataS("destAxisW")
-                    Case 5, 6
+                    Case STAGE_XT, STAGE_TX
                         calBoxTHsrcAxisX2.CalculateStr = UnitDataS("srcAxisX")
                         calBoxTHsrcAxisY2.CalculateStr = UnitDataS("srcAxisY")
                         calBoxTHdestAxisX2.CalculateStr = UnitDataS("destAxisX")
@@ -67,7 +67,7 @@ Partial Public Class NormalForm
                                 calBoxTHsrcAxisAngle2.CalculateStr = UnitDataS("srcAxisTheta")
                                 calBoxTHdestAxisAngle2.CalculateStr = UnitDataS("destAxisTheta")
                         End Select
-                    Case 7
+                    Case STAGE_XORY
                         calBFAxisXorYX.CalculateStr = UnitDataS("srcAxisX")
                         calBFAxisXorYY.CalculateStr = UnitDataS("srcAxisY")
                         calAFAxisXorYX.CalculateStr = UnitDataS("destAxisX")
@@ -75,13 +75,13 @@ Partial Public Class NormalForm
                 End Select
             ElseIf unitIdent = ROBOTDATA_NAME Then
                 Select Case robotType
-                    Case 0
+                    Case ROBOT_XYZ
                         ' Robot types 0 and 2 write into the same X/Y boxes as stage type 0.
                         calBoxSrcAxisX.CalculateStr = UnitDataS("srcAxisX")
                         calBoxSrcAxisY.CalculateStr = UnitDataS("srcAxisY")
                         calBoxdestAxisX.CalculateStr = UnitDataS("destAxisX")
                         calBoxdestAxisY.CalculateStr = UnitDataS("destAxisY")
-                    Case 1
+                    Case ROBOT_XYZR
                         calBoxTHsrcAxisX.CalculateStr = UnitDataS("srcAxisX")
                         calBoxTHsrcAxisY.CalculateStr = UnitDataS("srcAxisY")
                         calBoxTHdestAxisX.CalculateStr = UnitDataS("destAxisX")
@@ -90,7 +90,7 @@ Partial Public Class NormalForm
                         ' does not look at thetaType.
                         calBoxTHsrcAxisAngle.CalculateStr = UnitDataS("srcAxisAngle")
                         calBoxTHdestAxisAngle.CalculateStr = UnitDataS("destAxisAngle")
-                    Case 2
+                    Case ROBOT_XYZWPR
                         calBoxSrcAxisX.CalculateStr = UnitDataS("srcAxisX")
                         calBoxSrcAxisY.CalculateStr = UnitDataS("srcAxisY")
                         calBoxSrcAxisYaw.CalculateStr = UnitDataS("srcAxisYaw")

@@ -293,9 +293,9 @@ Partial Public Class NormalForm
 
         ' Values other than 1 and -1 return an empty string.
         Select Case rotPolarValue
-            Case 1
+            Case ROT_POSITIVE
                 rotPolarVal = GetText("lblPositive")
-            Case -1
+            Case ROT_NEGATIVE
                 rotPolarVal = GetText("lblNegative")
         End Select
 
@@ -313,13 +313,13 @@ Partial Public Class NormalForm
 
         ' Values outside 0 to 3 return an empty string.
         Select Case axisKind
-            Case 0
+            Case X_POSITIVE
                 AxisKindVal = GetText("lblAxisXPositive")
-            Case 1
+            Case X_NEGATIVE
                 AxisKindVal = GetText("lblAxisXNegative")
-            Case 2
+            Case Y_POSITIVE
                 AxisKindVal = GetText("lblAxisYPositive")
-            Case 3
+            Case Y_NEGATIVE
                 AxisKindVal = GetText("lblAxisYNegative")
         End Select
         Return AxisKindVal
@@ -345,9 +345,9 @@ Partial Public Class NormalForm
         moveAxis = Me.UnitDataN("moveAxis")
         ' For machine types 5 and 6, moveAxis chooses one axis and the other flag is ignored. For
         ' type 5 with moveAxis 0 and both flags 1, only the X text is shown.
-        If (machineType = 6 Or machineType = 5) And moveAxis = 0 Then
+        If (machineType = STAGE_TX Or machineType = STAGE_XT) And moveAxis = MOVEAXIS_X Then
             camMoveAxisY = 0
-        ElseIf (machineType = 6 Or machineType = 5) And moveAxis = 1 Then
+        ElseIf (machineType = STAGE_TX Or machineType = STAGE_XT) And moveAxis = MOVEAXIS_Y Then
             camMoveAxisX = 0
         End If
 
