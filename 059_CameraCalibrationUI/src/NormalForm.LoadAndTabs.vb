@@ -47,7 +47,7 @@ Partial Public Class NormalForm
         Catch ex As Exception
             ' After this message, loading carries on and the dialog still opens with whatever data
             ' was read.
-            MsgBox("DataLoad Catch")  '#11261
+            MsgBox("DataLoad Catch")
         End Try
         ' This is set after the Try block, so even when loading fails the OK, Cancel and tab
         ' handlers stop ignoring events.
@@ -63,7 +63,7 @@ Partial Public Class NormalForm
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' Until Load has finished, the click is ignored so no result is returned from a half-built
         ' dialog.
-        If bInit = False Then Exit Sub '#11317
+        If bInit = False Then Exit Sub
 
         'OK押下時は結果返却
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
@@ -72,7 +72,7 @@ Partial Public Class NormalForm
 
     'キャンセルボタンクリック
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        If bInit = False Then Exit Sub '#11317
+        If bInit = False Then Exit Sub
 
         'キャンセルは値返さず
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
@@ -81,7 +81,7 @@ Partial Public Class NormalForm
 #End If
 
     Private Sub tcNormal_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcNormal.SelectedIndexChanged
-        If bInit = False Then Exit Sub '#11317
+        If bInit = False Then Exit Sub
 
         ' The cursor timer runs only while the point tab is shown; every other tab leaves it
         ' stopped.
@@ -104,7 +104,6 @@ Partial Public Class NormalForm
             '校正データ設定
             RefreshAllCalibrationData()
         ElseIf tabPageNo = 0 Then
-            '#16213
             tmrCalibCursor.Interval = MAX_POINT
             tmrCalibCursor.Enabled = True
             lblPintMemo.Visible = True
@@ -170,7 +169,6 @@ Partial Public Class NormalForm
         End If
     End Sub
 
-    '#16213
     Private Sub InitControl()
         Dim ex As Exception
         ' Any exception ends the remaining setup without a message.
@@ -361,7 +359,7 @@ Partial Public Class NormalForm
     ''' figure editing on the sampling and dimension tabs.
     ''' </summary>
     Private Sub figSetArea_EditFinished(ByVal sender As Object, ByVal e As System.EventArgs)
-        If bInit = False Then Exit Sub '#11317
+        If bInit = False Then Exit Sub
 
         Dim iTabNo As Integer = tcNormal.SelectedIndex
         If iTabNo = 2 Then 'Modi 2012/04/20 唯一のみだったので、Caseは止める
