@@ -100,10 +100,10 @@ Partial Public Class NormalForm
             tcNormal.TabPages(tabPageNo).Controls.Add(grpDisplay)
         End If
 
-        If tabPageNo = 4 Then
+        If tabPageNo = RESULT_INDEX Then
             '校正データ設定
             RefreshAllCalibrationData()
-        ElseIf tabPageNo = 0 Then
+        ElseIf tabPageNo = POINT_SET_INDEX Then
             tmrCalibCursor.Interval = MAX_POINT
             tmrCalibCursor.Enabled = True
             lblPintMemo.Visible = True
@@ -113,7 +113,7 @@ Partial Public Class NormalForm
             btnSampling.Visible = False
             PointRefreshUISetting() 'Add 2011/08/30
             imgMain.subNo = SUBNO_POINTSETUP
-        ElseIf tabPageNo = 1 Then
+        ElseIf tabPageNo = VALUE_SET_INDEX Then
             '座標系、ユニット設定の背面制御
             lblCoordinate.Visible = True    'Add 2013/07/18
             lblOrigin.Visible = True    'Add 2013/07/18
@@ -143,7 +143,7 @@ Partial Public Class NormalForm
             btnMakeCalibPoint.Enabled = True 'Add 2013/07/18
 
             imgMain.subNo = 10000
-        ElseIf tabPageNo = 2 Then
+        ElseIf tabPageNo = SAMPLING_SET_INDEX Then
             btnDeletePoint.Visible = True   'Add 2013/07/18
             btnEditPoint.Visible = True   'Add 2013/07/18
             lstSamplingSet.Visible = True
@@ -159,7 +159,7 @@ Partial Public Class NormalForm
             SampSubNoChange()
             SamplingRefreshUISetting()  'Add 2011/08/30
             DispSetSamplingRefresh()
-        ElseIf tabPageNo = 3 Then
+        ElseIf tabPageNo = DIMENSION_SET_INDEX Then
             ' Like tab 2, the identifier is switched before the sub number so the figure area
             ' works on dimension data.
             figSetArea.DataIdent = "DimSetup" 'Add 2014/02/12
@@ -362,13 +362,13 @@ Partial Public Class NormalForm
         If bInit = False Then Exit Sub
 
         Dim iTabNo As Integer = tcNormal.SelectedIndex
-        If iTabNo = 2 Then 'Modi 2012/04/20 唯一のみだったので、Caseは止める
+        If iTabNo = SAMPLING_SET_INDEX Then 'Modi 2012/04/20 唯一のみだったので、Caseは止める
             grpDisplay.Visible = True
             grpSamplingSet.Visible = True
             figSetArea.Visible = False
             lstSamplingSet.Focus()
 
-        ElseIf iTabNo = 3 Then 'Modi 2012/04/20 唯一のみだったので、Caseは止める
+        ElseIf iTabNo = DIMENSION_SET_INDEX Then 'Modi 2012/04/20 唯一のみだったので、Caseは止める
             grpDisplay.Visible = True
             grpDimensionSet.Visible = True
             figSetArea.Visible = False
