@@ -751,17 +751,17 @@ Partial Public Class NormalForm
             imgMain.subNo = SUBNO_SETPOINTDISP1
         ElseIf UnitDataN("dimMode") = ProcLib.ProcParam.DimeMode.Point And _
             UnitDataN("dispSettingWidthPoint") = 0 Then
-            imgMain.subNo = 12048
+            imgMain.subNo = SUBNO_SETPOINTIMPT1
         ElseIf UnitDataN("dimMode") = ProcLib.ProcParam.DimeMode.Point And _
             UnitDataN("dispSettingWidthPoint") = 2 Then
             imgMain.subNo = SUBNO_SETPOINTDISP2
         ElseIf UnitDataN("dimMode") = ProcLib.ProcParam.DimeMode.Point And _
             UnitDataN("dispSettingWidthPoint") = 0 Then
-            imgMain.subNo = 12048
+            imgMain.subNo = SUBNO_SETPOINTIMPT1
         Else
             ' Any other combination falls back to 10000, for example Width mode with
             ' dispSettingWidth 2.
-            imgMain.subNo = 10000
+            imgMain.subNo = SUBNO_MEASUREIMAGE
         End If
     End Sub
 

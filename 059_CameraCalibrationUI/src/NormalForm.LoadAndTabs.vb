@@ -142,7 +142,7 @@ Partial Public Class NormalForm
 
             btnMakeCalibPoint.Enabled = True 'Add 2013/07/18
 
-            imgMain.subNo = 10000
+            imgMain.subNo = SUBNO_MEASUREIMAGE
         ElseIf tabPageNo = SAMPLING_SET_INDEX Then
             btnDeletePoint.Visible = True   'Add 2013/07/18
             btnEditPoint.Visible = True   'Add 2013/07/18
