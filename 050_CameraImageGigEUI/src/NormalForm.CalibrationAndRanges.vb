@@ -121,7 +121,7 @@ Partial Public Class NormalForm
             ' At most three calibration points can be added by clicking.
             If .Items.Count >= 3 Then Exit Sub
             ' Points are only taken while the calibration tab (index 1) is showing.
-            If tcNormal.SelectedIndex <> 1 Then Exit Sub
+            If tcNormal.SelectedIndex <> CALIBRATION_INDEX Then Exit Sub
 
             If rdoPoint.Checked = True Then
                 ' The handler is detached while the point dialog is open, so a second point dialog
@@ -178,7 +178,7 @@ Partial Public Class NormalForm
         If bInit = False Then Exit Sub
         With lstPointSet
             If .Items.Count <= 0 Then Exit Sub
-            If tcNormal.SelectedIndex <> 1 Then Exit Sub
+            If tcNormal.SelectedIndex <> CALIBRATION_INDEX Then Exit Sub
             If rdoPoint.Checked = False And rdoSampling.Checked = False Then Exit Sub
             Try
                 index = lstPointSet.FocusedItem.Index
@@ -252,7 +252,7 @@ Partial Public Class NormalForm
 
     Private Sub imgMain_DisplayUpdate(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgMain.DisplayUpdate
         ' The calibration cursor is only drawn on the calibration tab in point mode.
-        If tcNormal.SelectedIndex = 1 And rdoPoint.Checked Then
+        If tcNormal.SelectedIndex = CALIBRATION_INDEX And rdoPoint.Checked Then
             DrawCalibCursor()
         End If
     End Sub
