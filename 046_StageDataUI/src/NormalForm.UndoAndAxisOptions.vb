@@ -110,12 +110,12 @@ Partial Public Class NormalForm
         sameFlag = 0
 
         '単位データを取得
-        If UnitDataN("machineType") = 3 Then
+        If UnitDataN("machineType") = STAGE_UVW Then
             ' Machine type 3 compares 6 distance/angle entries and type 4 compares 8. Any other
             ' machineType leaves limitValue at 0, so the second loop runs no times and only the
             ' two rotation-centre entries decide the result.
             limitValue = 6
-        ElseIf UnitDataN("machineType") = 4 Then
+        ElseIf UnitDataN("machineType") = STAGE_UVWR Then
             limitValue = 8
         End If
 
@@ -200,7 +200,7 @@ Partial Public Class NormalForm
             UnitDataN("axisAngleW") = UnitDataN("axisAngleWBackUp")
             ' The fourth axis R is restored only on machine type 4, which matches the 8 entries
             ' compared for that type.
-            If UnitDataN("machineType") = 4 Then
+            If UnitDataN("machineType") = STAGE_UVWR Then
                 numRX.Value = UnitDataN("axisPosXRBackUp")
                 numRY.Value = UnitDataN("axisPosYRBackUp")
                 numR4.Value = UnitDataN("axisDistRBackUp")
@@ -231,7 +231,7 @@ Partial Public Class NormalForm
             UnitDataN("axisAngleV") = UnitDataN("axisAngleVBackUp")
             numTH3.Value = UnitDataN("axisAngleWBackUp")
             UnitDataN("axisAngleW") = UnitDataN("axisAngleWBackUp")
-            If UnitDataN("machineType") = 4 Then
+            If UnitDataN("machineType") = STAGE_UVWR Then
                 numRX.Value = UnitDataN("axisPosXRBackUp")
                 numRY.Value = UnitDataN("axisPosYRBackUp")
                 numR4.Value = UnitDataN("axisDistRBackUp")
