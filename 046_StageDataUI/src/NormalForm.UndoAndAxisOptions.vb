@@ -125,7 +125,7 @@ Partial Public Class NormalForm
 
             ' Both values are rounded to 6 decimals before comparing. Without this, a value that
             ' went through a control and back could count as changed.
-            If ToHalfAdjust(paraData, 6) <> ToHalfAdjust(backUpData, 6) Then
+            If ToHalfAdjust(paraData, ADJUST_DIGITS) <> ToHalfAdjust(backUpData, ADJUST_DIGITS) Then
                 sameFlag = 1
                 Exit For
             End If
@@ -142,8 +142,8 @@ Partial Public Class NormalForm
                 GetUnitData(j + DATANO_BACKUP, backUpData)
                 GetUnitData(j + RTH_PARA, paraData2)
                 GetUnitData(j + RTH_BACKUP, backUpData2)
-                If ToHalfAdjust(paraData, 6) <> ToHalfAdjust(backUpData, 6) _
-                    Or ToHalfAdjust(paraData2, 6) <> ToHalfAdjust(backUpData2, 6) Then
+                If ToHalfAdjust(paraData, ADJUST_DIGITS) <> ToHalfAdjust(backUpData, ADJUST_DIGITS) _
+                    Or ToHalfAdjust(paraData2, ADJUST_DIGITS) <> ToHalfAdjust(backUpData2, ADJUST_DIGITS) Then
                     sameFlag = 1
                     Exit For
                 End If
