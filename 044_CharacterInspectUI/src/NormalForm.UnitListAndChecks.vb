@@ -8,7 +8,7 @@ Partial Public Class NormalForm
 #Region " ユニット一覧作成 "
     Private Sub UpdateUnitList(ByVal scn As Integer, ByVal cmb As FZ_CustomControl.ComboBoxEx)
         Dim un As Integer = 0
-        Dim Title As String
+        Dim ident As String
         Dim disableFlg As Integer = 0
 
         cmb.Items.Clear()
@@ -23,10 +23,10 @@ Partial Public Class NormalForm
         ' Unit numbers are probed upward from 0, and the first empty ident ends the scan. A unit
         ' after a gap in numbering is never listed.
         Do While True
-            Title = FZ_FormBase.FZ_FormBase.GetUnitItemIdent(scn, un)
-            If Title = "" Then
+            ident = FZ_FormBase.FZ_FormBase.GetUnitItemIdent(scn, un)
+            If ident = "" Then
                 Exit Do
-            ElseIf Title = "ModelDictionary" Then
+            ElseIf ident = "ModelDictionary" Then
 
                 'ディセーブルかどうか
                 disableFlg = DisableUnit.GetDisableUnit(scn, un)
@@ -57,7 +57,7 @@ Partial Public Class NormalForm
     Private Sub SetUnitIndex(ByVal cmbUnit As FZ_CustomControl.ComboBoxEx, ByVal index As Integer)
         Dim i As Integer = 0
         Dim iTemp As Integer = 0
-        Dim style As String = ""
+        Dim itemText As String = ""
 
         cmbUnit.SelectedIndex = 0 ' 最初は「なし」を選択。
 
@@ -67,9 +67,9 @@ Partial Public Class NormalForm
 
         ' Start at 1 because entry 0 is "None". If no unit matches, "None" stays selected.
         For i = 1 To cmbUnit.Items.Count - 1
-            style = CType(cmbUnit.Items(i).ToString, String)
+            itemText = CType(cmbUnit.Items(i).ToString, String)
 
-            If Microsoft.VisualBasic.Left(style, 1) = "*" Then ' ディセーブル中のとき
+            If Microsoft.VisualBasic.Left(itemText, 1) = "*" Then ' ディセーブル中のとき
                 iTemp = 1
             Else
                 iTemp = 0
@@ -82,8 +82,8 @@ Partial Public Class NormalForm
 
             ' Disabled entries carry a leading "*", which is skipped before parsing. For example,
             ' "*3.Title" becomes "3.Title" and then 3.
-            L = CType(style, String).Length - iTemp
-            keyName = CType(CType(style, String).Substring(iTemp, L), String)
+            L = CType(itemText, String).Length - iTemp
+            keyName = CType(CType(itemText, String).Substring(iTemp, L), String)
 
             ' This relies on the "number.title" format written by UpdateUnitList. Changing that
             ' format means changing both methods.
