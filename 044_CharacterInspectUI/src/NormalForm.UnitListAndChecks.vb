@@ -67,7 +67,7 @@ Partial Public Class NormalForm
 
         ' Start at 1 because entry 0 is "None". If no unit matches, "None" stays selected.
         For i = 1 To cmbUnit.Items.Count - 1
-            itemText = CType(cmbUnit.Items(i).ToString, String)
+            itemText = cmbUnit.Items(i).ToString
 
             If Microsoft.VisualBasic.Left(itemText, 1) = "*" Then ' ディセーブル中のとき
                 iTemp = 1
@@ -82,8 +82,8 @@ Partial Public Class NormalForm
 
             ' Disabled entries carry a leading "*", which is skipped before parsing. For example,
             ' "*3.Title" becomes "3.Title" and then 3.
-            L = CType(itemText, String).Length - iTemp
-            keyName = CType(CType(itemText, String).Substring(iTemp, L), String)
+            L = itemText.Length - iTemp
+            keyName = itemText.Substring(iTemp, L)
 
             ' This relies on the "number.title" format written by UpdateUnitList. Changing that
             ' format means changing both methods.
