@@ -408,24 +408,24 @@ Public Class NormalForm
     Private Sub UpdateListIndex()
         listIndex.Items.Clear()
         Dim enableList As String = get_UnitDataS("enableAll")
-        Dim strage As String() = {"OFF", "ON"}
+        Dim onOffText As String() = {"OFF", "ON"}
         Dim codeNo As Integer = get_UnitDataN("codeNo")
         Dim strIndex As String = get_UnitDataS("patternNum")
         Dim maxIndex As Integer = Integer.Parse(strIndex.Substring(codeNo * 2, 2))
         Dim availability As Integer
         Dim indexIml As Integer
-        Dim nimo As ListViewItem
+        Dim lvItem As ListViewItem
 
         If maxIndex > 0 Then
             isLoading = True
             For indexIml = 0 To maxIndex - 1
-                nimo = New ListViewItem(CStr(indexIml))
+                lvItem = New ListViewItem(CStr(indexIml))
                 ' enableAll holds one digit per pattern of the current character, 0 or 1. The
-                ' digit is used directly as an index into strage, so any other digit throws.
+                ' digit is used directly as an index into onOffText, so any other digit throws.
                 availability = Integer.Parse(enableList.Substring(indexIml, 1))
-                nimo.SubItems.Add(strage(availability))
-                nimo.Checked = (availability = 1)
-                listIndex.Items.Add(nimo)
+                lvItem.SubItems.Add(onOffText(availability))
+                lvItem.Checked = (availability = 1)
+                listIndex.Items.Add(lvItem)
                 If Not (isEditableParam("enable") Or _
                        isEditableParam("allEditable")) Then
                     ' A gold background marks patterns whose enable state cannot be changed,
