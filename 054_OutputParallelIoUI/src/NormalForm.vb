@@ -491,7 +491,7 @@ Public Class NormalForm
                 Exit For
             End If
             ' wrongData must have an entry for every non-empty slot, or the index is out of range.
-            outData.Add(New OutputParallelData(CInt(intCnt), strOutput, strTitle, wrongData(intCnt)))     '//Modified at VER.1.1.0
+            outData.Add(New OutputParallelData(intCnt, strOutput, strTitle, wrongData(intCnt)))     '//Modified at VER.1.1.0
 
         Next
 
