@@ -246,9 +246,9 @@ Partial Public Class NormalForm
     Private Sub DispWarningMsg(ByVal indexNo As Integer)
 
         Dim sm As Integer
-        Dim tcOK As Integer
+        Dim noisePointCut As Integer
         Dim cm As Integer
-        tcOK = UnitDataN("noisePointCut")
+        noisePointCut = UnitDataN("noisePointCut")
         cm = UnitDataN("compMode")
         sm = UnitDataN("scanLines")
 
@@ -274,7 +274,7 @@ Partial Public Class NormalForm
 
         ' The warning shows only when scanLines exceeds SMAX, compMode is 1 and noisePointCut is
         ' 1, all at once.
-        If sm > SMAX And cm = 1 And tcOK = 1 Then
+        If sm > SMAX And cm = 1 And noisePointCut = 1 Then
             lblWarningMessage1.Visible = True
             lblWarningMessage2.Visible = True
         Else
