@@ -25,8 +25,8 @@ Partial Public Class NormalForm
         ' If the click left the figure without exactly four points, all four are rebuilt from the
         ' stored A to D positions and the drag is cancelled. This keeps the figure and the step
         ' parameters in step.
-        If referenceFigure.Polygon.PCount <> 4 Then
-            referenceFigure.Polygon.PCount = 4
+        If referenceFigure.Polygon.PCount <> MAX_POINT_NUM Then
+            referenceFigure.Polygon.PCount = MAX_POINT_NUM
 
             referenceFigure.Polygon.x(0) = UnitDataN("referencePosSXA")
             referenceFigure.Polygon.y(0) = UnitDataN("referencePosSYA")
@@ -75,8 +75,8 @@ Partial Public Class NormalForm
         If rdoVerRefUnitType.Checked Then Exit Sub
         referenceFigure.FixFigure(imgMain.GetMagnification)
 
-        If referenceFigure.Polygon.PCount <> 4 Then
-            referenceFigure.Polygon.PCount = 4
+        If referenceFigure.Polygon.PCount <> MAX_POINT_NUM Then
+            referenceFigure.Polygon.PCount = MAX_POINT_NUM
 
             For i As Integer = 0 To 3
                 referenceFigure.Polygon.x(i) = UnitDataN("referenceX" & i)
@@ -161,7 +161,7 @@ Partial Public Class NormalForm
 #Region " グラフィックデータ差込 "
     Private Sub GraphicDataLoad()
         ' The figure always has four points, A to D, before any coordinates are set.
-        referenceFigure.Polygon.PCount = 4
+        referenceFigure.Polygon.PCount = MAX_POINT_NUM
 
         '座標設定
         If checkPointDist() Then
