@@ -166,17 +166,17 @@ Partial Public Class NormalForm
         '座標設定
         If checkPointDist() Then
             '別ユニットよりコピーされる座標
-            referenceFigure.Polygon.x(0) = 100
-            referenceFigure.Polygon.y(0) = 100
+            referenceFigure.Polygon.x(0) = DEF_AREA_X1
+            referenceFigure.Polygon.y(0) = DEF_AREA_Y1
 
-            referenceFigure.Polygon.x(1) = 100
-            referenceFigure.Polygon.y(1) = 300
+            referenceFigure.Polygon.x(1) = DEF_AREA_X2
+            referenceFigure.Polygon.y(1) = DEF_AREA_Y2
 
-            referenceFigure.Polygon.x(2) = 300
-            referenceFigure.Polygon.y(2) = 300
+            referenceFigure.Polygon.x(2) = DEF_AREA_X3
+            referenceFigure.Polygon.y(2) = DEF_AREA_Y3
 
-            referenceFigure.Polygon.x(3) = 300
-            referenceFigure.Polygon.y(3) = 100
+            referenceFigure.Polygon.x(3) = DEF_AREA_X4
+            referenceFigure.Polygon.y(3) = DEF_AREA_Y4
 
 
             ' SetUnitData returning -1 means the default was not stored, so the coordinate is
