@@ -667,7 +667,7 @@ Partial Public Class NormalForm
     ''' </summary>
     Private Sub CheckModelRegister()
         Dim figdata() As Integer
-        Dim changeFlag As Boolean
+        Dim sameFlag As Boolean
         Dim No As Integer
         Dim num As Integer
         Dim figI() As Integer
@@ -680,7 +680,7 @@ Partial Public Class NormalForm
 
         ReDim figI(0)
         GetUnitFigure(0, unID, figI)
-        changeFlag = True
+        sameFlag = True
 
         ' The low 16 bits of element 0 give the count on each side. If they differ, the figures
         ' differ without comparing further elements.
@@ -695,18 +695,18 @@ Partial Public Class NormalForm
 
             For i = 0 To num - 1
                 If figdata(i) <> figI(i) Then
-                    changeFlag = False
+                    sameFlag = False
                     Exit For
                 End If
             Next i
         Else
-            changeFlag = False
+            sameFlag = False
 
         End If
 
-        ' changeFlag False means a mismatch. figsetModel is then reset to the unit's figure, and
+        ' sameFlag False means a mismatch. figsetModel is then reset to the unit's figure, and
         ' Message2 is shown.
-        If changeFlag = False Then
+        If sameFlag = False Then
             figsetModel.SetFigureData(figI)
             MessageDialog.Show(GetText("Message2"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
         End If
