@@ -18,17 +18,13 @@ Partial Public Class NormalForm
             ' A checked rdoSouMono means a percentage scale of 0 to 100; otherwise the scale is
             ' absolute brightness, 0 to 255.
             If rdoSouMono.Checked Then
-                Dim minVal = 0
-                Dim maxVal = 100
-                limEdgeLevelMono.MinValue = minVal
-                limEdgeLevelMono.MaxValue = maxVal
+                limEdgeLevelMono.MinValue = 0
+                limEdgeLevelMono.MaxValue = 100
                 limEdgeLevelMono.UppValue = UnitDataN("edgeLevelUpper")
                 limEdgeLevelMono.LowValue = UnitDataN("edgeLevel")
             Else
-                Dim minVal = 0
-                Dim maxVal = 255
-                limEdgeLevelMono.MinValue = minVal
-                limEdgeLevelMono.MaxValue = maxVal
+                limEdgeLevelMono.MinValue = 0
+                limEdgeLevelMono.MaxValue = 255
                 limEdgeLevelMono.UppValue = UnitDataN("edgeLevelUpperAbs")
                 limEdgeLevelMono.LowValue = UnitDataN("edgeLevelAbs")
             End If
@@ -39,16 +35,12 @@ Partial Public Class NormalForm
             ' percentage key or the absolute key.
             If rdoSouMono.Checked Then
                 sldEdgeLevelMono.DataIdent = "edgeLevel"
-                Dim minVal = 0
-                Dim maxVal = 100
-                sldEdgeLevelMono.MinValue = minVal
-                sldEdgeLevelMono.MaxValue = maxVal
+                sldEdgeLevelMono.MinValue = 0
+                sldEdgeLevelMono.MaxValue = 100
             Else
                 sldEdgeLevelMono.DataIdent = "edgeLevelAbs"
-                Dim minVal = 0
-                Dim maxVal = 255
-                sldEdgeLevelMono.MinValue = minVal
-                sldEdgeLevelMono.MaxValue = maxVal
+                sldEdgeLevelMono.MinValue = 0
+                sldEdgeLevelMono.MaxValue = 255
             End If
         End If
         If rdoProj.Checked Then
