@@ -571,7 +571,7 @@ Public Class ScgDataSaveDestination
 
         Dim bAll As Boolean
         Dim dialogResult As CONFIRM_RETURN
-        Dim bCopyCanceled As Boolean
+        Dim bCopyCompleted As Boolean
 
         bAll = False
         dialogResult = CONFIRM_RETURN.NO
@@ -605,18 +605,18 @@ Public Class ScgDataSaveDestination
 
         ' The move is committed only if the last answer was not CANCEL and every destination now
         ' exists, whether copied or already present.
-        bCopyCanceled = True
+        bCopyCompleted = True
         If dialogResult = ScgDataSaveDestination.CONFIRM_RETURN.CANCEL Then
-            bCopyCanceled = False
+            bCopyCompleted = False
         Else
             For Each copyTarget As CopyTarget In copyTargets
                 If 0 = IsExistFile(copyTarget.destFilePath) Then
-                    bCopyCanceled = False
+                    bCopyCompleted = False
                     Exit For
                 End If
             Next
         End If
-        If bCopyCanceled Then
+        If bCopyCompleted Then
             ' Sources are deleted only after all copies are confirmed, and only for files actually
             ' copied. Skipped files keep their source.
             For Each copyTarget As CopyTarget In copyTargets
