@@ -683,9 +683,7 @@ Public Class ScgDataSaveDestination
     Public Shared Function ConfigFilePath() As String
         'config.iniファイルが格納されているディレクトリパスを取得
         If _confpath Is Nothing Then
-            Dim SDcard As String
-            SDcard = GetFzPath(FzPathKind.fzPath_TSDataDirect_)
-            _confpath = SDcard
+            _confpath = GetFzPath(FzPathKind.fzPath_TSDataDirect_)
         End If
         Return _confpath
     End Function
