@@ -290,8 +290,7 @@ namespace FZ_SettingManager
                 var commonSetting = new IniFile(intLocalPath, System.Text.Encoding.Unicode, m_isRemote);
                 // The folder is the first comma field of the QuickAccess entry. The default ","
                 // gives an empty field, so a missing key fails with -1.
-                string tmp = commonSetting.ReadString("QuickAccess", quickAccessKey, ",");
-                FolderPath = tmp.Split(',')[0];
+                FolderPath = commonSetting.ReadString("QuickAccess", quickAccessKey, ",").Split(',')[0];
                 if (string.IsNullOrEmpty(FolderPath))
                     return -1;
                 if (RemoveFile(FolderPath) != 0)
@@ -413,8 +412,7 @@ namespace FZ_SettingManager
 
             commonSetting = new IniFile(srcPath, System.Text.Encoding.Unicode, m_isRemote);
             string quickAccessPath;
-            string tmp = commonSetting.ReadString("QuickAccess", quickAccessKey, ",");
-            quickAccessPath = tmp.Split(',')[0];
+            quickAccessPath = commonSetting.ReadString("QuickAccess", quickAccessKey, ",").Split(',')[0];
             // An empty QuickAccess path skips the copy and still returns 0.
             if (Operators.CompareString(quickAccessPath, "", false) != 0 && _CopyDirectory(quickAccessPath, Path.Combine(savePath, "QuickAccess")) != 0)
             {
