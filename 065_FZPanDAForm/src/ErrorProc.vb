@@ -76,7 +76,7 @@ Public Class ErrorProc
         Set(ByVal Value As Form)
             _userForm = Value
             If Me.Site Is Nothing OrElse Not Me.Site.DesignMode Then
-                HookWndProc(_userForm, AddressOf OnErrorProc, 1030UI)  'ウィンドウメッセージをフック
+                HookWndProc(_userForm, AddressOf OnErrorProc, SharedData.WM_ERRORPROC)  'ウィンドウメッセージをフック
                 ' When the form is set after OnFormLoad has run, register here, because OnFormLoad
                 ' will not run again.
                 If loadFlag Then
