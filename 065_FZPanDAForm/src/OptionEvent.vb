@@ -68,7 +68,7 @@ Public Class OptionEvent
 		For Each sample In instance.ToArray()
 			' This reinterprets the unsigned bits rather than converting them, so &HFFFFFFFF
 			' becomes -1. CInt would overflow on a UInt32 above Int32.MaxValue.
-			Dim eventNo As System.Int32 = CInt(BitConverter.ToInt32(BitConverter.GetBytes(wParam), 0))
+			Dim eventNo As System.Int32 = BitConverter.ToInt32(BitConverter.GetBytes(wParam), 0)
 			' lParam is passed through unchanged as the event's parameter.
 			Dim parameter As System.Int32 = lParam
 			sample.EventFunc(eventNo, parameter)

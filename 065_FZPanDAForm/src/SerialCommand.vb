@@ -113,7 +113,7 @@ Public Class SerialCommand
 		Dim i As Integer
 		For i = 0 To argumentCount - 1
 			argumentVisual(i) = ReadBoundedString(ct.lpData, offset, textLimit)
-			offset = offset + CLng(CType(argumentVisual(i), String).Length + 1) * 2
+			offset = offset + CLng(argumentVisual(i).Length + 1) * 2
 		Next
 		Dim errorVisual As System.String = ReadBoundedString(ct.lpData, 4096 + 4, dataSize)
 
