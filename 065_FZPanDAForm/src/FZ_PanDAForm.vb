@@ -608,13 +608,12 @@ Partial Public Class FZ_PanDAForm
             Return 0
         End If
 
-        ' Note the naming: uiIdent holds the item ident, and coreType holds the UI ident from
-        ' GetUnitUiIdent. The exe name is built from coreType, and the custom block folder from
-        ' uiIdent.
-        Dim uiIdent As String = FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitNo)
+        ' coreType holds the UI ident from GetUnitUiIdent. The exe name is built from coreType, and
+        ' the custom block folder from itemIdent.
+        Dim itemIdent As String = FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitNo)
         Dim coreType As String = GetUnitUiIdent(unitNo)
         ' Either ident missing means no UI can be located, which is reported as -1.
-        If uiIdent.Length = 0 Or coreType.Length = 0 Then Return -1
+        If itemIdent.Length = 0 Or coreType.Length = 0 Then Return -1
 
         ' UIプログラムのパスを取得（コアRA下を優先）
         Dim programPath As String
@@ -626,7 +625,7 @@ Partial Public Class FZ_PanDAForm
             GoTo SETUP_START
         End If
         ' カスタムブロックディレクトリ下
-        programPath = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.CustomBlock) & "CustomBlock\" & uiIdent & "\"
+        programPath = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.CustomBlock) & "CustomBlock\" & itemIdent & "\"
         programPath &= coreType & "_UI.exe"
         If System.IO.File.Exists(programPath) Then
             ' 専用UI
@@ -675,9 +674,9 @@ SETUP_START:
             Return 0
         End If
 
-        Dim uiIdent As String = FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitNo)
+        Dim itemIdent As String = FZ_FormBase.FZ_FormBase.GetUnitItemIdent(unitNo)
         Dim coreType As String = GetUnitUiIdent(unitNo)
-        If uiIdent.Length = 0 Or coreType.Length = 0 Then
+        If itemIdent.Length = 0 Or coreType.Length = 0 Then
             FZ_FormBase.FZ_FormBase.RaiseOptionEvent(&H80000004, unitNo)
             Return -1
         End If
@@ -692,7 +691,7 @@ SETUP_START:
             GoTo SETUP_START
         End If
         ' カスタムブロックディレクトリ下
-        programPath = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.CustomBlock) & "CustomBlock\" & uiIdent & "\"
+        programPath = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.CustomBlock) & "CustomBlock\" & itemIdent & "\"
         programPath &= coreType & "_UI.exe"
         If System.IO.File.Exists(programPath) Then
             ' 専用UI
