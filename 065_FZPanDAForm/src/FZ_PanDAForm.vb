@@ -792,9 +792,9 @@ SETUP_START:
 
     Public Shared Function GetRemoteOperationInfo(ByVal kind As RemoteOperationInfoKind) As String
         ' Same 256-character buffer limit as GetApplicationVersion.
-        Dim versionInfo As New StringBuilder(256)
-        GetRemoteOperationInfo(kind, versionInfo)
-        Return versionInfo.ToString
+        Dim operationInfo As New StringBuilder(256)
+        GetRemoteOperationInfo(kind, operationInfo)
+        Return operationInfo.ToString
     End Function
 
 End Class
