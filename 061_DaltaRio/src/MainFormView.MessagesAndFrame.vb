@@ -279,62 +279,62 @@ Partial Public Class MainFormView
     ''' </summary>
     Public Overrides Sub OnUpdate(ByVal sender As Object, ByVal type As Integer)
         ' The type argument is a bit mask, and each set bit picks one screen area to update. For
-        ' example, type = 3 (1 Or 2) refreshes the scene variable list and its toolbar but not the
-        ' scene variable rows (bit 4). Any bit with no test here is ignored.
+        ' example, SceneVarList Or SceneVarTool refreshes the scene variable list and its toolbar
+        ' but not the scene variable rows (SceneRowUpdate). Any bit with no test here is ignored.
         Dim refreshMgr As New RefreshManager
 
         'フロー画面更新
-        If ((type And 256) <> 0) Then
-            ' The flow list bit (256) is tested before flow selection (512), so when both are set,
-            ' the list is updated before the selection is applied to it.
+        If ((type And MainFormPresenter.UPDATE_TYPE.FlowList) <> 0) Then
+            ' FlowList is tested before FlowSelect, so when both are set, the list is updated before
+            ' the selection is applied to it.
             OnUpdate_FlowList(refreshMgr)
         End If
-        If ((type And 512) <> 0) Then
+        If ((type And MainFormPresenter.UPDATE_TYPE.FlowSelect) <> 0) Then
             OnUpdate_FlowSelect(refreshMgr)
         End If
-        If ((type And 2048) <> 0) Then
+        If ((type And MainFormPresenter.UPDATE_TYPE.UnitPropertyValue) <> 0) Then
             OnUpdate_UnitMeasureTime(refreshMgr)
         End If
 
         'ツールメニュー
-        If ((type And 8192) <> 0) Then
+        If ((type And MainFormPresenter.UPDATE_TYPE.ToolMenu) <> 0) Then
             OnUpdate_ToolMenu(refreshMgr)
         End If
 
         'シーン変数画面更新
-        If ((type And 1) <> 0) Then
+        If ((type And MainFormPresenter.UPDATE_TYPE.SceneVarList) <> 0) Then
             OnUpdate_SceneVarList(refreshMgr)
         End If
         '動的行追加、削除
-        If ((type And 4) <> 0) Then
+        If ((type And MainFormPresenter.UPDATE_TYPE.SceneRowUpdate) <> 0) Then
             OnUpdate_SceneRow(refreshMgr)
         End If
-        If ((type And 2) <> 0) Then
+        If ((type And MainFormPresenter.UPDATE_TYPE.SceneVarTool) <> 0) Then
             OnUpdate_SceneVarTool(refreshMgr)
         End If
 
         'システム変数画面更新
-        If ((type And SIZEGRIP_SIZE) <> 0) Then
+        If ((type And MainFormPresenter.UPDATE_TYPE.SystemVarList) <> 0) Then
             OnUpdate_SystemVarList(refreshMgr)
         End If
-        If ((type And 32) <> 0) Then
+        If ((type And MainFormPresenter.UPDATE_TYPE.SystemVarTool) <> 0) Then
             OnUpdate_SystemVarTool(refreshMgr)
         End If
         '動的行追加、削除
-        If ((type And 64) <> 0) Then
+        If ((type And MainFormPresenter.UPDATE_TYPE.SystemRowUpdate) <> 0) Then
             OnUpdate_SystemRow(refreshMgr)
         End If
 
         'メインフォームのタイトル・ラベルの色＆メニューの表示制御
-        If ((type And 1048576) <> 0) Then
+        If ((type And MainFormPresenter.UPDATE_TYPE.Frame) <> 0) Then
             OnUpdate_Frame(refreshMgr)
         End If
         'サイドウィンドウの開閉制御
-        If ((type And 2097152) <> 0) Then
+        If ((type And MainFormPresenter.UPDATE_TYPE.SideWindow) <> 0) Then
             OnUpdate_SideWindow(refreshMgr)
         End If
         '単位エディタ（パラメータエリア）
-        If ((type And 32768) <> 0) Then
+        If ((type And MainFormPresenter.UPDATE_TYPE.ParamArea) <> 0) Then
             OnUpdate_ParamArea(refreshMgr)
         End If
 
@@ -351,9 +351,9 @@ Partial Public Class MainFormView
 #End Region
 
     Private Sub m_optionEvent_OptionEvent(ByVal eventNo As Integer, ByVal parameter As Integer) Handles m_optionEvent.OptionEvent
-        ' Only event number 4 and EVENTNO_IXVANOR_ADDSCENE are handled. Any other eventNo is dropped,
-        ' and the parameter is passed through unchanged.
-        If (eventNo = 4) Then
+        ' Only EVENTNO_END_SETUPUNIT and EVENTNO_IXVANOR_ADDSCENE are handled. Any other eventNo is
+        ' dropped, and the parameter is passed through unchanged.
+        If (eventNo = EVENTNO_END_SETUPUNIT) Then
             Presenter.EndSetupUnit(parameter)
         ElseIf (eventNo = EVENTNO_IXVANOR_ADDSCENE) Then
             Presenter.ReceiveSceneAddedEvent(parameter)

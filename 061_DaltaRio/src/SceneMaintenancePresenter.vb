@@ -74,7 +74,7 @@ Public Class SceneMaintenancePresenter
             If m_selectedSceneNo <> value Then
                 m_selectedSceneNo = value
 
-                m_parent.RaiseUpdate(131072)
+                m_parent.RaiseUpdate(MainFormPresenter.UPDATE_TYPE.SceneListWindow)
             End If
         End Set
     End Property
@@ -131,7 +131,7 @@ Public Class SceneMaintenancePresenter
                         ' If the loaded slot is the current scene, its state is reinitialized.
                         ' Otherwise only a view update is raised.
                         If sceneLoadArgs.SceneNo <> SceneNo Then
-                            m_parent.RaiseUpdate(196608)
+                            m_parent.RaiseUpdate(MainFormPresenter.UPDATE_TYPE.SceneList Or MainFormPresenter.UPDATE_TYPE.SceneListWindow)
                         Else
                             m_parent.InitializeState()
                         End If
@@ -182,7 +182,7 @@ Public Class SceneMaintenancePresenter
         End If
 
         m_copyIndex = m_selectedSceneNo
-        m_parent.RaiseUpdate(131072)
+        m_parent.RaiseUpdate(MainFormPresenter.UPDATE_TYPE.SceneListWindow)
     End Sub
 
     Public Sub PasteScene()
@@ -276,7 +276,7 @@ Public Class SceneMaintenancePresenter
                 Model.CheckMemoryRemain()
 
                 If m_selectedSceneNo <> SceneNo Then
-                    m_parent.RaiseUpdate(196608)
+                    m_parent.RaiseUpdate(MainFormPresenter.UPDATE_TYPE.SceneList Or MainFormPresenter.UPDATE_TYPE.SceneListWindow)
                 Else
                     m_parent.InitializeState()
                 End If
@@ -331,7 +331,7 @@ Public Class SceneMaintenancePresenter
                 Model.CheckMemoryRemain()
 
                 If m_selectedSceneNo <> SceneNo Then
-                    m_parent.RaiseUpdate(196608)
+                    m_parent.RaiseUpdate(MainFormPresenter.UPDATE_TYPE.SceneList Or MainFormPresenter.UPDATE_TYPE.SceneListWindow)
                 Else
                     m_parent.InitializeState()
                 End If
@@ -400,7 +400,7 @@ Public Class SceneMaintenancePresenter
 
                 m_copyIndex = -1
 
-                m_parent.RaiseUpdate(131072)
+                m_parent.RaiseUpdate(MainFormPresenter.UPDATE_TYPE.SceneListWindow)
             End If
         End Using
     End Sub
@@ -532,7 +532,7 @@ Public Class SceneMaintenancePresenter
 
                 m_copyIndex = -1
 
-                m_parent.RaiseUpdate(131072)
+                m_parent.RaiseUpdate(MainFormPresenter.UPDATE_TYPE.SceneListWindow)
             End If
         End Using
     End Sub
@@ -550,7 +550,7 @@ Public Class SceneMaintenancePresenter
             dialog.ShowDialog(MyBase.View)
         End Using
         ' Raised however the info dialog was closed.
-        m_parent.RaiseUpdate(73728)
+        m_parent.RaiseUpdate(MainFormPresenter.UPDATE_TYPE.SceneList Or MainFormPresenter.UPDATE_TYPE.ToolMenu)
     End Sub
 
     Public ReadOnly Property ToolStripImageSize() As System.Drawing.Size

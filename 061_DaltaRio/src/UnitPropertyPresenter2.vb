@@ -128,11 +128,11 @@ Public Class UnitPropertyPresenter2
     ''' <param name="type"></param>
     ''' <remarks></remarks>
     Public Shadows Sub RaiseUpdate(ByVal type As Integer)
-        ' Only the page-rebuild notification (&H1000, sent by InitializeSettingForm) gets
+        ' Only the page-rebuild notification (UnitPropertyInit, sent by InitializeSettingForm) gets
         ' through while the view is missing, has no handle or is hidden; every other update
         ' type is dropped until the form is visible.
         If View Is Nothing OrElse Not DirectCast(View, System.Windows.Forms.Control).IsHandleCreated OrElse Not DirectCast(View, System.Windows.Forms.Control).Visible Then
-            If type <> &H1000 Then Exit Sub
+            If type <> MainFormPresenter.UPDATE_TYPE.UnitPropertyInit Then Exit Sub
         End If
 
         ' Shadows hides the base method, so a caller holding a ProcItemPresenter reference
@@ -172,7 +172,7 @@ Public Class UnitPropertyPresenter2
             Next
         End If
 
-        RaiseUpdate(&H1000)      ' ページを更新
+        RaiseUpdate(MainFormPresenter.UPDATE_TYPE.UnitPropertyInit)      ' ページを更新
     End Sub
 
     ''' <summary>
@@ -271,7 +271,7 @@ Public Class UnitPropertyPresenter2
                     m_pageContents(value).GotFocusProc()
                 End If
                 m_selectedPageIndex = value
-                RaiseUpdate(&H400000)
+                RaiseUpdate(MainFormPresenter.UPDATE_TYPE.UnitProperryFrame)
             End If
         End Set
     End Property
@@ -299,7 +299,7 @@ Public Class UnitPropertyPresenter2
             For Each content As ProcItemSettingPage In m_pageContents
                 content.ShowReadOnlyParameters = value
             Next
-            RaiseUpdate(&H400000)
+            RaiseUpdate(MainFormPresenter.UPDATE_TYPE.UnitProperryFrame)
         End Set
     End Property
 
@@ -319,7 +319,7 @@ Public Class UnitPropertyPresenter2
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub Content_StateChanged(ByVal sender As Object, ByVal e As EventArgs)
-        RaiseUpdate(&H400000)    ' タブの更新
+        RaiseUpdate(MainFormPresenter.UPDATE_TYPE.UnitProperryFrame)    ' タブの更新
     End Sub
 
     ''' <summary>
@@ -334,7 +334,7 @@ Public Class UnitPropertyPresenter2
         If m_selectedPageIndex >= 0 AndAlso m_selectedPageIndex < PageCount Then
             m_pageContents(m_selectedPageIndex).GotFocusProc()
         End If
-        RaiseUpdate(&H400000)
+        RaiseUpdate(MainFormPresenter.UPDATE_TYPE.UnitProperryFrame)
     End Sub
 
     ''' <summary>
@@ -558,7 +558,7 @@ Public Class UnitPropertyPresenter2
             For Each content As ProcItemSettingPage In m_pageContents
                 content.AutoScrollState = value
             Next
-            RaiseUpdate(&H400000)
+            RaiseUpdate(MainFormPresenter.UPDATE_TYPE.UnitProperryFrame)
 
         End Set
     End Property
@@ -572,7 +572,7 @@ Public Class UnitPropertyPresenter2
             If m_operationDisable = value Then Exit Property
 
             m_operationDisable = value
-            RaiseUpdate(&H400000)
+            RaiseUpdate(MainFormPresenter.UPDATE_TYPE.UnitProperryFrame)
         End Set
     End Property
 
