@@ -24,7 +24,7 @@ Public Class SceneMaintenance
     Private Const OMMITSIZE2 As Integer = 20
 
     ''' <summary>
-    ''' Width and height of the size grip. The literal 16 in the grip rectangle must match it.
+    ''' Width and height of the size grip.
     ''' </summary>
     Private Const SIZEGRIP_SIZE As Integer = 16
 
@@ -815,7 +815,7 @@ Public Class SceneMaintenance
         ' The grip occupies the bottom-right 16x16 pixels of the client area. For a 799x56 client
         ' it starts at (783, 40).
         Dim gripBounds As New Rectangle(cs.Width - SIZEGRIP_SIZE, _
-            cs.Height - SIZEGRIP_SIZE, 16, 16)
+            cs.Height - SIZEGRIP_SIZE, SIZEGRIP_SIZE, SIZEGRIP_SIZE)
 
         If System.Windows.Forms.Application.RenderWithVisualStyles AndAlso _
             System.Windows.Forms.VisualStyles.VisualStyleRenderer.IsElementDefined( _
