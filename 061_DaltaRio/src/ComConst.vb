@@ -8,7 +8,7 @@ Public Class ComConst
 
     ''' <summary>
     ''' Which scenes FZ_PanDAForm.GetSceneTitle(mode, titles) lists: all, those with content or the
-    ''' empty ones (Model.GetExistSceneTitles and GetEmptySceneTitles pass 1 and 2).
+    ''' empty ones.
     ''' </summary>
     Public Enum enumSceneSelect
         All = 0

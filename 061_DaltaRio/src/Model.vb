@@ -904,7 +904,7 @@ Public Class Model
     Public Function GetExistSceneTitles() As String()
         Dim ret As Integer
         Dim titles() As String = Nothing
-        ret = FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(1, titles)
+        ret = FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(CInt(ComConst.enumSceneSelect.Ground), titles)
         If ret <> 0 Then
             titles = New String() {}
         Else
@@ -917,7 +917,7 @@ Public Class Model
     Public Function GetEmptySceneTitles() As String()
         Dim ret As Integer
         Dim titles() As String = Nothing
-        ret = FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(2, titles)
+        ret = FZ_PanDAForm.FZ_PanDAForm.GetSceneTitle(CInt(ComConst.enumSceneSelect.EmptyOnly), titles)
         If ret <> 0 Then
             titles = New String() {}
         Else
