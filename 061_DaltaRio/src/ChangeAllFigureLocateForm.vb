@@ -914,8 +914,8 @@ Public Class ChangeAllFigureLocateForm
             Next
             ' The type is checked after the unit's groups are added. The first later unit of type
             ' 1 or 2 is therefore included, and the scan stops there.
-            Dim isNo As Integer = GetUnitInfo(ii, UnitInfoKind.guTYPE)
-            If isNo.Equals(1) OrElse GetUnitInfo(ii, UnitInfoKind.guTYPE).Equals(2) Then
+            Dim unitType As Integer = GetUnitInfo(ii, UnitInfoKind.guTYPE)
+            If unitType.Equals(1) OrElse GetUnitInfo(ii, UnitInfoKind.guTYPE).Equals(2) Then
                 imgMain.Refresh()
                 Exit For
             End If

@@ -242,44 +242,44 @@ Public Class FlowDiagramView
             cmenuPaste.Enabled = False
         End If
 
-        Dim tmp As Boolean
-        Dim tmp2 As Integer
+        Dim unitEditable As Boolean
+        Dim unitLocked As Integer
 
-        tmp = True
+        unitEditable = True
 
         ' No valid selection, or the termination unit selected, disables all per-unit commands
         ' below.
         If index < 0 OrElse index >= Presenter.UnitCount Then
-            tmp2 = 1
+            unitLocked = 1
         Else
-            tmp2 = 0
+            unitLocked = 0
         End If
 
-        tmp2 = tmp2 Or If(Presenter.IsTerminationUnit, 1, 0)
+        unitLocked = unitLocked Or If(Presenter.IsTerminationUnit, 1, 0)
 
-        If tmp2 Then
+        If unitLocked Then
             '最終ユニットは操作不可
-            tmp = False
+            unitEditable = False
         End If
 
         'コピー
-        btnUnitCopy.Enabled = tmp
-        cmenuCopy.Enabled = tmp
+        btnUnitCopy.Enabled = unitEditable
+        cmenuCopy.Enabled = unitEditable
         'ユニット削除
-        btnUnitDelete.Enabled = tmp
-        cmenuDelete.Enabled = tmp
+        btnUnitDelete.Enabled = unitEditable
+        cmenuDelete.Enabled = unitEditable
         'ユニット名称変更
-        btnUnitRename.Enabled = tmp
-        cmenuRename.Enabled = tmp
+        btnUnitRename.Enabled = unitEditable
+        cmenuRename.Enabled = unitEditable
         'ユニットセーブ
-        btnUnitSave.Enabled = tmp
-        cmenuSave.Enabled = tmp
+        btnUnitSave.Enabled = unitEditable
+        cmenuSave.Enabled = unitEditable
         'ユニットON/OFF
-        btnUnitEnable.Enabled = tmp
-        cmenuEnable.Enabled = tmp
+        btnUnitEnable.Enabled = unitEditable
+        cmenuEnable.Enabled = unitEditable
 
         'ユニット上移動
-        If tmp AndAlso index <> 0 Then
+        If unitEditable AndAlso index <> 0 Then
             btnUnitUp.Enabled = True
             cmenuMoveUp.Enabled = True
         Else
@@ -288,7 +288,7 @@ Public Class FlowDiagramView
         End If
 
         'ユニット下移動
-        If tmp AndAlso index <> Presenter.UnitCount - 1 Then
+        If unitEditable AndAlso index <> Presenter.UnitCount - 1 Then
             btnUnitDown.Enabled = True
             cmenuMoveDown.Enabled = True
         Else

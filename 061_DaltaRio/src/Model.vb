@@ -1316,36 +1316,36 @@ Public Class Model
     ''' </summary>
     Private Function ConvertFormat(ByVal beforeFormat As String) As String
         Dim afterFormat As String = ""
-        Dim temp As Integer
+        Dim iPos As Integer
         Dim indexStart As Integer = 0
         Dim index As Integer = 0
         While True
-            temp = beforeFormat.IndexOf("%"c, indexStart)
-            If temp = -1 Then
+            iPos = beforeFormat.IndexOf("%"c, indexStart)
+            If iPos = -1 Then
                 afterFormat += beforeFormat.Substring(indexStart)
                 Exit While
             End If
 
-            afterFormat += beforeFormat.Substring(indexStart, temp - indexStart)
-            If "%".Equals(beforeFormat.Substring(temp + 1, 1)) Then
+            afterFormat += beforeFormat.Substring(indexStart, iPos - indexStart)
+            If "%".Equals(beforeFormat.Substring(iPos + 1, 1)) Then
                 afterFormat += "%"
-                indexStart = temp + 2
+                indexStart = iPos + 2
             Else
                 ' Flags, width, precision and length modifiers are dropped by jumping to the
                 ' first conversion letter after the '%'.
-                temp = beforeFormat.IndexOfAny(New [Char]() {"o"c, "d"c, "i"c, "x"c, "X"c,
+                iPos = beforeFormat.IndexOfAny(New [Char]() {"o"c, "d"c, "i"c, "x"c, "X"c,
                                                              "u"c, "c"c, "s"c, "f"c, "e"c,
                                                              "E"c, "g"c, "G"c, "p"c, "n"c},
-                                                       temp + 1)
+                                                       iPos + 1)
                 ' With no conversion letter after a '%', the rest of the text from the last
                 ' copied position is appended unchanged and scanning stops.
-                If temp = -1 Then
+                If iPos = -1 Then
                     afterFormat += beforeFormat.Substring(indexStart)
                     Exit While
                 End If
                 afterFormat += String.Format("{{{0}}}", index)
                 index += 1
-                indexStart = temp + 1
+                indexStart = iPos + 1
             End If
         End While
         Return afterFormat

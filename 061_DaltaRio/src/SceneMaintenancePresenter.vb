@@ -206,12 +206,12 @@ Public Class SceneMaintenancePresenter
             Return
         End If
 
-        Dim podifiedTitle As String = ViewCommon.GetOmittedString(GetSceneTitle(m_copyIndex), OMMITSIZE)
+        Dim srcTitle As String = ViewCommon.GetOmittedString(GetSceneTitle(m_copyIndex), OMMITSIZE)
         Dim omittedTitle As String = ViewCommon.GetOmittedString(GetSceneTitle(m_selectedSceneNo), OMMITSIZE)
 
         ' Shows the source title first and the target title second, the same order LoadScene uses
         ' with the file name.
-        Dim message As String = String.Format(MessageMgr.GetText("MaintenanceOverwriteConfirm"), podifiedTitle, omittedTitle)
+        Dim message As String = String.Format(MessageMgr.GetText("MaintenanceOverwriteConfirm"), srcTitle, omittedTitle)
         If MessageMgr.ShowConfirmDialog(MyBase.View, message, {}, "MaintenanceOverwriteTitle") = Windows.Forms.DialogResult.Yes Then
             m_parent.CopyScene(m_copyIndex, m_selectedSceneNo)
         End If

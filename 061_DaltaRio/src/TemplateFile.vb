@@ -16,11 +16,11 @@ Public Class TemplateFile
       Me.m_rootPath = rootPath
       ' infoString must be "name\size\timestamp", e.g. "a.txt\1024\ts" gives name a.txt and size
       ' 1024. Fewer than three parts or a non-numeric size throws.
-      Dim tmp As String() = Split(infoString, "\")
-      Me.m_name = tmp(0)
+      Dim fields As String() = Split(infoString, "\")
+      Me.m_name = fields(0)
       Me.m_displayName = displayName
-      Me.m_size = CType(tmp(1), Long)
-      Me.m_timestamp = tmp(2)
+      Me.m_size = CType(fields(1), Long)
+      Me.m_timestamp = fields(2)
       Me.m_path = System.IO.Path.Combine(Me.m_rootPath, Me.m_name)
    End Sub
    ''コンストラクタ
