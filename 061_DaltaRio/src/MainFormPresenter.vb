@@ -1680,8 +1680,7 @@ Partial Public Class MainFormPresenter
         ' With no row there is nothing to validate, so the input is accepted.
         If index < 0 Then Return True
         Dim varName As String = m_model.GetSystemVariableName(index)
-        Dim result As Boolean = m_model.CheckChangeSystemVariableSymbol(varName, name)
-        Return result
+        Return m_model.CheckChangeSystemVariableSymbol(varName, name)
     End Function
 
     ''' <summary>
@@ -2526,8 +2525,7 @@ Partial Public Class MainFormPresenter
     Public Function CheckSetScVarName(ByVal index As Integer, ByVal name As String) As Boolean
         If index < 0 Then Return True
         Dim varName As String = m_model.GetSceneVariableName(index)
-        Dim result As Boolean = m_model.CheckChangeSceneVariableSymbol(varName, name)
-        Return result
+        Return m_model.CheckChangeSceneVariableSymbol(varName, name)
     End Function
 
     ''' <summary>
@@ -2537,8 +2535,7 @@ Partial Public Class MainFormPresenter
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Function CheckVarComment(ByVal comment As String) As Boolean
-        Dim result As Boolean = m_model.CheckVariableComment(comment)
-        Return result
+        Return m_model.CheckVariableComment(comment)
     End Function
 
     ''' <summary>

@@ -464,8 +464,7 @@ Public Class Model
     End Function
 
     Public Function RemoveVariable(ByVal name As String) As Boolean
-        Dim result As Boolean = m_scneVariables.RemoveVariable(name)
-        Return result
+        Return m_scneVariables.RemoveVariable(name)
     End Function
 
     Public Function GetSceneVariableCount() As Integer
@@ -501,15 +500,13 @@ Public Class Model
 
     Public Function SetSceneVariableSymbol(ByVal targetVariableName As String,
                                            ByVal newSymbolName As String) As Boolean
-        Dim result As Boolean = m_scneVariables.SetVariableSymbol(targetVariableName, newSymbolName)
-        Return result
+        Return m_scneVariables.SetVariableSymbol(targetVariableName, newSymbolName)
     End Function
 
     Public Function SetSceneVariableSymbolType(ByVal targetVariableName As String,
                                            ByVal newSymbolName As String,
                                            ByVal type As VariableManager.VariableType) As Boolean
-        Dim result As Boolean = m_scneVariables.SetVariableSymbolType(targetVariableName, newSymbolName, type)
-        Return result
+        Return m_scneVariables.SetVariableSymbolType(targetVariableName, newSymbolName, type)
     End Function
 
     Public Function GetSceneVariableType(ByVal name As String) As VariableManager.VariableType
@@ -521,8 +518,7 @@ Public Class Model
     End Function
 
     Public Function SetSceneVariableArrayElements(ByVal name As String, ByVal elements() As Integer) As Boolean
-        Dim result As Boolean = m_scneVariables.SetVariableArrayElements(name, elements)
-        Return result
+        Return m_scneVariables.SetVariableArrayElements(name, elements)
     End Function
 
     Public Function GetSceneVariable(ByVal index As Integer) As VariableManager.Variable
@@ -616,8 +612,7 @@ Public Class Model
     End Function
 
     Public Function RemoveSystemVariable(ByVal name As String) As Boolean
-        Dim result As Boolean = m_systemVariables.RemoveVariable(name)
-        Return result
+        Return m_systemVariables.RemoveVariable(name)
     End Function
 
     Public Function GetSystemVariableCount() As Integer
@@ -638,15 +633,13 @@ Public Class Model
 
     Public Function SetSystemVariableSymbol(ByVal targetVariableName As String,
                                        ByVal newSymbolName As String) As Boolean
-        Dim result As Boolean = m_systemVariables.SetVariableSymbol(targetVariableName, newSymbolName)
-        Return result
+        Return m_systemVariables.SetVariableSymbol(targetVariableName, newSymbolName)
     End Function
 
     Public Function SetSystemVariableNameType(ByVal targetVariableName As String,
                                            ByVal newSymbolName As String,
                                            ByVal type As VariableManager.VariableType) As Boolean
-        Dim result As Boolean = m_systemVariables.SetVariableSymbolType(targetVariableName, newSymbolName, type)
-        Return result
+        Return m_systemVariables.SetVariableSymbolType(targetVariableName, newSymbolName, type)
     End Function
 
     Public Function CheckChangeSystemVariableSymbol(ByVal targetVariableName As String,
@@ -669,8 +662,7 @@ Public Class Model
     End Function
 
     Public Function SetSystemVariableArrayElements(ByVal name As String, ByVal elements() As Integer) As Boolean
-        Dim result As Boolean = m_systemVariables.SetVariableArrayElements(name, elements)
-        Return result
+        Return m_systemVariables.SetVariableArrayElements(name, elements)
     End Function
 
     Public Function GetSystemVariable(ByVal index As Integer) As VariableManager.Variable
@@ -1039,8 +1031,7 @@ Public Class Model
     End Function
 
     Public Function GetUnitMask(ByVal unitNo As Integer) As Integer
-        Dim ret As Integer = FZ_FormBase.FZ_FormBase.GetUnitInfo(unitNo, FZ_FormBase.FZ_FormBase.UnitInfoKind.unitMask)
-        Return ret
+        Return FZ_FormBase.FZ_FormBase.GetUnitInfo(unitNo, FZ_FormBase.FZ_FormBase.UnitInfoKind.unitMask)
     End Function
 
     Public Function SetUnitEnable(ByVal unitNo As Integer, ByVal enable As Boolean) As Boolean

@@ -117,8 +117,7 @@ Public Class PopupPanel
 
         For Each ctl As Control In page.Controls
             If TypeOf ctl Is PopupPanelTitle Then
-                Dim title As PopupPanelTitle = DirectCast(ctl, PopupPanelTitle)
-                Return title
+                Return DirectCast(ctl, PopupPanelTitle)
             End If
         Next
 
