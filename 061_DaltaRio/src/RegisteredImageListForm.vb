@@ -275,7 +275,7 @@ Public Class RegisteredImageListForm
         If lstImage.SelectedIndices.Count <> 1 Then
             Return Nothing
         End If
-        Dim tmpIndex As Integer = CInt(lstImage.SelectedIndices(0))
+        Dim tmpIndex As Integer = lstImage.SelectedIndices(0)
         If tmpIndex < 0 OrElse m_fileList.Count <= tmpIndex Then
             Return Nothing
         Else
