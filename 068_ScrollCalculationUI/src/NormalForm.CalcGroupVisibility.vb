@@ -8,14 +8,14 @@ Partial Public Class NormalForm
 
         ' The unit ident is looked up with the unit number alone when sceneNo is -1, and with both
         ' sceneNo and unitNo otherwise.
-        Dim isStage As Integer = CInt(UnitDataN("sceneNo"))
+        Dim sceneNo As Integer = CInt(UnitDataN("sceneNo"))
         Dim unitNo As Integer = CInt(UnitDataN("unitNo"))
         Dim unitIdent As String
 
-        If isStage = -1 Then
+        If sceneNo = -1 Then
             unitIdent = GetUnitItemIdent(unitNo)
         Else
-            unitIdent = GetUnitItemIdent(isStage, unitNo)
+            unitIdent = GetUnitItemIdent(sceneNo, unitNo)
         End If
 
         '============================================================================
