@@ -345,17 +345,17 @@ Partial Public Class NormalForm
 
 #Region "軸種類情報取得"
     Private Function getAxisKind(ByVal axisKind As Integer) As String
-        Dim machineTypeStr As String = ""
+        Dim axisKindText As String = ""
 
         ' Values outside 0 to 3 return an empty string.
         Select Case axisKind
-            Case 0 : machineTypeStr = GetText("lblAxisXPositive")
-            Case 1 : machineTypeStr = GetText("lblAxisXNegative")
-            Case 2 : machineTypeStr = GetText("lblAxisYPositive")
-            Case 3 : machineTypeStr = GetText("lblAxisYNegative")
+            Case 0 : axisKindText = GetText("lblAxisXPositive")
+            Case 1 : axisKindText = GetText("lblAxisXNegative")
+            Case 2 : axisKindText = GetText("lblAxisYPositive")
+            Case 3 : axisKindText = GetText("lblAxisYNegative")
         End Select
 
-        Return machineTypeStr
+        Return axisKindText
     End Function
 #End Region
 #Region "追従指定情報取得"
