@@ -349,10 +349,10 @@ Partial Public Class NormalForm
 
         ' Values outside 0 to 3 return an empty string.
         Select Case axisKind
-            Case 0 : axisKindText = GetText("lblAxisXPositive")
-            Case 1 : axisKindText = GetText("lblAxisXNegative")
-            Case 2 : axisKindText = GetText("lblAxisYPositive")
-            Case 3 : axisKindText = GetText("lblAxisYNegative")
+            Case X_POSITIVE : axisKindText = GetText("lblAxisXPositive")
+            Case X_NEGATIVE : axisKindText = GetText("lblAxisXNegative")
+            Case Y_POSITIVE : axisKindText = GetText("lblAxisYPositive")
+            Case Y_NEGATIVE : axisKindText = GetText("lblAxisYNegative")
         End Select
 
         Return axisKindText
@@ -364,8 +364,8 @@ Partial Public Class NormalForm
 
         ' Only 1 and -1 have text, and any other value returns an empty string.
         Select Case rotPolarValue
-            Case 1 : rotPolarValueStr = GetText("lblPositive")
-            Case -1 : rotPolarValueStr = GetText("lblNegative")
+            Case ROT_POSITIVE : rotPolarValueStr = GetText("lblPositive")
+            Case ROT_NEGATIVE : rotPolarValueStr = GetText("lblNegative")
         End Select
 
         Return rotPolarValueStr
