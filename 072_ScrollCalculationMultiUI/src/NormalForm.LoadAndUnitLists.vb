@@ -441,13 +441,13 @@ Partial Public Class NormalForm
 
         ' Values outside 0 to 3 give an empty string.
         Select Case axisKind
-            Case 0
+            Case X_POSITIVE
                 kindText = GetText("lblAxisXPositive")
-            Case 1
+            Case X_NEGATIVE
                 kindText = GetText("lblAxisXNegative")
-            Case 2
+            Case Y_POSITIVE
                 kindText = GetText("lblAxisYPositive")
-            Case 3
+            Case Y_NEGATIVE
                 kindText = GetText("lblAxisYNegative")
         End Select
 
@@ -465,9 +465,9 @@ Partial Public Class NormalForm
 
         ' Only 1 and -1 have text; any other value, including 0, gives an empty string.
         Select Case rotPolarValue
-            Case 1
+            Case ROT_POSITIVE
                 polarText = GetText("lblPositive")
-            Case -1
+            Case ROT_NEGATIVE
                 polarText = GetText("lblNegative")
         End Select
 
