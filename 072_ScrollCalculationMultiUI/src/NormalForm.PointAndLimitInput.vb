@@ -702,24 +702,24 @@ Partial Public Class NormalForm
         Dim stageType As Integer = CInt(get_UnitDataN("machineType"))
         Dim moveAxis As Integer
         moveAxis = CInt(get_UnitDataN("moveAxis"))
-        Dim thApp As Integer = CInt(get_UnitDataN("thetaType"))
+        Dim thetaType As Integer = CInt(get_UnitDataN("thetaType"))
         ' For stage 5 and 6, moveAxis 0 restores the Y limits and moveAxis 1 restores the X
         ' limits. thetaType picks the XYθ set (0) or the linear-θ set (1).
         If (stageType = 5 Or stageType = 6) And moveAxis = 0 Then
-            If thApp = 0 Then
+            If thetaType = 0 Then
                 lmtXYTMoveY.DataIdentLow = "lowerMoveY"
                 lmtXYTMoveY.DataIdentUpp = "upperMoveY"
-            ElseIf thApp = 1 Then
+            ElseIf thetaType = 1 Then
                 lmtXYLMoveY.DataIdentLow = "lowerMoveY"
                 lmtXYLMoveY.DataIdentUpp = "upperMoveY"
             End If
         End If
 
         If (stageType = 5 Or stageType = 6) And moveAxis = 1 Then
-            If thApp = 0 Then
+            If thetaType = 0 Then
                 lmtXYTMoveX.DataIdentLow = "lowerMoveX"
                 lmtXYTMoveX.DataIdentUpp = "upperMoveX"
-            ElseIf thApp = 1 Then
+            ElseIf thetaType = 1 Then
                 lmtXYLMoveX.DataIdentLow = "lowerMoveX"
                 lmtXYLMoveX.DataIdentUpp = "upperMoveX"
             End If
