@@ -68,8 +68,8 @@ Public Class MainForm
         Get
             ' Returns -1 when no row is selected, as happens when the list is cleared or
             ' deselected.
-            Dim index As Integer = Me.listRegImage.SelectedIndices.Count
-            If index <= 0 Then Return -1
+            Dim selectedCount As Integer = Me.listRegImage.SelectedIndices.Count
+            If selectedCount <= 0 Then Return -1
 
             ' Combo page times 20 plus the row on that page. For example, page 3 row 5 gives 65.
             Return Me.ComboBox1.SelectedIndex * ImageCountInPage + Me.listRegImage.SelectedIndices(0)
@@ -78,8 +78,8 @@ Public Class MainForm
 
     Private ReadOnly Property SelectedListIndex() As Integer
         Get
-            Dim index As Integer = Me.listRegImage.SelectedIndices.Count
-            If index <= 0 Then Return -1
+            Dim selectedCount As Integer = Me.listRegImage.SelectedIndices.Count
+            If selectedCount <= 0 Then Return -1
 
             Return Me.listRegImage.SelectedIndices(0)
 
