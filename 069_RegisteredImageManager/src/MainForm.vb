@@ -249,7 +249,7 @@ Public Class MainForm
     '登録画像の選択された index
     Private BeforeSelection As Integer = -1
 
-    Private Sub cmbRegImage_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listRegImage.SelectedIndexChanged
+    Private Sub listRegImage_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listRegImage.SelectedIndexChanged
         ' A different image may have fewer pages, so the preview restarts at its first page.
         Me.prevPageNo = 0
         Me.UpdatePreview()
