@@ -311,8 +311,8 @@ Public Class MainForm
 
         ' This gives 50 pages starting at 0, 20, …, 980, covering slots 000–999. For example, 40
         ' is labelled "040 - 059".
-        For index As Integer = 0 To 999 Step 20
-            ComboBox1.Items.Add(regImageMsg + index.ToString("000") + " - " + (index + 20 - 1).ToString("000"))
+        For index As Integer = 0 To 999 Step ImageCountInPage
+            ComboBox1.Items.Add(regImageMsg + index.ToString("000") + " - " + (index + ImageCountInPage - 1).ToString("000"))
         Next
         ' DropDownList stops typed text, so SelectedIndex always names one of the pages.
         ComboBox1.DropDownStyle = ComboBoxStyle.DropDownList
