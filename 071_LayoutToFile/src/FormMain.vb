@@ -265,7 +265,7 @@ Partial Public Class FormMain
                     Dim myOperateSetting As New LayoutSetting(layoutIdx)
                     ' Only layouts whose Layout_State is 1 are exported, so disabled slots leave
                     ' no rows.
-                    If myOperateSetting.GetLayoutDataInt("Layout_State", 0) <> 1 Then
+                    If myOperateSetting.GetLayoutDataInt("Layout_State", 0) <> LayoutSetting.LayoutState.Enabled Then
                         Continue For
                     End If
 
