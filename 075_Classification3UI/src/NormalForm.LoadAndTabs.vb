@@ -105,7 +105,7 @@ Partial Public Class NormalForm
         Dim it As ListViewItem
         Dim modelIndex As Integer
         Dim IndexString As String
-        Dim nZuMax As String = ""
+        Dim registFlags As String = ""
         Dim cnt As Integer
 
         ' Rows are built only while the list is empty. Later calls only refresh the counts and
@@ -127,7 +127,7 @@ Partial Public Class NormalForm
         ' bRegist ends True if any slot of any index is registered, and False when none is.
         bRegist = False
         listFlg = True
-        Call GetUnitData(10002, nZuMax)
+        Call GetUnitData(10002, registFlags)
 
         For iIndex = 0 To NumIndex - 1
             cnt = 0
@@ -137,7 +137,7 @@ Partial Public Class NormalForm
                 ' registered. With NumModel 10, index 2 and model 3 read character 23. The string
                 ' must hold at least NumIndex * NumModel characters, or indexing raises
                 ' IndexOutOfRangeException.
-                If nZuMax(iIndex * NumModel + modelIndex) = "1" Then
+                If registFlags(iIndex * NumModel + modelIndex) = "1" Then
                     cnt = cnt + 1
                     bRegist = True
                 End If
