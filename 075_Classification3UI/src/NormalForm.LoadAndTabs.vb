@@ -482,17 +482,17 @@ Partial Public Class NormalForm
 
     Public Overrides Function UpdateTargetData() As Integer
 
-            Dim status3 As Double
+            Dim flagValue As Double
 
-            Call GetUnitData("changeSize", status3)
-            If status3 = 0 Then
+            Call GetUnitData("changeSize", flagValue)
+            If flagValue = 0 Then
                 limScale.Enabled = False
             Else
                 limScale.Enabled = True
             End If
 
-            Call GetUnitData("rotation", status3)
-            If status3 = 0 Then
+            Call GetUnitData("rotation", flagValue)
+            If flagValue = 0 Then
                 limTurnRange.Enabled = False
             Else
                 limTurnRange.Enabled = True
@@ -500,45 +500,45 @@ Partial Public Class NormalForm
 
             ' The auto flags work in reverse: a nonzero auto flag locks the manual slider, while a
             ' nonzero changeSize or rotation enables its limit.
-            Call GetUnitData("edgeLevelMeasAuto", status3)
-            If status3 = 0 Then
+            Call GetUnitData("edgeLevelMeasAuto", flagValue)
+            If flagValue = 0 Then
                 sldEdgeLevelMeas.Enabled = True
             Else
                 sldEdgeLevelMeas.Enabled = False
             End If
 
-            Call GetUnitData("edgeLevelModelAuto", status3)
-            If status3 = 0 Then
+            Call GetUnitData("edgeLevelModelAuto", flagValue)
+            If flagValue = 0 Then
                 sldEdgeLevelModel.Enabled = True
             Else
                 sldEdgeLevelModel.Enabled = False
             End If
 
-            Call GetUnitData("candidateLevelRoughAuto", status3)
-            If status3 = 0 Then
+            Call GetUnitData("candidateLevelRoughAuto", flagValue)
+            If flagValue = 0 Then
                 valCandidateLvRough.Enabled = True
             Else
                 valCandidateLvRough.Enabled = False
             End If
 
 
-            Call GetUnitData("changeSize", status3)
-            If status3 = 0 Then
+            Call GetUnitData("changeSize", flagValue)
+            If flagValue = 0 Then
                 limScale.Enabled = False
             Else
                 limScale.Enabled = True
             End If
 
 
-            Call GetUnitData("searchModelImage", status3)
-            If status3 = 0 Then
+            Call GetUnitData("searchModelImage", flagValue)
+            If flagValue = 0 Then
                 chkImageKind.Checked = False
             Else
                 chkImageKind.Checked = True
             End If
 
-            Call GetUnitData("searchSubModelImage", status3)
-            If status3 = 0 Then
+            Call GetUnitData("searchSubModelImage", flagValue)
+            If flagValue = 0 Then
                 chkImageKind2.Checked = False
             Else
                 chkImageKind2.Checked = True
