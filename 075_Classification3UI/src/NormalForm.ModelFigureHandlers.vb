@@ -170,9 +170,9 @@ Partial Public Class NormalForm
             ' Puts the stored coordinates back into figsetModel, so the editor shows the
             ' registered shape instead of the rejected one.
             Call figsetModel.SetFigureData(figureData1)
-            ' modelRegistorResult picks the message. -7 and ERROR_2000MODEL each have their own
+            ' modelRegistorResult picks the message. ERROR_MEMORY and ERROR_2000MODEL each have their own
             ' text, and any other value gets the general registration error.
-            If setRet = -7 Then
+            If setRet = ERROR_MEMORY Then
                 Dim msg As String
                 Dim title As String
                 msg = GetText("MessageModelErrorMemory1") + vbNewLine + GetText("MessageModelErrorMemory2") + vbNewLine + GetText("MessageModelErrorMemory3") + vbNewLine + GetText("MessageModelErrorMemory4")

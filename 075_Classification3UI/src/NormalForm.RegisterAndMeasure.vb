@@ -27,7 +27,7 @@ Partial Public Class NormalForm
             lblModelRegWarnMsg.Visible = False
             lblModelRegWarnMsg2.Visible = False
             figsetModel.CautionMessage = ""
-        ElseIf UnitDataN("modelRegistorResult") = -7 Then
+        ElseIf UnitDataN("modelRegistorResult") = ERROR_MEMORY Then
             Dim errMsgTxt As String = GetText("MessageModelErrorMemory1") + vbNewLine + _
                                     GetText("MessageModelErrorMemory2") + vbNewLine + _
                                     GetText("MessageModelErrorMemory3") + vbNewLine + _
