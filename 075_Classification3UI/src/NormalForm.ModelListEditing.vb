@@ -351,7 +351,7 @@ Partial Public Class NormalForm
 		End If
 
 		'モデル登録ステータス設定
-		bRegistCheck(indexNo * 5 + modelNo) = False
+		bRegistCheck(indexNo * NumModel + modelNo) = False
 		' The status must be cleared before RegistCheck re-evaluates it.
 		RegistCheck()
 
