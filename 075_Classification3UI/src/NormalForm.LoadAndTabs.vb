@@ -186,7 +186,7 @@ Partial Public Class NormalForm
         tcNormal.TabPages(nSelectTab).Controls.Add(imgMain)
         tcNormal.TabPages(nSelectTab).Controls.Add(zoomMain)
 
-        If nSelectTab = 0 And grppnlIndex.Visible Then
+        If nSelectTab = TAB_MODEL And grppnlIndex.Visible Then
             imgMain.Visible = False
             zoomMain.Visible = False
             imgModel.Visible = True
@@ -198,7 +198,7 @@ Partial Public Class NormalForm
             grpPage.Visible = False
         End If
 
-        If nSelectTab = 0 Then
+        If nSelectTab = TAB_MODEL Then
             grpFigsetModel.Controls.Add(figsetModel)
 
             If grppnlIndex.Visible = False Then
@@ -220,7 +220,7 @@ Partial Public Class NormalForm
             figsetModel.DataIdent = ""
             figsetModel.UnregisteredMessage = "#Unregistered"
 
-        ElseIf nSelectTab = 1 Then
+        ElseIf nSelectTab = TAB_REGION Then
 
             ' Tab 1 edits one full-screen figure at slot 36 * NumModel under its own identifier,
             ' with OR/NOT disabled.
@@ -238,7 +238,7 @@ Partial Public Class NormalForm
         ' The sub image is chosen only after the figure settings for the new tab are applied.
         Call setImageSubNo()
 
-        If nSelectTab = 2 Then
+        If nSelectTab = TAB_MEAS Then
             Call Me.memoryErrorDisp()
         End If
 
