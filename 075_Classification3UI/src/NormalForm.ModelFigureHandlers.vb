@@ -697,7 +697,7 @@ Partial Public Class NormalForm
 #End Region
 #Region "画像種類セレクトChanged"
 
-    Private Sub cmbImageKind_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkImageKind2.CheckStateChanged, chkImageKind.CheckStateChanged
+    Private Sub chkImageKind_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkImageKind2.CheckStateChanged, chkImageKind.CheckStateChanged
         setImageSubNo()
     End Sub
 
