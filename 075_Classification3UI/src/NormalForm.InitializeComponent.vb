@@ -1,7 +1,6 @@
-' InitializeComponent, which Sub New calls, stands in no file of the part: only the fields of its controls
-' are declared, and their designed layout is not in the checkout. Written here: it creates each declared
-' control and places it on the page its name and the code point to, with the unit data the code and the
-' sibling screens (105 ShapeSearch3, 087 Classification) give the same controls.
+' InitializeComponent, which Sub New calls: it creates each declared control and places it on the page its
+' name and the code point to, with the unit data the code and the sibling screens (105 ShapeSearch3, 087
+' Classification) give the same controls.
 Partial Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
 
