@@ -676,12 +676,12 @@ Public Class DispSetupBtn
         If (IsNumeric(unitName)) Then
             Return CInt(unitName)
         End If
-        Dim unitNameTmp = ""
+        Dim unitNoText = ""
         ' The return value is ignored. Only a numeric result from the scene data lookup counts as
         ' a match.
-        FZ_FormBase.FZ_FormBase.GetSceneData("unitLabel:" & unitName, unitNameTmp)
-        If IsNumeric(unitNameTmp) Then
-            Return CInt(unitNameTmp)
+        FZ_FormBase.FZ_FormBase.GetSceneData("unitLabel:" & unitName, unitNoText)
+        If IsNumeric(unitNoText) Then
+            Return CInt(unitNoText)
         End If
 
         GetUnitNo = -1
