@@ -205,7 +205,7 @@ Public Class MasterScnEdit
         ' trailing backslash is added only when it is missing.
         fPath = FZ_SharedClass.SetTerminateBackslash(dlgSavingFolder.FolderName) & cmbSavingScn.Text
         'ファイル上書き確認
-        If CheckFile(fPath) = &H7 Then
+        If CheckFile(fPath) = DialogResult.No Then
             Return
         End If
 
@@ -408,7 +408,7 @@ Public Class MasterScnEdit
             msg2 = """" & fileName & """" & Me.GetText("SaveOverwriteConfirm1") & vbCrLf & Me.GetText("SaveOverwriteConfirm2")
             Dim result As DialogResult = FZ_SharedClass.ShowMsg(msg, msg2)
             ' The dialog result is returned as its numeric value, and the caller compares it with
-            ' &H7 (No).
+            ' DialogResult.No.
             Return result
         End If
         Return DialogResult.Yes
