@@ -384,7 +384,6 @@ Public Class MasterScnEdit
 
     'フォルダパスの確認
     Private Function CheckFolderPath(ByVal folderPath As String) As Boolean
-        Dim bFlg As Boolean = True
         ' An empty path is rejected before the directory lookup.
         If folderPath = "" Then
             Return False
