@@ -188,9 +188,9 @@ Public Class FHV_LightSettingControlLTM_Single
                         '常時点灯
                         alwaysLightCheck = parentForm.UnitDataN("internalLightAlwaysLight" + strCameraNo)
                         If (alwaysLightCheck = 1) Then
-                            strGains = parentForm.UnitDataS("internalLightAlwaysLightGain" + strCameraNo.ToString)
+                            strGains = parentForm.UnitDataS("internalLightAlwaysLightGain" + strCameraNo)
                         Else
-                            strGains = parentForm.UnitDataS("internalLightGain" + strCameraNo.ToString)
+                            strGains = parentForm.UnitDataS("internalLightGain" + strCameraNo)
                         End If
                         ' A width of -2 sizes the gain column to fit its header text.
                         lstLightSetting.Columns(2).Width = -2
@@ -463,7 +463,7 @@ Public Class FHV_LightSettingControlLTM_Single
         If (alwaysLightCheck = 1) Then
             'check on
             Dim strGains As String = ""
-            strGains = parentForm.UnitDataS("internalLightAlwaysLightGain" + strCameraNo.ToString)
+            strGains = parentForm.UnitDataS("internalLightAlwaysLightGain" + strCameraNo)
             sldPartsValue.DataIdent = "internalLightAlwaysLightGain" + strCameraNo
             UpdateList(strGains, chNum, partOfCh)
             UpdatePatternDiagramAll()
@@ -473,9 +473,9 @@ Public Class FHV_LightSettingControlLTM_Single
             sldPartsValue.DataIdent = "internalLightGain" + strCameraNo
             alwaysLightCheck = parentForm.UnitDataN("internalLightAlwaysLight" + strCameraNo)
             If alwaysLightCheck = 1 Then
-                strGains = parentForm.UnitDataS("internalLightAlwaysLightGain" + strCameraNo.ToString)
+                strGains = parentForm.UnitDataS("internalLightAlwaysLightGain" + strCameraNo)
             Else
-                strGains = parentForm.UnitDataS("internalLightGain" + strCameraNo.ToString)
+                strGains = parentForm.UnitDataS("internalLightGain" + strCameraNo)
             End If
             UpdateList(strGains, chNum, partOfCh)
             UpdatePatternDiagramAll()
