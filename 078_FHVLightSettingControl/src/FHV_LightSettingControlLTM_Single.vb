@@ -424,7 +424,7 @@ Public Class FHV_LightSettingControlLTM_Single
         Dim count As Integer
         Dim PartNum As Integer
         Dim strSaveString As String
-        PartNum = 4
+        PartNum = NUMBEROFPART
         strSaveString = ""
         ' The saved string always has 8 pairs, 16 characters. Only rows 0-3 come from the list,
         ' and the last four pairs are always "00". For example, gains 10, 64, 127, 0 give
