@@ -714,9 +714,9 @@ Public Class FHV_LightSettingControlLTM_MultiColor
             '点灯する色の組み合わせに応じて塗りつぶし色を選択する。
             Dim i As Integer
             For i = 0 To NUMBEROFPART - 1
-                Dim drawPart() As Point = New Point(4) {}
+                Dim drawPart() As Point = New Point(DIAGRAMNUMBEROFPOINT) {}
                 Dim j As Integer
-                For j = 0 To 4
+                For j = 0 To DIAGRAMNUMBEROFPOINT
                     drawPart(j) = arrayLightingDiagramPoint(i, j)
                 Next
 

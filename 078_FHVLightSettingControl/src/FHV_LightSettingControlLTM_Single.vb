@@ -273,8 +273,8 @@ Public Class FHV_LightSettingControlLTM_Single
                 End If
                 '照明パターンをセットする
                 For partsCount As Integer = 0 To 3 'パーツ数
-                    Dim points(4) As Point
-                    For point As Integer = 0 To 4
+                    Dim points(DIAGRAMNUMBEROFPOINT) As Point
+                    For point As Integer = 0 To DIAGRAMNUMBEROFPOINT
                         points(point) = arrayLightingDiagramPoint(partsCount, point)
                     Next
                     '常時点灯
@@ -322,8 +322,8 @@ Public Class FHV_LightSettingControlLTM_Single
 
             '黒いライン、ターゲットパーツの描画
             For partsCount As Integer = 0 To 3
-                Dim points(4) As Point
-                For Point As Integer = 0 To 4
+                Dim points(DIAGRAMNUMBEROFPOINT) As Point
+                For Point As Integer = 0 To DIAGRAMNUMBEROFPOINT
                     points(Point) = arrayLightingDiagramPoint(partsCount, Point)
                 Next
                 ' A nonzero entry draws the part with a 4-pixel black outline. All entries start
