@@ -806,14 +806,14 @@ Public Class FHV_LightSettingControlLTM_MultiColor
 
     'パターン選択のリスト内容をスライダーの値にする
     Private Sub UpdateListValuRGB(ByVal indexRed As Integer, ByVal indexGreen As Integer, ByVal indexBlue As Integer, ByVal indexIR As Integer)
-        Dim strLight As Integer
+        Dim selectedRow As Integer
 
         '選択中リストのindexを取得
         Dim i As Integer
         For i = 0 To lstLightSetting.Items.Count - 1
-            ' strLight stays 0 when no row is selected, so row 0 is written.
+            ' selectedRow stays 0 when no row is selected, so row 0 is written.
             If lstLightSetting.Items(i).Selected = True Then
-                strLight = i
+                selectedRow = i
                 Exit For
             End If
         Next
@@ -821,10 +821,10 @@ Public Class FHV_LightSettingControlLTM_MultiColor
         isValueChange = True
 
         ' The Integer is assigned to Text through implicit conversion.
-        lstLightSetting.Items(strLight).SubItems(1).Text = lightGainArray(indexRed)
-        lstLightSetting.Items(strLight).SubItems(2).Text = lightGainArray(indexGreen)
-        lstLightSetting.Items(strLight).SubItems(3).Text = lightGainArray(indexBlue)
-        lstLightSetting.Items(strLight).SubItems(4).Text = lightGainArray(indexIR)
+        lstLightSetting.Items(selectedRow).SubItems(1).Text = lightGainArray(indexRed)
+        lstLightSetting.Items(selectedRow).SubItems(2).Text = lightGainArray(indexGreen)
+        lstLightSetting.Items(selectedRow).SubItems(3).Text = lightGainArray(indexBlue)
+        lstLightSetting.Items(selectedRow).SubItems(4).Text = lightGainArray(indexIR)
 
         isValueChange = False
     End Sub
