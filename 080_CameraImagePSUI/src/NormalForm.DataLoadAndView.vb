@@ -225,10 +225,10 @@ Partial Public Class NormalForm
             ''ViewImage, OutImageのデフォルトロード
             If bInit = False Then cmbViewImage.SelectedIndex = 0
 
-            Dim lop As Double = UnitDataN("outputImage")
-            Dim ipp As Double = UnitDataN("inputPattern")
-            Dim tioi As Integer = clsTypeOutImageManager.GetIndexFromValue(lop, ipp)
-            cmbOutImage.SelectedIndex = tioi
+            Dim outputImage As Double = UnitDataN("outputImage")
+            Dim inputPattern As Double = UnitDataN("inputPattern")
+            Dim outImageIndex As Integer = clsTypeOutImageManager.GetIndexFromValue(outputImage, inputPattern)
+            cmbOutImage.SelectedIndex = outImageIndex
 
             ''ラインブライトネス設定
             DataLoadLineBright()
@@ -349,10 +349,10 @@ Partial Public Class NormalForm
         ctrLensSetting.DataLoad(iCameraNo, ITEM_NAME)
 
         ''ViewImage, OutputImageのデフォルトロード
-        Dim lop As Double = UnitDataN("outputImage")
-        Dim ipp As Double = UnitDataN("inputPattern")
-        Dim tioi As Integer = clsTypeOutImageManager.GetIndexFromValue(lop, ipp)
-        cmbOutImage.SelectedIndex = tioi
+        Dim outputImage As Double = UnitDataN("outputImage")
+        Dim inputPattern As Double = UnitDataN("inputPattern")
+        Dim outImageIndex As Integer = clsTypeOutImageManager.GetIndexFromValue(outputImage, inputPattern)
+        cmbOutImage.SelectedIndex = outImageIndex
 
         ''ラインブライトネス設定
         DataLoadLineBright()
