@@ -601,24 +601,24 @@ Partial Public Class NormalForm
                             selectLine = lstPointSet.FocusedItem.Index
                             ' 編集対象欄が選択されている場合
                             Dim tmp As String
-                            Dim a1 As Double = 0
-                            Dim a2 As Double = 0
-                            Dim b1 As Double = 0
-                            Dim b2 As Double = 0
+                            Dim pointX As Double = 0
+                            Dim pointY As Double = 0
+                            Dim actualX As Double = 0
+                            Dim actualY As Double = 0
                             ' Parses "(a,b)" into two numbers. InStr is 1-based, so for "12.5,30"
                             ' it returns 5, giving "12.5" and Substring(5, 2) = "30". Val reads
                             ' only a period as the decimal point, whatever the culture.
                             tmp = lstPointSet.Items(selectLine).SubItems(1).Text.Replace("(", "").Replace(")", "")
-                            a1 = Val(tmp.Substring(0, InStr(tmp, ",") - 1))
-                            a2 = Val(tmp.Substring(InStr(tmp, ","), tmp.Length - InStr(tmp, ",")))
+                            pointX = Val(tmp.Substring(0, InStr(tmp, ",") - 1))
+                            pointY = Val(tmp.Substring(InStr(tmp, ","), tmp.Length - InStr(tmp, ",")))
                             tmp = lstPointSet.Items(selectLine).SubItems(2).Text.Replace("(", "").Replace(")", "")
-                            b1 = Val(tmp.Substring(0, InStr(tmp, ",") - 1))
-                            b2 = Val(tmp.Substring(InStr(tmp, ","), tmp.Length - InStr(tmp, ",")))
+                            actualX = Val(tmp.Substring(0, InStr(tmp, ",") - 1))
+                            actualY = Val(tmp.Substring(InStr(tmp, ","), tmp.Length - InStr(tmp, ",")))
 
                             If rdoPoint.Checked Then
                                 ' The dialog is preloaded with the row's current image and real
                                 ' coordinates.
-                                selectDlg = New PointSetting(Me, a1, a2, b1, b2, 9999.9999, 9999.9999)
+                                selectDlg = New PointSetting(Me, pointX, pointY, actualX, actualY, 9999.9999, 9999.9999)
                                 imgMain.Refresh()
                                 If selectDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                                     Try 'Exceptionの原因①への対応
@@ -642,8 +642,8 @@ Partial Public Class NormalForm
                                 selectSampling.Owner = Me
 
                                 ' The sampling dialog starts from the row's real coordinates.
-                                selectSampling.positionX = b1
-                                selectSampling.positionY = b2
+                                selectSampling.positionX = actualX
+                                selectSampling.positionY = actualY
 
                                 imgMain.Refresh()
 
