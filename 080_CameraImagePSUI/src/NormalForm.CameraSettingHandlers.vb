@@ -453,8 +453,8 @@ Partial Public Class NormalForm
                 ' The string needs at least four comma fields. When field 3 is "0" the warning
                 ' label is shown, and any other value hides it.
                 Dim strPsInfo As String() = strInternalLightPSInfo.Split(",".ToCharArray)
-                Dim bPsInfoAdjustType As String = strPsInfo(3)
-                If Not bPsInfoAdjustType = "0" Then bIsChannelOffsetEnable = False Else bIsChannelOffsetEnable = True
+                Dim psInfoAdjustType As String = strPsInfo(3)
+                If Not psInfoAdjustType = "0" Then bIsChannelOffsetEnable = False Else bIsChannelOffsetEnable = True
             End If
             Dim strLightGain As String = UnitDataS("lightGain" & iCameraNo.ToString)
             ' Only the first two characters are parsed, as hexadecimal, so "1F" gives 31.
