@@ -3,7 +3,7 @@ Imports FZ_CustomControl
 Partial Public Class PointSetting
     Inherits FZ_FormBase.FZ_FormBase
 
-    Private childForm As NormalForm
+    Private mainForm As NormalForm
     ''' <summary>
     ''' Edits are written back into the given form's fields only when OK is pressed. MaxsizeX and
     ''' MaxsizeY replace the designer's point upper limits of 9999.9999.
@@ -16,7 +16,7 @@ Partial Public Class PointSetting
 
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
         Try
-            childForm = form
+            mainForm = form
 
             Me.Text = form.GetText("CoordinateSet")
             btnCancel.Text = form.GetText("Cancel")
@@ -57,10 +57,10 @@ Partial Public Class PointSetting
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Try
-            childForm.gpointX = CType(stdPoint, FZ_CustomControl.PointSetControl).PositionX
-            childForm.gpointY = CType(stdPoint, FZ_CustomControl.PointSetControl).PositionY
-            childForm.gActualX = CType(stdActual, FZ_CustomControl.PointSetControl).PositionX
-            childForm.gActualY = CType(stdActual, FZ_CustomControl.PointSetControl).PositionY
+            mainForm.gpointX = CType(stdPoint, FZ_CustomControl.PointSetControl).PositionX
+            mainForm.gpointY = CType(stdPoint, FZ_CustomControl.PointSetControl).PositionY
+            mainForm.gActualX = CType(stdActual, FZ_CustomControl.PointSetControl).PositionX
+            mainForm.gActualY = CType(stdActual, FZ_CustomControl.PointSetControl).PositionY
         Catch ex As Exception
 
         End Try
@@ -87,7 +87,7 @@ Partial Public Class PointSetting
     Private Sub stdPoint_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles stdPoint.ValueChanged
         If bInit = True Then
             ' Repaints the main form's image whenever the point changes after loading.
-            childForm.imgMain.Refresh()
+            mainForm.imgMain.Refresh()
         End If
     End Sub
 End Class
