@@ -8,7 +8,7 @@ Public Class IniFile
 
     Private Declare Unicode Function GetPrivateProfileStringW Lib "Kernel32.dll" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As StringBuilder, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
     Private Declare Ansi Function GetPrivateProfileStringByByteArray Lib "Kernel32.dll" Alias "GetPrivateProfileStringA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As Byte(), ByVal nSize As Integer, ByVal lpFileName As String) As Integer
-    Private Declare Ansi Function GetPrivateProfileSectionNamesW Lib "Kernel32.dll" Alias "GetPrivateProfileSectionNamesA" (ByVal lpReturnedBuffer As Byte(), ByVal nSize As Integer, ByVal lpFileName As String) As Integer
+    Private Declare Ansi Function GetPrivateProfileSectionNamesA Lib "Kernel32.dll" Alias "GetPrivateProfileSectionNamesA" (ByVal lpReturnedBuffer As Byte(), ByVal nSize As Integer, ByVal lpFileName As String) As Integer
     Private Declare Unicode Function WritePrivateProfileStringW Lib "Kernel32.dll" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
 
     Sub New(ByVal Filepath As String)
@@ -54,9 +54,8 @@ Public Class IniFile
         Dim strTemp As String
 
         ReDim tmp(1024)
-        ' Despite its name, this binds to the ANSI entry point, so the bytes are decoded with
-        ' Encoding.Default.
-        rslt = GetPrivateProfileSectionNamesW(tmp, tmp.Length, ini)
+        ' The ANSI entry point fills the buffer, so the bytes are decoded with Encoding.Default.
+        rslt = GetPrivateProfileSectionNamesA(tmp, tmp.Length, ini)
         If rslt > 0 Then
             strTemp = System.Text.Encoding.Default.GetString(tmp, 0, rslt - 1)
             strSection = strTemp.Split(New Char() {vbNullChar})
