@@ -31,7 +31,6 @@ Public Class IniFile
         Dim rslt As Integer
         Dim tmp() As Byte
         Dim strTemp1 As String
-        Dim strTemp2() As String
 
         ' Stays empty when the section has no keys or the file cannot be read.
         GetKeyList = {}
@@ -42,8 +41,7 @@ Public Class IniFile
         If rslt > 0 Then
             ' Encoding.Default matches the system code page used by the ANSI call.
             strTemp1 = System.Text.Encoding.Default.GetString(tmp, 0, rslt - 1)
-            strTemp2 = strTemp1.Split(New Char() {vbNullChar})
-            GetKeyList = strTemp2
+            GetKeyList = strTemp1.Split(New Char() {vbNullChar})
         End If
 
     End Function
