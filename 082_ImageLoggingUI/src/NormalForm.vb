@@ -37,10 +37,10 @@ Public Class NormalForm
         If CType(sender, FZ_CustomControl.RadioButtonEx).Checked AndAlso Me.IsHandleCreated Then
             Dim num As Integer = CType(sender, FZ_CustomControl.RadioButtonEx).Value
             ' The buttons carry 0, 1 and 2, which Mod 3 leaves unchanged, e.g. 2 Mod 3 = 2.
-            Dim oddNumber As Integer = num Mod 3
+            Dim loggingMode As Integer = num Mod 3
             'ロギング判定のコントロール制御
-            CameraControlSetting(oddNumber)
-            set_UnitDataN("imageLogging", oddNumber)
+            CameraControlSetting(loggingMode)
+            set_UnitDataN("imageLogging", loggingMode)
         End If
     End Sub
 
