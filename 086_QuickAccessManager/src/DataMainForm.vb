@@ -525,7 +525,7 @@ Public Class DataMainForm
     ''' </summary>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Private Function GetAccessDataList(ByVal megf As Boolean) As List(Of AccessData)
+    Private Function GetAccessDataList(ByVal dropEmptyPath As Boolean) As List(Of AccessData)
 
         Dim retList As New List(Of AccessData)
 
@@ -557,9 +557,9 @@ Public Class DataMainForm
                 Dim strList() As String = Split(retData, ",")
 
                 retPass = strList(0)
-                ' With megf True (display), entries with an empty path are dropped. With False
-                ' (comparison at OK) they are kept.
-                If retPass = "" And megf = True Then
+                ' With dropEmptyPath True (display), entries with an empty path are dropped. With
+                ' False (comparison at OK) they are kept.
+                If retPass = "" And dropEmptyPath = True Then
                     Continue For
                 End If
 
