@@ -126,14 +126,14 @@ Public Class DataMainForm
                 Exit Sub
             End If
 
-            For Each object1 In m_clsListAccessDataList
+            For Each entry In m_clsListAccessDataList
                 Dim strSetKey As String = Nothing
                 Dim strSetData As String = Nothing
-                strSetKey = object1.NameIdent
+                strSetKey = entry.NameIdent
                 ' Stored as "path,name", for example "C:\Data,Reports". On reading, only the first
                 ' two comma-separated fields are used, so a comma inside a path or name does not
                 ' round-trip.
-                strSetData = object1.DestinationDirectory & "," & object1.DispName
+                strSetData = entry.DestinationDirectory & "," & entry.DispName
                 ' A non-zero result shows the I/O warning and leaves the handler at once. Entries
                 ' after this one stay unwritten, and no closing message is shown.
                 If SetProfileDataEx(IniFileNamePath, PRARAMETER, strSetKey, strSetData, m_isRemote) <> 0 Then
@@ -279,9 +279,9 @@ Public Class DataMainForm
                 ' Removes the first entry with the selected identifier, which is an earlier row if
                 ' identifiers repeat. Exit For must follow Remove, because continuing to enumerate
                 ' a modified List throws.
-                For Each object1 In m_clsListAccessDataList
-                    If object1.NameIdent = retObj.NameIdent Then
-                        m_clsListAccessDataList.Remove(object1)
+                For Each entry In m_clsListAccessDataList
+                    If entry.NameIdent = retObj.NameIdent Then
+                        m_clsListAccessDataList.Remove(entry)
                         Exit For
                     End If
                 Next
