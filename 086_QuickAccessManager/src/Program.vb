@@ -4,12 +4,12 @@ Module Program
     ''' アプリケーションのメイン エントリ ポイントです。
     ''' </summary>
     Sub Main()
-        Dim owerMode As String = CStr(FZ_FormBase.FZ_FormBase.GetOperatingMode())
+        Dim operatingMode As String = CStr(FZ_FormBase.FZ_FormBase.GetOperatingMode())
 
         Dim dm As DataMainForm
 
         ' リモートアプリケーション実行中はクイックアクセスマネージャ起動不可とする
-        If Not FZ_PanDAForm.FZ_PanDAForm.GetCoreRANo() = 0 And Not owerMode = 1 Then
+        If Not FZ_PanDAForm.FZ_PanDAForm.GetCoreRANo() = 0 And Not operatingMode = 1 Then
             dm = New DataMainForm("MsgboxErrorTitle")
             Exit Sub
         Else
