@@ -507,15 +507,15 @@ Partial Public Class NormalForm
         ' the slot.
         Dim modelVector(4) As Integer
         If numPageNo.Value > 1 Then
-            SetUnitFigure(indexNo * 5 + modelNo + 1, modelVector)
+            SetUnitFigure(indexNo * NumModel + modelNo + 1, modelVector)
         Else
-            SetUnitFigure(indexNo * 5 + modelNo, modelVector)
+            SetUnitFigure(indexNo * NumModel + modelNo, modelVector)
         End If
 
         ' The local flags are cleared directly rather than reread from unit data, so UpdateMessage
         ' reflects the removal at once.
-        bFigureCheck(indexNo * 5 + modelNo) = False
-        bModelCheck(indexNo * 5 + modelNo) = False
+        bFigureCheck(indexNo * NumModel + modelNo) = False
+        bModelCheck(indexNo * NumModel + modelNo) = False
 
         UpdateMessage()
 

@@ -110,9 +110,9 @@ Partial Public Class NormalForm
                 End If
                 ' The data identifier counts 5 models per index. Example: indexNo 3 with modelNo 2
                 ' gives "model17".
-                Me.btnEntry.DataIdent = "model" + CStr(indexNo * 5 + modelNo)
-                Me.btnEdit.DataIdent = "model" + CStr(indexNo * 5 + modelNo)
-                Me.btnDelete.DataIdent = "model" + CStr(indexNo * 5 + modelNo)
+                Me.btnEntry.DataIdent = "model" + CStr(indexNo * NumModel + modelNo)
+                Me.btnEdit.DataIdent = "model" + CStr(indexNo * NumModel + modelNo)
+                Me.btnDelete.DataIdent = "model" + CStr(indexNo * NumModel + modelNo)
             Catch ex As Exception
 
             End Try
@@ -184,9 +184,9 @@ Partial Public Class NormalForm
         listIndex.Items(index).SubItems(1).Text = registCount.ToString()
         ' These identifiers use the indexNo field, not the index parameter, so they follow the
         ' current selection.
-        Me.btnEntry.DataIdent = "model" + CStr(indexNo * 5 + modelNo)
-        Me.btnEdit.DataIdent = "model" + CStr(indexNo * 5 + modelNo)
-        Me.btnDelete.DataIdent = "model" + CStr(indexNo * 5 + modelNo)
+        Me.btnEntry.DataIdent = "model" + CStr(indexNo * NumModel + modelNo)
+        Me.btnEdit.DataIdent = "model" + CStr(indexNo * NumModel + modelNo)
+        Me.btnDelete.DataIdent = "model" + CStr(indexNo * NumModel + modelNo)
 
     End Sub
 
