@@ -69,10 +69,10 @@ Partial Public Class NormalForm
         ReDim UnitData(0)
         Dim size As Integer
         Dim target As Integer
-        Dim keeptotal As Integer
+        Dim figureKind As Integer
         ' The slot is taken from the editor, so this checks whichever figure the last edit button
         ' selected.
-        GetUnitFigure(figsetEmbrocationTrack.DataIdentNum_Figure, keeptotal, UnitData)
+        GetUnitFigure(figsetEmbrocationTrack.DataIdentNum_Figure, figureKind, UnitData)
         ErrFlg = True
 
 
@@ -611,13 +611,13 @@ Partial Public Class NormalForm
             Case 2
                 Dim unit() As Integer
                 ReDim unit(0)
-                Dim startI As Integer
+                Dim figureKind As Integer
                 Dim flag As Integer '有効ならば0
                 SUB_KIND = SUBNO_COMMON
 
                 ' Slot 0 is the inspection area. The existing comment notes that 0 in the high
                 ' bits means valid.
-                GetUnitFigure(0, startI, unit)
+                GetUnitFigure(0, figureKind, unit)
 
                 If UnitDataN("binaryImage") <> 0 Then
                     ' &HFFFF0000 is an Integer literal, -65536, so this keeps the high 16 bits of
