@@ -109,7 +109,7 @@ Public Class OutputDataEditForm
     ''' <param name="sender">イベント発生先</param>
     ''' <param name="e">イベントデータ</param>
     ''' <remarks></remarks>
-    Private Sub TestForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub OutputDataEditForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' コントロールの初期化
         InitControl()
