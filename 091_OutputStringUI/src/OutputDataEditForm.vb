@@ -200,13 +200,13 @@ Public Class OutputDataEditForm
                         .SetAutoStringConfig()
                     Else
                         ' 長さ : 固定長
-                        Dim enmLolocation As StringConfig.LocationTypes = If(rdoLocationLeft.Checked, _
+                        Dim enmLocation As StringConfig.LocationTypes = If(rdoLocationLeft.Checked, _
                                                                              StringConfig.LocationTypes.Left, _
                                                                              StringConfig.LocationTypes.Right)
 
                         ' Location is read only for fixed length. Auto length stores no size or
                         ' location.
-                        .SetFixedStringConfig(CType(numSize.Value, Integer), enmLolocation)
+                        .SetFixedStringConfig(CType(numSize.Value, Integer), enmLocation)
                     End If
 
             End Select
