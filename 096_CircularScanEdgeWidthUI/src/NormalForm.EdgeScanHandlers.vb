@@ -394,11 +394,11 @@ Partial Public Class NormalForm
 
     Private Function isEditableParam(ByVal Ident As String) As Boolean
         Dim EditableParam() As String
-        Dim editableDate As String = ""
-        FZ_FormBase.FZ_FormBase.GetUnitData(unitNo, "editableData", editableDate)
+        Dim editableData As String = ""
+        FZ_FormBase.FZ_FormBase.GetUnitData(unitNo, "editableData", editableData)
         ' editableData is a ';'-separated list. Contains matches whole entries exactly and is
         ' case-sensitive.
-        EditableParam = editableDate.Split(";")
+        EditableParam = editableData.Split(";")
         If EditableParam.Contains(Ident) = True Then
             Return True
         End If
