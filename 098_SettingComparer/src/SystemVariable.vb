@@ -1368,7 +1368,7 @@ Friend Class SystemVariable
 
         Dim columnIndex As Integer = e.ColumnIndex
 
-        Dim dev As VariableManager.VariableType
+        Dim srcType As VariableManager.VariableType
 
         If columnIndex = colTypeSet.Index OrElse columnIndex = colIniValSet.Index OrElse _
             columnIndex = colValSet.Index OrElse columnIndex = colCommentSet.Index Then
@@ -1382,14 +1382,14 @@ Friend Class SystemVariable
         ElseIf columnIndex = colElementSet.Index Then
             ' The element button is hidden for single-value types and for missing variables; only
             ' arrays have element sizes.
-            dev = CType(dataGridView.Rows(e.RowIndex).Cells(colSrcType.Index).Value, VariableManager.VariableType)
-            If (dev = VariableManager.VariableType.Invalid) Or
-                (dev = VariableManager.VariableType.Integer) Or
-                (dev = VariableManager.VariableType.IntegerSave) Or
-                (dev = VariableManager.VariableType.Double) Or
-                (dev = VariableManager.VariableType.DoubleSave) Or
-                (dev = VariableManager.VariableType.String) Or
-                (dev = VariableManager.VariableType.StringSave) Then
+            srcType = CType(dataGridView.Rows(e.RowIndex).Cells(colSrcType.Index).Value, VariableManager.VariableType)
+            If (srcType = VariableManager.VariableType.Invalid) Or
+                (srcType = VariableManager.VariableType.Integer) Or
+                (srcType = VariableManager.VariableType.IntegerSave) Or
+                (srcType = VariableManager.VariableType.Double) Or
+                (srcType = VariableManager.VariableType.DoubleSave) Or
+                (srcType = VariableManager.VariableType.String) Or
+                (srcType = VariableManager.VariableType.StringSave) Then
                 dataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Style = guardCellsStyle
             Else
                 dataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Style = sameCellsStyle
@@ -1399,15 +1399,15 @@ Friend Class SystemVariable
 
             ' Array values cannot be typed in and change only through the "..." button. On the
             ' read-only side these cells are always locked.
-            dev = CType(dataGridView.Rows(e.RowIndex).Cells(colSrcType.Index).Value, VariableManager.VariableType)
+            srcType = CType(dataGridView.Rows(e.RowIndex).Cells(colSrcType.Index).Value, VariableManager.VariableType)
             '文字列と#数配列
-            If (dev = VariableManager.VariableType.Invalid) Or _
-                (dev = VariableManager.VariableType.IntegerArray) Or _
-                (dev = VariableManager.VariableType.IntegerArraySave) Or _
-                (dev = VariableManager.VariableType.DoubleArray) Or _
-                (dev = VariableManager.VariableType.DoubleArraySave) Or _
-                (dev = VariableManager.VariableType.StringArray) Or _
-                (dev = VariableManager.VariableType.StringArraySave) Then
+            If (srcType = VariableManager.VariableType.Invalid) Or _
+                (srcType = VariableManager.VariableType.IntegerArray) Or _
+                (srcType = VariableManager.VariableType.IntegerArraySave) Or _
+                (srcType = VariableManager.VariableType.DoubleArray) Or _
+                (srcType = VariableManager.VariableType.DoubleArraySave) Or _
+                (srcType = VariableManager.VariableType.StringArray) Or _
+                (srcType = VariableManager.VariableType.StringArraySave) Then
 
                 dataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).ReadOnly = True
                 e.CellStyle.BackColor = Color.LightGray
