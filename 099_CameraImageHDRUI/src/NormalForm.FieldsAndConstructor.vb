@@ -88,9 +88,9 @@ Partial Public Class NormalForm
     Private Sub CheckSamplingFase()
         ' Button rules: sampling needs a selected item and fewer than 9 points, calibration needs
         ' at least 2 points, and edit and delete need at least 1.
-        Dim iSamplingNo As Integer
+        Dim iFigureKind As Integer
         Dim iDPN(6) As Integer
-        GetUnitFigure(0, iSamplingNo, iDPN)
+        GetUnitFigure(0, iFigureKind, iDPN)
         ' Any value above 65536 counts as a selected item; 65536 itself does not.
         If iDPN(0) > 65536 Then
             '選択項目あり
