@@ -330,8 +330,7 @@ Public Class SystemVariableParameter
                 If str.Length > 255 Then
                     ' 252 characters plus the "..." appended below keep the result at 255
                     ' characters.
-                    Dim cutStr As String = str.Substring(0, 252)
-                    str = cutStr
+                    str = str.Substring(0, 252)
                     isOmitted = True
                 End If
 
