@@ -720,9 +720,7 @@ Friend Class SystemVariable
                     srcIniVal = srcIniVal.Remove(srcIniVal.Length - 1, 1)
                 End While
                 If srcIniVal.Length > 255 Then
-                    Dim tmpSubstr As String
-                    tmpSubstr = srcIniVal.Substring(0, 252)
-                    srcIniVal = tmpSubstr
+                    srcIniVal = srcIniVal.Substring(0, 252)
                     srcIniVal = srcIniVal + "..."
                 End If
 
@@ -735,9 +733,7 @@ Friend Class SystemVariable
                     srcVal = srcVal.Remove(srcVal.Length - 1, 1)
                 End While
                 If srcVal.Length > 255 Then
-                    Dim tmpSubstr As String
-                    tmpSubstr = srcVal.Substring(0, 252)
-                    srcVal = tmpSubstr
+                    srcVal = srcVal.Substring(0, 252)
                     srcVal = srcVal + "..."
                 End If
 
