@@ -490,7 +490,7 @@ Partial Public Class NormalForm
     Private Sub ImageKindUpdate()
         ' Index 0 gives 10000 (SUBNO_COMMON); 1 to 3 give 50000 (SUBNO_EXTRACTIMAGE). The combo
         ' may hold at most four items.
-        Dim aryImgVersion() As Integer = {10000, 50000, 50000, 50000}
+        Dim aryImgVersion() As Integer = {SUBNO_COMMON, SUBNO_EXTRACTIMAGE, SUBNO_EXTRACTIMAGE, SUBNO_EXTRACTIMAGE}
         If cmbImageKind.SelectedIndex <> -1 Then
             imgMain.subNo = aryImgVersion(cmbImageKind.SelectedIndex)
 
@@ -592,9 +592,9 @@ Partial Public Class NormalForm
             End If
             '辺縁塗りつぶし・止め塗りつぶし
             If UnitDataN("edgeFill") = 1 Then    '端部塗りつぶし
-                SUB_KIND = SUB_KIND + 4
+                SUB_KIND = SUB_KIND + SUBNO_ORIGINAL_EDGEFILL
             ElseIf UnitDataN("edgeFill") = 2 Then      '止め塗りつぶし
-                SUB_KIND = SUB_KIND + 8
+                SUB_KIND = SUB_KIND + SUBNO_ORIGINAL_STOPGAP
             End If
 
 
@@ -640,9 +640,9 @@ Partial Public Class NormalForm
                     ' On this tab edge fill is added only in binary mode; index 3 adds it in
                     ' either mode.
                     If UnitDataN("edgeFill") = 1 Then    '端部塗りつぶし
-                        SUB_KIND = SUB_KIND + 4
+                        SUB_KIND = SUB_KIND + SUBNO_ORIGINAL_EDGEFILL
                     ElseIf UnitDataN("edgeFill") = 2 Then      '止め塗りつぶし
-                        SUB_KIND = SUB_KIND + 8
+                        SUB_KIND = SUB_KIND + SUBNO_ORIGINAL_STOPGAP
                     End If
 
                 End If
@@ -658,13 +658,13 @@ Partial Public Class NormalForm
                     ' editing the mask gives 10000 + 512 = 10512.
                     Select Case figsetEmbrocationTrack.DataIdentNum_Figure
                         Case 0   '検査領域
-                            SUB_KIND = SUB_KIND + 256
+                            SUB_KIND = SUB_KIND + SUBNO_ORIGINAL_EDIT_REGION
 
                         Case 1    '経路線
                             SUB_KIND = SUB_KIND + SUBNO_ORIGINAL_EDIT_STARTLINE
 
                         Case 2   'マスク領域
-                            SUB_KIND = SUB_KIND + 512
+                            SUB_KIND = SUB_KIND + SUBNO_ORIGINAL_EDIT_MASK
 
                         Case 3
                             SUB_KIND = SUB_KIND + SUBNO_ORIGINAL_EDIT_ENDLINE
