@@ -17,7 +17,7 @@ Partial Public Class NormalForm
         imgMain.unitNo = unitNo
         imgModel.unitNo = unitNo
 
-        imgMain.subNo = 10000
+        imgMain.subNo = SUBNO_COMMON
         imgModel.subNo = SUBNO_MODELMAGE
 
         figsetSetting.ImageWindow = imgMain
@@ -233,7 +233,7 @@ Partial Public Class NormalForm
 
         Else
             ' This restores the same subNo that Load assigns to imgMain.
-            imgMain.subNo = 10000
+            imgMain.subNo = SUBNO_COMMON
         End If
 
         imgMain.Refresh()
