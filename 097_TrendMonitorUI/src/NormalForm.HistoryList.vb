@@ -351,7 +351,7 @@ Partial Public Class NormalForm
             If Me.UnitDataN("holdMaxCount") > 0 Then
                 ' Round the page count up. Example: 2500 results give Ceiling(2.5) = 3 pages, and
                 ' 0 results still give 1 page.
-                Me.vscPage.MaxValue = Math.Ceiling(Me.UnitDataN("holdMaxCount") / 1000)
+                Me.vscPage.MaxValue = Math.Ceiling(Me.UnitDataN("holdMaxCount") / MAXITEMCOUNT)
             Else
                 Me.vscPage.MaxValue = 1
             End If
