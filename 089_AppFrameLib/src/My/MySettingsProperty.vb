@@ -1,7 +1,7 @@
 Namespace My
 
     ''' <summary>
-    ''' My.Settings, which MySettings.Designer.vb reads (its settings module is not in the checkout).
+    ''' My.Settings: the default instance of MySettings, which its auto-save handler saves.
     ''' </summary>
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
     Friend Module MySettingsProperty
