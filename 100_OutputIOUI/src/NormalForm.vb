@@ -84,8 +84,8 @@ Partial Public Class NormalForm
 #Region "外部からデータ更新を受ける処理"
     Public Overrides Function UpdateTargetData() As Integer
         '適用出力データリストの取得
-        Dim blnParaExit() As Integer = Nothing
-        Dim aryOutputList As List(Of OutputData) = GetOutputDataList(blnParaExit)
+        Dim deleteOutputNos() As Integer = Nothing
+        Dim aryOutputList As List(Of OutputData) = GetOutputDataList(deleteOutputNos)
 
         '出力データリストを表示する
         lstOutputDataList.DispOutputDataList(aryOutputList, False)
@@ -207,15 +207,15 @@ Partial Public Class NormalForm
     Private Sub SetControlData()
 
         '適用出力データリストの取得
-        Dim blnParaExit() As Integer = Nothing
-        Dim aryOutputList As List(Of OutputData) = GetOutputDataList(blnParaExit)
+        Dim deleteOutputNos() As Integer = Nothing
+        Dim aryOutputList As List(Of OutputData) = GetOutputDataList(deleteOutputNos)
 
         '出力データリストを表示する
         lstOutputDataList.DispOutputDataList(aryOutputList, True)
         lstOutputDataList.AddBlankData(OutputIOData.CreateBlankOutputData(-1))
-        ' blnParaExit holds the numbers from the first empty output to 1023, or Nothing when all
+        ' deleteOutputNos holds the numbers from the first empty output to 1023, or Nothing when all
         ' 1024 are set.
-        lstOutputDataList.DeleteOutputData(blnParaExit)
+        lstOutputDataList.DeleteOutputData(deleteOutputNos)
 
         'プレビューエリアの設定
         SyncPreviewScrollBar(SyncPreviewScrollBarTriggers.OutputDataSeted)
@@ -227,7 +227,7 @@ Partial Public Class NormalForm
     '出力データリストをメモリテーブルにセットする処理
     Private Function GetOutputDataList(ByRef deleteOutputNos() As Integer) As List(Of OutputData)
         Dim ret As New List(Of OutputData)
-        Dim OutputNoListener As New List(Of Integer)
+        Dim deleteOutputNoList As New List(Of Integer)
         deleteOutputNos = Nothing
         ' Keys run from output0000 to output1023. The first empty name ends the list: later
         ' entries are not read, and every number from that one to 1023 is returned for deletion.
@@ -240,15 +240,15 @@ Partial Public Class NormalForm
             'データが空なら出力データリスト終了
             If String.IsNullOrEmpty(outputName) Then
                 For noL As Integer = lcount To 1023
-                    OutputNoListener.Add(noL)
+                    deleteOutputNoList.Add(noL)
                 Next
                 Exit For
             Else
                 ret.Add(New OutputIOData(lcount, outputName, title))
             End If
         Next
-        If OutputNoListener.Count > 0 Then
-            deleteOutputNos = OutputNoListener.ToArray()
+        If deleteOutputNoList.Count > 0 Then
+            deleteOutputNos = deleteOutputNoList.ToArray()
         End If
         Return ret
     End Function
