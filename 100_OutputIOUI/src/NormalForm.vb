@@ -323,8 +323,8 @@ Partial Public Class NormalForm
         ' and track position are all filled.
         stcScrollInfo.fMask = 23UI
 
-        ' Bar 1 is SB_VERT; the data box's own vertical bar is the source for the shared bar.
-        txtPreviewData.GetScrollInfo(txtPreviewData.Handle, 1, stcScrollInfo)
+        ' The data box's own vertical bar is the source for the shared bar.
+        txtPreviewData.GetScrollInfo(txtPreviewData.Handle, FZ_CustomControl.ScrollBarConstants.SB_VERT, stcScrollInfo)
         Return stcScrollInfo
     End Function
 #End Region
