@@ -117,8 +117,7 @@ Public Class Serializer
             Return
         End If
 
-        Dim tmp As String = fullName
-        Dim tmparray() As String = tmp.Split(New Char() {CChar(Delimiter)})
+        Dim tmparray() As String = fullName.Split(New Char() {CChar(Delimiter)})
         parent = _rootElement
 
         Dim node As XmlElement = Nothing, name As String
@@ -233,10 +232,7 @@ Public Class Serializer
     ''' </summary>
     Public Sub SetValue(ByVal element As String, ByVal paramName As String, ByVal type As Type, ByVal value As Object)
         Dim elem As XmlElement = GetElementByName(element, True)
-        Dim tmp As String = ""
-
-        tmp = GetConvertedString(type, value)
-        elem.SetAttribute(paramName, tmp)
+        elem.SetAttribute(paramName, GetConvertedString(type, value))
     End Sub
 
 
@@ -371,8 +367,7 @@ Public Class Serializer
             Return Nothing
         End If
 
-        Dim tmp As String = fullName
-        Dim tmparray() As String = tmp.Split(New Char() {CChar(Delimiter)})
+        Dim tmparray() As String = fullName.Split(New Char() {CChar(Delimiter)})
         node = _rootElement
 
         Dim child As XmlElement = Nothing, name As String
