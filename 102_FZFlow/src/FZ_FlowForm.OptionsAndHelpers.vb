@@ -322,14 +322,14 @@ Partial Public Class FZ_FlowForm
 
 #End Region
 
-    Protected Function GetSystemDataBool(ByVal str1 As String, ByVal str2 As String, ByVal def As Boolean) As Boolean
+    Protected Function GetSystemDataBool(ByVal section As String, ByVal dataIdent As String, ByVal def As Boolean) As Boolean
         Dim ret As Integer
         Dim val As String = ""
-        ret = GetSystemData(str1, str2, val)
+        ret = GetSystemData(section, dataIdent, val)
         ' A non-zero result means the value could not be read. The default is stored so the next
         ' read finds it.
         If ret <> 0 Then
-            AddSystemData(str1, str2, def.ToString())
+            AddSystemData(section, dataIdent, def.ToString())
             Return def
         End If
         ' Only the exact text "True" reads as true. Any other stored value, including "true",
