@@ -7,7 +7,7 @@ Imports System.Windows.Forms
 Partial Public Class FZ_FlowForm
     Inherits FZ_PanDAForm.FZ_PanDAForm
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FZ_FlowForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' PC mode always uses a bordered 1024x743 client area. Otherwise the form fills the
             ' screen without a border only when the primary screen is exactly 1024x768.
