@@ -404,8 +404,8 @@ Partial Public Class SecuritySettingForm2
         End If
 
         ' Using disposes the form once the message loop ends.
-        Using demon As New SecuritySettingForm2
-            Application.Run(demon)
+        Using mainForm As New SecuritySettingForm2
+            Application.Run(mainForm)
         End Using
         Return 0
     End Function
@@ -486,13 +486,13 @@ Partial Public Class SecuritySettingForm2
 
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddUser.Click
-        Using demon As New UserSettingForm
-            demon.Text = GetText("CaptionAddUser")
-            demon.lblUserNameText.Visible = False
+        Using dlg As New UserSettingForm
+            dlg.Text = GetText("CaptionAddUser")
+            dlg.lblUserNameText.Visible = False
 
             ' An Abort result from the dialog also closes this form, and the list is not
             ' refreshed.
-            If demon.ShowDialog() = Windows.Forms.DialogResult.Abort Then
+            If dlg.ShowDialog() = Windows.Forms.DialogResult.Abort Then
                 Me.Close()
                 Return
             End If
@@ -518,12 +518,12 @@ Partial Public Class SecuritySettingForm2
             modifyType = UserSettingForm.MODIFY_TYPE.PASSWORD
         End If
 
-        Using demon As New UserSettingForm(modifyType, info.UserName, info.UserGroupNo, info.Password)
-            demon.Text = GetText("CaptionUserSetting")
-            demon.skbUserNameText.Visible = False
+        Using dlg As New UserSettingForm(modifyType, info.UserName, info.UserGroupNo, info.Password)
+            dlg.Text = GetText("CaptionUserSetting")
+            dlg.skbUserNameText.Visible = False
 
             ' As when adding, Abort closes this form.
-            If demon.ShowDialog() = Windows.Forms.DialogResult.Abort Then
+            If dlg.ShowDialog() = Windows.Forms.DialogResult.Abort Then
                 Me.Close()
                 Return
             End If
