@@ -328,12 +328,12 @@ Partial Public Class SecuritySettingForm2
 
 
         lvUserAccount.Items.Clear()
-        Dim sortedList As ListViewItem
+        Dim sortedItem As ListViewItem
         For i = 0 To sortedArray.Count - 1
 
-            sortedList = CType(sortedArray(i), SortWrapper).sortItem
+            sortedItem = CType(sortedArray(i), SortWrapper).sortItem
 
-            With CType(sortedList.Tag, UserInfo)
+            With CType(sortedItem.Tag, UserInfo)
                 ' Users whose group bit is not set in PreviewGroup are skipped. With no group
                 ' button selected the list stays empty, and a group number above 7 never matches
                 ' any button.
@@ -341,7 +341,7 @@ Partial Public Class SecuritySettingForm2
                     Continue For
                 End If
             End With
-            lvUserAccount.Items.Add(sortedList)
+            lvUserAccount.Items.Add(sortedItem)
         Next
         lvUserAccount.EndUpdate()
 
