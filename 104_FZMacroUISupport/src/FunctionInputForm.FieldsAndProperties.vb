@@ -93,33 +93,33 @@ Partial Public Class FunctionInputForm
                     ' Entries are matched on Text. A second function with the same Text is not
                     ' added. Instead, the existing entry's Text is switched to its MenuText, so
                     ' the name appears once.
-                    Dim i0q = ql.Find(Function(a) a.Text = item.Text)
-                    If i0q Is Nothing Then
+                    Dim sameTextItem = ql.Find(Function(a) a.Text = item.Text)
+                    If sameTextItem Is Nothing Then
                         ql.Add(item)
                     Else
-                        i0q.Text = i0q.MenuText
+                        sameTextItem.Text = sameTextItem.MenuText
                     End If
                 End If
             Next
         End If
 
-        Dim i0 As Integer
+        Dim idx As Integer
         ' Reference values are offered only while the reference value area is enabled.
         If _refValueAreaValid AndAlso (Not txtMacro.RefValue Is Nothing) Then
-            Dim i1 = txtMacro.RefValue
-            For i0 = 0 To i1.Length - 1
+            Dim refValues = txtMacro.RefValue
+            For idx = 0 To refValues.Length - 1
                 ' In VB, comparing a String with Nothing treats Nothing as an empty string, so
                 ' both Nothing and "" entries are skipped.
-                If i1(i0) <> Nothing Then
-                    ql.Add(New IntellisenseItem(i1(i0), 0))
+                If refValues(idx) <> Nothing Then
+                    ql.Add(New IntellisenseItem(refValues(idx), 0))
                 End If
             Next
         End If
 
         If (Not labelListData Is Nothing) Then
-            For Each iq In labelListData
+            For Each labelEntry In labelListData
                 ' Labels are offered by their dictionary value, not their key.
-                ql.Add(New IntellisenseItem(iq.Value, 15))
+                ql.Add(New IntellisenseItem(labelEntry.Value, 15))
             Next
         End If
 
