@@ -470,7 +470,7 @@ Partial Public Class FunctionInputForm
                 i = 1
             End If
 
-            SipShowIM(CInt(i))
+            SipShowIM(i)
             _keyBord = Not _keyBord
         Else
             ScreenKeyboard.Show()
@@ -803,7 +803,7 @@ Partial Public Class FunctionInputForm
         ' Elsewhere the keyboard process is killed if it is still running.
         If osv.Platform = System.PlatformID.WinCE Then
             If _keyBord Then
-                SipShowIM(CInt(0))
+                SipShowIM(0)
                 _keyBord = Not _keyBord
             End If
         Else

@@ -756,7 +756,7 @@ Public Class RichTextEditor
         Dim item As MenuItem = sender
         ContextMenuItemText = item.Text
         ' Bubble context menu event
-        RaiseEvent ClickContextMenuItem(CType(sender, Object), e)
+        RaiseEvent ClickContextMenuItem(sender, e)
     End Sub
 
     Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
@@ -905,8 +905,8 @@ Public Class RichTextEditor
         Dim res As Integer = MyBase.WndProc(hwnd, msg, wParam, lParam)
         If Environment.OSVersion.Platform = PlatformID.WinCE Then
             ' x is the low 16 bits of lParam and y the high 16 bits.
-            Dim x As Integer = CType(lParam.ToInt32() And &HFFFF, Integer)
-            Dim y As Integer = CType(lParam.ToInt32() >> 16 And &HFFFF, Integer)
+            Dim x As Integer = lParam.ToInt32() And &HFFFF
+            Dim y As Integer = lParam.ToInt32() >> 16 And &HFFFF
 
             Dim buttons As MouseButtons = Windows.Forms.MouseButtons.None
 
@@ -927,8 +927,8 @@ Public Class RichTextEditor
         Dim res As Integer = MyBase.WndProc(hwnd, msg, wParam, lParam)
         If Environment.OSVersion.Platform = PlatformID.WinCE Then
             Dim buttons As MouseButtons = System.Windows.Forms.MouseButtons.Left
-            Dim x As Integer = CType(lParam.ToInt32() And &HFFFF, Integer)
-            Dim y As Integer = CType(lParam.ToInt32() >> 16 And &HFFFF, Integer)
+            Dim x As Integer = lParam.ToInt32() And &HFFFF
+            Dim y As Integer = lParam.ToInt32() >> 16 And &HFFFF
             OnMouseUp(New System.Windows.Forms.MouseEventArgs(buttons, 1, x, y, 0))
         End If
         handled = True
@@ -939,8 +939,8 @@ Public Class RichTextEditor
         Dim res As Integer = MyBase.WndProc(hwnd, msg, wParam, lParam)
         If Environment.OSVersion.Platform = PlatformID.WinCE Then
             Dim buttons As MouseButtons = System.Windows.Forms.MouseButtons.Left
-            Dim x As Integer = CType(lParam.ToInt32() And &HFFFF, Integer)
-            Dim y As Integer = CType(lParam.ToInt32() >> 16 And &HFFFF, Integer)
+            Dim x As Integer = lParam.ToInt32() And &HFFFF
+            Dim y As Integer = lParam.ToInt32() >> 16 And &HFFFF
             OnMouseDown(New System.Windows.Forms.MouseEventArgs(buttons, 1, x, y, 0))
         End If
         handled = True
@@ -1191,7 +1191,7 @@ Public Class RichTextEditor
         firstline = GetFirstVisibleLine()
         ' The number of LF characters before the first visible row equals the zero-based logical
         ' line it belongs to.
-        firstlogicalline = Me.CountCharacter(Me.Text.Substring(0, GetFirstCharIndexFromLine(firstline)), CType(ControlChars.Lf, Char))
+        firstlogicalline = Me.CountCharacter(Me.Text.Substring(0, GetFirstCharIndexFromLine(firstline)), ControlChars.Lf)
         Return firstlogicalline
     End Function
 
@@ -1605,7 +1605,7 @@ Public Class RichTextEditor
             preText = tmpText.Substring(0, tmpSelectionStart)
         End If
 
-        Dim splitText() As String = preText.Split(CType(ControlChars.Lf, Char))
+        Dim splitText() As String = preText.Split(ControlChars.Lf)
         lineCount = splitText.Length
         colCount = splitText(splitText.Length - 1).Length
 
@@ -2224,13 +2224,13 @@ Public Class RichTextEditor
                         End If
                         ''///////////////////////////////////////////////////////////
                     Else
-                        If (CheckDivision(gItem.FuncName, gItem.MainClass, CType(Me.Text.Chars(gItem.FuncPos), Char)) = False) Then
+                        If (CheckDivision(gItem.FuncName, gItem.MainClass, Me.Text.Chars(gItem.FuncPos)) = False) Then
                             checkFlg = False
                         End If
                     End If
                 End If
                 If funcPos > 0 Then
-                    If (CheckDivision(gItem.FuncName, gItem.MainClass, CType(Me.Text.Chars(funcPos - 1), Char)) = False) Then
+                    If (CheckDivision(gItem.FuncName, gItem.MainClass, Me.Text.Chars(funcPos - 1)) = False) Then
                         checkFlg = False
                     End If
                 End If
@@ -2423,7 +2423,7 @@ Public Class RichTextEditor
 
         If mainClass = 1 Or mainClass = 4 Then
             '2015/09/01　タイマーを半角スペース区切りにする______rev.2.21
-            If checkChr = " " Or checkChr = ":" Or checkChr = CType(ControlChars.Lf, Char) Then
+            If checkChr = " " Or checkChr = ":" Or checkChr = ControlChars.Lf Then
                 Return True
             End If
 
@@ -2435,7 +2435,7 @@ Public Class RichTextEditor
             Or checkChr = "+" Or checkChr = "-" Or checkChr = "/" _
             Or checkChr = "," Or checkChr = ";" Or checkChr = ":" _
             Or checkChr = """" Or checkChr = "=" Or checkChr = "<" Or checkChr = ">" _
-            Or checkChr = CType(ControlChars.Lf, Char) Then
+            Or checkChr = ControlChars.Lf Then
             Return True
         End If
 
@@ -2739,7 +2739,7 @@ Public Class RichTextEditor
                     ElseIf revStr.Length > orgStr.Length Then
                         ' The character just before the name in the text must be a separator for
                         ' this class, so a name inside a longer word does not match.
-                        If Me.CheckDivision(info.GuideName, info.GuideMainClass, CType(revStr(orgStr.Length), Char)) = True Then
+                        If Me.CheckDivision(info.GuideName, info.GuideMainClass, revStr(orgStr.Length)) = True Then
                             checkFlg = True
                         End If
                     End If
@@ -2750,7 +2750,7 @@ Public Class RichTextEditor
                         If info.GuideMainClass = 1 Or info.GuideMainClass = 4 Then
                             ' When CheckCommand reports the statement unsuitable, no guide is
                             ' made. m_CurLineNo and m_CurPosition have already been updated.
-                            If CheckCommand(selectPos, CType(info.GuideItemCount, Integer)) Then
+                            If CheckCommand(selectPos, info.GuideItemCount) Then
                                 Return False
                             End If
                         End If
