@@ -451,20 +451,20 @@ Public Class ParamDataRow
 
     Public ReadOnly Property Text() As String
         Get
-            Dim tbefix As String = ""
+            Dim formatText As String = ""
             If m_paramDef Is Nothing Then
                 ' Non-param rows take their title from message text keyed by name plus "_title".
                 ' "#ERROR" or empty falls back to the raw name.
-                tbefix = m_table.GetMessageText(m_name & "_title")
+                formatText = m_table.GetMessageText(m_name & "_title")
             Else
-                tbefix = m_paramDef.ParamName
+                formatText = m_paramDef.ParamName
             End If
-            If (tbefix = "#ERROR") OrElse (String.IsNullOrEmpty(tbefix)) Then
+            If (formatText = "#ERROR") OrElse (String.IsNullOrEmpty(formatText)) Then
                 Return m_name
             End If
             ' {0} gets the array index, which is -1 for rows outside an array. "Axis {0}" at index
             ' 2 gives "Axis 2".
-            Return String.Format(tbefix, m_arrayIndex)
+            Return String.Format(formatText, m_arrayIndex)
         End Get
     End Property
 
@@ -482,18 +482,18 @@ Public Class ParamDataRow
 
     Public ReadOnly Property Description() As String
         Get
-            Dim tbefix As String = ""
+            Dim formatText As String = ""
             If m_paramDef Is Nothing Then
-                tbefix = m_table.GetMessageText(m_name & "_description")
+                formatText = m_table.GetMessageText(m_name & "_description")
             Else
-                tbefix = m_paramDef.Description
+                formatText = m_paramDef.Description
             End If
-            If (tbefix = "#ERROR") OrElse (String.IsNullOrEmpty(tbefix)) Then
+            If (formatText = "#ERROR") OrElse (String.IsNullOrEmpty(formatText)) Then
                 Return ""
             End If
             ' Literal backslash-r-backslash-n sequences in the text become real line breaks.
-            tbefix = Replace(tbefix, "\r\n", vbNewLine)
-            Return String.Format(tbefix, m_arrayIndex)
+            formatText = Replace(formatText, "\r\n", vbNewLine)
+            Return String.Format(formatText, m_arrayIndex)
         End Get
     End Property
 
