@@ -565,11 +565,11 @@ Public Class VariableManager
         Dim ident As String = var.IdentWithSize
         '@ ã¨ãå¤æ°ã®å    ¥åãããè¦?ç´ æ°ã¨ãç¾å¨ä¿æãã?ã?ã?ã?ã?å¤¤åã?ç¾å¨ã?®ã?¾ã?²ã?¨ããã
         If oldelements.Length = elements.Length Then
-            Dim je As Boolean = True
+            Dim sameElements As Boolean = True
             For i As Integer = 0 To oldelements.Length - 1
-                If oldelements(i) <> elements(i) Then je = False
+                If oldelements(i) <> elements(i) Then sameElements = False
             Next
-            If je Then
+            If sameElements Then
                 Return True
             End If
         End If
