@@ -254,7 +254,7 @@ Public Class VariableManager
         Dim stat As Integer = m_varAPI.SetVariableComment(var.IdentWithSize, comment)
         If stat <> 0 Then Return False
         var.Comment = comment
-        m_listLen += CType(len, Integer)
+        m_listLen += len
         Return True
     End Function
 

@@ -358,7 +358,7 @@ Public Class VariableType
     ''' Comparing with Nothing is allowed and gives True only when both sides are Nothing.
     ''' </summary>
     Public Shared Operator =(ByVal c1 As VariableType, ByVal c2 As VariableType) As Boolean
-        Return CType(c1, Object) Is CType(c2, Object)
+        Return c1 Is c2
     End Operator
     ''' <summary>
     ''' Kept as the exact negation of =, also by identity.
