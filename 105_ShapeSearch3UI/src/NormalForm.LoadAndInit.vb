@@ -49,7 +49,7 @@ Partial Public Class NormalForm
         Call RefreshMeasureResult()
         Call UpdateMessage()
 
-        If tcNormal.SelectedIndex = 0 Then
+        If tcNormal.SelectedIndex = TAB_MODEL Then
 
             ' Each branch runs only for one change of input type away from the load value with its
             ' mode flag set, and it clears that flag so the reset runs once.
@@ -155,7 +155,7 @@ Partial Public Class NormalForm
 
         ' The memory error display is refreshed only when tab 4 is selected.
         Select Case i
-            Case 4
+            Case TAB_MEAS
                 Call memoryErrorDisp()
         End Select
     End Sub
@@ -165,7 +165,7 @@ Partial Public Class NormalForm
         ' Each tab shows its own preview image number. On the model tab the base depends on input
         ' type and viewModelImage. Example: input type 1 with viewModelImage False gives 100002.
         Select Case tcNormal.SelectedIndex
-            Case 0
+            Case TAB_MODEL
                 Dim subNo As Integer
                 If UnitDataN("inputType") = 0 Then
                     'インプットタイプがカメラ入力の場合
@@ -196,19 +196,19 @@ Partial Public Class NormalForm
                         imgMain.subNo = imgMain.subNo + SUBNO_MODELREGISTORED2
                     End If
                 End If
-            Case 1
+            Case TAB_REGION
                 imgMain.subNo = 100003
-            Case 2
+            Case TAB_DETECTPOINT
                 imgMain.subNo = 100006
-            Case 3
+            Case TAB_REFPOINT
                 imgMain.subNo = 100007
-            Case 4
+            Case TAB_MEAS
                 If grpDetailCondition.Visible = False Then
                     imgMain.subNo = 100016
                 Else
                     imgMain.subNo = 100032
                 End If
-            Case 5
+            Case TAB_OUTPUT
                 imgMain.subNo = SUBNO_OFFSET
             Case Else
                 imgMain.subNo = SUBNO_OFFSET
@@ -219,7 +219,7 @@ Partial Public Class NormalForm
 
     Private Sub setControlSetting()
         Select Case tcNormal.SelectedIndex
-            Case 0
+            Case TAB_MODEL
                 If modelDetailView = False Then
                     chkImageKind.Enabled = True
                     chkImageKind2.Enabled = True
@@ -227,13 +227,13 @@ Partial Public Class NormalForm
                     chkImageKind.Enabled = False
                     chkImageKind2.Enabled = False
                 End If
-            Case 1
-            Case 2
-            Case 3
-            Case 4
+            Case TAB_REGION
+            Case TAB_DETECTPOINT
+            Case TAB_REFPOINT
+            Case TAB_MEAS
                 chkImageKind.Enabled = True
                 chkImageKind2.Enabled = True
-            Case 5
+            Case TAB_OUTPUT
         End Select
     End Sub
     '******** コントロール設定 ********
@@ -576,7 +576,7 @@ Partial Public Class NormalForm
     Private Sub figsetModel_ModeChanged(ByVal sender As Object, ByVal e As FZ_CustomControl.FigEditModeEventArgs) Handles figsetModel.ModeChanged
         ' Mode changes are handled only on the model tab.
         Select Case tcNormal.SelectedIndex
-            Case 0
+            Case TAB_MODEL
                 ' While a model figure is being created, image registration and the detail button
                 ' are locked. Input type is also locked, but only for camera input.
                 If e.Mode = FZ_CustomControl.FigEditMode.Created Then
