@@ -257,11 +257,11 @@ Partial Public Class NormalForm
         imgMain.unitNo = unitNo
 
         '-- モデル登録領域 --
-        figsetModel.DataIdentNum_Figure = 0
+        figsetModel.DataIdentNum_Figure = FIGNO_MODEL
         figsetModel.FigureMax = 8
 
         '-- サーチ領域 --
-        figsetRegion.DataIdentNum_Figure = 1
+        figsetRegion.DataIdentNum_Figure = FIGNO_REGION
         figsetRegion.FigureMax = 8
 
         '-- 画面更新 --

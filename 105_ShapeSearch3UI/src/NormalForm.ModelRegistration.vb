@@ -61,7 +61,7 @@ Partial Public Class NormalForm
         figsetModel.GetFigureData(model)
         Dim mem() As Integer = New Integer(0) {}
         Dim memcount As Integer
-        GetUnitFigure(0, memcount, mem)
+        GetUnitFigure(FIGNO_MODEL, memcount, mem)
 
         '図形の一致を検証する
         ret = True
@@ -153,7 +153,7 @@ Partial Public Class NormalForm
         Dim ret As Boolean = True
         Dim mem() As Integer = New Integer(0) {}
         Dim memcount As Integer
-        GetUnitFigure(1, memcount, mem)
+        GetUnitFigure(FIGNO_REGION, memcount, mem)
 
         Dim region() As Integer = New Integer(0) {}
         figsetRegion.GetFigureData(region)
