@@ -116,7 +116,7 @@ Partial Public Class NormalForm
             ' On failure the editor is reset to the figure read back from the unit, so the drawing
             ' shows what is actually stored.
             figsetModel.SetFigureData(mem)
-            If result = -7 Then
+            If result = ERROR_MEMORY Then
 
                 Dim message As String = GetText("MessageModelErrorMemory1") + vbCrLf + _
                     GetText("MessageModelErrorMemory2") + vbCrLf + _

@@ -309,7 +309,7 @@ Partial Public Class NormalForm
             End If
 
 
-        ElseIf UnitDataN("modelRegistorResult") = -7 Then
+        ElseIf UnitDataN("modelRegistorResult") = ERROR_MEMORY Then
             Dim Text As String = GetText("MessageModelErrorMemory1") + vbCrLf + GetText("MessageModelErrorMemory2") + vbCrLf + GetText("MessageModelErrorMemory3") + vbCrLf + GetText("MessageModelErrorMemory4")
             Dim Title As String = GetText("MsgboxTitle")
             FZ_CustomControl.MessageDialog.Show(Text, Title, MessageBoxButtons.OK)
