@@ -25,7 +25,7 @@ Partial Public Class GrayExtractControl
 
     Public Property LowValue As Double
         Get
-            Return CType(GetNumber("LowValue"), Double)
+            Return GetNumber("LowValue")
         End Get
         Set(ByVal value As Double)
             SetNumber("LowValue", value)
@@ -34,7 +34,7 @@ Partial Public Class GrayExtractControl
 
     Public Property UppValue As Double
         Get
-            Return CType(GetNumber("UppValue"), Double)
+            Return GetNumber("UppValue")
         End Get
         Set(ByVal value As Double)
             SetNumber("UppValue", value)

@@ -33,7 +33,7 @@ Partial Public Class PointSetControl
 
     Public Property PositionX As Double
         Get
-            Return CType(GetNumber("PositionX"), Double)
+            Return GetNumber("PositionX")
         End Get
         Set(ByVal value As Double)
             SetNumber("PositionX", value)
@@ -42,7 +42,7 @@ Partial Public Class PointSetControl
 
     Public Property PositionY As Double
         Get
-            Return CType(GetNumber("PositionY"), Double)
+            Return GetNumber("PositionY")
         End Get
         Set(ByVal value As Double)
             SetNumber("PositionY", value)
