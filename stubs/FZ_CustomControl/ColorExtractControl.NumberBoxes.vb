@@ -7,13 +7,12 @@ Partial Public Class ColorExtractControl
         row.Dock = DockStyle.Bottom
         row.Height = 28
         For Each field As String In New String() {"H_Low", "H_Upp", "S_Low", "S_Upp", "V_Low", "V_Upp"}
-            Dim f As String = field
             Dim box As New NumberEdit()
-            box.Name = f
+            box.Name = field
             box.Width = 44
             box.ShowNumber(0, 0)
-            AddHandler box.Committed, Sub(v As Double) SetNumber(f, v)
-            _boxes(f) = box
+            AddHandler box.Committed, Sub(v As Double) SetNumber(field, v)
+            _boxes(field) = box
             row.Controls.Add(box)
         Next
         Me.Controls.Add(row)

@@ -7,13 +7,12 @@ Partial Public Class GrayExtractControl
         row.Dock = DockStyle.Bottom
         row.Height = 28
         For Each field As String In New String() {"LowValue", "UppValue"}
-            Dim f As String = field
             Dim box As New NumberEdit()
-            box.Name = f
+            box.Name = field
             box.Width = 60
             box.ShowNumber(0, 0)
-            AddHandler box.Committed, Sub(v As Double) SetNumber(f, v)
-            _boxes(f) = box
+            AddHandler box.Committed, Sub(v As Double) SetNumber(field, v)
+            _boxes(field) = box
             row.Controls.Add(box)
         Next
         Me.Controls.Add(row)
