@@ -1355,7 +1355,7 @@ EXPORT int CopyScene(int srcSceneNo, int destSceneNo)
  * callers read *count titles and hand the block back to the ...2 call. */
 typedef struct { int total; wch *buf; size_t cap; } TitleBlock;
 
-static wch *pack_titles(int first, int total, int *count, int group)
+static wch *pack_titles(int first, int total, int *count, int kind)
 {
     size_t cap = 0, used = 0;
     wch *buf = NULL;
@@ -1363,15 +1363,15 @@ static wch *pack_titles(int first, int total, int *count, int group)
     for (int i = first; i < total; i++, n++) {
         wch t[BUFCAP + 1];
         char p[PATHMAX];
-        if (group == 1) get_file_str(group_file(p, i), "title", t, BUFCAP + 1);
+        if (kind == 1) get_file_str(group_file(p, i), "title", t, BUFCAP + 1);
         else {
-            /* A scene reads "<sceneNo>.<title>"; a scene left out by the mode (2: only scenes with
+            /* A scene reads "<sceneNo>.<title>"; a scene left out by kind (2: only scenes with
              * units, 3: only scenes without) is an empty entry. */
             int units = unit_exists(i, 0);
             char no[16];
             t[0] = 0;
             snprintf(no, sizeof no, "%d.", i);
-            if (group == 0 || (group == 2 && units) || (group == 3 && !units)) {
+            if (kind == 0 || (kind == 2 && units) || (kind == 3 && !units)) {
                 int k = u2w(no, t, BUFCAP);
                 get_file_str(scene_file(p, i), "sceneTitle", t + k, BUFCAP + 1 - k);
             }
@@ -1388,11 +1388,11 @@ static wch *pack_titles(int first, int total, int *count, int group)
 }
 
 /* The block from the first call is kept for the follow-up calls, which take it by value. */
-static int titles0(int first, int *total, int *count, wch **data, int group)
+static int titles0(int first, int *total, int *count, wch **data, int kind)
 {
-    int all = group == 1 ? group_count() : scene_count();
+    int all = kind == 1 ? group_count() : scene_count();
     if (first < 0) first = 0;
-    wch *b = pack_titles(first, all, count, group);
+    wch *b = pack_titles(first, all, count, kind);
     *total = all - first;
     /* room for any later batch: the follow-up calls write into this block */
     size_t need = 0;
@@ -1405,10 +1405,10 @@ static int titles0(int first, int *total, int *count, wch **data, int group)
     return 0;
 }
 
-static int titles1(int first, int *count, wch *data, int group)
+static int titles1(int first, int *count, wch *data, int kind)
 {
     /* Everything was returned by the first call. */
-    (void)first; (void)data; (void)group;
+    (void)first; (void)data; (void)kind;
     *count = 0;
     return 0;
 }
