@@ -1394,7 +1394,7 @@ static int titles0(int first, int *total, int *count, wch **data, int kind)
     if (first < 0) first = 0;
     wch *b = pack_titles(first, all, count, kind);
     *total = all - first;
-    /* room for any later batch: the follow-up calls write into this block */
+    /* the titles go into a block that keeps its length in front of it: titles2 frees it from there */
     size_t need = 0;
     for (int i = 0; i < *count; i++) { while (b[need]) need++; need++; }
     wch *blk = malloc((need + 1) * sizeof(wch) + sizeof(size_t));
