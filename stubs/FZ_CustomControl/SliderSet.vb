@@ -46,7 +46,7 @@ Partial Public Class SliderSet
     Private WithEvents trkValue As New TrackBar()
     Private _showing As Boolean
 
-    ''' <summary>Track bar positions per unit of the number.</summary>
+    ''' <summary>Track bar positions from MinValue to MaxValue.</summary>
     Private Const Steps As Integer = 1000
 
     Public Sub New()
