@@ -1797,8 +1797,8 @@ EXPORT int MeasureStart(void) { return state_set_int("measureStopped", 0); }
 EXPORT int MeasureStop(void) { return state_set_int("measureStopped", 1); }
 EXPORT int MeasureStop2(int timeout) { (void)timeout; return state_set_int("measureStopped", 1); }
 /* Declared (timeout) in one part and (coreRANo, timeout) in another: neither argument is used. */
-EXPORT int LockMeasureStop(int a, int b) { (void)a; (void)b; return 0; }
-EXPORT int UnlockMeasureStop(int a) { (void)a; return 0; }
+EXPORT int LockMeasureStop(int coreRANo, int timeout) { (void)coreRANo; (void)timeout; return 0; }
+EXPORT int UnlockMeasureStop(int coreRANo) { (void)coreRANo; return 0; }
 EXPORT int Measure(int wait) { (void)wait; return 0; }
 EXPORT int ReMeasure0(int preImageNo, int wait) { (void)preImageNo; (void)wait; return 0; }
 EXPORT int ReMeasure1(char *fileName, int wait) { free(vbstr(fileName)); (void)wait; return 0; }
@@ -3068,7 +3068,7 @@ EXPORT int DeviceIoControl(void *h, int code, void *in, int inSize, void *out, i
 EXPORT void DisableProcessWindowsGhosting(void) {}
 EXPORT int LockWindowUpdate(void *h) { (void)h; return 1; }
 EXPORT int SetWindowPos(void *h, void *after, int x, int y, int cx, int cy, unsigned flags) { (void)h; (void)after; (void)x; (void)y; (void)cx; (void)cy; (void)flags; return 1; }
-EXPORT int AttachThreadInput(int a, int b, int attach) { (void)a; (void)b; (void)attach; return 1; }
+EXPORT int AttachThreadInput(int idAttach, int idAttachTo, int attach) { (void)idAttach; (void)idAttachTo; (void)attach; return 1; }
 EXPORT void *GetForegroundWindow(void) { return NULL; }
 EXPORT int GetWindowThreadProcessId(void *h, int *pid) { (void)h; if (pid) *pid = 0; return 0; }
 EXPORT int GetSystemMetrics(int index) { (void)index; return 0; }
