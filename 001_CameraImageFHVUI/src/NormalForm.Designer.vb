@@ -156,7 +156,7 @@ Partial Public Class NormalForm
         Me.tcNormal.Location = New System.Drawing.Point(-4, 7)
         Me.tcNormal.Name = "tcNormal"
         Me.tcNormal.SelectedIndex = 0
-        Me.tcNormal.Size = New System.Drawing.Size(MAX_MECHA_AF, 714)
+        Me.tcNormal.Size = New System.Drawing.Size(1024, 714)
         Me.tcNormal.TabIndex = 2
         '
         'TabPage1
@@ -1538,7 +1538,7 @@ Partial Public Class NormalForm
         Me.tsbNormal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
         Me.tsbNormal.Location = New System.Drawing.Point(-1, 0)
         Me.tsbNormal.Name = "tsbNormal"
-        Me.tsbNormal.Size = New System.Drawing.Size(MAX_MECHA_AF, 30)
+        Me.tsbNormal.Size = New System.Drawing.Size(1024, 30)
         Me.tsbNormal.TabControl = Nothing
         Me.tsbNormal.TabIndex = 1
         '
@@ -1551,7 +1551,7 @@ Partial Public Class NormalForm
         Me.tsbNormal2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
         Me.tsbNormal2.Location = New System.Drawing.Point(-2, 0)
         Me.tsbNormal2.Name = "tsbNormal2"
-        Me.tsbNormal2.Size = New System.Drawing.Size(MAX_MECHA_AF, 30)
+        Me.tsbNormal2.Size = New System.Drawing.Size(1024, 30)
         Me.tsbNormal2.TabControl = Nothing
         Me.tsbNormal2.TabIndex = 41
         '
@@ -2002,7 +2002,7 @@ Partial Public Class NormalForm
         Me.tabTop.Location = New System.Drawing.Point(-4, 7)
         Me.tabTop.Name = "tabTop"
         Me.tabTop.SelectedIndex = 0
-        Me.tabTop.Size = New System.Drawing.Size(MAX_MECHA_AF, 744)
+        Me.tabTop.Size = New System.Drawing.Size(1024, 744)
         Me.tabTop.TabIndex = 3
         '
         'tabpageCamera
@@ -2024,7 +2024,7 @@ Partial Public Class NormalForm
         Me.tsbTop.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
         Me.tsbTop.Location = New System.Drawing.Point(0, 0)
         Me.tsbTop.Name = "tsbTop"
-        Me.tsbTop.Size = New System.Drawing.Size(MAX_MECHA_AF, 30)
+        Me.tsbTop.Size = New System.Drawing.Size(1024, 30)
         Me.tsbTop.TabControl = Nothing
         Me.tsbTop.TabIndex = 4
         '
