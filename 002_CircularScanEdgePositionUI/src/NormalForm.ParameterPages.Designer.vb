@@ -272,7 +272,7 @@ Partial Public Class NormalForm
         Me.grpParameter.FrameWidth = 2
         Me.grpParameter.Location = New System.Drawing.Point(13, 45)
         Me.grpParameter.Name = "grpParameter"
-        Me.grpParameter.Size = New System.Drawing.Size(341, FIGURE_KIND_CIRCUMFERENCE)
+        Me.grpParameter.Size = New System.Drawing.Size(341, 256)
         Me.grpParameter.TabIndex = 3
         Me.grpParameter.TextIdent = "MeasParameter"
         Me.grpParameter.TitleColor = System.Drawing.Color.Black
@@ -762,7 +762,7 @@ Partial Public Class NormalForm
         Me.lblMeasureType.Name = "lblMeasureType"
         Me.lblMeasureType.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblMeasureType.RefreshWindow = Nothing
-        Me.lblMeasureType.Size = New System.Drawing.Size(FIGURE_KIND_CIRCUMFERENCE, 14)
+        Me.lblMeasureType.Size = New System.Drawing.Size(256, 14)
         Me.lblMeasureType.StopChangeEvent = True
         Me.lblMeasureType.TabIndex = 55
         Me.lblMeasureType.Text = "Measure type :"
