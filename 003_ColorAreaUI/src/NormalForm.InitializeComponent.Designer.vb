@@ -198,7 +198,7 @@ Partial Public Class NormalForm
         Me.tcNormal.Controls.Add(Me.tabMenu5)
         Me.tcNormal.Controls.Add(Me.TabPage1)
         Me.tcNormal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.tcNormal.Location = New System.Drawing.Point(0, SUBNO_REF)
+        Me.tcNormal.Location = New System.Drawing.Point(0, 16)
         Me.tcNormal.Name = "tcNormal"
         Me.tcNormal.SelectedIndex = 0
         Me.tcNormal.Size = New System.Drawing.Size(1024, 728)
@@ -261,7 +261,7 @@ Partial Public Class NormalForm
         Me.btnClear.RefreshWindow = Nothing
         Me.btnClear.Size = New System.Drawing.Size(83, 24)
         Me.btnClear.StopChangeEvent = True
-        Me.btnClear.TabIndex = SUBNO_REF
+        Me.btnClear.TabIndex = 16
         Me.btnClear.Text = "クリア"
         Me.btnClear.TextAlign = System.Drawing.ContentAlignment.TopCenter
         Me.btnClear.TextIdent = "btnClear"
@@ -798,7 +798,7 @@ Partial Public Class NormalForm
         Me.rdArea4.Name = "rdArea4"
         Me.rdArea4.RefreshWindow = Me.imgMain
         Me.rdArea4.Size = New System.Drawing.Size(125, 21)
-        Me.rdArea4.TabIndex = SUBNO_REF
+        Me.rdArea4.TabIndex = 16
         Me.rdArea4.Text = "色抽出範囲4"
         Me.rdArea4.TextIdent = "ExtractColor4"
         Me.rdArea4.TransparentBackground = True
@@ -2157,7 +2157,7 @@ Partial Public Class NormalForm
         Me.lblOutPutValueX.DataIdent = ""
         Me.lblOutPutValueX.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NULL
         Me.lblOutPutValueX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblOutPutValueX.Location = New System.Drawing.Point(109, SUBNO_MEASURERESULT)
+        Me.lblOutPutValueX.Location = New System.Drawing.Point(109, 32)
         Me.lblOutPutValueX.Name = "lblOutPutValueX"
         Me.lblOutPutValueX.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblOutPutValueX.RefreshWindow = Nothing
@@ -2193,7 +2193,7 @@ Partial Public Class NormalForm
         Me.lblX.DataIdent = ""
         Me.lblX.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NULL
         Me.lblX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblX.Location = New System.Drawing.Point(24, SUBNO_MEASURERESULT)
+        Me.lblX.Location = New System.Drawing.Point(24, 32)
         Me.lblX.Name = "lblX"
         Me.lblX.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblX.RefreshWindow = Nothing
@@ -2605,7 +2605,7 @@ Partial Public Class NormalForm
         Me.lblMeasArea.Name = "lblMeasArea"
         Me.lblMeasArea.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblMeasArea.RefreshWindow = Nothing
-        Me.lblMeasArea.Size = New System.Drawing.Size(232, SUBNO_REF)
+        Me.lblMeasArea.Size = New System.Drawing.Size(232, 16)
         Me.lblMeasArea.StopChangeEvent = True
         Me.lblMeasArea.TabIndex = 2
         Me.lblMeasArea.Text = "-9999999.999"
@@ -2671,7 +2671,7 @@ Partial Public Class NormalForm
         Me.lblMeasY.Name = "lblMeasY"
         Me.lblMeasY.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblMeasY.RefreshWindow = Nothing
-        Me.lblMeasY.Size = New System.Drawing.Size(232, SUBNO_REF)
+        Me.lblMeasY.Size = New System.Drawing.Size(232, 16)
         Me.lblMeasY.StopChangeEvent = True
         Me.lblMeasY.TabIndex = 8
         Me.lblMeasY.Text = "-9999999.999"
@@ -2689,7 +2689,7 @@ Partial Public Class NormalForm
         Me.LabelEx6.Name = "LabelEx6"
         Me.LabelEx6.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.LabelEx6.RefreshWindow = Nothing
-        Me.LabelEx6.Size = New System.Drawing.Size(78, SUBNO_REF)
+        Me.LabelEx6.Size = New System.Drawing.Size(78, 16)
         Me.LabelEx6.StopChangeEvent = True
         Me.LabelEx6.TabIndex = 6
         Me.LabelEx6.Text = "重心Y:"
@@ -2707,7 +2707,7 @@ Partial Public Class NormalForm
         Me.lblMeasX.Name = "lblMeasX"
         Me.lblMeasX.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblMeasX.RefreshWindow = Nothing
-        Me.lblMeasX.Size = New System.Drawing.Size(232, SUBNO_REF)
+        Me.lblMeasX.Size = New System.Drawing.Size(232, 16)
         Me.lblMeasX.StopChangeEvent = True
         Me.lblMeasX.TabIndex = 5
         Me.lblMeasX.Text = "-9999999.999"
@@ -2725,7 +2725,7 @@ Partial Public Class NormalForm
         Me.LabelEx4.Name = "LabelEx4"
         Me.LabelEx4.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.LabelEx4.RefreshWindow = Nothing
-        Me.LabelEx4.Size = New System.Drawing.Size(78, SUBNO_REF)
+        Me.LabelEx4.Size = New System.Drawing.Size(78, 16)
         Me.LabelEx4.StopChangeEvent = True
         Me.LabelEx4.TabIndex = 3
         Me.LabelEx4.Text = "重心 X："
@@ -2743,7 +2743,7 @@ Partial Public Class NormalForm
         Me.LabelEx1.Name = "LabelEx1"
         Me.LabelEx1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.LabelEx1.RefreshWindow = Nothing
-        Me.LabelEx1.Size = New System.Drawing.Size(72, SUBNO_REF)
+        Me.LabelEx1.Size = New System.Drawing.Size(72, 16)
         Me.LabelEx1.StopChangeEvent = True
         Me.LabelEx1.TabIndex = 0
         Me.LabelEx1.Text = "面積:"
@@ -2827,7 +2827,7 @@ Partial Public Class NormalForm
         Me.lblEdgeFill.Name = "lblEdgeFill"
         Me.lblEdgeFill.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblEdgeFill.RefreshWindow = Nothing
-        Me.lblEdgeFill.Size = New System.Drawing.Size(162, SUBNO_REF)
+        Me.lblEdgeFill.Size = New System.Drawing.Size(162, 16)
         Me.lblEdgeFill.StopChangeEvent = True
         Me.lblEdgeFill.TabIndex = 10
         Me.lblEdgeFill.Text = "輪郭塗り潰し : "
@@ -2878,7 +2878,7 @@ Partial Public Class NormalForm
         Me.GroupPanel1.Location = New System.Drawing.Point(13, 166)
         Me.GroupPanel1.Name = "GroupPanel1"
         Me.GroupPanel1.Size = New System.Drawing.Size(341, 74)
-        Me.GroupPanel1.TabIndex = SUBNO_REF
+        Me.GroupPanel1.TabIndex = 16
         Me.GroupPanel1.TextIdent = ""
         Me.GroupPanel1.TitleColor = System.Drawing.Color.Black
         Me.GroupPanel1.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
