@@ -166,7 +166,7 @@ Me.btnClear.Name = "btnClear"
 Me.btnClear.RefreshWindow = Nothing
 Me.btnClear.Size = New System.Drawing.Size(83, 24)
 Me.btnClear.StopChangeEvent = True
-Me.btnClear.TabIndex = SUBNO_REF
+Me.btnClear.TabIndex = 16
 Me.btnClear.Text = "クリア"
 Me.btnClear.TextAlign = System.Drawing.ContentAlignment.TopCenter
 Me.btnClear.TextIdent = "btnClear"
@@ -627,7 +627,7 @@ Me.rdArea4.Location = New System.Drawing.Point(19, 79)
 Me.rdArea4.Name = "rdArea4"
 Me.rdArea4.RefreshWindow = Me.imgMain
 Me.rdArea4.Size = New System.Drawing.Size(125, 21)
-Me.rdArea4.TabIndex = SUBNO_REF
+Me.rdArea4.TabIndex = 16
 Me.rdArea4.Text = "色抽出範囲4"
 Me.rdArea4.TextIdent = "ExtractColor4"
 Me.rdArea4.TransparentBackground = True
@@ -813,7 +813,7 @@ Me.tcNormal.Controls.Add(Me.tabMenu5)
 Me.tcNormal.Controls.Add(Me.tabMenuJudege)
 Me.tcNormal.Controls.Add(Me.tabMenu7)
 Me.tcNormal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-Me.tcNormal.Location = New System.Drawing.Point(0, SUBNO_REF)
+Me.tcNormal.Location = New System.Drawing.Point(0, 16)
 Me.tcNormal.Name = "tcNormal"
 Me.tcNormal.SelectedIndex = 0
 Me.tcNormal.Size = New System.Drawing.Size(1024, 728)

@@ -511,7 +511,7 @@ Partial Public Class NormalForm
         Me.lblRotRectAngleRefAxis.Name = "lblRotRectAngleRefAxis"
         Me.lblRotRectAngleRefAxis.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRotRectAngleRefAxis.RefreshWindow = Nothing
-        Me.lblRotRectAngleRefAxis.Size = New System.Drawing.Size(300, SUBNO_REF)
+        Me.lblRotRectAngleRefAxis.Size = New System.Drawing.Size(300, 16)
         Me.lblRotRectAngleRefAxis.StopChangeEvent = True
         Me.lblRotRectAngleRefAxis.TabIndex = 63
         Me.lblRotRectAngleRefAxis.Text = "回転矩形角度の基準軸 :"
@@ -694,7 +694,7 @@ Partial Public Class NormalForm
         Me.chkJudge6.DataIdent = "testDispFlag5"
         Me.chkJudge6.DataType = FZ_CustomControl.DATATYPE.COMMON
         Me.chkJudge6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chkJudge6.Location = New System.Drawing.Point(SUBNO_REF, 49)
+        Me.chkJudge6.Location = New System.Drawing.Point(16, 49)
         Me.chkJudge6.Name = "chkJudge6"
         Me.chkJudge6.RefreshWindow = Me.imgMain
         Me.chkJudge6.Size = New System.Drawing.Size(25, 25)
@@ -707,7 +707,7 @@ Partial Public Class NormalForm
         Me.chkJudge7.DataIdent = "testDispFlag6"
         Me.chkJudge7.DataType = FZ_CustomControl.DATATYPE.COMMON
         Me.chkJudge7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chkJudge7.Location = New System.Drawing.Point(SUBNO_REF, 76)
+        Me.chkJudge7.Location = New System.Drawing.Point(16, 76)
         Me.chkJudge7.Name = "chkJudge7"
         Me.chkJudge7.RefreshWindow = Me.imgMain
         Me.chkJudge7.Size = New System.Drawing.Size(25, 25)
@@ -720,7 +720,7 @@ Partial Public Class NormalForm
         Me.chkJudge8.DataIdent = "testDispFlag7"
         Me.chkJudge8.DataType = FZ_CustomControl.DATATYPE.COMMON
         Me.chkJudge8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chkJudge8.Location = New System.Drawing.Point(SUBNO_REF, 103)
+        Me.chkJudge8.Location = New System.Drawing.Point(16, 103)
         Me.chkJudge8.Name = "chkJudge8"
         Me.chkJudge8.RefreshWindow = Me.imgMain
         Me.chkJudge8.Size = New System.Drawing.Size(25, 25)
@@ -733,7 +733,7 @@ Partial Public Class NormalForm
         Me.chkJudge5.DataIdent = "testDispFlag4"
         Me.chkJudge5.DataType = FZ_CustomControl.DATATYPE.COMMON
         Me.chkJudge5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chkJudge5.Location = New System.Drawing.Point(SUBNO_REF, 22)
+        Me.chkJudge5.Location = New System.Drawing.Point(16, 22)
         Me.chkJudge5.Name = "chkJudge5"
         Me.chkJudge5.RefreshWindow = Me.imgMain
         Me.chkJudge5.Size = New System.Drawing.Size(25, 25)

@@ -469,7 +469,7 @@ Partial Public Class NormalForm
         Me.lblFeat4.DataIdent = ""
         Me.lblFeat4.DataType = FZ_CustomControl.DATATYPE.BIT01
         Me.lblFeat4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblFeat4.Location = New System.Drawing.Point(5, SUBNO_MEASURERESULT)
+        Me.lblFeat4.Location = New System.Drawing.Point(5, 32)
         Me.lblFeat4.Name = "lblFeat4"
         Me.lblFeat4.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblFeat4.RefreshWindow = Nothing

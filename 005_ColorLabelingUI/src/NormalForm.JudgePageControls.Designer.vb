@@ -397,7 +397,7 @@ Partial Public Class NormalForm
         Me.lblFeat0.DataIdent = ""
         Me.lblFeat0.DataType = FZ_CustomControl.DATATYPE.Label
         Me.lblFeat0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblFeat0.Location = New System.Drawing.Point(5, SUBNO_MEASURERESULT)
+        Me.lblFeat0.Location = New System.Drawing.Point(5, 32)
         Me.lblFeat0.Name = "lblFeat0"
         Me.lblFeat0.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblFeat0.RefreshWindow = Nothing

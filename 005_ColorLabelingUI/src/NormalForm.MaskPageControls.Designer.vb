@@ -741,7 +741,7 @@ Partial Public Class NormalForm
         Me.grpMask.Location = New System.Drawing.Point(13, 15)
         Me.grpMask.Name = "grpMask"
         Me.grpMask.Size = New System.Drawing.Size(341, 54)
-        Me.grpMask.TabIndex = SUBNO_MEASURERESULT
+        Me.grpMask.TabIndex = 32
         Me.grpMask.TextIdent = ""
         Me.grpMask.TitleColor = System.Drawing.Color.Black
         Me.grpMask.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10!)

@@ -75,7 +75,7 @@ Partial Public Class NormalForm
         Me.chkJudge2.DataIdent = "testDispFlag1"
         Me.chkJudge2.DataType = FZ_CustomControl.DATATYPE.PARAM
         Me.chkJudge2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chkJudge2.Location = New System.Drawing.Point(SUBNO_REF, 49)
+        Me.chkJudge2.Location = New System.Drawing.Point(16, 49)
         Me.chkJudge2.Name = "chkJudge2"
         Me.chkJudge2.RefreshWindow = Me.imgMain
         Me.chkJudge2.Size = New System.Drawing.Size(25, 25)
@@ -90,7 +90,7 @@ Partial Public Class NormalForm
         Me.chkJudge3.DataIdent = "testDispFlag2"
         Me.chkJudge3.DataType = FZ_CustomControl.DATATYPE.PARAM
         Me.chkJudge3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chkJudge3.Location = New System.Drawing.Point(SUBNO_REF, 76)
+        Me.chkJudge3.Location = New System.Drawing.Point(16, 76)
         Me.chkJudge3.Name = "chkJudge3"
         Me.chkJudge3.RefreshWindow = Me.imgMain
         Me.chkJudge3.Size = New System.Drawing.Size(25, 25)
@@ -105,7 +105,7 @@ Partial Public Class NormalForm
         Me.chkJudge4.DataIdent = "testDispFlag3"
         Me.chkJudge4.DataType = FZ_CustomControl.DATATYPE.PARAM
         Me.chkJudge4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chkJudge4.Location = New System.Drawing.Point(SUBNO_REF, 103)
+        Me.chkJudge4.Location = New System.Drawing.Point(16, 103)
         Me.chkJudge4.Name = "chkJudge4"
         Me.chkJudge4.RefreshWindow = Me.imgMain
         Me.chkJudge4.Size = New System.Drawing.Size(25, 25)
@@ -120,7 +120,7 @@ Partial Public Class NormalForm
         Me.chkJudge1.DataIdent = "testDispFlag0"
         Me.chkJudge1.DataType = FZ_CustomControl.DATATYPE.PARAM
         Me.chkJudge1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chkJudge1.Location = New System.Drawing.Point(SUBNO_REF, 22)
+        Me.chkJudge1.Location = New System.Drawing.Point(16, 22)
         Me.chkJudge1.Name = "chkJudge1"
         Me.chkJudge1.RefreshWindow = Me.imgMain
         Me.chkJudge1.Size = New System.Drawing.Size(25, 25)
@@ -723,7 +723,7 @@ Partial Public Class NormalForm
         Me.lblNeighborhoodMode.Name = "lblNeighborhoodMode"
         Me.lblNeighborhoodMode.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblNeighborhoodMode.RefreshWindow = Nothing
-        Me.lblNeighborhoodMode.Size = New System.Drawing.Size(122, SUBNO_REF)
+        Me.lblNeighborhoodMode.Size = New System.Drawing.Size(122, 16)
         Me.lblNeighborhoodMode.StopChangeEvent = True
         Me.lblNeighborhoodMode.TabIndex = 63
         Me.lblNeighborhoodMode.Text = "処理モード : "
@@ -797,7 +797,7 @@ Partial Public Class NormalForm
         Me.lblMaxN.Name = "lblMaxN"
         Me.lblMaxN.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblMaxN.RefreshWindow = Nothing
-        Me.lblMaxN.Size = New System.Drawing.Size(168, SUBNO_REF)
+        Me.lblMaxN.Size = New System.Drawing.Size(168, 16)
         Me.lblMaxN.StopChangeEvent = True
         Me.lblMaxN.TabIndex = 59
         Me.lblMaxN.Text = "ラベル最大数:"

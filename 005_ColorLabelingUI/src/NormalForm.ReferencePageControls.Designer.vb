@@ -92,7 +92,7 @@ Partial Public Class NormalForm
         Me.lblNumber.Name = "lblNumber"
         Me.lblNumber.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblNumber.RefreshWindow = Nothing
-        Me.lblNumber.Size = New System.Drawing.Size(168, SUBNO_REF)
+        Me.lblNumber.Size = New System.Drawing.Size(168, 16)
         Me.lblNumber.StopChangeEvent = True
         Me.lblNumber.TabIndex = 3
         Me.lblNumber.Text = "ラベル番号:"
@@ -242,7 +242,7 @@ Partial Public Class NormalForm
         Me.LabelEx2.DataIdent = ""
         Me.LabelEx2.DataType = FZ_CustomControl.DATATYPE.STR
         Me.LabelEx2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.LabelEx2.Location = New System.Drawing.Point(109, SUBNO_MEASURERESULT)
+        Me.LabelEx2.Location = New System.Drawing.Point(109, 32)
         Me.LabelEx2.Name = "LabelEx2"
         Me.LabelEx2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.LabelEx2.RefreshWindow = Nothing
@@ -278,7 +278,7 @@ Partial Public Class NormalForm
         Me.LabelEx4.DataIdent = ""
         Me.LabelEx4.DataType = FZ_CustomControl.DATATYPE.STR
         Me.LabelEx4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.LabelEx4.Location = New System.Drawing.Point(24, SUBNO_MEASURERESULT)
+        Me.LabelEx4.Location = New System.Drawing.Point(24, 32)
         Me.LabelEx4.Name = "LabelEx4"
         Me.LabelEx4.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.LabelEx4.RefreshWindow = Nothing
@@ -428,7 +428,7 @@ Partial Public Class NormalForm
         Me.lblOutPutValueX.DataIdent = ""
         Me.lblOutPutValueX.DataType = FZ_CustomControl.DATATYPE.STR
         Me.lblOutPutValueX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblOutPutValueX.Location = New System.Drawing.Point(109, SUBNO_MEASURERESULT)
+        Me.lblOutPutValueX.Location = New System.Drawing.Point(109, 32)
         Me.lblOutPutValueX.Name = "lblOutPutValueX"
         Me.lblOutPutValueX.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblOutPutValueX.RefreshWindow = Nothing
@@ -464,7 +464,7 @@ Partial Public Class NormalForm
         Me.lblX.DataIdent = ""
         Me.lblX.DataType = FZ_CustomControl.DATATYPE.STR
         Me.lblX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblX.Location = New System.Drawing.Point(24, SUBNO_MEASURERESULT)
+        Me.lblX.Location = New System.Drawing.Point(24, 32)
         Me.lblX.Name = "lblX"
         Me.lblX.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblX.RefreshWindow = Nothing
