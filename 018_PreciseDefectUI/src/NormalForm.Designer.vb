@@ -177,7 +177,7 @@ Partial Class NormalForm
 		Me.tsbNormal.Font = New System.Drawing.Font("MS UI Gothic", 9.0!)
 		Me.tsbNormal.Location = New System.Drawing.Point(0, 0)
 		Me.tsbNormal.Name = "tsbNormal"
-		Me.tsbNormal.Size = New System.Drawing.Size(SUBNO_MASKIMAGE_COLORDIFF, 40)
+		Me.tsbNormal.Size = New System.Drawing.Size(1024, 40)
 		Me.tsbNormal.TabControl = Nothing
 		Me.tsbNormal.TabIndex = 0
 		'
@@ -192,7 +192,7 @@ Partial Class NormalForm
 		Me.tcNormal.Location = New System.Drawing.Point(0, 16)
 		Me.tcNormal.Name = "tcNormal"
 		Me.tcNormal.SelectedIndex = 0
-		Me.tcNormal.Size = New System.Drawing.Size(SUBNO_MASKIMAGE_COLORDIFF, 728)
+		Me.tcNormal.Size = New System.Drawing.Size(1024, 728)
 		Me.tcNormal.TabIndex = 1
 		'
 		'tabRegion
@@ -1516,7 +1516,7 @@ Partial Class NormalForm
 		Me.cmbColor.Name = "cmbColor"
 		Me.cmbColor.RefreshWindow = Me.imgMain
 		Me.cmbColor.Size = New System.Drawing.Size(178, 21)
-		Me.cmbColor.TabIndex = SUBNO_MASKIMAGE_RESULT
+		Me.cmbColor.TabIndex = 32
 		Me.cmbColor.UnitNo = -1
 		'
 		'lblcolor
@@ -2031,7 +2031,7 @@ Partial Class NormalForm
 		Me.pnlJudge.Location = New System.Drawing.Point(12, 36)
 		Me.pnlJudge.Name = "pnlJudge"
 		Me.pnlJudge.Size = New System.Drawing.Size(354, 200)
-		Me.pnlJudge.TabIndex = SUBNO_MASKIMAGE_RESULT
+		Me.pnlJudge.TabIndex = 32
 		Me.pnlJudge.TextIdent = "pnlJudge"
 		Me.pnlJudge.TitleColor = System.Drawing.Color.Black
 		Me.pnlJudge.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
