@@ -163,7 +163,7 @@ Partial Class NormalForm
         Me.tsbNormal.ButtonImageON = CType(resources.GetObject("tsbNormal.ButtonImageON"), System.Drawing.Image)
         Me.tsbNormal.Location = New System.Drawing.Point(0, 0)
         Me.tsbNormal.Name = "tsbNormal"
-        Me.tsbNormal.Size = New System.Drawing.Size(SUBNO_COMMON_APPROPOINT, 40)
+        Me.tsbNormal.Size = New System.Drawing.Size(1024, 40)
         Me.tsbNormal.TabControl = Nothing
         Me.tsbNormal.TabIndex = 0
         '
@@ -178,7 +178,7 @@ Partial Class NormalForm
         Me.tcNormal.Location = New System.Drawing.Point(0, 16)
         Me.tcNormal.Name = "tcNormal"
         Me.tcNormal.SelectedIndex = 0
-        Me.tcNormal.Size = New System.Drawing.Size(SUBNO_COMMON_APPROPOINT, 728)
+        Me.tcNormal.Size = New System.Drawing.Size(1024, 728)
         Me.tcNormal.TabIndex = 1
         '
         'tabMenu1
@@ -519,7 +519,7 @@ Partial Class NormalForm
         Me.calY7.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY7.Location = New System.Drawing.Point(79, 527)
-        Me.calY7.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY7.MaxLength = 256
         Me.calY7.Name = "calY7"
         Me.calY7.RefreshWindow = Me.imgMain
         Me.calY7.Size = New System.Drawing.Size(241, 20)
@@ -536,7 +536,7 @@ Partial Class NormalForm
         Me.calX7.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX7.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX7.Location = New System.Drawing.Point(79, 500)
-        Me.calX7.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX7.MaxLength = 256
         Me.calX7.Name = "calX7"
         Me.calX7.RefreshWindow = Me.imgMain
         Me.calX7.Size = New System.Drawing.Size(241, 20)
@@ -553,7 +553,7 @@ Partial Class NormalForm
         Me.calY6.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY6.Location = New System.Drawing.Point(79, 467)
-        Me.calY6.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY6.MaxLength = 256
         Me.calY6.Name = "calY6"
         Me.calY6.RefreshWindow = Me.imgMain
         Me.calY6.Size = New System.Drawing.Size(241, 20)
@@ -570,7 +570,7 @@ Partial Class NormalForm
         Me.calX6.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX6.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX6.Location = New System.Drawing.Point(79, 440)
-        Me.calX6.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX6.MaxLength = 256
         Me.calX6.Name = "calX6"
         Me.calX6.RefreshWindow = Me.imgMain
         Me.calX6.Size = New System.Drawing.Size(241, 20)
@@ -587,7 +587,7 @@ Partial Class NormalForm
         Me.calY5.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY5.Location = New System.Drawing.Point(79, 407)
-        Me.calY5.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY5.MaxLength = 256
         Me.calY5.Name = "calY5"
         Me.calY5.RefreshWindow = Me.imgMain
         Me.calY5.Size = New System.Drawing.Size(241, 20)
@@ -604,7 +604,7 @@ Partial Class NormalForm
         Me.calX5.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX5.Location = New System.Drawing.Point(79, 380)
-        Me.calX5.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX5.MaxLength = 256
         Me.calX5.Name = "calX5"
         Me.calX5.RefreshWindow = Me.imgMain
         Me.calX5.Size = New System.Drawing.Size(241, 20)
@@ -621,7 +621,7 @@ Partial Class NormalForm
         Me.calY4.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY4.Location = New System.Drawing.Point(79, 347)
-        Me.calY4.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY4.MaxLength = 256
         Me.calY4.Name = "calY4"
         Me.calY4.RefreshWindow = Me.imgMain
         Me.calY4.Size = New System.Drawing.Size(241, 20)
@@ -638,7 +638,7 @@ Partial Class NormalForm
         Me.calX4.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX4.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX4.Location = New System.Drawing.Point(79, 320)
-        Me.calX4.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX4.MaxLength = 256
         Me.calX4.Name = "calX4"
         Me.calX4.RefreshWindow = Me.imgMain
         Me.calX4.Size = New System.Drawing.Size(241, 20)
@@ -655,7 +655,7 @@ Partial Class NormalForm
         Me.calY3.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY3.Location = New System.Drawing.Point(79, 287)
-        Me.calY3.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY3.MaxLength = 256
         Me.calY3.Name = "calY3"
         Me.calY3.RefreshWindow = Me.imgMain
         Me.calY3.Size = New System.Drawing.Size(241, 20)
@@ -672,7 +672,7 @@ Partial Class NormalForm
         Me.calX3.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX3.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX3.Location = New System.Drawing.Point(79, 260)
-        Me.calX3.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX3.MaxLength = 256
         Me.calX3.Name = "calX3"
         Me.calX3.RefreshWindow = Me.imgMain
         Me.calX3.Size = New System.Drawing.Size(241, 20)
@@ -689,7 +689,7 @@ Partial Class NormalForm
         Me.calY2.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY2.Location = New System.Drawing.Point(79, 227)
-        Me.calY2.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY2.MaxLength = 256
         Me.calY2.Name = "calY2"
         Me.calY2.RefreshWindow = Me.imgMain
         Me.calY2.Size = New System.Drawing.Size(241, 20)
@@ -706,7 +706,7 @@ Partial Class NormalForm
         Me.calX2.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX2.Location = New System.Drawing.Point(79, 200)
-        Me.calX2.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX2.MaxLength = 256
         Me.calX2.Name = "calX2"
         Me.calX2.RefreshWindow = Me.imgMain
         Me.calX2.Size = New System.Drawing.Size(241, 20)
@@ -723,7 +723,7 @@ Partial Class NormalForm
         Me.calY1.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY1.Location = New System.Drawing.Point(79, 167)
-        Me.calY1.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY1.MaxLength = 256
         Me.calY1.Name = "calY1"
         Me.calY1.RefreshWindow = Me.imgMain
         Me.calY1.Size = New System.Drawing.Size(241, 20)
@@ -740,7 +740,7 @@ Partial Class NormalForm
         Me.calX1.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX1.Location = New System.Drawing.Point(79, 140)
-        Me.calX1.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX1.MaxLength = 256
         Me.calX1.Name = "calX1"
         Me.calX1.RefreshWindow = Me.imgMain
         Me.calX1.Size = New System.Drawing.Size(241, 20)
@@ -757,7 +757,7 @@ Partial Class NormalForm
         Me.calY0.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY0.Location = New System.Drawing.Point(79, 107)
-        Me.calY0.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY0.MaxLength = 256
         Me.calY0.Name = "calY0"
         Me.calY0.RefreshWindow = Me.imgMain
         Me.calY0.Size = New System.Drawing.Size(241, 20)
@@ -774,7 +774,7 @@ Partial Class NormalForm
         Me.calX0.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX0.Location = New System.Drawing.Point(79, 80)
-        Me.calX0.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX0.MaxLength = 256
         Me.calX0.Name = "calX0"
         Me.calX0.RefreshWindow = Me.imgMain
         Me.calX0.Size = New System.Drawing.Size(241, 20)
@@ -1651,7 +1651,7 @@ Partial Class NormalForm
         Me.calY107.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY107.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY107.Location = New System.Drawing.Point(79, 527)
-        Me.calY107.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY107.MaxLength = 256
         Me.calY107.Name = "calY107"
         Me.calY107.RefreshWindow = Me.imgMain
         Me.calY107.Size = New System.Drawing.Size(241, 20)
@@ -1668,7 +1668,7 @@ Partial Class NormalForm
         Me.calX107.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX107.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX107.Location = New System.Drawing.Point(79, 500)
-        Me.calX107.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX107.MaxLength = 256
         Me.calX107.Name = "calX107"
         Me.calX107.RefreshWindow = Me.imgMain
         Me.calX107.Size = New System.Drawing.Size(241, 20)
@@ -1685,7 +1685,7 @@ Partial Class NormalForm
         Me.calY106.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY106.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY106.Location = New System.Drawing.Point(79, 467)
-        Me.calY106.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY106.MaxLength = 256
         Me.calY106.Name = "calY106"
         Me.calY106.RefreshWindow = Me.imgMain
         Me.calY106.Size = New System.Drawing.Size(241, 20)
@@ -1702,7 +1702,7 @@ Partial Class NormalForm
         Me.calX106.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX106.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX106.Location = New System.Drawing.Point(79, 440)
-        Me.calX106.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX106.MaxLength = 256
         Me.calX106.Name = "calX106"
         Me.calX106.RefreshWindow = Me.imgMain
         Me.calX106.Size = New System.Drawing.Size(241, 20)
@@ -1719,7 +1719,7 @@ Partial Class NormalForm
         Me.calY105.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY105.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY105.Location = New System.Drawing.Point(79, 407)
-        Me.calY105.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY105.MaxLength = 256
         Me.calY105.Name = "calY105"
         Me.calY105.RefreshWindow = Me.imgMain
         Me.calY105.Size = New System.Drawing.Size(241, 20)
@@ -1736,7 +1736,7 @@ Partial Class NormalForm
         Me.calX105.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX105.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX105.Location = New System.Drawing.Point(79, 380)
-        Me.calX105.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX105.MaxLength = 256
         Me.calX105.Name = "calX105"
         Me.calX105.RefreshWindow = Me.imgMain
         Me.calX105.Size = New System.Drawing.Size(241, 20)
@@ -1753,7 +1753,7 @@ Partial Class NormalForm
         Me.calY104.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY104.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY104.Location = New System.Drawing.Point(79, 347)
-        Me.calY104.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY104.MaxLength = 256
         Me.calY104.Name = "calY104"
         Me.calY104.RefreshWindow = Me.imgMain
         Me.calY104.Size = New System.Drawing.Size(241, 20)
@@ -1770,7 +1770,7 @@ Partial Class NormalForm
         Me.calX104.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX104.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX104.Location = New System.Drawing.Point(79, 320)
-        Me.calX104.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX104.MaxLength = 256
         Me.calX104.Name = "calX104"
         Me.calX104.RefreshWindow = Me.imgMain
         Me.calX104.Size = New System.Drawing.Size(241, 20)
@@ -1787,7 +1787,7 @@ Partial Class NormalForm
         Me.calY103.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY103.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY103.Location = New System.Drawing.Point(79, 287)
-        Me.calY103.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY103.MaxLength = 256
         Me.calY103.Name = "calY103"
         Me.calY103.RefreshWindow = Me.imgMain
         Me.calY103.Size = New System.Drawing.Size(241, 20)
@@ -1804,7 +1804,7 @@ Partial Class NormalForm
         Me.calX103.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX103.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX103.Location = New System.Drawing.Point(79, 260)
-        Me.calX103.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX103.MaxLength = 256
         Me.calX103.Name = "calX103"
         Me.calX103.RefreshWindow = Me.imgMain
         Me.calX103.Size = New System.Drawing.Size(241, 20)
@@ -1821,7 +1821,7 @@ Partial Class NormalForm
         Me.calY102.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY102.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY102.Location = New System.Drawing.Point(79, 227)
-        Me.calY102.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY102.MaxLength = 256
         Me.calY102.Name = "calY102"
         Me.calY102.RefreshWindow = Me.imgMain
         Me.calY102.Size = New System.Drawing.Size(241, 20)
@@ -1838,7 +1838,7 @@ Partial Class NormalForm
         Me.calX102.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX102.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX102.Location = New System.Drawing.Point(79, 200)
-        Me.calX102.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX102.MaxLength = 256
         Me.calX102.Name = "calX102"
         Me.calX102.RefreshWindow = Me.imgMain
         Me.calX102.Size = New System.Drawing.Size(241, 20)
@@ -1855,7 +1855,7 @@ Partial Class NormalForm
         Me.calY101.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY101.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY101.Location = New System.Drawing.Point(79, 167)
-        Me.calY101.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY101.MaxLength = 256
         Me.calY101.Name = "calY101"
         Me.calY101.RefreshWindow = Me.imgMain
         Me.calY101.Size = New System.Drawing.Size(241, 20)
@@ -1872,7 +1872,7 @@ Partial Class NormalForm
         Me.calX101.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX101.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX101.Location = New System.Drawing.Point(79, 140)
-        Me.calX101.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX101.MaxLength = 256
         Me.calX101.Name = "calX101"
         Me.calX101.RefreshWindow = Me.imgMain
         Me.calX101.Size = New System.Drawing.Size(241, 20)
@@ -1889,7 +1889,7 @@ Partial Class NormalForm
         Me.calY100.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calY100.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calY100.Location = New System.Drawing.Point(79, 107)
-        Me.calY100.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calY100.MaxLength = 256
         Me.calY100.Name = "calY100"
         Me.calY100.RefreshWindow = Me.imgMain
         Me.calY100.Size = New System.Drawing.Size(241, 20)
@@ -1906,7 +1906,7 @@ Partial Class NormalForm
         Me.calX100.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calX100.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calX100.Location = New System.Drawing.Point(79, 80)
-        Me.calX100.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calX100.MaxLength = 256
         Me.calX100.Name = "calX100"
         Me.calX100.RefreshWindow = Me.imgMain
         Me.calX100.Size = New System.Drawing.Size(241, 20)
@@ -2382,7 +2382,7 @@ Partial Class NormalForm
         Me.calYP0.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calYP0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calYP0.Location = New System.Drawing.Point(87, 48)
-        Me.calYP0.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calYP0.MaxLength = 256
         Me.calYP0.Name = "calYP0"
         Me.calYP0.RefreshWindow = Me.imgMain
         Me.calYP0.Size = New System.Drawing.Size(241, 20)
@@ -2399,7 +2399,7 @@ Partial Class NormalForm
         Me.calXP0.DataType = FZ_CustomControl.DATATYPE.INT
         Me.calXP0.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
         Me.calXP0.Location = New System.Drawing.Point(87, 22)
-        Me.calXP0.MaxLength = SUBNO_COMMON_APPROLINE0
+        Me.calXP0.MaxLength = 256
         Me.calXP0.Name = "calXP0"
         Me.calXP0.RefreshWindow = Me.imgMain
         Me.calXP0.Size = New System.Drawing.Size(241, 20)
