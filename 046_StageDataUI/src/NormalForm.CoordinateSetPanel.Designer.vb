@@ -64,7 +64,7 @@ Partial Public Class NormalForm
         Me.numRotCenterX.DataType = FZ_CustomControl.DATATYPE.F4
         Me.numRotCenterX.DecimalDigits = 6
         Me.numRotCenterX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.numRotCenterX.Location = New System.Drawing.Point(156, TOP_CENTERXY)
+        Me.numRotCenterX.Location = New System.Drawing.Point(156, 172)
         Me.numRotCenterX.MaxValue = 99999.999999R
         Me.numRotCenterX.Measurement = 0.0R
         Me.numRotCenterX.MinValue = POS_MIN
@@ -368,7 +368,7 @@ Partial Public Class NormalForm
         Me.cmbAxisW.Location = New System.Drawing.Point(196, 137)
         Me.cmbAxisW.Name = "cmbAxisW"
         Me.cmbAxisW.RefreshWindow = Nothing
-        Me.cmbAxisW.Size = New System.Drawing.Size(RTH_PARA, 20)
+        Me.cmbAxisW.Size = New System.Drawing.Size(130, 20)
         Me.cmbAxisW.TabIndex = 79
         Me.cmbAxisW.UnitNo = -1
         '
@@ -416,7 +416,7 @@ Partial Public Class NormalForm
         Me.cmbAxisU.Location = New System.Drawing.Point(196, 71)
         Me.cmbAxisU.Name = "cmbAxisU"
         Me.cmbAxisU.RefreshWindow = Nothing
-        Me.cmbAxisU.Size = New System.Drawing.Size(RTH_PARA, 20)
+        Me.cmbAxisU.Size = New System.Drawing.Size(130, 20)
         Me.cmbAxisU.TabIndex = 79
         Me.cmbAxisU.UnitNo = -1
         '

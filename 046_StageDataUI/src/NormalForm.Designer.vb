@@ -357,7 +357,7 @@ Partial Public Class NormalForm
         Me.grpXorYStage.Controls.Add(Me.lblXorYOppositeAngle)
         Me.grpXorYStage.FrameColor = System.Drawing.Color.RoyalBlue
         Me.grpXorYStage.FrameWidth = 2
-        Me.grpXorYStage.Location = New System.Drawing.Point(13, RTH_PARA)
+        Me.grpXorYStage.Location = New System.Drawing.Point(13, 130)
         Me.grpXorYStage.Name = "grpXorYStage"
         Me.grpXorYStage.Size = New System.Drawing.Size(479, 188)
         Me.grpXorYStage.TextIdent = "grpXorYStage"
@@ -511,13 +511,13 @@ Partial Public Class NormalForm
         Me.numXorYOppositeRatio.DataType = FZ_CustomControl.DATATYPE.DT_SHORTTYPE
         Me.numXorYOppositeRatio.DecimalDigits = 6
         Me.numXorYOppositeRatio.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.numXorYOppositeRatio.Location = New System.Drawing.Point(333, STAGEROTPOS_PARA)
+        Me.numXorYOppositeRatio.Location = New System.Drawing.Point(333, 124)
         Me.numXorYOppositeRatio.MaxValue = 9.999999R
         Me.numXorYOppositeRatio.Measurement = 1.0R
         Me.numXorYOppositeRatio.MinValue = 0.1R
         Me.numXorYOppositeRatio.Name = "numXorYOppositeRatio"
         Me.numXorYOppositeRatio.RefreshWindow = Nothing
-        Me.numXorYOppositeRatio.Size = New System.Drawing.Size(RTH_PARA, 20)
+        Me.numXorYOppositeRatio.Size = New System.Drawing.Size(130, 20)
         Me.numXorYOppositeRatio.StopChangeEvent = True
         Me.numXorYOppositeRatio.TabIndex = 94
         Me.numXorYOppositeRatio.TextIdent = ""
@@ -538,7 +538,7 @@ Partial Public Class NormalForm
         Me.numXorYOppositeAngle.MinValue = 1.0R
         Me.numXorYOppositeAngle.Name = "numXorYOppositeAngle"
         Me.numXorYOppositeAngle.RefreshWindow = Nothing
-        Me.numXorYOppositeAngle.Size = New System.Drawing.Size(RTH_PARA, 20)
+        Me.numXorYOppositeAngle.Size = New System.Drawing.Size(130, 20)
         Me.numXorYOppositeAngle.StopChangeEvent = True
         Me.numXorYOppositeAngle.TabIndex = 93
         Me.numXorYOppositeAngle.TextIdent = ""
@@ -611,7 +611,7 @@ Partial Public Class NormalForm
         Me.lblXorYOppositeRatio.DataIdent = ""
         Me.lblXorYOppositeRatio.DataType = FZ_CustomControl.DATATYPE.DT_NONE
         Me.lblXorYOppositeRatio.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblXorYOppositeRatio.Location = New System.Drawing.Point(13, STAGEROTPOS_PARA)
+        Me.lblXorYOppositeRatio.Location = New System.Drawing.Point(13, 124)
         Me.lblXorYOppositeRatio.Name = "lblXorYOppositeRatio"
         Me.lblXorYOppositeRatio.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblXorYOppositeRatio.RefreshWindow = Nothing
@@ -691,7 +691,7 @@ Partial Public Class NormalForm
         Me.grpXTStage.Controls.Add(Me.lblOppositeAngle)
         Me.grpXTStage.FrameColor = System.Drawing.Color.RoyalBlue
         Me.grpXTStage.FrameWidth = 2
-        Me.grpXTStage.Location = New System.Drawing.Point(502, RTH_PARA)
+        Me.grpXTStage.Location = New System.Drawing.Point(502, 130)
         Me.grpXTStage.Name = "grpXTStage"
         Me.grpXTStage.Size = New System.Drawing.Size(479, 309)
         Me.grpXTStage.TextIdent = ""

@@ -86,7 +86,7 @@ Partial Public Class NormalForm
         Me.lblGearResolution4.Name = "lblGearResolution4"
         Me.lblGearResolution4.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblGearResolution4.RefreshWindow = Nothing
-        Me.lblGearResolution4.Size = New System.Drawing.Size(RTH_PARA, 25)
+        Me.lblGearResolution4.Size = New System.Drawing.Size(130, 25)
 
         Me.lblGearResolution4.StopChangeEvent = True
         Me.lblGearResolution4.TabIndex = 11
@@ -412,7 +412,7 @@ Partial Public Class NormalForm
         Me.lblGearResolution3.Name = "lblGearResolution3"
         Me.lblGearResolution3.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblGearResolution3.RefreshWindow = Nothing
-        Me.lblGearResolution3.Size = New System.Drawing.Size(RTH_PARA, 25)
+        Me.lblGearResolution3.Size = New System.Drawing.Size(130, 25)
 
         Me.lblGearResolution3.StopChangeEvent = True
         Me.lblGearResolution3.TabIndex = 11
@@ -646,7 +646,7 @@ Partial Public Class NormalForm
         Me.lblGearResolution1.Name = "lblGearResolution1"
         Me.lblGearResolution1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblGearResolution1.RefreshWindow = Nothing
-        Me.lblGearResolution1.Size = New System.Drawing.Size(RTH_PARA, 25)
+        Me.lblGearResolution1.Size = New System.Drawing.Size(130, 25)
 
         Me.lblGearResolution1.StopChangeEvent = True
         Me.lblGearResolution1.TabIndex = 11

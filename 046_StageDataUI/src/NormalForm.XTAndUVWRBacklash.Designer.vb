@@ -60,7 +60,7 @@ Partial Public Class NormalForm
         Me.lblXorYGearResolution.Name = "lblXorYGearResolution"
         Me.lblXorYGearResolution.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblXorYGearResolution.RefreshWindow = Nothing
-        Me.lblXorYGearResolution.Size = New System.Drawing.Size(RTH_PARA, 25)
+        Me.lblXorYGearResolution.Size = New System.Drawing.Size(130, 25)
         Me.lblXorYGearResolution.StopChangeEvent = True
         Me.lblXorYGearResolution.TabIndex = 11
         Me.lblXorYGearResolution.Text = "ギアの分解能"
@@ -189,7 +189,7 @@ Partial Public Class NormalForm
         Me.lblGearResolution5.Name = "lblGearResolution5"
         Me.lblGearResolution5.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblGearResolution5.RefreshWindow = Nothing
-        Me.lblGearResolution5.Size = New System.Drawing.Size(RTH_PARA, 25)
+        Me.lblGearResolution5.Size = New System.Drawing.Size(130, 25)
         Me.lblGearResolution5.StopChangeEvent = True
         Me.lblGearResolution5.TabIndex = 11
         Me.lblGearResolution5.Text = "ギアの分解能"

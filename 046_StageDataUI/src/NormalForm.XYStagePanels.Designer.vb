@@ -102,13 +102,13 @@ Partial Public Class NormalForm
         Me.numOppositeRatio.DataType = FZ_CustomControl.DATATYPE.REAL
         Me.numOppositeRatio.DecimalDigits = 6
         Me.numOppositeRatio.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.numOppositeRatio.Location = New System.Drawing.Point(333, STAGEROTPOS_PARA)
+        Me.numOppositeRatio.Location = New System.Drawing.Point(333, 124)
         Me.numOppositeRatio.MaxValue = 9.999999
         Me.numOppositeRatio.Measurement = 1
         Me.numOppositeRatio.MinValue = 0.1
         Me.numOppositeRatio.Name = "numOppositeRatio"
         Me.numOppositeRatio.RefreshWindow = Nothing
-        Me.numOppositeRatio.Size = New System.Drawing.Size(RTH_PARA, 20)
+        Me.numOppositeRatio.Size = New System.Drawing.Size(130, 20)
         Me.numOppositeRatio.StopChangeEvent = True
         Me.numOppositeRatio.TabIndex = 94
         Me.numOppositeRatio.TextIdent = ""
@@ -129,7 +129,7 @@ Partial Public Class NormalForm
         Me.numOppositeAngle.MinValue = 1
         Me.numOppositeAngle.Name = "numOppositeAngle"
         Me.numOppositeAngle.RefreshWindow = Nothing
-        Me.numOppositeAngle.Size = New System.Drawing.Size(RTH_PARA, 20)
+        Me.numOppositeAngle.Size = New System.Drawing.Size(130, 20)
         Me.numOppositeAngle.StopChangeEvent = True
         Me.numOppositeAngle.TabIndex = 93
         Me.numOppositeAngle.TextIdent = ""
@@ -223,7 +223,7 @@ Partial Public Class NormalForm
         Me.numCenterPosDist3.MinValue = 0
         Me.numCenterPosDist3.Name = "numCenterPosDist3"
         Me.numCenterPosDist3.RefreshWindow = Nothing
-        Me.numCenterPosDist3.Size = New System.Drawing.Size(RTH_PARA, 20)
+        Me.numCenterPosDist3.Size = New System.Drawing.Size(130, 20)
         Me.numCenterPosDist3.StopChangeEvent = True
         Me.numCenterPosDist3.TabIndex = 51
         Me.numCenterPosDist3.TextIdent = ""
@@ -331,7 +331,7 @@ Partial Public Class NormalForm
         Me.lblOppositeRatio.DataIdent = ""
         Me.lblOppositeRatio.DataType = FZ_CustomControl.DATATYPE.STRING
         Me.lblOppositeRatio.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblOppositeRatio.Location = New System.Drawing.Point(13, STAGEROTPOS_PARA)
+        Me.lblOppositeRatio.Location = New System.Drawing.Point(13, 124)
         Me.lblOppositeRatio.Name = "lblOppositeRatio"
         Me.lblOppositeRatio.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblOppositeRatio.RefreshWindow = Nothing
@@ -520,7 +520,7 @@ Partial Public Class NormalForm
         Me.grpXYLStage.Controls.Add(Me.lblCenterPosDist)
         Me.grpXYLStage.FrameColor = System.Drawing.Color.RoyalBlue
         Me.grpXYLStage.FrameWidth = 2
-        Me.grpXYLStage.Location = New System.Drawing.Point(13, RTH_PARA)
+        Me.grpXYLStage.Location = New System.Drawing.Point(13, 130)
         Me.grpXYLStage.Name = "grpXYLStage"
         Me.grpXYLStage.Size = New System.Drawing.Size(479, 219)
         Me.grpXYLStage.TextIdent = ""
@@ -743,7 +743,7 @@ Partial Public Class NormalForm
         Me.lblThetaKind.DataIdent = ""
         Me.lblThetaKind.DataType = FZ_CustomControl.DATATYPE.STRING
         Me.lblThetaKind.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblThetaKind.Location = New System.Drawing.Point(13, STAGEROTPOS_PARA)
+        Me.lblThetaKind.Location = New System.Drawing.Point(13, 124)
         Me.lblThetaKind.Name = "lblThetaKind"
         Me.lblThetaKind.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblThetaKind.RefreshWindow = Nothing
@@ -769,7 +769,7 @@ Partial Public Class NormalForm
         Me.numCenterPosDist.MinValue = 0
         Me.numCenterPosDist.Name = "numCenterPosDist"
         Me.numCenterPosDist.RefreshWindow = Nothing
-        Me.numCenterPosDist.Size = New System.Drawing.Size(RTH_PARA, 20)
+        Me.numCenterPosDist.Size = New System.Drawing.Size(130, 20)
         Me.numCenterPosDist.StopChangeEvent = True
         Me.numCenterPosDist.TabIndex = 51
         Me.numCenterPosDist.TextIdent = ""

@@ -135,7 +135,7 @@ Partial Class NormalForm
         Me.lblGearResolution2.Name = "lblGearResolution2"
         Me.lblGearResolution2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblGearResolution2.RefreshWindow = Nothing
-        Me.lblGearResolution2.Size = New System.Drawing.Size(RTH_PARA, 25)
+        Me.lblGearResolution2.Size = New System.Drawing.Size(130, 25)
         Me.lblGearResolution2.StopChangeEvent = True
         Me.lblGearResolution2.TabIndex = 11
         Me.lblGearResolution2.Text = "ギアの分解能"
