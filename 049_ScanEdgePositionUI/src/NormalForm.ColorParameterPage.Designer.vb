@@ -225,7 +225,7 @@ Partial Public Class NormalForm
         Me.valBrusacInlierDist.DataType = FZ_CustomControl.DATATYPE.NUMERIC
         Me.valBrusacInlierDist.DecimalDigits = 0
         Me.valBrusacInlierDist.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.valBrusacInlierDist.Interval = SUBNO_COMMON
+        Me.valBrusacInlierDist.Interval = 10000
         Me.valBrusacInlierDist.Location = New System.Drawing.Point(147, 74)
         Me.valBrusacInlierDist.MaxValue = 10000
         Me.valBrusacInlierDist.MinValue = 0

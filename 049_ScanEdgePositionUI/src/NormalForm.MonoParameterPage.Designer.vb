@@ -690,7 +690,7 @@ Private Sub InitializeComponentPart3()
         Me.valBrusacInlierDistM.DataType = CType(1, FZ_CustomControl.DATATYPE)
         Me.valBrusacInlierDistM.DecimalDigits = 0
         Me.valBrusacInlierDistM.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.valBrusacInlierDistM.Interval = SUBNO_COMMON
+        Me.valBrusacInlierDistM.Interval = 10000
         Me.valBrusacInlierDistM.Location = New System.Drawing.Point(148, 70)
         Me.valBrusacInlierDistM.MaxValue = 10000
         Me.valBrusacInlierDistM.MinValue = 0
