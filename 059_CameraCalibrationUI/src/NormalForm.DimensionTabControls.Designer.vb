@@ -607,7 +607,7 @@ Partial Class NormalForm
         Me.numCorrectCenterY.MinValue = -9999.9999R
         Me.numCorrectCenterY.Name = "numCorrectCenterY"
         Me.numCorrectCenterY.RefreshWindow = Nothing
-        Me.numCorrectCenterY.Size = New System.Drawing.Size(MAX_POINT, 20)
+        Me.numCorrectCenterY.Size = New System.Drawing.Size(100, 20)
         Me.numCorrectCenterY.StopChangeEvent = True
         Me.numCorrectCenterY.TabIndex = 83
         Me.numCorrectCenterY.TextIdent = ""
@@ -629,7 +629,7 @@ Partial Class NormalForm
         Me.numCorrectAngleY.MinValue = -180R
         Me.numCorrectAngleY.Name = "numCorrectAngleY"
         Me.numCorrectAngleY.RefreshWindow = Nothing
-        Me.numCorrectAngleY.Size = New System.Drawing.Size(MAX_POINT, 20)
+        Me.numCorrectAngleY.Size = New System.Drawing.Size(100, 20)
         Me.numCorrectAngleY.StopChangeEvent = True
         Me.numCorrectAngleY.TabIndex = 83
         Me.numCorrectAngleY.TextIdent = ""
@@ -651,7 +651,7 @@ Partial Class NormalForm
         Me.numCorrectScaleY.MinValue = 0.5R
         Me.numCorrectScaleY.Name = "numCorrectScaleY"
         Me.numCorrectScaleY.RefreshWindow = Nothing
-        Me.numCorrectScaleY.Size = New System.Drawing.Size(MAX_POINT, 20)
+        Me.numCorrectScaleY.Size = New System.Drawing.Size(100, 20)
         Me.numCorrectScaleY.StopChangeEvent = True
         Me.numCorrectScaleY.TabIndex = 83
         Me.numCorrectScaleY.TextIdent = ""
@@ -673,7 +673,7 @@ Partial Class NormalForm
         Me.numCorrectCenterX.MinValue = -9999.9999R
         Me.numCorrectCenterX.Name = "numCorrectCenterX"
         Me.numCorrectCenterX.RefreshWindow = Nothing
-        Me.numCorrectCenterX.Size = New System.Drawing.Size(MAX_POINT, 20)
+        Me.numCorrectCenterX.Size = New System.Drawing.Size(100, 20)
         Me.numCorrectCenterX.StopChangeEvent = True
         Me.numCorrectCenterX.TabIndex = 83
         Me.numCorrectCenterX.TextIdent = ""
@@ -695,7 +695,7 @@ Partial Class NormalForm
         Me.numCorrectAngleX.MinValue = -180R
         Me.numCorrectAngleX.Name = "numCorrectAngleX"
         Me.numCorrectAngleX.RefreshWindow = Nothing
-        Me.numCorrectAngleX.Size = New System.Drawing.Size(MAX_POINT, 20)
+        Me.numCorrectAngleX.Size = New System.Drawing.Size(100, 20)
         Me.numCorrectAngleX.StopChangeEvent = True
         Me.numCorrectAngleX.TabIndex = 83
         Me.numCorrectAngleX.TextIdent = ""
@@ -717,7 +717,7 @@ Partial Class NormalForm
         Me.numCorrectScaleX.MinValue = 0.5R
         Me.numCorrectScaleX.Name = "numCorrectScaleX"
         Me.numCorrectScaleX.RefreshWindow = Nothing
-        Me.numCorrectScaleX.Size = New System.Drawing.Size(MAX_POINT, 20)
+        Me.numCorrectScaleX.Size = New System.Drawing.Size(100, 20)
         Me.numCorrectScaleX.StopChangeEvent = True
         Me.numCorrectScaleX.TabIndex = 83
         Me.numCorrectScaleX.TextIdent = ""

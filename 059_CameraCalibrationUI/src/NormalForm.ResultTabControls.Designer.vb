@@ -132,7 +132,7 @@ Partial Public Class NormalForm
         Me.lblAngleXYVal.Name = "lblAngleXYVal"
         Me.lblAngleXYVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblAngleXYVal.RefreshWindow = Nothing
-        Me.lblAngleXYVal.Size = New System.Drawing.Size(MAX_POINT, 18)
+        Me.lblAngleXYVal.Size = New System.Drawing.Size(100, 18)
         Me.lblAngleXYVal.StopChangeEvent = True
         Me.lblAngleXYVal.TabIndex = 85
         Me.lblAngleXYVal.Text = "0.000000"
@@ -168,7 +168,7 @@ Partial Public Class NormalForm
         Me.lblAngleYVal.Name = "lblAngleYVal"
         Me.lblAngleYVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblAngleYVal.RefreshWindow = Nothing
-        Me.lblAngleYVal.Size = New System.Drawing.Size(MAX_POINT, 18)
+        Me.lblAngleYVal.Size = New System.Drawing.Size(100, 18)
         Me.lblAngleYVal.StopChangeEvent = True
         Me.lblAngleYVal.TabIndex = 83
         Me.lblAngleYVal.Text = "0.000000"
@@ -204,7 +204,7 @@ Partial Public Class NormalForm
         Me.lblAngleXVal.Name = "lblAngleXVal"
         Me.lblAngleXVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblAngleXVal.RefreshWindow = Nothing
-        Me.lblAngleXVal.Size = New System.Drawing.Size(MAX_POINT, 18)
+        Me.lblAngleXVal.Size = New System.Drawing.Size(100, 18)
         Me.lblAngleXVal.StopChangeEvent = True
         Me.lblAngleXVal.TabIndex = 81
         Me.lblAngleXVal.Text = "0.000000"
@@ -240,7 +240,7 @@ Partial Public Class NormalForm
         Me.lblCenterYVal.Name = "lblCenterYVal"
         Me.lblCenterYVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCenterYVal.RefreshWindow = Nothing
-        Me.lblCenterYVal.Size = New System.Drawing.Size(MAX_POINT, 18)
+        Me.lblCenterYVal.Size = New System.Drawing.Size(100, 18)
         Me.lblCenterYVal.StopChangeEvent = True
         Me.lblCenterYVal.TabIndex = 79
         Me.lblCenterYVal.Text = "0.000000"
@@ -258,7 +258,7 @@ Partial Public Class NormalForm
         Me.lblCenterXVal.Name = "lblCenterXVal"
         Me.lblCenterXVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCenterXVal.RefreshWindow = Nothing
-        Me.lblCenterXVal.Size = New System.Drawing.Size(MAX_POINT, 18)
+        Me.lblCenterXVal.Size = New System.Drawing.Size(100, 18)
         Me.lblCenterXVal.StopChangeEvent = True
         Me.lblCenterXVal.TabIndex = 78
         Me.lblCenterXVal.Text = "0.000000"
@@ -312,7 +312,7 @@ Partial Public Class NormalForm
         Me.lblScaleYVal.Name = "lblScaleYVal"
         Me.lblScaleYVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblScaleYVal.RefreshWindow = Nothing
-        Me.lblScaleYVal.Size = New System.Drawing.Size(MAX_POINT, 18)
+        Me.lblScaleYVal.Size = New System.Drawing.Size(100, 18)
         Me.lblScaleYVal.StopChangeEvent = True
         Me.lblScaleYVal.TabIndex = 75
         Me.lblScaleYVal.Text = "0.000000"
@@ -348,7 +348,7 @@ Partial Public Class NormalForm
         Me.lblScaleXVal.Name = "lblScaleXVal"
         Me.lblScaleXVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblScaleXVal.RefreshWindow = Nothing
-        Me.lblScaleXVal.Size = New System.Drawing.Size(MAX_POINT, 18)
+        Me.lblScaleXVal.Size = New System.Drawing.Size(100, 18)
         Me.lblScaleXVal.StopChangeEvent = True
         Me.lblScaleXVal.TabIndex = 73
         Me.lblScaleXVal.Text = "0.000000"
@@ -384,7 +384,7 @@ Partial Public Class NormalForm
         Me.lblCalibFVal.Name = "lblCalibFVal"
         Me.lblCalibFVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCalibFVal.RefreshWindow = Nothing
-        Me.lblCalibFVal.Size = New System.Drawing.Size(MAX_POINT, 18)
+        Me.lblCalibFVal.Size = New System.Drawing.Size(100, 18)
         Me.lblCalibFVal.StopChangeEvent = True
         Me.lblCalibFVal.TabIndex = 37
         Me.lblCalibFVal.Text = "0.000000"
@@ -402,7 +402,7 @@ Partial Public Class NormalForm
         Me.lblCalibEVal.Name = "lblCalibEVal"
         Me.lblCalibEVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCalibEVal.RefreshWindow = Nothing
-        Me.lblCalibEVal.Size = New System.Drawing.Size(MAX_POINT, 18)
+        Me.lblCalibEVal.Size = New System.Drawing.Size(100, 18)
         Me.lblCalibEVal.StopChangeEvent = True
         Me.lblCalibEVal.TabIndex = 36
         Me.lblCalibEVal.Text = "0.000000"
@@ -420,7 +420,7 @@ Partial Public Class NormalForm
         Me.lblCalibDVal.Name = "lblCalibDVal"
         Me.lblCalibDVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCalibDVal.RefreshWindow = Nothing
-        Me.lblCalibDVal.Size = New System.Drawing.Size(MAX_POINT, 18)
+        Me.lblCalibDVal.Size = New System.Drawing.Size(100, 18)
         Me.lblCalibDVal.StopChangeEvent = True
         Me.lblCalibDVal.TabIndex = 35
         Me.lblCalibDVal.Text = "0.000000"
@@ -438,7 +438,7 @@ Partial Public Class NormalForm
         Me.lblCalibCVal.Name = "lblCalibCVal"
         Me.lblCalibCVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCalibCVal.RefreshWindow = Nothing
-        Me.lblCalibCVal.Size = New System.Drawing.Size(MAX_POINT, 18)
+        Me.lblCalibCVal.Size = New System.Drawing.Size(100, 18)
         Me.lblCalibCVal.StopChangeEvent = True
         Me.lblCalibCVal.TabIndex = 34
         Me.lblCalibCVal.Text = "0.000000"
@@ -456,7 +456,7 @@ Partial Public Class NormalForm
         Me.lblCalibBVal.Name = "lblCalibBVal"
         Me.lblCalibBVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCalibBVal.RefreshWindow = Nothing
-        Me.lblCalibBVal.Size = New System.Drawing.Size(MAX_POINT, 18)
+        Me.lblCalibBVal.Size = New System.Drawing.Size(100, 18)
         Me.lblCalibBVal.StopChangeEvent = True
         Me.lblCalibBVal.TabIndex = 33
         Me.lblCalibBVal.Text = "0.000000"
@@ -474,7 +474,7 @@ Partial Public Class NormalForm
         Me.lblCalibAVal.Name = "lblCalibAVal"
         Me.lblCalibAVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCalibAVal.RefreshWindow = Nothing
-        Me.lblCalibAVal.Size = New System.Drawing.Size(MAX_POINT, 18)
+        Me.lblCalibAVal.Size = New System.Drawing.Size(100, 18)
         Me.lblCalibAVal.StopChangeEvent = True
         Me.lblCalibAVal.TabIndex = 32
         Me.lblCalibAVal.Text = "0.000000"
