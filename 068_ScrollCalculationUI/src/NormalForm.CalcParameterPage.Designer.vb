@@ -291,7 +291,7 @@ Partial Public Class NormalForm
         Me.lblWX2.RefreshWindow = Nothing
         Me.lblWX2.Size = New System.Drawing.Size(90, 19)
         Me.lblWX2.StopChangeEvent = True
-        Me.lblWX2.TabIndex = LOCATION_Y
+        Me.lblWX2.TabIndex = 70
         Me.lblWX2.Text = "WX ："
         Me.lblWX2.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblWX2.TextIdent = "lblWX"
@@ -309,7 +309,7 @@ Partial Public Class NormalForm
         Me.lblVX2.RefreshWindow = Nothing
         Me.lblVX2.Size = New System.Drawing.Size(90, 19)
         Me.lblVX2.StopChangeEvent = True
-        Me.lblVX2.TabIndex = HEIGHT_XORY
+        Me.lblVX2.TabIndex = 72
         Me.lblVX2.Text = "VX ："
         Me.lblVX2.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblVX2.TextIdent = "lblVX"
@@ -363,7 +363,7 @@ Partial Public Class NormalForm
         Me.lblUXValue2.RefreshWindow = Nothing
         Me.lblUXValue2.Size = New System.Drawing.Size(125, 19)
         Me.lblUXValue2.StopChangeEvent = True
-        Me.lblUXValue2.TabIndex = LOCATION_LMTX
+        Me.lblUXValue2.TabIndex = 44
         Me.lblUXValue2.Text = "0.000000"
         Me.lblUXValue2.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblUXValue2.TextIdent = ""
@@ -518,7 +518,7 @@ Partial Public Class NormalForm
         Me.calCurrentAxisRoll_XYZWPR.RefreshWindow = Nothing
         Me.calCurrentAxisRoll_XYZWPR.Size = New System.Drawing.Size(174, 20)
         Me.calCurrentAxisRoll_XYZWPR.StopChangeEvent = True
-        Me.calCurrentAxisRoll_XYZWPR.TabIndex = LOCATION_X
+        Me.calCurrentAxisRoll_XYZWPR.TabIndex = 30
         Me.calCurrentAxisRoll_XYZWPR.TextIdent = ""
         Me.calCurrentAxisRoll_XYZWPR.TransparentBackground = False
         Me.calCurrentAxisRoll_XYZWPR.UnitNo = -1

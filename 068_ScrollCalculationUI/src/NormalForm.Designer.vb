@@ -204,7 +204,7 @@ Partial Public Class NormalForm
         Me.lblRotPolarVal8.DataIdent = ""
         Me.lblRotPolarVal8.DataType = FZ_CustomControl.DATATYPE.dtString
         Me.lblRotPolarVal8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblRotPolarVal8.Location = New System.Drawing.Point(15, HEIGHT_XORY)
+        Me.lblRotPolarVal8.Location = New System.Drawing.Point(15, 72)
         Me.lblRotPolarVal8.Name = "lblRotPolarVal8"
         Me.lblRotPolarVal8.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRotPolarVal8.RefreshWindow = Nothing
@@ -240,7 +240,7 @@ Partial Public Class NormalForm
         Me.lblRotXT.DataIdent = ""
         Me.lblRotXT.DataType = FZ_CustomControl.DATATYPE.dtString
         Me.lblRotXT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblRotXT.Location = New System.Drawing.Point(186, HEIGHT_XORY)
+        Me.lblRotXT.Location = New System.Drawing.Point(186, 72)
         Me.lblRotXT.Name = "lblRotXT"
         Me.lblRotXT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRotXT.RefreshWindow = Nothing
@@ -392,7 +392,7 @@ Partial Public Class NormalForm
         Me.lblDist.RefreshWindow = Nothing
         Me.lblDist.Size = New System.Drawing.Size(125, 19)
         Me.lblDist.StopChangeEvent = True
-        Me.lblDist.TabIndex = LOCATION_LMTX
+        Me.lblDist.TabIndex = 44
         Me.lblDist.Text = "0.000000"
         Me.lblDist.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblDist.TextIdent = ""
@@ -522,7 +522,7 @@ Partial Public Class NormalForm
         Me.lblMoveAxisXYT.RefreshWindow = Nothing
         Me.lblMoveAxisXYT.Size = New System.Drawing.Size(150, 19)
         Me.lblMoveAxisXYT.StopChangeEvent = True
-        Me.lblMoveAxisXYT.TabIndex = LOCATION_LMTY
+        Me.lblMoveAxisXYT.TabIndex = 87
         Me.lblMoveAxisXYT.Text = "X軸 + Y軸"
         Me.lblMoveAxisXYT.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblMoveAxisXYT.TextIdent = ""
@@ -612,7 +612,7 @@ Partial Public Class NormalForm
         Me.lblStageXYT.RefreshWindow = Nothing
         Me.lblStageXYT.Size = New System.Drawing.Size(178, 19)
         Me.lblStageXYT.StopChangeEvent = True
-        Me.lblStageXYT.TabIndex = LOCATION_LMTX
+        Me.lblStageXYT.TabIndex = 44
         Me.lblStageXYT.Text = "XYθステージ"
         Me.lblStageXYT.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblStageXYT.TextIdent = ""

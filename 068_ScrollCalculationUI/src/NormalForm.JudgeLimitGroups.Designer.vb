@@ -31,7 +31,7 @@ Partial Public Class NormalForm
         Me.lmtXYLMoveY.RefreshWindow = Nothing
         Me.lmtXYLMoveY.Size = New System.Drawing.Size(223, 20)
         Me.lmtXYLMoveY.StopChangeEvent = True
-        Me.lmtXYLMoveY.TabIndex = HEIGHT_XORY
+        Me.lmtXYLMoveY.TabIndex = 72
         Me.lmtXYLMoveY.Text = "LimitBox16"
         Me.lmtXYLMoveY.TextIdent = ""
         Me.lmtXYLMoveY.TransparentBackground = True
@@ -108,7 +108,7 @@ Partial Public Class NormalForm
         Me.lblMovingX1.RefreshWindow = Nothing
         Me.lblMovingX1.Size = New System.Drawing.Size(100, 15)
         Me.lblMovingX1.StopChangeEvent = True
-        Me.lblMovingX1.TabIndex = LOCATION_X
+        Me.lblMovingX1.TabIndex = 30
         Me.lblMovingX1.Text = "0.0000"
         Me.lblMovingX1.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblMovingX1.TextIdent = "lblAngle"
@@ -231,7 +231,7 @@ Partial Public Class NormalForm
         Me.lmtXYTMoveY.RefreshWindow = Nothing
         Me.lmtXYTMoveY.Size = New System.Drawing.Size(223, 20)
         Me.lmtXYTMoveY.StopChangeEvent = True
-        Me.lmtXYTMoveY.TabIndex = HEIGHT_XORY
+        Me.lmtXYTMoveY.TabIndex = 72
         Me.lmtXYTMoveY.Text = "LimitBox19"
         Me.lmtXYTMoveY.TextIdent = ""
         Me.lmtXYTMoveY.TransparentBackground = True
@@ -308,7 +308,7 @@ Partial Public Class NormalForm
         Me.lblMovingX3.RefreshWindow = Nothing
         Me.lblMovingX3.Size = New System.Drawing.Size(100, 15)
         Me.lblMovingX3.StopChangeEvent = True
-        Me.lblMovingX3.TabIndex = LOCATION_X
+        Me.lblMovingX3.TabIndex = 30
         Me.lblMovingX3.Text = "0.0000"
         Me.lblMovingX3.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblMovingX3.TextIdent = "lblAngle"
@@ -431,7 +431,7 @@ Partial Public Class NormalForm
         Me.lmtUVWMoveV.RefreshWindow = Nothing
         Me.lmtUVWMoveV.Size = New System.Drawing.Size(223, 20)
         Me.lmtUVWMoveV.StopChangeEvent = True
-        Me.lmtUVWMoveV.TabIndex = HEIGHT_XORY
+        Me.lmtUVWMoveV.TabIndex = 72
         Me.lmtUVWMoveV.Text = "LimitBox22"
         Me.lmtUVWMoveV.TextIdent = ""
         Me.lmtUVWMoveV.TransparentBackground = True
@@ -508,7 +508,7 @@ Partial Public Class NormalForm
         Me.lblMovingU2.RefreshWindow = Nothing
         Me.lblMovingU2.Size = New System.Drawing.Size(100, 15)
         Me.lblMovingU2.StopChangeEvent = True
-        Me.lblMovingU2.TabIndex = LOCATION_X
+        Me.lblMovingU2.TabIndex = 30
         Me.lblMovingU2.Text = "0.0000"
         Me.lblMovingU2.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblMovingU2.TextIdent = "lblAngle"
@@ -657,7 +657,7 @@ Partial Public Class NormalForm
         Me.lmtUVWRMoveV.RefreshWindow = Nothing
         Me.lmtUVWRMoveV.Size = New System.Drawing.Size(223, 20)
         Me.lmtUVWRMoveV.StopChangeEvent = True
-        Me.lmtUVWRMoveV.TabIndex = HEIGHT_XORY
+        Me.lmtUVWRMoveV.TabIndex = 72
         Me.lmtUVWRMoveV.Text = "LimitBox28"
         Me.lmtUVWRMoveV.TextIdent = ""
         Me.lmtUVWRMoveV.TransparentBackground = True
@@ -752,7 +752,7 @@ Partial Public Class NormalForm
         Me.lblMovingU1.RefreshWindow = Nothing
         Me.lblMovingU1.Size = New System.Drawing.Size(100, 15)
         Me.lblMovingU1.StopChangeEvent = True
-        Me.lblMovingU1.TabIndex = LOCATION_X
+        Me.lblMovingU1.TabIndex = 30
         Me.lblMovingU1.Text = "0.0000"
         Me.lblMovingU1.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblMovingU1.TextIdent = "lblAngle"

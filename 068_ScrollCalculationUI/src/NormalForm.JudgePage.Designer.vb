@@ -904,7 +904,7 @@ Partial Public Class NormalForm
         'lmtXYZWPRMoveY.StopChangeEvent
         '
         Me.lmtXYZWPRMoveY.StopChangeEvent = True
-        Me.lmtXYZWPRMoveY.TabIndex = HEIGHT_XORY
+        Me.lmtXYZWPRMoveY.TabIndex = 72
         Me.lmtXYZWPRMoveY.Text = "LimitBox16"
         '
         'lmtXYZWPRMoveY.textIdent
@@ -1074,7 +1074,7 @@ Partial Public Class NormalForm
         'lblXYZWPRMovingX.StopChangeEvent
         '
         Me.lblXYZWPRMovingX.StopChangeEvent = True
-        Me.lblXYZWPRMovingX.TabIndex = LOCATION_X
+        Me.lblXYZWPRMovingX.TabIndex = 30
         Me.lblXYZWPRMovingX.Text = "0.0000"
         Me.lblXYZWPRMovingX.TextAlign = System.Drawing.ContentAlignment.TopLeft
         '
@@ -1285,7 +1285,7 @@ Partial Public Class NormalForm
         'lmtXYMoveY.StopChangeEvent
         '
         Me.lmtXYMoveY.StopChangeEvent = True
-        Me.lmtXYMoveY.TabIndex = HEIGHT_XORY
+        Me.lmtXYMoveY.TabIndex = 72
         Me.lmtXYMoveY.Text = "LimitBox24"
         '
         'lmtXYMoveY.textIdent
@@ -1410,7 +1410,7 @@ Partial Public Class NormalForm
         'lblMovingX2.StopChangeEvent
         '
         Me.lblMovingX2.StopChangeEvent = True
-        Me.lblMovingX2.TabIndex = LOCATION_X
+        Me.lblMovingX2.TabIndex = 30
         Me.lblMovingX2.Text = "0.0000"
         Me.lblMovingX2.TextAlign = System.Drawing.ContentAlignment.TopLeft
         '

@@ -215,7 +215,7 @@ Partial Public Class NormalForm
         Me.calInitialMeasAngle.RefreshWindow = Nothing
         Me.calInitialMeasAngle.Size = New System.Drawing.Size(174, 20)
         Me.calInitialMeasAngle.StopChangeEvent = True
-        Me.calInitialMeasAngle.TabIndex = LOCATION_X
+        Me.calInitialMeasAngle.TabIndex = 30
         Me.calInitialMeasAngle.TextIdent = ""
         Me.calInitialMeasAngle.TransparentBackground = False
         Me.calInitialMeasAngle.UnitNo = -1
@@ -231,7 +231,7 @@ Partial Public Class NormalForm
         Me.lblInitialMeasAngle.RefreshWindow = Nothing
         Me.lblInitialMeasAngle.Size = New System.Drawing.Size(100, 20)
         Me.lblInitialMeasAngle.StopChangeEvent = True
-        Me.lblInitialMeasAngle.TabIndex = LOCATION_X
+        Me.lblInitialMeasAngle.TabIndex = 30
         Me.lblInitialMeasAngle.Text = "定義時角度 :"
         Me.lblInitialMeasAngle.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblInitialMeasAngle.TextIdent = "lblInitialAngle"

@@ -194,7 +194,7 @@ Partial Public Class NormalForm
         Me.RadioButtonEx3.Location = New System.Drawing.Point(199, 34)
         Me.RadioButtonEx3.Name = "RadioButtonEx3"
         Me.RadioButtonEx3.RefreshWindow = Nothing
-        Me.RadioButtonEx3.Size = New System.Drawing.Size(LOCATION_Y, 20)
+        Me.RadioButtonEx3.Size = New System.Drawing.Size(70, 20)
         Me.RadioButtonEx3.TabIndex = 6
         Me.RadioButtonEx3.TabStop = False
         Me.RadioButtonEx3.Text = "しない"
@@ -245,7 +245,7 @@ Partial Public Class NormalForm
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
         Me.rdoUndo.RefreshWindow = Nothing
-        Me.rdoUndo.Size = New System.Drawing.Size(LOCATION_Y, 18)
+        Me.rdoUndo.Size = New System.Drawing.Size(70, 18)
         Me.rdoUndo.TabIndex = 6
         Me.rdoUndo.TabStop = False
         Me.rdoUndo.Text = "しない"
@@ -312,7 +312,7 @@ Partial Public Class NormalForm
         Me.LimitBox5.RefreshWindow = Nothing
         Me.LimitBox5.Size = New System.Drawing.Size(223, 20)
         Me.LimitBox5.StopChangeEvent = True
-        Me.LimitBox5.TabIndex = HEIGHT_XORY
+        Me.LimitBox5.TabIndex = 72
         Me.LimitBox5.Text = "LimitBox5"
         Me.LimitBox5.TextIdent = ""
         Me.LimitBox5.TransparentBackground = True
@@ -435,7 +435,7 @@ Partial Public Class NormalForm
         Me.LimitBox14.RefreshWindow = Nothing
         Me.LimitBox14.Size = New System.Drawing.Size(223, 20)
         Me.LimitBox14.StopChangeEvent = True
-        Me.LimitBox14.TabIndex = HEIGHT_XORY
+        Me.LimitBox14.TabIndex = 72
         Me.LimitBox14.Text = "LimitBox14"
         Me.LimitBox14.TextIdent = ""
         Me.LimitBox14.TransparentBackground = True
@@ -558,7 +558,7 @@ Partial Public Class NormalForm
         Me.LimitBox10.RefreshWindow = Nothing
         Me.LimitBox10.Size = New System.Drawing.Size(223, 20)
         Me.LimitBox10.StopChangeEvent = True
-        Me.LimitBox10.TabIndex = HEIGHT_XORY
+        Me.LimitBox10.TabIndex = 72
         Me.LimitBox10.Text = "LimitBox10"
         Me.LimitBox10.TextIdent = ""
         Me.LimitBox10.TransparentBackground = True
@@ -658,7 +658,7 @@ Partial Public Class NormalForm
         Me.LimitBox6.RefreshWindow = Nothing
         Me.LimitBox6.Size = New System.Drawing.Size(223, 20)
         Me.LimitBox6.StopChangeEvent = True
-        Me.LimitBox6.TabIndex = HEIGHT_XORY
+        Me.LimitBox6.TabIndex = 72
         Me.LimitBox6.Text = "LimitBox6"
         Me.LimitBox6.TextIdent = ""
         Me.LimitBox6.TransparentBackground = True
@@ -786,7 +786,7 @@ Partial Public Class NormalForm
         Me.LimitBox1.RefreshWindow = Nothing
         Me.LimitBox1.Size = New System.Drawing.Size(223, 20)
         Me.LimitBox1.StopChangeEvent = True
-        Me.LimitBox1.TabIndex = HEIGHT_XORY
+        Me.LimitBox1.TabIndex = 72
         Me.LimitBox1.Text = "LimitBox1"
         Me.LimitBox1.TextIdent = ""
         Me.LimitBox1.TransparentBackground = True

@@ -354,7 +354,7 @@ Partial Public Class NormalForm
         Me.lblRobotXYZ.RefreshWindow = Nothing
         Me.lblRobotXYZ.Size = New System.Drawing.Size(198, 19)
         Me.lblRobotXYZ.StopChangeEvent = True
-        Me.lblRobotXYZ.TabIndex = LOCATION_LMTX
+        Me.lblRobotXYZ.TabIndex = 44
         Me.lblRobotXYZ.Text = "3軸(XYZ)ロボット"
         Me.lblRobotXYZ.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblRobotXYZ.TextIdent = "lblRobotXYZ"
@@ -406,7 +406,7 @@ Partial Public Class NormalForm
         Me.lblStageXY.RefreshWindow = Nothing
         Me.lblStageXY.Size = New System.Drawing.Size(198, 19)
         Me.lblStageXY.StopChangeEvent = True
-        Me.lblStageXY.TabIndex = LOCATION_LMTX
+        Me.lblStageXY.TabIndex = 44
         Me.lblStageXY.Text = "XYステージ"
         Me.lblStageXY.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblStageXY.TextIdent = "lblXYStage"
@@ -678,7 +678,7 @@ Partial Public Class NormalForm
         Me.lblDist7.RefreshWindow = Nothing
         Me.lblDist7.Size = New System.Drawing.Size(125, 19)
         Me.lblDist7.StopChangeEvent = True
-        Me.lblDist7.TabIndex = LOCATION_LMTX
+        Me.lblDist7.TabIndex = 44
         Me.lblDist7.Text = "0.000000"
         Me.lblDist7.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblDist7.TextIdent = ""

@@ -89,7 +89,7 @@ Partial Public Class NormalForm
         Me.lblSliderTypeUvw.DataIdent = ""
         Me.lblSliderTypeUvw.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.lblSliderTypeUvw.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblSliderTypeUvw.Location = New System.Drawing.Point(15, HEIGHT_XORY)
+        Me.lblSliderTypeUvw.Location = New System.Drawing.Point(15, 72)
         Me.lblSliderTypeUvw.Name = "lblSliderTypeUvw"
         Me.lblSliderTypeUvw.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblSliderTypeUvw.RefreshWindow = Nothing
@@ -125,7 +125,7 @@ Partial Public Class NormalForm
         Me.lblSliderYesOrNoUvw.DataIdent = ""
         Me.lblSliderYesOrNoUvw.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.lblSliderYesOrNoUvw.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblSliderYesOrNoUvw.Location = New System.Drawing.Point(130, HEIGHT_XORY)
+        Me.lblSliderYesOrNoUvw.Location = New System.Drawing.Point(130, 72)
         Me.lblSliderYesOrNoUvw.Name = "lblSliderYesOrNoUvw"
         Me.lblSliderYesOrNoUvw.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblSliderYesOrNoUvw.RefreshWindow = Nothing
@@ -294,7 +294,7 @@ Partial Public Class NormalForm
         Me.lblAxisKindU1.RefreshWindow = Nothing
         Me.lblAxisKindU1.Size = New System.Drawing.Size(125, 19)
         Me.lblAxisKindU1.StopChangeEvent = True
-        Me.lblAxisKindU1.TabIndex = LOCATION_LMTX
+        Me.lblAxisKindU1.TabIndex = 44
         Me.lblAxisKindU1.Text = "X軸正極性"
         Me.lblAxisKindU1.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblAxisKindU1.TextIdent = ""
@@ -427,7 +427,7 @@ Partial Public Class NormalForm
         Me.lblTH1_1.RefreshWindow = Nothing
         Me.lblTH1_1.Size = New System.Drawing.Size(85, 19)
         Me.lblTH1_1.StopChangeEvent = True
-        Me.lblTH1_1.TabIndex = LOCATION_LMTY
+        Me.lblTH1_1.TabIndex = 87
         Me.lblTH1_1.Text = "Θ1 ："
         Me.lblTH1_1.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblTH1_1.TextIdent = "lblTH1"
@@ -517,7 +517,7 @@ Partial Public Class NormalForm
         Me.lblR1Value1.RefreshWindow = Nothing
         Me.lblR1Value1.Size = New System.Drawing.Size(125, 19)
         Me.lblR1Value1.StopChangeEvent = True
-        Me.lblR1Value1.TabIndex = LOCATION_LMTX
+        Me.lblR1Value1.TabIndex = 44
         Me.lblR1Value1.Text = "0.000000"
         Me.lblR1Value1.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblR1Value1.TextIdent = ""
@@ -582,7 +582,7 @@ Partial Public Class NormalForm
         Me.grpCoordSetting1.FrameWidth = 2
         Me.grpCoordSetting1.Location = New System.Drawing.Point(15, 294)
         Me.grpCoordSetting1.Name = "grpCoordSetting1"
-        Me.grpCoordSetting1.Size = New System.Drawing.Size(507, LOCATION_LMTT)
+        Me.grpCoordSetting1.Size = New System.Drawing.Size(507, 132)
         Me.grpCoordSetting1.TextIdent = "grpCoordSetting"
         Me.grpCoordSetting1.TitleColor = System.Drawing.SystemColors.WindowText
         Me.grpCoordSetting1.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)

@@ -32,7 +32,7 @@ Partial Public Class NormalForm
         Me.lblWX1.RefreshWindow = Nothing
         Me.lblWX1.Size = New System.Drawing.Size(90, 19)
         Me.lblWX1.StopChangeEvent = True
-        Me.lblWX1.TabIndex = LOCATION_Y
+        Me.lblWX1.TabIndex = 70
         Me.lblWX1.Text = "WX ："
         Me.lblWX1.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblWX1.TextIdent = "lblWX"
@@ -51,7 +51,7 @@ Partial Public Class NormalForm
         Me.lblVX1.RefreshWindow = Nothing
         Me.lblVX1.Size = New System.Drawing.Size(90, 19)
         Me.lblVX1.StopChangeEvent = True
-        Me.lblVX1.TabIndex = HEIGHT_XORY
+        Me.lblVX1.TabIndex = 72
         Me.lblVX1.Text = "VX ："
         Me.lblVX1.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblVX1.TextIdent = "lblVX"
@@ -108,7 +108,7 @@ Partial Public Class NormalForm
         Me.lblUXValue1.RefreshWindow = Nothing
         Me.lblUXValue1.Size = New System.Drawing.Size(125, 19)
         Me.lblUXValue1.StopChangeEvent = True
-        Me.lblUXValue1.TabIndex = LOCATION_LMTX
+        Me.lblUXValue1.TabIndex = 44
         Me.lblUXValue1.Text = "0.000000"
         Me.lblUXValue1.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblUXValue1.TextIdent = ""
@@ -459,7 +459,7 @@ Partial Public Class NormalForm
         Me.lblAxisKindU2.RefreshWindow = Nothing
         Me.lblAxisKindU2.Size = New System.Drawing.Size(125, 19)
         Me.lblAxisKindU2.StopChangeEvent = True
-        Me.lblAxisKindU2.TabIndex = LOCATION_LMTX
+        Me.lblAxisKindU2.TabIndex = 44
         Me.lblAxisKindU2.Text = "X軸正極性"
         Me.lblAxisKindU2.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblAxisKindU2.TextIdent = ""
@@ -641,7 +641,7 @@ Partial Public Class NormalForm
         Me.lblTH1_2.RefreshWindow = Nothing
         Me.lblTH1_2.Size = New System.Drawing.Size(85, 19)
         Me.lblTH1_2.StopChangeEvent = True
-        Me.lblTH1_2.TabIndex = LOCATION_LMTY
+        Me.lblTH1_2.TabIndex = 87
         Me.lblTH1_2.Text = "Θ1 ："
         Me.lblTH1_2.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblTH1_2.TextIdent = "lblTH1"
@@ -755,7 +755,7 @@ Partial Public Class NormalForm
         Me.lblR1Value2.RefreshWindow = Nothing
         Me.lblR1Value2.Size = New System.Drawing.Size(125, 19)
         Me.lblR1Value2.StopChangeEvent = True
-        Me.lblR1Value2.TabIndex = LOCATION_LMTX
+        Me.lblR1Value2.TabIndex = 44
         Me.lblR1Value2.Text = "0.000000"
         Me.lblR1Value2.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblR1Value2.TextIdent = ""
