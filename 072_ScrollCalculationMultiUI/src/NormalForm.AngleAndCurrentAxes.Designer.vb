@@ -154,7 +154,7 @@ Partial Class NormalForm
         Me.calcAnglePoint1.RefreshWindow = Nothing
         Me.calcAnglePoint1.Size = New System.Drawing.Size(176, 20)
         Me.calcAnglePoint1.StopChangeEvent = True
-        Me.calcAnglePoint1.TabIndex = LOCATION_LMTX
+        Me.calcAnglePoint1.TabIndex = 44
         Me.calcAnglePoint1.Text = "CalculationBox2"
         Me.calcAnglePoint1.TextIdent = ""
         Me.calcAnglePoint1.TransparentBackground = True
@@ -201,7 +201,7 @@ Partial Class NormalForm
         Me.rdbAxisAngleY.DataIdent = "angleAxis"
         Me.rdbAxisAngleY.DataType = FZ_CustomControl.DATATYPE.TYPE_NUM
         Me.rdbAxisAngleY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.rdbAxisAngleY.Location = New System.Drawing.Point(HEIGHT_UVWRM, 20)
+        Me.rdbAxisAngleY.Location = New System.Drawing.Point(260, 20)
         Me.rdbAxisAngleY.Name = "rdbAxisAngleY"
         Me.rdbAxisAngleY.RefreshWindow = Nothing
         Me.rdbAxisAngleY.Size = New System.Drawing.Size(111, 21)

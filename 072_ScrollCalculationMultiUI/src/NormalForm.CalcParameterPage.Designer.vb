@@ -80,7 +80,7 @@ Partial Public Class NormalForm
         Me.lblR1Value1.RefreshWindow = Nothing
         Me.lblR1Value1.Size = New System.Drawing.Size(125, 19)
         Me.lblR1Value1.StopChangeEvent = True
-        Me.lblR1Value1.TabIndex = LOCATION_LMTX
+        Me.lblR1Value1.TabIndex = 44
         Me.lblR1Value1.Text = "0.000000"
         Me.lblR1Value1.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblR1Value1.TextIdent = ""
@@ -145,7 +145,7 @@ Partial Public Class NormalForm
         Me.grpCoordSetting1.FrameWidth = 2
         Me.grpCoordSetting1.Location = New System.Drawing.Point(15, 294)
         Me.grpCoordSetting1.Name = "grpCoordSetting1"
-        Me.grpCoordSetting1.Size = New System.Drawing.Size(507, LOCATION_LMTT)
+        Me.grpCoordSetting1.Size = New System.Drawing.Size(507, 132)
         Me.grpCoordSetting1.TextIdent = "grpCoordSetting"
         Me.grpCoordSetting1.TitleColor = System.Drawing.SystemColors.WindowText
         Me.grpCoordSetting1.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
@@ -229,7 +229,7 @@ Partial Public Class NormalForm
         Me.lblRotCenterY1.DataIdent = ""
         Me.lblRotCenterY1.DataType = FZ_CustomControl.DATATYPE.Str
         Me.lblRotCenterY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblRotCenterY1.Location = New System.Drawing.Point(HEIGHT_UVWRM, 100)
+        Me.lblRotCenterY1.Location = New System.Drawing.Point(260, 100)
         Me.lblRotCenterY1.Name = "lblRotCenterY1"
         Me.lblRotCenterY1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRotCenterY1.RefreshWindow = Nothing
@@ -247,7 +247,7 @@ Partial Public Class NormalForm
         Me.lblWY1.DataIdent = ""
         Me.lblWY1.DataType = FZ_CustomControl.DATATYPE.Str
         Me.lblWY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblWY1.Location = New System.Drawing.Point(HEIGHT_UVWRM, 75)
+        Me.lblWY1.Location = New System.Drawing.Point(260, 75)
         Me.lblWY1.Name = "lblWY1"
         Me.lblWY1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblWY1.RefreshWindow = Nothing
@@ -283,7 +283,7 @@ Partial Public Class NormalForm
         Me.lblVY1.DataIdent = ""
         Me.lblVY1.DataType = FZ_CustomControl.DATATYPE.Str
         Me.lblVY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblVY1.Location = New System.Drawing.Point(HEIGHT_UVWRM, 50)
+        Me.lblVY1.Location = New System.Drawing.Point(260, 50)
         Me.lblVY1.Name = "lblVY1"
         Me.lblVY1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblVY1.RefreshWindow = Nothing
@@ -307,7 +307,7 @@ Partial Public Class NormalForm
         Me.lblWX1.RefreshWindow = Nothing
         Me.lblWX1.Size = New System.Drawing.Size(90, 19)
         Me.lblWX1.StopChangeEvent = True
-        Me.lblWX1.TabIndex = LOCATION_Y
+        Me.lblWX1.TabIndex = 70
         Me.lblWX1.Text = "WX ："
         Me.lblWX1.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblWX1.TextIdent = "lblWX"
@@ -337,7 +337,7 @@ Partial Public Class NormalForm
         Me.lblUY1.DataIdent = ""
         Me.lblUY1.DataType = FZ_CustomControl.DATATYPE.Str
         Me.lblUY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblUY1.Location = New System.Drawing.Point(HEIGHT_UVWRM, 25)
+        Me.lblUY1.Location = New System.Drawing.Point(260, 25)
         Me.lblUY1.Name = "lblUY1"
         Me.lblUY1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblUY1.RefreshWindow = Nothing
@@ -379,7 +379,7 @@ Partial Public Class NormalForm
         Me.lblUXValue1.RefreshWindow = Nothing
         Me.lblUXValue1.Size = New System.Drawing.Size(125, 19)
         Me.lblUXValue1.StopChangeEvent = True
-        Me.lblUXValue1.TabIndex = LOCATION_LMTX
+        Me.lblUXValue1.TabIndex = 44
         Me.lblUXValue1.Text = "0.000000"
         Me.lblUXValue1.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblUXValue1.TextIdent = ""

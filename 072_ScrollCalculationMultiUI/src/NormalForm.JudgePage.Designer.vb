@@ -91,7 +91,7 @@ Partial Class NormalForm
         Me.chkRefSetting.DataIdent = "referenceSetting"
         Me.chkRefSetting.DataType = FZ_CustomControl.DATATYPE.DT_FLOAT
         Me.chkRefSetting.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.chkRefSetting.Location = New System.Drawing.Point(LOCATION_LMTT, 312)
+        Me.chkRefSetting.Location = New System.Drawing.Point(132, 312)
         Me.chkRefSetting.Name = "chkRefSetting"
         Me.chkRefSetting.RefreshWindow = Nothing
         Me.chkRefSetting.Size = New System.Drawing.Size(222, 20)
@@ -152,7 +152,7 @@ Partial Class NormalForm
         Me.lblDiviationMaxXY.DataIdent = ""
         Me.lblDiviationMaxXY.DataType = FZ_CustomControl.DATATYPE.DT_FLOAT
         Me.lblDiviationMaxXY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblDiviationMaxXY.Location = New System.Drawing.Point(LOCATION_T, 110)
+        Me.lblDiviationMaxXY.Location = New System.Drawing.Point(115, 110)
         Me.lblDiviationMaxXY.Name = "lblDiviationMaxXY"
         Me.lblDiviationMaxXY.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDiviationMaxXY.RefreshWindow = Nothing
@@ -258,7 +258,7 @@ Partial Class NormalForm
         Me.lblMovingX2.RefreshWindow = Nothing
         Me.lblMovingX2.Size = New System.Drawing.Size(100, 15)
         Me.lblMovingX2.StopChangeEvent = True
-        Me.lblMovingX2.TabIndex = LOCATION_X
+        Me.lblMovingX2.TabIndex = 30
         Me.lblMovingX2.Text = "0.0000"
         Me.lblMovingX2.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblMovingX2.TextIdent = "lblAngle"
@@ -422,7 +422,7 @@ Partial Class NormalForm
         Me.lblDiviationMaxXYT.DataIdent = ""
         Me.lblDiviationMaxXYT.DataType = FZ_CustomControl.DATATYPE.DT_FLOAT
         Me.lblDiviationMaxXYT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblDiviationMaxXYT.Location = New System.Drawing.Point(LOCATION_T, LOCATION_M)
+        Me.lblDiviationMaxXYT.Location = New System.Drawing.Point(115, LOCATION_M)
         Me.lblDiviationMaxXYT.Name = "lblDiviationMaxXYT"
         Me.lblDiviationMaxXYT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDiviationMaxXYT.RefreshWindow = Nothing
@@ -482,7 +482,7 @@ Partial Class NormalForm
         Me.lblMovingX3.RefreshWindow = Nothing
         Me.lblMovingX3.Size = New System.Drawing.Size(100, 15)
         Me.lblMovingX3.StopChangeEvent = True
-        Me.lblMovingX3.TabIndex = LOCATION_X
+        Me.lblMovingX3.TabIndex = 30
         Me.lblMovingX3.Text = "0.0000"
         Me.lblMovingX3.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblMovingX3.TextIdent = "lblAngle"
@@ -700,7 +700,7 @@ Partial Class NormalForm
         Me.lblDiviationMaxUVW.DataIdent = ""
         Me.lblDiviationMaxUVW.DataType = FZ_CustomControl.DATATYPE.DT_FLOAT
         Me.lblDiviationMaxUVW.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblDiviationMaxUVW.Location = New System.Drawing.Point(LOCATION_T, LOCATION_M)
+        Me.lblDiviationMaxUVW.Location = New System.Drawing.Point(115, LOCATION_M)
         Me.lblDiviationMaxUVW.Name = "lblDiviationMaxUVW"
         Me.lblDiviationMaxUVW.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDiviationMaxUVW.RefreshWindow = Nothing
@@ -742,7 +742,7 @@ Partial Class NormalForm
         Me.lblMovingU2.RefreshWindow = Nothing
         Me.lblMovingU2.Size = New System.Drawing.Size(100, 15)
         Me.lblMovingU2.StopChangeEvent = True
-        Me.lblMovingU2.TabIndex = LOCATION_X
+        Me.lblMovingU2.TabIndex = 30
         Me.lblMovingU2.Text = "0.0000"
         Me.lblMovingU2.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblMovingU2.TextIdent = "lblAngle"

@@ -27,7 +27,7 @@ Partial Public Class NormalForm
         Me.RadioButtonEx3.Location = New System.Drawing.Point(199, 34)
         Me.RadioButtonEx3.Name = "RadioButtonEx3"
         Me.RadioButtonEx3.RefreshWindow = Nothing
-        Me.RadioButtonEx3.Size = New System.Drawing.Size(LOCATION_Y, 20)
+        Me.RadioButtonEx3.Size = New System.Drawing.Size(70, 20)
         Me.RadioButtonEx3.TabIndex = 6
         Me.RadioButtonEx3.TabStop = False
         Me.RadioButtonEx3.Text = "しない"
@@ -78,7 +78,7 @@ Partial Public Class NormalForm
         Me.rdoUndo.Location = New System.Drawing.Point(199, 34)
         Me.rdoUndo.Name = "rdoUndo"
         Me.rdoUndo.RefreshWindow = Nothing
-        Me.rdoUndo.Size = New System.Drawing.Size(LOCATION_Y, 18)
+        Me.rdoUndo.Size = New System.Drawing.Size(70, 18)
         Me.rdoUndo.TabIndex = 6
         Me.rdoUndo.TabStop = False
         Me.rdoUndo.Text = "しない"

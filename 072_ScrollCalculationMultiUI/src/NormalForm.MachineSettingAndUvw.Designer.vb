@@ -10,7 +10,7 @@ Partial Public Class NormalForm
         '
         'lblUY2
         '
-        Me.lblUY2.Location = New System.Drawing.Point(HEIGHT_UVWRM, 25)
+        Me.lblUY2.Location = New System.Drawing.Point(260, 25)
         Me.lblUY2.Name = "lblUY2"
         Me.lblUY2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblUY2.RefreshWindow = Nothing
@@ -52,7 +52,7 @@ Partial Public Class NormalForm
         Me.lblUXValue2.RefreshWindow = Nothing
         Me.lblUXValue2.Size = New System.Drawing.Size(125, 19)
         Me.lblUXValue2.StopChangeEvent = True
-        Me.lblUXValue2.TabIndex = LOCATION_LMTX
+        Me.lblUXValue2.TabIndex = 44
         Me.lblUXValue2.Text = "0.000000"
         Me.lblUXValue2.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblUXValue2.TextIdent = ""
@@ -156,7 +156,7 @@ Partial Public Class NormalForm
         Me.cmbSceneNo.Location = New System.Drawing.Point(166, 29)
         Me.cmbSceneNo.Name = "cmbSceneNo"
         Me.cmbSceneNo.RefreshWindow = Nothing
-        Me.cmbSceneNo.Size = New System.Drawing.Size(HEIGHT_XYM, 20)
+        Me.cmbSceneNo.Size = New System.Drawing.Size(162, 20)
         Me.cmbSceneNo.TabIndex = 78
         Me.cmbSceneNo.UnitNo = -1
         '
@@ -168,7 +168,7 @@ Partial Public Class NormalForm
         Me.cmbUnitNo.Location = New System.Drawing.Point(166, 64)
         Me.cmbUnitNo.Name = "cmbUnitNo"
         Me.cmbUnitNo.RefreshWindow = Nothing
-        Me.cmbUnitNo.Size = New System.Drawing.Size(HEIGHT_XYM, 20)
+        Me.cmbUnitNo.Size = New System.Drawing.Size(162, 20)
         Me.cmbUnitNo.TabIndex = 5
         Me.cmbUnitNo.UnitNo = -1
         '
@@ -253,7 +253,7 @@ Partial Public Class NormalForm
         Me.lblRobotXYZ.RefreshWindow = Nothing
         Me.lblRobotXYZ.Size = New System.Drawing.Size(198, 19)
         Me.lblRobotXYZ.StopChangeEvent = True
-        Me.lblRobotXYZ.TabIndex = LOCATION_LMTX
+        Me.lblRobotXYZ.TabIndex = 44
         Me.lblRobotXYZ.Text = "3軸(XYZ)ロボット"
         Me.lblRobotXYZ.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblRobotXYZ.TextIdent = "lblRobotXYZ"
@@ -305,7 +305,7 @@ Partial Public Class NormalForm
         Me.lblStageXY.RefreshWindow = Nothing
         Me.lblStageXY.Size = New System.Drawing.Size(198, 19)
         Me.lblStageXY.StopChangeEvent = True
-        Me.lblStageXY.TabIndex = LOCATION_LMTX
+        Me.lblStageXY.TabIndex = 44
         Me.lblStageXY.Text = "XYステージ"
         Me.lblStageXY.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblStageXY.TextIdent = "lblXYStage"
@@ -517,7 +517,7 @@ Partial Public Class NormalForm
         Me.lblAxisV1.DataIdent = ""
         Me.lblAxisV1.DataType = FZ_CustomControl.DATATYPE.SHORT_
         Me.lblAxisV1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblAxisV1.Location = New System.Drawing.Point(HEIGHT_UVWRM, 25)
+        Me.lblAxisV1.Location = New System.Drawing.Point(260, 25)
         Me.lblAxisV1.Name = "lblAxisV1"
         Me.lblAxisV1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblAxisV1.RefreshWindow = Nothing
@@ -595,7 +595,7 @@ Partial Public Class NormalForm
         Me.lblAxisKindU1.RefreshWindow = Nothing
         Me.lblAxisKindU1.Size = New System.Drawing.Size(125, 19)
         Me.lblAxisKindU1.StopChangeEvent = True
-        Me.lblAxisKindU1.TabIndex = LOCATION_LMTX
+        Me.lblAxisKindU1.TabIndex = 44
         Me.lblAxisKindU1.Text = "X軸正極性"
         Me.lblAxisKindU1.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblAxisKindU1.TextIdent = ""
@@ -650,7 +650,7 @@ Partial Public Class NormalForm
         Me.lblTH3_1.DataIdent = ""
         Me.lblTH3_1.DataType = FZ_CustomControl.DATATYPE.SHORT_
         Me.lblTH3_1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblTH3_1.Location = New System.Drawing.Point(HEIGHT_UVWRM, 75)
+        Me.lblTH3_1.Location = New System.Drawing.Point(260, 75)
         Me.lblTH3_1.Name = "lblTH3_1"
         Me.lblTH3_1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblTH3_1.RefreshWindow = Nothing
@@ -668,7 +668,7 @@ Partial Public Class NormalForm
         Me.lblTH2_1.DataIdent = ""
         Me.lblTH2_1.DataType = FZ_CustomControl.DATATYPE.SHORT_
         Me.lblTH2_1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblTH2_1.Location = New System.Drawing.Point(HEIGHT_UVWRM, 50)
+        Me.lblTH2_1.Location = New System.Drawing.Point(260, 50)
         Me.lblTH2_1.Name = "lblTH2_1"
         Me.lblTH2_1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblTH2_1.RefreshWindow = Nothing
@@ -722,13 +722,13 @@ Partial Public Class NormalForm
         Me.lblTH1_1.DataIdent = ""
         Me.lblTH1_1.DataType = FZ_CustomControl.DATATYPE.SHORT_
         Me.lblTH1_1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblTH1_1.Location = New System.Drawing.Point(HEIGHT_UVWRM, 25)
+        Me.lblTH1_1.Location = New System.Drawing.Point(260, 25)
         Me.lblTH1_1.Name = "lblTH1_1"
         Me.lblTH1_1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblTH1_1.RefreshWindow = Nothing
         Me.lblTH1_1.Size = New System.Drawing.Size(85, 19)
         Me.lblTH1_1.StopChangeEvent = True
-        Me.lblTH1_1.TabIndex = LOCATION_LMTY
+        Me.lblTH1_1.TabIndex = 87
         Me.lblTH1_1.Text = "Θ1 ："
         Me.lblTH1_1.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblTH1_1.TextIdent = "lblTH1"

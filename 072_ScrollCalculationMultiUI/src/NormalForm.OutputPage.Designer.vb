@@ -227,7 +227,7 @@ Partial Public Class NormalForm
         Me.lblDiviationMaxUVWR.DataIdent = ""
         Me.lblDiviationMaxUVWR.DataType = FZ_CustomControl.DATATYPE.REAL
         Me.lblDiviationMaxUVWR.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblDiviationMaxUVWR.Location = New System.Drawing.Point(LOCATION_T, 203)
+        Me.lblDiviationMaxUVWR.Location = New System.Drawing.Point(115, 203)
         Me.lblDiviationMaxUVWR.Name = "lblDiviationMaxUVWR"
         Me.lblDiviationMaxUVWR.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDiviationMaxUVWR.RefreshWindow = Nothing
@@ -287,7 +287,7 @@ Partial Public Class NormalForm
         Me.lblMovingU1.RefreshWindow = Nothing
         Me.lblMovingU1.Size = New System.Drawing.Size(100, 15)
         Me.lblMovingU1.StopChangeEvent = True
-        Me.lblMovingU1.TabIndex = LOCATION_X
+        Me.lblMovingU1.TabIndex = 30
         Me.lblMovingU1.Text = "0.0000"
         Me.lblMovingU1.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblMovingU1.TextIdent = "lblAngle"
@@ -548,7 +548,7 @@ Partial Public Class NormalForm
         Me.lblDiviationMaxXYL.DataIdent = ""
         Me.lblDiviationMaxXYL.DataType = FZ_CustomControl.DATATYPE.REAL
         Me.lblDiviationMaxXYL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblDiviationMaxXYL.Location = New System.Drawing.Point(LOCATION_T, LOCATION_M)
+        Me.lblDiviationMaxXYL.Location = New System.Drawing.Point(115, LOCATION_M)
         Me.lblDiviationMaxXYL.Name = "lblDiviationMaxXYL"
         Me.lblDiviationMaxXYL.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDiviationMaxXYL.RefreshWindow = Nothing
@@ -608,7 +608,7 @@ Partial Public Class NormalForm
         Me.lblMovingX1.RefreshWindow = Nothing
         Me.lblMovingX1.Size = New System.Drawing.Size(100, 15)
         Me.lblMovingX1.StopChangeEvent = True
-        Me.lblMovingX1.TabIndex = LOCATION_X
+        Me.lblMovingX1.TabIndex = 30
         Me.lblMovingX1.Text = "0.0000"
         Me.lblMovingX1.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblMovingX1.TextIdent = "lblAngle"
@@ -740,7 +740,7 @@ Partial Public Class NormalForm
         Me.rdbOpp.Location = New System.Drawing.Point(15, 34)
         Me.rdbOpp.Name = "rdbOpp"
         Me.rdbOpp.RefreshWindow = Nothing
-        Me.rdbOpp.Size = New System.Drawing.Size(LOCATION_M, 20)
+        Me.rdbOpp.Size = New System.Drawing.Size(160, 20)
         Me.rdbOpp.TabIndex = 5
         Me.rdbOpp.TabStop = False
         Me.rdbOpp.Text = "相対移動"

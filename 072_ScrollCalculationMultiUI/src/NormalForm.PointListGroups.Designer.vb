@@ -165,7 +165,7 @@ Partial Public Class NormalForm
         Me.calcStandY.MaxLength = 256
         Me.calcStandY.Name = "calcStandY"
         Me.calcStandY.RefreshWindow = Nothing
-        Me.calcStandY.Size = New System.Drawing.Size(LOCATION_LMTM, 20)
+        Me.calcStandY.Size = New System.Drawing.Size(178, 20)
         Me.calcStandY.StopChangeEvent = True
         Me.calcStandY.TabIndex = 35
         Me.calcStandY.Text = "CalculationBox2"
@@ -182,7 +182,7 @@ Partial Public Class NormalForm
         Me.calcStandX.MaxLength = 256
         Me.calcStandX.Name = "calcStandX"
         Me.calcStandX.RefreshWindow = Nothing
-        Me.calcStandX.Size = New System.Drawing.Size(LOCATION_LMTM, 20)
+        Me.calcStandX.Size = New System.Drawing.Size(178, 20)
         Me.calcStandX.StopChangeEvent = True
         Me.calcStandX.TabIndex = 34
         Me.calcStandX.Text = "CalculationBox1"
@@ -293,7 +293,7 @@ Partial Public Class NormalForm
         Me.lblAxisPos.RefreshWindow = Nothing
         Me.lblAxisPos.Size = New System.Drawing.Size(100, 20)
         Me.lblAxisPos.StopChangeEvent = True
-        Me.lblAxisPos.TabIndex = LOCATION_X
+        Me.lblAxisPos.TabIndex = 30
         Me.lblAxisPos.Text = "計測軸 :"
         Me.lblAxisPos.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblAxisPos.TextIdent = "Axis"
@@ -390,7 +390,7 @@ Partial Public Class NormalForm
         Me.lblDiviationPermit.Name = "lblDiviationPermit"
         Me.lblDiviationPermit.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDiviationPermit.RefreshWindow = Nothing
-        Me.lblDiviationPermit.Size = New System.Drawing.Size(HEIGHT_UVWRM, 20)
+        Me.lblDiviationPermit.Size = New System.Drawing.Size(260, 20)
         Me.lblDiviationPermit.StopChangeEvent = True
         Me.lblDiviationPermit.TabIndex = 91
         Me.lblDiviationPermit.Text = "許容誤差 ："
@@ -408,7 +408,7 @@ Partial Public Class NormalForm
         Me.lblPointNumMin.Name = "lblPointNumMin"
         Me.lblPointNumMin.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblPointNumMin.RefreshWindow = Nothing
-        Me.lblPointNumMin.Size = New System.Drawing.Size(HEIGHT_UVWRM, 20)
+        Me.lblPointNumMin.Size = New System.Drawing.Size(260, 20)
         Me.lblPointNumMin.StopChangeEvent = True
         Me.lblPointNumMin.TabIndex = 91
         Me.lblPointNumMin.Text = "The number of min. necessary points :"
@@ -432,7 +432,7 @@ Partial Public Class NormalForm
         Me.valDiviationPermit.PushChange = 1.0R
         Me.valDiviationPermit.PushMargin = 500
         Me.valDiviationPermit.RefreshWindow = Nothing
-        Me.valDiviationPermit.Size = New System.Drawing.Size(LOCATION_M, 25)
+        Me.valDiviationPermit.Size = New System.Drawing.Size(160, 25)
         Me.valDiviationPermit.StopChangeEvent = True
         Me.valDiviationPermit.TabIndex = 90
         Me.valDiviationPermit.TextIdent = ""
@@ -455,7 +455,7 @@ Partial Public Class NormalForm
         Me.valPointNumMin.PushChange = 1.0R
         Me.valPointNumMin.PushMargin = 500
         Me.valPointNumMin.RefreshWindow = Nothing
-        Me.valPointNumMin.Size = New System.Drawing.Size(LOCATION_M, 25)
+        Me.valPointNumMin.Size = New System.Drawing.Size(160, 25)
         Me.valPointNumMin.StopChangeEvent = True
         Me.valPointNumMin.TabIndex = 90
         Me.valPointNumMin.TextIdent = ""
@@ -714,7 +714,7 @@ Partial Public Class NormalForm
         Me.calcStandYM.MaxLength = 256
         Me.calcStandYM.Name = "calcStandYM"
         Me.calcStandYM.RefreshWindow = Nothing
-        Me.calcStandYM.Size = New System.Drawing.Size(LOCATION_LMTM, 20)
+        Me.calcStandYM.Size = New System.Drawing.Size(178, 20)
         Me.calcStandYM.StopChangeEvent = True
         Me.calcStandYM.TabIndex = 35
         Me.calcStandYM.Text = "CalculationBox2"
@@ -731,7 +731,7 @@ Partial Public Class NormalForm
         Me.calcStandXM.MaxLength = 256
         Me.calcStandXM.Name = "calcStandXM"
         Me.calcStandXM.RefreshWindow = Nothing
-        Me.calcStandXM.Size = New System.Drawing.Size(LOCATION_LMTM, 20)
+        Me.calcStandXM.Size = New System.Drawing.Size(178, 20)
         Me.calcStandXM.StopChangeEvent = True
         Me.calcStandXM.TabIndex = 34
         Me.calcStandXM.Text = "CalculationBox1"

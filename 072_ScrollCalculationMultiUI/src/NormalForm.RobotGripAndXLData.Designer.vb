@@ -431,7 +431,7 @@ Partial Class NormalForm
         Me.lblDist7.RefreshWindow = Nothing
         Me.lblDist7.Size = New System.Drawing.Size(125, 19)
         Me.lblDist7.StopChangeEvent = True
-        Me.lblDist7.TabIndex = LOCATION_LMTX
+        Me.lblDist7.TabIndex = 44
         Me.lblDist7.Text = "0.000000"
         Me.lblDist7.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblDist7.TextIdent = ""
@@ -687,7 +687,7 @@ Partial Class NormalForm
 		Me.lblXthCoordinateValue.DataIdent = ""
 		Me.lblXthCoordinateValue.DataType = FZ_CustomControl.DATATYPE.TYPE_LABEL
 		Me.lblXthCoordinateValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-		Me.lblXthCoordinateValue.Location = New System.Drawing.Point(LOCATION_LMTM, 104)
+		Me.lblXthCoordinateValue.Location = New System.Drawing.Point(178, 104)
 		Me.lblXthCoordinateValue.Name = "lblXthCoordinateValue"
 		Me.lblXthCoordinateValue.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
 		Me.lblXthCoordinateValue.RefreshWindow = Nothing

@@ -24,7 +24,7 @@ Partial Class NormalForm
         Me.lblMoveAxis8.DataIdent = ""
         Me.lblMoveAxis8.DataType = FZ_CustomControl.DATATYPE.NON
         Me.lblMoveAxis8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblMoveAxis8.Location = New System.Drawing.Point(LOCATION_LMTM, 47)
+        Me.lblMoveAxis8.Location = New System.Drawing.Point(178, 47)
         Me.lblMoveAxis8.Name = "lblMoveAxis8"
         Me.lblMoveAxis8.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblMoveAxis8.RefreshWindow = Nothing
@@ -60,7 +60,7 @@ Partial Class NormalForm
         Me.lblMoveAxisXT.DataIdent = ""
         Me.lblMoveAxisXT.DataType = FZ_CustomControl.DATATYPE.NON
         Me.lblMoveAxisXT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblMoveAxisXT.Location = New System.Drawing.Point(LOCATION_LMTM, 134)
+        Me.lblMoveAxisXT.Location = New System.Drawing.Point(178, 134)
         Me.lblMoveAxisXT.Name = "lblMoveAxisXT"
         Me.lblMoveAxisXT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblMoveAxisXT.RefreshWindow = Nothing
@@ -78,7 +78,7 @@ Partial Class NormalForm
         Me.lblThetaTypeXT.DataIdent = ""
         Me.lblThetaTypeXT.DataType = FZ_CustomControl.DATATYPE.NON
         Me.lblThetaTypeXT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblThetaTypeXT.Location = New System.Drawing.Point(LOCATION_LMTM, 159)
+        Me.lblThetaTypeXT.Location = New System.Drawing.Point(178, 159)
         Me.lblThetaTypeXT.Name = "lblThetaTypeXT"
         Me.lblThetaTypeXT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblThetaTypeXT.RefreshWindow = Nothing
@@ -150,13 +150,13 @@ Partial Class NormalForm
         Me.lblStageXT.DataIdent = ""
         Me.lblStageXT.DataType = FZ_CustomControl.DATATYPE.NON
         Me.lblStageXT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblStageXT.Location = New System.Drawing.Point(LOCATION_LMTM, 25)
+        Me.lblStageXT.Location = New System.Drawing.Point(178, 25)
         Me.lblStageXT.Name = "lblStageXT"
         Me.lblStageXT.PasswordChar = Nothing
         Me.lblStageXT.RefreshWindow = Nothing
         Me.lblStageXT.Size = New System.Drawing.Size(150, 19)
         Me.lblStageXT.StopChangeEvent = True
-        Me.lblStageXT.TabIndex = LOCATION_LMTX
+        Me.lblStageXT.TabIndex = 44
         Me.lblStageXT.Text = "Xθステージ"
         Me.lblStageXT.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblStageXT.TextIdent = ""
@@ -168,7 +168,7 @@ Partial Class NormalForm
         Me.lblRotXT.DataIdent = ""
         Me.lblRotXT.DataType = FZ_CustomControl.DATATYPE.NON
         Me.lblRotXT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblRotXT.Location = New System.Drawing.Point(LOCATION_LMTM, 76)
+        Me.lblRotXT.Location = New System.Drawing.Point(178, 76)
         Me.lblRotXT.Name = "lblRotXT"
         Me.lblRotXT.PasswordChar = Nothing
         Me.lblRotXT.RefreshWindow = Nothing
@@ -320,7 +320,7 @@ Partial Class NormalForm
         Me.lblDist.RefreshWindow = Nothing
         Me.lblDist.Size = New System.Drawing.Size(125, 19)
         Me.lblDist.StopChangeEvent = True
-        Me.lblDist.TabIndex = LOCATION_LMTX
+        Me.lblDist.TabIndex = 44
         Me.lblDist.Text = "0.000000"
         Me.lblDist.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblDist.TextIdent = ""
@@ -430,7 +430,7 @@ Partial Class NormalForm
         Me.lblCamMoveXYT.Name = "lblCamMoveXYT"
         Me.lblCamMoveXYT.PasswordChar = Nothing
         Me.lblCamMoveXYT.RefreshWindow = Nothing
-        Me.lblCamMoveXYT.Size = New System.Drawing.Size(HEIGHT_XYM, 19)
+        Me.lblCamMoveXYT.Size = New System.Drawing.Size(162, 19)
         Me.lblCamMoveXYT.StopChangeEvent = True
         Me.lblCamMoveXYT.TabIndex = 88
         Me.lblCamMoveXYT.Text = "カメラ移動軸 ："
@@ -538,9 +538,9 @@ Partial Class NormalForm
         Me.lblStageXYT.Name = "lblStageXYT"
         Me.lblStageXYT.PasswordChar = Nothing
         Me.lblStageXYT.RefreshWindow = Nothing
-        Me.lblStageXYT.Size = New System.Drawing.Size(LOCATION_M, 19)
+        Me.lblStageXYT.Size = New System.Drawing.Size(160, 19)
         Me.lblStageXYT.StopChangeEvent = True
-        Me.lblStageXYT.TabIndex = LOCATION_LMTX
+        Me.lblStageXYT.TabIndex = 44
         Me.lblStageXYT.Text = "XYθステージ"
         Me.lblStageXYT.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblStageXYT.TextIdent = ""
@@ -556,7 +556,7 @@ Partial Class NormalForm
         Me.lblRotXYT.Name = "lblRotXYT"
         Me.lblRotXYT.PasswordChar = Nothing
         Me.lblRotXYT.RefreshWindow = Nothing
-        Me.lblRotXYT.Size = New System.Drawing.Size(LOCATION_M, 19)
+        Me.lblRotXYT.Size = New System.Drawing.Size(160, 19)
         Me.lblRotXYT.StopChangeEvent = True
         Me.lblRotXYT.TabIndex = 47
         Me.lblRotXYT.Text = "正極性"

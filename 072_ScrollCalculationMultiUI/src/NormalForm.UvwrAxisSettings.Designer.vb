@@ -9,7 +9,7 @@ Partial Public Class NormalForm
         '
         'lblAxisR2
         '
-        Me.lblAxisR2.Location = New System.Drawing.Point(HEIGHT_UVWRM, 50)
+        Me.lblAxisR2.Location = New System.Drawing.Point(260, 50)
         Me.lblAxisR2.Name = "lblAxisR2"
         Me.lblAxisR2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblAxisR2.RefreshWindow = Nothing
@@ -27,7 +27,7 @@ Partial Public Class NormalForm
         Me.lblAxisV2.DataIdent = ""
         Me.lblAxisV2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE
         Me.lblAxisV2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblAxisV2.Location = New System.Drawing.Point(HEIGHT_UVWRM, 25)
+        Me.lblAxisV2.Location = New System.Drawing.Point(260, 25)
         Me.lblAxisV2.Name = "lblAxisV2"
         Me.lblAxisV2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblAxisV2.RefreshWindow = Nothing
@@ -123,7 +123,7 @@ Partial Public Class NormalForm
         Me.lblAxisKindU2.RefreshWindow = Nothing
         Me.lblAxisKindU2.Size = New System.Drawing.Size(125, 19)
         Me.lblAxisKindU2.StopChangeEvent = True
-        Me.lblAxisKindU2.TabIndex = LOCATION_LMTX
+        Me.lblAxisKindU2.TabIndex = 44
         Me.lblAxisKindU2.Text = "X軸正極性"
         Me.lblAxisKindU2.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblAxisKindU2.TextIdent = ""
@@ -182,7 +182,7 @@ Partial Public Class NormalForm
         Me.lblTH4_2.DataIdent = ""
         Me.lblTH4_2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE
         Me.lblTH4_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblTH4_2.Location = New System.Drawing.Point(HEIGHT_UVWRM, 100)
+        Me.lblTH4_2.Location = New System.Drawing.Point(260, 100)
         Me.lblTH4_2.Name = "lblTH4_2"
         Me.lblTH4_2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblTH4_2.RefreshWindow = Nothing
@@ -200,7 +200,7 @@ Partial Public Class NormalForm
         Me.lblTH3_2.DataIdent = ""
         Me.lblTH3_2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE
         Me.lblTH3_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblTH3_2.Location = New System.Drawing.Point(HEIGHT_UVWRM, 75)
+        Me.lblTH3_2.Location = New System.Drawing.Point(260, 75)
         Me.lblTH3_2.Name = "lblTH3_2"
         Me.lblTH3_2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblTH3_2.RefreshWindow = Nothing
@@ -236,7 +236,7 @@ Partial Public Class NormalForm
         Me.lblTH2_2.DataIdent = ""
         Me.lblTH2_2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE
         Me.lblTH2_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblTH2_2.Location = New System.Drawing.Point(HEIGHT_UVWRM, 50)
+        Me.lblTH2_2.Location = New System.Drawing.Point(260, 50)
         Me.lblTH2_2.Name = "lblTH2_2"
         Me.lblTH2_2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblTH2_2.RefreshWindow = Nothing
@@ -290,13 +290,13 @@ Partial Public Class NormalForm
         Me.lblTH1_2.DataIdent = ""
         Me.lblTH1_2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE
         Me.lblTH1_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblTH1_2.Location = New System.Drawing.Point(HEIGHT_UVWRM, 25)
+        Me.lblTH1_2.Location = New System.Drawing.Point(260, 25)
         Me.lblTH1_2.Name = "lblTH1_2"
         Me.lblTH1_2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblTH1_2.RefreshWindow = Nothing
         Me.lblTH1_2.Size = New System.Drawing.Size(85, 19)
         Me.lblTH1_2.StopChangeEvent = True
-        Me.lblTH1_2.TabIndex = LOCATION_LMTY
+        Me.lblTH1_2.TabIndex = 87
         Me.lblTH1_2.Text = "Θ1 ："
         Me.lblTH1_2.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblTH1_2.TextIdent = "lblTH1"
@@ -404,7 +404,7 @@ Partial Public Class NormalForm
         Me.lblR1Value2.RefreshWindow = Nothing
         Me.lblR1Value2.Size = New System.Drawing.Size(125, 19)
         Me.lblR1Value2.StopChangeEvent = True
-        Me.lblR1Value2.TabIndex = LOCATION_LMTX
+        Me.lblR1Value2.TabIndex = 44
         Me.lblR1Value2.Text = "0.000000"
         Me.lblR1Value2.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.lblR1Value2.TextIdent = ""
@@ -593,11 +593,11 @@ Partial Public Class NormalForm
         Me.lblRotCenterY2.DataIdent = ""
         Me.lblRotCenterY2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE
         Me.lblRotCenterY2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblRotCenterY2.Location = New System.Drawing.Point(HEIGHT_UVWRM, 125)
+        Me.lblRotCenterY2.Location = New System.Drawing.Point(260, 125)
         Me.lblRotCenterY2.Name = "lblRotCenterY2"
         Me.lblRotCenterY2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRotCenterY2.RefreshWindow = Nothing
-        Me.lblRotCenterY2.Size = New System.Drawing.Size(LOCATION_LMTT, 19)
+        Me.lblRotCenterY2.Size = New System.Drawing.Size(132, 19)
         Me.lblRotCenterY2.StopChangeEvent = True
         Me.lblRotCenterY2.TabIndex = 76
         Me.lblRotCenterY2.Text = "回転中心Y ："
@@ -611,7 +611,7 @@ Partial Public Class NormalForm
         Me.lblRY2.DataIdent = ""
         Me.lblRY2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE
         Me.lblRY2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblRY2.Location = New System.Drawing.Point(HEIGHT_UVWRM, 100)
+        Me.lblRY2.Location = New System.Drawing.Point(260, 100)
         Me.lblRY2.Name = "lblRY2"
         Me.lblRY2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRY2.RefreshWindow = Nothing
@@ -629,7 +629,7 @@ Partial Public Class NormalForm
         Me.lblWY2.DataIdent = ""
         Me.lblWY2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE
         Me.lblWY2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblWY2.Location = New System.Drawing.Point(HEIGHT_UVWRM, 75)
+        Me.lblWY2.Location = New System.Drawing.Point(260, 75)
         Me.lblWY2.Name = "lblWY2"
         Me.lblWY2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblWY2.RefreshWindow = Nothing
@@ -683,7 +683,7 @@ Partial Public Class NormalForm
         Me.lblVY2.DataIdent = ""
         Me.lblVY2.DataType = FZ_CustomControl.DATATYPE.DATATYPE_NONE
         Me.lblVY2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.lblVY2.Location = New System.Drawing.Point(HEIGHT_UVWRM, 50)
+        Me.lblVY2.Location = New System.Drawing.Point(260, 50)
         Me.lblVY2.Name = "lblVY2"
         Me.lblVY2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblVY2.RefreshWindow = Nothing
@@ -707,7 +707,7 @@ Partial Public Class NormalForm
         Me.lblWX2.RefreshWindow = Nothing
         Me.lblWX2.Size = New System.Drawing.Size(90, 19)
         Me.lblWX2.StopChangeEvent = True
-        Me.lblWX2.TabIndex = LOCATION_Y
+        Me.lblWX2.TabIndex = 70
         Me.lblWX2.Text = "WX ："
         Me.lblWX2.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblWX2.TextIdent = "lblWX"
