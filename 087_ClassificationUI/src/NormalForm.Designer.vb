@@ -662,7 +662,7 @@ Partial Class NormalForm
         Me.trkSeido2.DataType = FZ_CustomControl.DATATYPE.INT_ARRAY
         Me.trkSeido2.DecimalDigits = 0
         Me.trkSeido2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.trkSeido2.Interval = SELECTMODEL_DIVISION
+        Me.trkSeido2.Interval = 100
         Me.trkSeido2.LargeChange = 1.0R
         Me.trkSeido2.Location = New System.Drawing.Point(134, 133)
         Me.trkSeido2.MaxValue = 5
@@ -958,7 +958,7 @@ Partial Class NormalForm
         Me.trkStab.DataType = FZ_CustomControl.DATATYPE.INT_ARRAY
         Me.trkStab.DecimalDigits = 0
         Me.trkStab.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.trkStab.Interval = SELECTMODEL_DIVISION
+        Me.trkStab.Interval = 100
         Me.trkStab.LargeChange = 1.0R
         Me.trkStab.Location = New System.Drawing.Point(134, 175)
         Me.trkStab.MaxValue = 3
@@ -987,7 +987,7 @@ Partial Class NormalForm
         Me.trkSeido1.DataType = FZ_CustomControl.DATATYPE.INT_ARRAY
         Me.trkSeido1.DecimalDigits = 0
         Me.trkSeido1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.trkSeido1.Interval = SELECTMODEL_DIVISION
+        Me.trkSeido1.Interval = 100
         Me.trkSeido1.LargeChange = 1.0R
         Me.trkSeido1.Location = New System.Drawing.Point(134, 133)
         Me.trkSeido1.MaxValue = 15
@@ -1177,7 +1177,7 @@ Partial Class NormalForm
         Me.valRotdeg.DataType = FZ_CustomControl.DATATYPE.INT_ARRAY
         Me.valRotdeg.DecimalDigits = 0
         Me.valRotdeg.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.valRotdeg.Interval = SELECTMODEL_DIVISION
+        Me.valRotdeg.Interval = 100
         Me.valRotdeg.Location = New System.Drawing.Point(161, 39)
         Me.valRotdeg.MaxValue = 30
         Me.valRotdeg.MinValue = 1
@@ -1465,7 +1465,7 @@ Partial Class NormalForm
         Me.valCandidateLv.DataIdent = "candidateLevel"
         Me.valCandidateLv.DataType = FZ_CustomControl.DATATYPE.INT_ARRAY
         Me.valCandidateLv.DecimalDigits = 0
-        Me.valCandidateLv.Interval = SELECTMODEL_DIVISION
+        Me.valCandidateLv.Interval = 100
         Me.valCandidateLv.Location = New System.Drawing.Point(188, 50)
         Me.valCandidateLv.MaxValue = 100
         Me.valCandidateLv.MinValue = 0
@@ -2030,7 +2030,7 @@ Partial Class NormalForm
         Me.trbarSerchSpeed.DataType = FZ_CustomControl.DATATYPE.INT_ARRAY
         Me.trbarSerchSpeed.DecimalDigits = 0
         Me.trbarSerchSpeed.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.trbarSerchSpeed.Interval = SELECTMODEL_DIVISION
+        Me.trbarSerchSpeed.Interval = 100
         Me.trbarSerchSpeed.LargeChange = 1.0R
         Me.trbarSerchSpeed.Location = New System.Drawing.Point(68, 48)
         Me.trbarSerchSpeed.MaxValue = 10
@@ -2223,7 +2223,7 @@ Partial Class NormalForm
         Me.sldValue.DataType = FZ_CustomControl.DATATYPE.INT
         Me.sldValue.DecimalDigits = 0
         Me.sldValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.sldValue.Interval = SELECTMODEL_DIVISION
+        Me.sldValue.Interval = 100
         Me.sldValue.LargeChange = 10.0R
         Me.sldValue.Location = New System.Drawing.Point(20, 25)
         Me.sldValue.MaxValue = 100
