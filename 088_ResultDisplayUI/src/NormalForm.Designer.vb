@@ -214,7 +214,7 @@ Partial Public Class NormalForm
         Me.pnlFigSetting.Location = New System.Drawing.Point(3, 15)
         Me.pnlFigSetting.Name = "pnlFigSetting"
         Me.pnlFigSetting.Size = New System.Drawing.Size(364, 640)
-        Me.pnlFigSetting.TabIndex = MAX_INTEGER_DIGIT
+        Me.pnlFigSetting.TabIndex = 10
         Me.pnlFigSetting.TextIdent = ""
         Me.pnlFigSetting.TitleColor = System.Drawing.Color.Black
         Me.pnlFigSetting.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
@@ -320,7 +320,7 @@ Partial Public Class NormalForm
         Me.valSubNo.DataType = FZ_CustomControl.DATATYPE.INTEGER_TYPE
         Me.valSubNo.DecimalDigits = 0
         Me.valSubNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.valSubNo.Interval = MAXUNIT
+        Me.valSubNo.Interval = 100
         Me.valSubNo.Location = New System.Drawing.Point(132, 53)
         Me.valSubNo.MaxValue = 99.0R
         Me.valSubNo.MinValue = -1.0R
@@ -444,7 +444,7 @@ Partial Public Class NormalForm
         Me.vallength.DataType = FZ_CustomControl.DATATYPE.INTEGER_TYPE
         Me.vallength.DecimalDigits = 4
         Me.vallength.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.vallength.Interval = MAXUNIT
+        Me.vallength.Interval = 100
         Me.vallength.Location = New System.Drawing.Point(110, 93)
         Me.vallength.MaxValue = 9999.9999R
         Me.vallength.MinValue = 0.0R
@@ -468,7 +468,7 @@ Partial Public Class NormalForm
         Me.valInterval.DataType = FZ_CustomControl.DATATYPE.INTEGER_TYPE
         Me.valInterval.DecimalDigits = 4
         Me.valInterval.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.valInterval.Interval = MAXUNIT
+        Me.valInterval.Interval = 100
         Me.valInterval.Location = New System.Drawing.Point(110, 67)
         Me.valInterval.MaxValue = 9999.9999R
         Me.valInterval.MinValue = 0.0R
@@ -679,7 +679,7 @@ Partial Public Class NormalForm
         Me.btnPanelFEdit.ImageDisabled = Nothing
         Me.btnPanelFEdit.ImageEnabledOFF = Nothing
         Me.btnPanelFEdit.ImageEnabledON = Nothing
-        Me.btnPanelFEdit.Location = New System.Drawing.Point(250, MAX_INTEGER_DIGIT)
+        Me.btnPanelFEdit.Location = New System.Drawing.Point(250, 10)
         Me.btnPanelFEdit.Name = "btnPanelFEdit"
         Me.btnPanelFEdit.RefreshWindow = Nothing
         Me.btnPanelFEdit.Size = New System.Drawing.Size(80, 40)
@@ -799,7 +799,7 @@ Partial Public Class NormalForm
         Me.txtValF5.DataIdent = ""
         Me.txtValF5.DataType = FZ_CustomControl.DATATYPE.STRING_TYPE
         Me.txtValF5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.txtValF5.Location = New System.Drawing.Point(MAXUNIT, 166)
+        Me.txtValF5.Location = New System.Drawing.Point(100, 166)
         Me.txtValF5.Name = "txtValF5"
         Me.txtValF5.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtValF5.RefreshWindow = Nothing
