@@ -142,7 +142,7 @@ Partial Class NormalForm
 		Me.tsbNormal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10!)
 		Me.tsbNormal.Location = New System.Drawing.Point(0, 0)
 		Me.tsbNormal.Name = "tsbNormal"
-		Me.tsbNormal.Size = New System.Drawing.Size(SUBNO_ORIGINAL_EDIT_STARTLINE, 40)
+		Me.tsbNormal.Size = New System.Drawing.Size(1024, 40)
 		Me.tsbNormal.TabControl = Nothing
 		Me.tsbNormal.TabIndex = 0
 		'
@@ -157,7 +157,7 @@ Partial Class NormalForm
 		Me.tcNormal.Location = New System.Drawing.Point(0, 18)
 		Me.tcNormal.Name = "tcNormal"
 		Me.tcNormal.SelectedIndex = 0
-		Me.tcNormal.Size = New System.Drawing.Size(SUBNO_ORIGINAL_EDIT_STARTLINE, 725)
+		Me.tcNormal.Size = New System.Drawing.Size(1024, 725)
 		Me.tcNormal.TabIndex = 1
 		'
 		'tabMenu1
