@@ -589,7 +589,7 @@ Partial Public Class NormalForm
         Me.lblDirection.Name = "lblDirection"
         Me.lblDirection.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDirection.RefreshWindow = Nothing
-        Me.lblDirection.Size = New System.Drawing.Size(FIGURE_KIND_CIRCUMFERENCE, 14)
+        Me.lblDirection.Size = New System.Drawing.Size(256, 14)
         Me.lblDirection.StopChangeEvent = True
         Me.lblDirection.TabIndex = 55
         Me.lblDirection.Text = "計測方向 :"
@@ -1820,7 +1820,7 @@ Partial Public Class NormalForm
         Me.lblMeasureType.Name = "lblMeasureType"
         Me.lblMeasureType.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblMeasureType.RefreshWindow = Nothing
-        Me.lblMeasureType.Size = New System.Drawing.Size(FIGURE_KIND_CIRCUMFERENCE, 14)
+        Me.lblMeasureType.Size = New System.Drawing.Size(256, 14)
         Me.lblMeasureType.StopChangeEvent = True
         Me.lblMeasureType.TabIndex = 55
         Me.lblMeasureType.Text = "Measure type :"
