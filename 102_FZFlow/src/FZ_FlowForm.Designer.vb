@@ -124,7 +124,7 @@ Partial Public Class FZ_FlowForm
         'cmbScene
         '
         Me.cmbScene.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
-        Me.cmbScene.Location = New System.Drawing.Point(730, MAX_FOLDER_LEVEL)
+        Me.cmbScene.Location = New System.Drawing.Point(730, 10)
         Me.cmbScene.Name = "cmbScene"
         Me.cmbScene.Size = New System.Drawing.Size(294, 20)
         Me.cmbScene.TabIndex = 53
@@ -694,7 +694,7 @@ Partial Public Class FZ_FlowForm
         Me.lblUnitName.RefreshWindow = Nothing
         Me.lblUnitName.Size = New System.Drawing.Size(320, 24)
         Me.lblUnitName.StopChangeEvent = True
-        Me.lblUnitName.TabIndex = MAX_FOLDER_LEVEL
+        Me.lblUnitName.TabIndex = 10
         Me.lblUnitName.Text = "0.Camera image"
         Me.lblUnitName.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblUnitName.TextIdent = ""
