@@ -266,7 +266,7 @@ Partial Public Class NormalForm
         Me.tsbNormal.ButtonImageON = CType(resources.GetObject("tsbNormal.ButtonImageON"), System.Drawing.Image)
         Me.tsbNormal.Location = New System.Drawing.Point(0, 0)
         Me.tsbNormal.Name = "tsbNormal"
-        Me.tsbNormal.Size = New System.Drawing.Size(SUBNO_MODELREGISTORED2, 40)
+        Me.tsbNormal.Size = New System.Drawing.Size(1024, 40)
         Me.tsbNormal.TabControl = Nothing
         Me.tsbNormal.TabIndex = 0
         '
@@ -279,10 +279,10 @@ Partial Public Class NormalForm
         Me.tcNormal.Controls.Add(Me.tabMeasParam)
         Me.tcNormal.Controls.Add(Me.tabOutput)
         Me.tcNormal.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.tcNormal.Location = New System.Drawing.Point(0, SUBNO_MEASRESULT)
+        Me.tcNormal.Location = New System.Drawing.Point(0, 16)
         Me.tcNormal.Name = "tcNormal"
         Me.tcNormal.SelectedIndex = 0
-        Me.tcNormal.Size = New System.Drawing.Size(SUBNO_MODELREGISTORED2, 728)
+        Me.tcNormal.Size = New System.Drawing.Size(1024, 728)
         Me.tcNormal.TabIndex = 1
         '
         'tabModel
@@ -578,7 +578,7 @@ Partial Public Class NormalForm
         Me.rdoInputImage.DataIdent = "inputType"
         Me.rdoInputImage.DataType = FZ_CustomControl.DATATYPE.DATA_INT
         Me.rdoInputImage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.rdoInputImage.Location = New System.Drawing.Point(SUBNO_MEASRESULT, 20)
+        Me.rdoInputImage.Location = New System.Drawing.Point(16, 20)
         Me.rdoInputImage.Name = "rdoInputImage"
         Me.rdoInputImage.RefreshWindow = Me.imgMain
         Me.rdoInputImage.Size = New System.Drawing.Size(120, 22)
@@ -627,7 +627,7 @@ Partial Public Class NormalForm
         Me.chkImageKind2.DataIdent = "searchSubModelImage"
         Me.chkImageKind2.DataType = FZ_CustomControl.DATATYPE.DATA_INT
         Me.chkImageKind2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chkImageKind2.Location = New System.Drawing.Point(SUBNO_MEASRESULT, 81)
+        Me.chkImageKind2.Location = New System.Drawing.Point(16, 81)
         Me.chkImageKind2.Name = "chkImageKind2"
         Me.chkImageKind2.RefreshWindow = Nothing
         Me.chkImageKind2.Size = New System.Drawing.Size(206, 22)
@@ -643,7 +643,7 @@ Partial Public Class NormalForm
         Me.chkImageKind.DataIdent = "searchModelImage"
         Me.chkImageKind.DataType = FZ_CustomControl.DATATYPE.DATA_INT
         Me.chkImageKind.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chkImageKind.Location = New System.Drawing.Point(SUBNO_MEASRESULT, 53)
+        Me.chkImageKind.Location = New System.Drawing.Point(16, 53)
         Me.chkImageKind.Name = "chkImageKind"
         Me.chkImageKind.RefreshWindow = Nothing
         Me.chkImageKind.Size = New System.Drawing.Size(206, 22)
@@ -659,7 +659,7 @@ Partial Public Class NormalForm
         Me.chkShowInputImage.DataIdent = "showInputImage"
         Me.chkShowInputImage.DataType = FZ_CustomControl.DATATYPE.DATA_INT
         Me.chkShowInputImage.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chkShowInputImage.Location = New System.Drawing.Point(SUBNO_MEASRESULT, 25)
+        Me.chkShowInputImage.Location = New System.Drawing.Point(16, 25)
         Me.chkShowInputImage.Name = "chkShowInputImage"
         Me.chkShowInputImage.RefreshWindow = Me.imgMain
         Me.chkShowInputImage.Size = New System.Drawing.Size(166, 22)

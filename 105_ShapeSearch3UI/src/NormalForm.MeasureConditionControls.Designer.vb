@@ -11,7 +11,7 @@ Partial Public Class NormalForm
         Me.lblCandidateLvRough.Name = "lblCandidateLvRough"
         Me.lblCandidateLvRough.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCandidateLvRough.RefreshWindow = Nothing
-        Me.lblCandidateLvRough.Size = New System.Drawing.Size(180, SUBNO_MEASRESULT)
+        Me.lblCandidateLvRough.Size = New System.Drawing.Size(180, 16)
         Me.lblCandidateLvRough.StopChangeEvent = True
         Me.lblCandidateLvRough.TabIndex = 80
         Me.lblCandidateLvRough.Text = "候補点レベル(粗サーチ) : "
@@ -89,7 +89,7 @@ Partial Public Class NormalForm
         Me.LabelEx4.RefreshWindow = Nothing
         Me.LabelEx4.Size = New System.Drawing.Size(177, 18)
         Me.LabelEx4.StopChangeEvent = True
-        Me.LabelEx4.TabIndex = SUBNO_MODELEDGE
+        Me.LabelEx4.TabIndex = 64
         Me.LabelEx4.Text = "歪み許容レベル :"
         Me.LabelEx4.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.LabelEx4.TextIdent = "DistLevel"
@@ -232,7 +232,7 @@ Partial Public Class NormalForm
         Me.lblOverlayAreaPer.Name = "lblOverlayAreaPer"
         Me.lblOverlayAreaPer.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblOverlayAreaPer.RefreshWindow = Nothing
-        Me.lblOverlayAreaPer.Size = New System.Drawing.Size(139, SUBNO_MEASRESULT)
+        Me.lblOverlayAreaPer.Size = New System.Drawing.Size(139, 16)
         Me.lblOverlayAreaPer.StopChangeEvent = True
         Me.lblOverlayAreaPer.TabIndex = 75
         Me.lblOverlayAreaPer.Text = "重なり許容率(%) :"
@@ -246,7 +246,7 @@ Partial Public Class NormalForm
         Me.chkOverlayArea.DataIdent = "checkOverlayArea"
         Me.chkOverlayArea.DataType = FZ_CustomControl.DATATYPE.NUMERIC
         Me.chkOverlayArea.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chkOverlayArea.Location = New System.Drawing.Point(SUBNO_MEASRESULTEDGE, 233)
+        Me.chkOverlayArea.Location = New System.Drawing.Point(32, 233)
         Me.chkOverlayArea.Name = "chkOverlayArea"
         Me.chkOverlayArea.RefreshWindow = Me.imgMain
         Me.chkOverlayArea.Size = New System.Drawing.Size(179, 22)
@@ -266,7 +266,7 @@ Partial Public Class NormalForm
         Me.lblReSortCondition.Name = "lblReSortCondition"
         Me.lblReSortCondition.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblReSortCondition.RefreshWindow = Nothing
-        Me.lblReSortCondition.Size = New System.Drawing.Size(117, SUBNO_MEASRESULT)
+        Me.lblReSortCondition.Size = New System.Drawing.Size(117, 16)
         Me.lblReSortCondition.StopChangeEvent = True
         Me.lblReSortCondition.TabIndex = 73
         Me.lblReSortCondition.Text = "再ソート条件 : "
@@ -294,7 +294,7 @@ Partial Public Class NormalForm
         Me.chkIsReSort.DataIdent = "isReSort"
         Me.chkIsReSort.DataType = FZ_CustomControl.DATATYPE.NUMERIC
         Me.chkIsReSort.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chkIsReSort.Location = New System.Drawing.Point(SUBNO_MEASRESULTEDGE, 166)
+        Me.chkIsReSort.Location = New System.Drawing.Point(32, 166)
         Me.chkIsReSort.Name = "chkIsReSort"
         Me.chkIsReSort.RefreshWindow = Nothing
         Me.chkIsReSort.Size = New System.Drawing.Size(179, 22)
@@ -310,7 +310,7 @@ Partial Public Class NormalForm
         Me.lblTurnRange1.DataIdent = ""
         Me.lblTurnRange1.DataType = FZ_CustomControl.DATATYPE.CHARACTER
         Me.lblTurnRange1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblTurnRange1.Location = New System.Drawing.Point(SUBNO_MEASRESULTEDGE, 83)
+        Me.lblTurnRange1.Location = New System.Drawing.Point(32, 83)
         Me.lblTurnRange1.Name = "lblTurnRange1"
         Me.lblTurnRange1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblTurnRange1.RefreshWindow = Nothing
@@ -367,11 +367,11 @@ Partial Public Class NormalForm
         Me.lblCount.DataIdent = ""
         Me.lblCount.DataType = FZ_CustomControl.DATATYPE.CHARACTER
         Me.lblCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblCount.Location = New System.Drawing.Point(SUBNO_MEASRESULTEDGE, 121)
+        Me.lblCount.Location = New System.Drawing.Point(32, 121)
         Me.lblCount.Name = "lblCount"
         Me.lblCount.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCount.RefreshWindow = Nothing
-        Me.lblCount.Size = New System.Drawing.Size(117, SUBNO_MEASRESULT)
+        Me.lblCount.Size = New System.Drawing.Size(117, 16)
         Me.lblCount.StopChangeEvent = True
         Me.lblCount.TabIndex = 67
         Me.lblCount.Text = "最大検出数 : "
@@ -435,7 +435,7 @@ Partial Public Class NormalForm
         Me.valSearchNo.RefreshWindow = Nothing
         Me.valSearchNo.Size = New System.Drawing.Size(141, 25)
         Me.valSearchNo.StopChangeEvent = True
-        Me.valSearchNo.TabIndex = SUBNO_MODELEDGE
+        Me.valSearchNo.TabIndex = 64
         Me.valSearchNo.TextIdent = ""
         Me.valSearchNo.TransparentBackground = True
         Me.valSearchNo.UnitNo = -1
@@ -446,11 +446,11 @@ Partial Public Class NormalForm
         Me.lblSearchNo.DataIdent = ""
         Me.lblSearchNo.DataType = FZ_CustomControl.DATATYPE.CHARACTER
         Me.lblSearchNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblSearchNo.Location = New System.Drawing.Point(SUBNO_MEASRESULTEDGE, 214)
+        Me.lblSearchNo.Location = New System.Drawing.Point(32, 214)
         Me.lblSearchNo.Name = "lblSearchNo"
         Me.lblSearchNo.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblSearchNo.RefreshWindow = Nothing
-        Me.lblSearchNo.Size = New System.Drawing.Size(117, SUBNO_MEASRESULT)
+        Me.lblSearchNo.Size = New System.Drawing.Size(117, 16)
         Me.lblSearchNo.StopChangeEvent = True
         Me.lblSearchNo.TabIndex = 63
         Me.lblSearchNo.Text = "サーチ番号 : "
@@ -464,11 +464,11 @@ Partial Public Class NormalForm
         Me.lblSort.DataIdent = ""
         Me.lblSort.DataType = FZ_CustomControl.DATATYPE.CHARACTER
         Me.lblSort.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblSort.Location = New System.Drawing.Point(SUBNO_MEASRESULTEDGE, 145)
+        Me.lblSort.Location = New System.Drawing.Point(32, 145)
         Me.lblSort.Name = "lblSort"
         Me.lblSort.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblSort.RefreshWindow = Nothing
-        Me.lblSort.Size = New System.Drawing.Size(117, SUBNO_MEASRESULT)
+        Me.lblSort.Size = New System.Drawing.Size(117, 16)
         Me.lblSort.StopChangeEvent = True
         Me.lblSort.TabIndex = 62
         Me.lblSort.Text = "ソート : "
@@ -500,7 +500,7 @@ Partial Public Class NormalForm
         Me.lblCandidateLv.Name = "lblCandidateLv"
         Me.lblCandidateLv.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCandidateLv.RefreshWindow = Nothing
-        Me.lblCandidateLv.Size = New System.Drawing.Size(180, SUBNO_MEASRESULT)
+        Me.lblCandidateLv.Size = New System.Drawing.Size(180, 16)
         Me.lblCandidateLv.StopChangeEvent = True
         Me.lblCandidateLv.TabIndex = 58
         Me.lblCandidateLv.Text = "候補点レベル : "
@@ -629,7 +629,7 @@ Partial Public Class NormalForm
         Me.lblSearchNumVal.Name = "lblSearchNumVal"
         Me.lblSearchNumVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblSearchNumVal.RefreshWindow = Nothing
-        Me.lblSearchNumVal.Size = New System.Drawing.Size(84, SUBNO_MEASRESULT)
+        Me.lblSearchNumVal.Size = New System.Drawing.Size(84, 16)
         Me.lblSearchNumVal.StopChangeEvent = True
         Me.lblSearchNumVal.TabIndex = 15
         Me.lblSearchNumVal.Text = "-99999.9999"
@@ -670,7 +670,7 @@ Partial Public Class NormalForm
         Me.lblSearchNum.Name = "lblSearchNum"
         Me.lblSearchNum.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblSearchNum.RefreshWindow = Nothing
-        Me.lblSearchNum.Size = New System.Drawing.Size(117, SUBNO_MEASRESULT)
+        Me.lblSearchNum.Size = New System.Drawing.Size(117, 16)
         Me.lblSearchNum.StopChangeEvent = True
         Me.lblSearchNum.TabIndex = 13
         Me.lblSearchNum.Text = "検出数 : "
@@ -711,7 +711,7 @@ Partial Public Class NormalForm
         Me.lblSokanVal.Name = "lblSokanVal"
         Me.lblSokanVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblSokanVal.RefreshWindow = Nothing
-        Me.lblSokanVal.Size = New System.Drawing.Size(117, SUBNO_MEASRESULT)
+        Me.lblSokanVal.Size = New System.Drawing.Size(117, 16)
         Me.lblSokanVal.StopChangeEvent = True
         Me.lblSokanVal.TabIndex = 11
         Me.lblSokanVal.Text = "相関値 : "
@@ -729,7 +729,7 @@ Partial Public Class NormalForm
         Me.lblCorrVal.Name = "lblCorrVal"
         Me.lblCorrVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCorrVal.RefreshWindow = Nothing
-        Me.lblCorrVal.Size = New System.Drawing.Size(71, SUBNO_MEASRESULT)
+        Me.lblCorrVal.Size = New System.Drawing.Size(71, 16)
         Me.lblCorrVal.StopChangeEvent = True
         Me.lblCorrVal.TabIndex = 10
         Me.lblCorrVal.Text = "-9999.999"
@@ -747,7 +747,7 @@ Partial Public Class NormalForm
         Me.lblSearchAngleVal.Name = "lblSearchAngleVal"
         Me.lblSearchAngleVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblSearchAngleVal.RefreshWindow = Nothing
-        Me.lblSearchAngleVal.Size = New System.Drawing.Size(84, SUBNO_MEASRESULT)
+        Me.lblSearchAngleVal.Size = New System.Drawing.Size(84, 16)
         Me.lblSearchAngleVal.StopChangeEvent = True
         Me.lblSearchAngleVal.TabIndex = 9
         Me.lblSearchAngleVal.Text = "-9999.999"
@@ -765,7 +765,7 @@ Partial Public Class NormalForm
         Me.lblSearchYVal.Name = "lblSearchYVal"
         Me.lblSearchYVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblSearchYVal.RefreshWindow = Nothing
-        Me.lblSearchYVal.Size = New System.Drawing.Size(84, SUBNO_MEASRESULT)
+        Me.lblSearchYVal.Size = New System.Drawing.Size(84, 16)
         Me.lblSearchYVal.StopChangeEvent = True
         Me.lblSearchYVal.TabIndex = 8
         Me.lblSearchYVal.Text = "-99999.9999"
@@ -783,7 +783,7 @@ Partial Public Class NormalForm
         Me.lblSearchXVal.Name = "lblSearchXVal"
         Me.lblSearchXVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblSearchXVal.RefreshWindow = Nothing
-        Me.lblSearchXVal.Size = New System.Drawing.Size(84, SUBNO_MEASRESULT)
+        Me.lblSearchXVal.Size = New System.Drawing.Size(84, 16)
     End Sub
 
 End Class

@@ -490,7 +490,7 @@ Partial Class NormalForm
         Me.stdsetMidPosition.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
         Me.stdsetMidPosition.ImageWindow = Me.imgMain
         Me.stdsetMidPosition.Interval = 100
-        Me.stdsetMidPosition.Location = New System.Drawing.Point(9, SUBNO_MEASRESULT)
+        Me.stdsetMidPosition.Location = New System.Drawing.Point(9, 16)
         Me.stdsetMidPosition.MaxX = 99999.0R
         Me.stdsetMidPosition.MaxY = 99999.0R
         Me.stdsetMidPosition.MinX = 0.0R
@@ -634,7 +634,7 @@ Partial Class NormalForm
         Me.lblBackView.Name = "lblBackView"
         Me.lblBackView.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblBackView.RefreshWindow = Nothing
-        Me.lblBackView.Size = New System.Drawing.Size(70, SUBNO_MEASRESULT)
+        Me.lblBackView.Size = New System.Drawing.Size(70, 16)
         Me.lblBackView.StopChangeEvent = True
         Me.lblBackView.TabIndex = 55
         Me.lblBackView.Text = "背景色 :"
@@ -674,7 +674,7 @@ Partial Class NormalForm
         Me.lblFrontView.Name = "lblFrontView"
         Me.lblFrontView.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblFrontView.RefreshWindow = Nothing
-        Me.lblFrontView.Size = New System.Drawing.Size(70, SUBNO_MEASRESULT)
+        Me.lblFrontView.Size = New System.Drawing.Size(70, 16)
         Me.lblFrontView.StopChangeEvent = True
         Me.lblFrontView.TabIndex = 53
         Me.lblFrontView.Text = "前景色 :"
@@ -744,7 +744,7 @@ Partial Class NormalForm
         Me.rdoDiamond.Name = "rdoDiamond"
         Me.rdoDiamond.RefreshWindow = Me.imgMain
         Me.rdoDiamond.Size = New System.Drawing.Size(78, 22)
-        Me.rdoDiamond.TabIndex = SUBNO_MODELEDGE
+        Me.rdoDiamond.TabIndex = 64
         Me.rdoDiamond.Text = "菱形"
         Me.rdoDiamond.TextIdent = "Diamond"
         Me.rdoDiamond.TransparentBackground = True

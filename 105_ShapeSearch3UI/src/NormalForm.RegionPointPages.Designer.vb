@@ -321,7 +321,7 @@ Partial Public Class NormalForm
         Me.lblOutPutValueX.DataIdent = ""
         Me.lblOutPutValueX.DataType = FZ_CustomControl.DATATYPE.[NONE]
         Me.lblOutPutValueX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblOutPutValueX.Location = New System.Drawing.Point(109, SUBNO_MEASRESULTEDGE)
+        Me.lblOutPutValueX.Location = New System.Drawing.Point(109, 32)
         Me.lblOutPutValueX.Name = "lblOutPutValueX"
         Me.lblOutPutValueX.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblOutPutValueX.RefreshWindow = Nothing
@@ -375,7 +375,7 @@ Partial Public Class NormalForm
         Me.lblX.DataIdent = ""
         Me.lblX.DataType = FZ_CustomControl.DATATYPE.[NONE]
         Me.lblX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblX.Location = New System.Drawing.Point(24, SUBNO_MEASRESULTEDGE)
+        Me.lblX.Location = New System.Drawing.Point(24, 32)
         Me.lblX.Name = "lblX"
         Me.lblX.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblX.RefreshWindow = Nothing
