@@ -63,7 +63,7 @@ Public Class OutputDataEditForm
         m_dataId = index
     End Sub
 
-    Private Sub TestForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub OutputDataEditForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '必須
         InitControl()
 

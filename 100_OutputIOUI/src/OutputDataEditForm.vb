@@ -79,7 +79,7 @@ Public Class OutputDataEditForm
     End Sub
 
 
-    Private Sub TestForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub OutputDataEditForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' コントロール初期化
         InitControl()
