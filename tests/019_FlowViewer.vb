@@ -95,6 +95,18 @@ Public Class T019_FlowViewer
     End Sub
 
     <Fact>
+    Public Sub DeletingAFolderStartClosedByAnotherBlockEndDeletesItAlone()
+        Using f As FlowViewer.FlowViewerForm = Start()
+            HostData.Unit(4, "LoopEnd", "Loop end")
+            Assert.True(CBool(Run(f, "UpdateFlow", False)))
+            f.DeleteUnitProc(2)
+            Assert.Equal("Search", Ident(2))
+            Assert.Equal("LoopEnd", Ident(3))
+            Assert.Equal("DataOutput", Ident(4))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DraggingAUnitOntoAnotherMovesItThere()
         Using f As FlowViewer.FlowViewerForm = Start()
             Dim fromUnit As FlowViewer.Unit_Base = Units(f)(5)
