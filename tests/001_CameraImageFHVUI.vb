@@ -60,4 +60,22 @@ Public Class T001_CameraImageFHVUI
             Assert.True(All(Of FHV_LightSettingControl.FHV_LightSettingControlLTM_Single)(f)(0).Visible)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub TheWhiteBalanceTimerShowsAnErrorStateTheUnitReports()
+        ProcItemForm.Initialize.textHandle = FZ_FormBase.FZ_FormBase.OpenTextData("CameraImageFHV", 0)
+        Using f As CameraImageFHV_UI.NormalForm = Open(0)
+            IO.Directory.CreateDirectory(IO.Path.Combine(HostData.Folder(), "text"))
+            IO.File.WriteAllLines(IO.Path.Combine(HostData.Folder(), "text", "CameraImageFHV.txt"), {"AutoSetPossible=Possible", "AutoSetError=Error"})
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 2
+            Dim label As Control = Find(Of Control)(f, "lblAutoSetting")
+            Assert.Equal("Possible", label.Text)
+            IO.File.AppendAllText(IO.Path.Combine(HostData.Folder(), "scenes", "0", "unit0.txt"), "d:checkWhiteBalance0=-3" & vbLf)
+            Dim until As Date = Now.AddSeconds(3)
+            While label.Text <> "Error" AndAlso Now < until
+                Application.DoEvents()
+            End While
+            Assert.Equal("Error", label.Text)
+        End Using
+    End Sub
 End Class
