@@ -154,6 +154,29 @@ Public Class T003_ColorAreaUI
     End Sub
 
     <Fact>
+    Public Sub ADynamicMaskImageTheControllerCannotUseIsReportedOnTheDynamicMaskLabel()
+        Dim dir As String = HostData.Fresh()
+        File.WriteAllText(Path.Combine(dir, "system.txt"), "ImageInfo/format=2" & vbLf)
+        HostData.Unit(0, "CameraImage", "Camera")
+        File.AppendAllText(Path.Combine(dir, "scenes", "0", "unit0.txt"), "i:5=3" & vbLf)
+        HostData.Unit(1, "ColorArea", "Color area", "isMask=1", "maskType=1", "DynUnitNo=0", "DynImageNo=0")
+        ProcItemForm.Initialize.unitNo = 1
+        Using f As New ColorArea_UI.NormalForm()
+            f.Show()
+            Find(Of TabControl)(f, "tcNormal").SelectedIndex = 3
+            Dim imageNo As FZ_CustomControl.ValueSetControl = Find(Of FZ_CustomControl.ValueSetControl)(f, "vscDynImageNum")
+            Assert.True(imageNo.Enabled)
+            Assert.False(Find(Of Control)(f, "lblDynErrorMes").Visible)
+            ' The controller finds the format of image 2 unfit for a mask.
+            File.AppendAllText(Path.Combine(dir, "scenes", "0", "unit1.txt"), "d:GetImageFormate=1" & vbLf)
+            imageNo.Value = 2
+            Assert.Equal("2", Stored("DynImageNo"))
+            Assert.True(Find(Of Control)(f, "lblDynErrorMes").Visible)
+            Assert.False(Find(Of Control)(f, "lblStaticErrorMes").Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EditingTheMaskFiguresShowsOnlyTheirEditorUntilTheEditEnds()
         Using f As ColorArea_UI.NormalForm = Open(2, "isMask=1", "maskType=0", "staticMaskType=0")
             Find(Of TabControl)(f, "tcNormal").SelectedIndex = 3
