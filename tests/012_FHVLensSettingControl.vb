@@ -37,6 +37,26 @@ Public Class T012_FHVLensSettingControl
     End Sub
 
     <Fact>
+    Public Sub OnTheSecondCameraAMoveReachesThatCamerasFocusAndNotTheFirsts()
+        ' Loaded as the camera screens other than CameraImageFHV load it.
+        HostData.Fresh()
+        HostData.Unit(0, "CameraImagePS", "Camera", "lensModelInfo1=LENS-A,1,S1", "focus0=300", "focus1=200", "autofocus1=1")
+        ProcItemForm.Initialize.unitNo = 0
+        Using f As New ProcItemForm.ProcItemForm()
+            Dim lens As New FHV_LensSettingControl.FHV_LensSettingControl()
+            f.Controls.Add(lens)
+            f.Show()
+            lens.InitControl(f, 0)
+            lens.DataLoad(1, "CameraImagePS")
+            Dim sld As FZ_CustomControl.SliderSet = Find(Of FZ_CustomControl.SliderSet)(f, "sldFocus")
+            Assert.Equal(200.0, sld.Measurement)
+            sld.Measurement = 500
+            Assert.Equal("500", HostData.Value("scenes/0/unit0.txt", "d:focus1"))
+            Assert.Equal("300", HostData.Value("scenes/0/unit0.txt", "d:focus0"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AutoFocusRunsBehindTheProgressWindowAndShowsTheLensPosition()
         Using f As ProcItemForm.ProcItemForm = Open("lensModelInfo0=LENS-A,1,S1", "focus0=300", "autofocus0=1")
             HostData.Unit(0, "CameraImageFHV", "Camera", "lensModelInfo0=LENS-A,1,S1", "focus0=640", "autofocus0=1")

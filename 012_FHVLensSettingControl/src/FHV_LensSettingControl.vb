@@ -235,6 +235,7 @@ Public Class FHV_LensSettingControl
         End If
 
         isValueChange = False
+        sldFocus.DataIdent = "focus" & strCameraNo
         bInit = True
         focus_tmp = sldFocus.Measurement
         focus_set = sldFocus.Measurement
