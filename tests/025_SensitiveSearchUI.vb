@@ -90,4 +90,23 @@ Public Class T025_SensitiveSearchUI
         Assert.Equal({"80", "95", "3", "1"}, {"lowerCorrelation", "upperCorrelation", "upperCount", "rotation"}.Select(Function(k) HostData.Value("scenes/0/unit2.txt", "d:" & k)).ToArray())
         Assert.Equal("1", HostData.Value("state.txt", "setupExitMode"))
     End Sub
+
+    <Fact>
+    Public Sub AModelFigureDrawnOnAKindTwoAreaIsKeptWithoutAWarning()
+        Using f As SensitiveSearch_UI.NormalForm = Open("GetAreaItemKind=2")
+            Dim shown As Boolean = False
+            Dim closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        Dim dlg As Form = Application.OpenForms.OfType(Of FZ_CustomControl.MessageDialog)().FirstOrDefault()
+                                        If dlg Is Nothing Then Return
+                                        shown = True
+                                        dlg.Close()
+                                    End Sub
+            closer.Start()
+            Find(Of FZ_CustomControl.FigureSetControl)(f, "figsetSetting").SetFigureData({&H10018, 1, 10, 20, 200, 150})
+            closer.Stop()
+            Assert.False(shown)
+            Assert.Equal("0,65560,1,10,20,200,150", HostData.Value("scenes/0/unit0.txt", "f0"))
+        End Using
+    End Sub
 End Class

@@ -37,9 +37,9 @@ Partial Public Class NormalForm
             Dim b_modeldata As Boolean = modelData = 2
 
             ' CheckFigureRegister has already run before this test. When the item kind is 2 and
-            ' the figures match, Message2 is shown. Otherwise CheckFigureRegisterMessage resets
+            ' the figures differ, Message2 is shown. Otherwise CheckFigureRegisterMessage resets
             ' the control and warns only on a mismatch.
-            If b_modeldata And (Result_1 <> 1) Then
+            If b_modeldata And (Result_1 = 1) Then
                 '図形が変更されて異常検出が２の場合
                 figsetSetting.SetFigureData(FigureData)
                 GetUnitFigure(0, FigureKind, FigureData)
