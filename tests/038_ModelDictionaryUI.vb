@@ -130,4 +130,18 @@ Public Class T038_ModelDictionaryUI
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AClickOnAModelBoxSelectsThatCharacterAndModelForEntry()
+        Using f As ModelDictionary_UI.NormalForm = Open()
+            ' The box of character "1" (second row of the first column), model 2: x 100..132, y 53..85.
+            GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Find(Of Control)(f, "imgModel"), {New MouseEventArgs(MouseButtons.Left, 1, 110, 60, 0)})
+            Assert.Equal(1, Find(Of ListView)(f, "listIndex").SelectedIndices(0))
+            Assert.Equal(2, Find(Of ListView)(f, "listModel").SelectedIndices(0))
+            Assert.True(Find(Of Control)(f, "btnEntry").Enabled)
+            Assert.Equal("StrModel7", Find(Of FZ_CustomControl.ImageButton)(f, "btnEntry").DataIdent)
+            Find(Of Button)(f, "btnEntry").PerformClick()
+            Assert.Equal(7, Find(Of FZ_CustomControl.FigureSetControl)(f, "figsetSetting").DataIdentNum_Figure)
+        End Using
+    End Sub
 End Class

@@ -515,7 +515,7 @@ Partial Public Class NormalForm
                 ' in the gaps match nothing. Example: i = 14, j = 2 gives x = 210 + 30 + 70 = 310
                 ' and y = 2 * 38 + 15 = 91, a hit box of 310..342 by 91..123.
                 x = CInt(Math.Floor(i / 12) * 210 + 30 + j * 35)
-                y = i Mod 12 * 38 + 15
+                y = (i Mod 12) * 38 + 15
 
                 If (e.X >= x) And (e.X <= (x + 32)) And (e.Y >= y) And (e.Y <= (y + 32)) Then
                     ' The old selection is cleared before indexNo and modelNo change; after the
