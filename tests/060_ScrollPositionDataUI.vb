@@ -38,4 +38,24 @@ Public Class T060_ScrollPositionDataUI
             Assert.Equal("0", HostData.Value("scenes/0/unit3.txt", "d:autoMeasure"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub TheRobotsAngleBoxesAreCaptionedAsAnglesAfterAnLStageWasShown()
+        Dim dir As String = HostData.Fresh()
+        HostData.Unit(0, "StageData", "Stage")
+        HostData.Unit(1, "RobotData", "Robot")
+        HostData.Unit(2, "ScrollPositionData", "Position", "sceneNo=-1", "unitNo=0", "machineType=1", "thetaType=1")
+        Directory.CreateDirectory(Path.Combine(dir, "text"))
+        File.WriteAllLines(Path.Combine(dir, "text", "ScrollPositionData.txt"), {"calcBoxCaptionBfAngle=Angle before", "calcBoxCaptionBfLinear=Linear before"})
+        ProcItemForm.Initialize.unitNo = 2
+        ProcItemForm.Initialize.textHandle = FZ_FormBase.FZ_FormBase.OpenTextData("ScrollPositionData", 0)
+        Using f As New ScrollPositionData_UI.NormalForm()
+            f.Show()
+            Dim angle As FZ_CustomControl.CalculationBox = Find(Of FZ_CustomControl.CalculationBox)(f, "calBoxTHsrcAxisAngle")
+            Assert.Equal("Linear before", angle.Caption)
+            Find(Of ComboBox)(f, "cmbUnitNo").SelectedIndex = 1
+            Assert.True(Find(Of Control)(f, "grpDataXYZR").Visible)
+            Assert.Equal("Angle before", angle.Caption)
+        End Using
+    End Sub
 End Class
