@@ -12,7 +12,12 @@ Public Class T071_LayoutToFile
             f.Show()
             Find(Of TabControl)(f, "TabControl1").SelectedIndex = tab
             Find(Of FZ_CustomControl.FileDialog)(f, dialogName).FileName = fileName
-            Find(Of Button)(f, "btnOK").PerformClick()
+            ' A message the run shows (such as a failed upload) is closed as the user would.
+            Using t As New Timer With {.Interval = 300}
+                AddHandler t.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(d) d.Modal).ToList().ForEach(Sub(d) d.Close())
+                t.Start()
+                Find(Of Button)(f, "btnOK").PerformClick()
+            End Using
         End Using
     End Sub
 
@@ -49,5 +54,19 @@ Public Class T071_LayoutToFile
         Assert.Equal("1", HostData.Value("system.txt", "PanDA/Layout8_State"))
         Assert.Equal(CInt(FZ_PanDASupport.EnuLayout.ANABA200_AC100).ToString(), HostData.Value("system.txt", "PanDA/Layout8_Type"))
         Assert.Equal("255,-1", HostData.Value("state.txt", "lastOptionEvent"))
+    End Sub
+
+    <Fact>
+    Public Sub UploadOfAFileWithoutTabsKeepsTheStoredLayouts()
+        Dim dir As String = HostData.Fresh()
+        File.WriteAllLines(Path.Combine(dir, "system.txt"), {"PanDA/Layout20_State=1", "PanDA/Layout20_Title=Old"})
+        Dim csv As String = Path.Combine(dir, "in.csv")
+        ' No tab at all, and a line without a tab after a _Type row.
+        For Each second As String In {"Layout2_Title Setup", "Layout0_Type" & vbTab & "0" & vbTab & """0"""}
+            File.WriteAllLines(csv, {"Kind", second, "Layout2_Title Setup"}, Text.Encoding.Unicode)
+            RunTab(1, "dlgULSettingFile", csv)
+            Assert.Equal("1", HostData.Value("system.txt", "PanDA/Layout20_State"))
+            Assert.Equal("Old", HostData.Value("system.txt", "PanDA/Layout20_Title"))
+        Next
     End Sub
 End Class

@@ -410,12 +410,6 @@ Partial Public Class FormMain
     Private Function ExecuteUpload() As Boolean
         Try
             Dim i As Integer
-            ' Every one of the 128 layout slots is cleared before the file is checked or read.
-            ' Only layouts that the file or the default step below sets remain after an upload.
-            For i = 0 To 127
-                LayoutSetting.DeleteLayoutSettingData(i)
-            Next
-
             '最大拡張レイアウトがCSVに記述されているか?
             Dim ExistMaxExpandedLayout As Boolean = True
 
@@ -424,6 +418,12 @@ Partial Public Class FormMain
             If Me.CheckLayoutMaxExpandFile(ExistMaxExpandedLayout) = False Then
                 Return False
             End If
+
+            ' Every one of the 128 layout slots is cleared once the check above has read the file.
+            ' Only layouts that the file or the default step below sets remain after an upload.
+            For i = 0 To 127
+                LayoutSetting.DeleteLayoutSettingData(i)
+            Next
 
             '最大拡張レイアウト(標準レイアウト❶〜❼も含む)がCSVに記述されていない場合
             If Not ExistMaxExpandedLayout Then
@@ -546,6 +546,7 @@ Partial Public Class FormMain
 
                 line = sr.ReadLine()
                 dataWord = ""
+                result = False
                 Do Until line = ""
                     line = line.TrimEnd(vbTab)
                     ii = line.IndexOf(vbTab)
@@ -556,17 +557,15 @@ Partial Public Class FormMain
 
                     ''最大拡張レイアウトがCSVに記述されているか?
                     ii = dataWord.IndexOf("_Type")
-                    ' Any key containing _Type counts, for example Layout3_Type, and the first
-                    ' match ends the scan.
+                    ' Any key containing _Type counts, for example Layout3_Type. The scan goes on to
+                    ' the end, so that a later line without a tab stops the upload here too.
                     If ii <> -1 Then
                         result = True
-                        Return True
                     End If
                     line = sr.ReadLine()
                 Loop
                 ' True means the file was read, with or without _Type rows. Only False means it
                 ' could not be read.
-                result = False
                 Return True
 
             End Using
