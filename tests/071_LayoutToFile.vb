@@ -69,4 +69,17 @@ Public Class T071_LayoutToFile
             Assert.Equal("Old", HostData.Value("system.txt", "PanDA/Layout20_Title"))
         Next
     End Sub
+
+    <Fact>
+    Public Sub LoadingAShorterLayoutFileBlanksTheSlotsLeftoverEntries()
+        Dim dir As String = HostData.Fresh()
+        File.WriteAllLines(Path.Combine(dir, "system.txt"), {"PanDA/LayoutSetting3_0=MDI_MsgBox.MsgBox",
+            "PanDA/LayoutSetting5_0=A", "PanDA/LayoutSetting5_1=B", "PanDA/LayoutSetting5_2=C"})
+        Dim ini As String = Path.Combine(dir, "three.ini")
+        Assert.Equal(0, LayoutToFile.LayoutSetting.SaveLayoutSettingData(3, ini))
+        Assert.Equal(0, LayoutToFile.LayoutSetting.LoadLayoutSettingData(ini, 5))
+        Assert.Equal("MDI_MsgBox.MsgBox", HostData.Value("system.txt", "PanDA/LayoutSetting5_0"))
+        Assert.Equal("", HostData.Value("system.txt", "PanDA/LayoutSetting5_1"))
+        Assert.Equal("", HostData.Value("system.txt", "PanDA/LayoutSetting5_2"))
+    End Sub
 End Class

@@ -479,6 +479,17 @@ EXIT_NG:
                     End If
                     layoutError = layoutError Or SetSystemData(PANDA_SECTION, "LayoutSetting" & LayoutNo_To & "_" & i, data)
                 Next
+
+                ' As in CopyLayoutSettingData, the slot's leftover entries after the loaded ones
+                ' are blanked, so that the slot does not mix old entries with the file's.
+                Dim tmp As String = ""
+                For j As Integer = i To 99
+                    Call GetSystemData(PANDA_SECTION, "LayoutSetting" & LayoutNo_To & "_" & j, tmp)
+                    If String.IsNullOrEmpty(tmp) Then
+                        Exit For
+                    End If
+                    layoutError = layoutError Or SetSystemData(PANDA_SECTION, "LayoutSetting" & LayoutNo_To & "_" & j, "")
+                Next
             Else
                 layoutError = layoutError Or SetLayoutGallery(LayoutNo_To, data)
             End If
