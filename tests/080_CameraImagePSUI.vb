@@ -5,12 +5,15 @@ Public Class T080_CameraImagePSUI
         Return CType(c.Controls.Find(name, True)(0), T)
     End Function
 
-    Private Shared Function Open() As CameraImagePS_UI.NormalForm
-        HostData.Fresh()
-        HostData.Unit(0, "CameraImagePS", "PS", "cameraNo=0", "cameraModelList=CAM-A,CAM-B", "cameraModel=CAM-A",
+    Private Shared Function Open(ByVal ParamArray more() As String) As CameraImagePS_UI.NormalForm
+        Dim dir As String = HostData.Fresh()
+        IO.Directory.CreateDirectory(IO.Path.Combine(dir, "text"))
+        IO.File.WriteAllLines(IO.Path.Combine(dir, "text", "CameraImagePS.txt"), {"channelOffset11=-3 px"})
+        HostData.Unit(0, "CameraImagePS", "PS", {"cameraNo=0", "cameraModelList=CAM-A,CAM-B", "cameraModel=CAM-A",
                       "exposureTime=500", "_exposureTime=500,10,10000,20", "gain=2", "_gain=2,1,8,1", "inputPattern=0",
-                      "_whiteBalance=1.2,0.001,4,0.001/1,0.001,4,0.001/1.5,0.001,4,0.001")
+                      "_whiteBalance=1.2,0.001,4,0.001/1,0.001,4,0.001/1.5,0.001,4,0.001"}.Concat(more).ToArray())
         ProcItemForm.Initialize.unitNo = 0
+        ProcItemForm.Initialize.textHandle = FZ_FormBase.FZ_FormBase.OpenTextData("CameraImagePS", 0)
         Dim f As New CameraImagePS_UI.NormalForm()
         f.Show()
         Return f
@@ -40,6 +43,13 @@ Public Class T080_CameraImagePSUI
             Assert.Equal("CAM-A", cmb.Text)
             cmb.SelectedIndex = 2
             Assert.Equal("CAM-B", HostData.Value("scenes/0/unit0.txt", "d:cameraModel"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheLightSettingsOpenBeforeAnyLightGainIsStored()
+        Using f As CameraImagePS_UI.NormalForm = Open("lightMode0=1", "channelOffset=-3")
+            Assert.Equal("-3 px", Find(Of Control)(f, "lblChannelOffsetValue").Text)
         End Using
     End Sub
 End Class
