@@ -41,8 +41,8 @@ Partial Public Class NormalForm
             ' the control and warns only on a mismatch.
             If b_modeldata And (Result_1 = 1) Then
                 '図形が変更されて異常検出が２の場合
-                figsetSetting.SetFigureData(FigureData)
                 GetUnitFigure(0, FigureKind, FigureData)
+                figsetSetting.SetFigureData(FigureData)
                 figsetSetting.FigureKind = FigureKind
                 MessageDialog.Show(GetText("Message2"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
             Else
