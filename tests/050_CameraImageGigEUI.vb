@@ -11,10 +11,10 @@ Public Class T050_CameraImageGigEUI
     End Sub
 
     ''' <summary>Unit 0 of a controller with two GigE cameras, its screen shown.</summary>
-    Private Shared Function Open() As CameraImageGigE_UI.NormalForm
+    Private Shared Function Open(Optional ByVal cameraNo As Integer = 0) As CameraImageGigE_UI.NormalForm
         Dim dir As String = HostData.Fresh()
         File.WriteAllLines(Path.Combine(dir, "system.txt"), {"SystemInfo/GigECameraMax=2"})
-        HostData.Unit(0, "CameraImageGigE", "GigE", "cameraNo=0", "exposureTime=500", "_exposureTime=500,10,10000,10",
+        HostData.Unit(0, "CameraImageGigE", "GigE", "cameraNo=" & cameraNo, "exposureTime=500", "_exposureTime=500,10,10000,10",
                       "gain=2", "_gain=2,1,8,1", "additionalParam0=cam>Width:640")
         ProcItemForm.Initialize.unitNo = 0
         Dim f As New CameraImageGigE_UI.NormalForm()
@@ -32,6 +32,17 @@ Public Class T050_CameraImageGigEUI
             Assert.Equal("1", HostData.Value("scenes/0/unit0.txt", "d:cameraNo"))
             Find(Of Button)(f, "btnOK").PerformClick()
             Assert.Equal(1, ProcItemForm.Initialize.exitMode)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ASavedCameraBeyondTheLimitStaysSelectedAndTheUnitDataShows()
+        Using f As CameraImageGigE_UI.NormalForm = Open(4)
+            Dim cameras As ComboBox = Find(Of ComboBox)(f, "cmbCameraNo")
+            Assert.Equal(3, cameras.Items.Count)
+            Assert.Equal(4, CInt(cameras.SelectedValue))
+            Assert.Equal("cam>Width:640", Find(Of TextBox)(f, "editorAddParam").Lines(0))
+            Assert.Equal("4", HostData.Value("scenes/0/unit0.txt", "d:cameraNo"))
         End Using
     End Sub
 

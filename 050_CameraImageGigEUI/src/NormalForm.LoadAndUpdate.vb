@@ -261,11 +261,14 @@ Partial Public Class NormalForm
                 End If
 
                 ' ValueMember "No" makes SelectedValue the camera number. Assigning it fires
-                ' SelectedIndexChanged, which writes cameraNo back to unit data.
+                ' SelectedIndexChanged, which writes cameraNo back to unit data. Assigning
+                ' DataSource already selects the first camera that way and overwrites
+                ' iSelectCanmeraNo, so the saved number is kept aside first.
+                Dim savedCameraNo As Integer = iSelectCanmeraNo
                 .ValueMember = "No"
                 .DisplayMember = "Name"
                 .DataSource = l
-                .SelectedValue = iSelectCanmeraNo
+                .SelectedValue = savedCameraNo
             End With
 
             '----------------------------------------------------------------------
@@ -398,9 +401,9 @@ Partial Public Class NormalForm
     '■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■
     Public Overrides Function UpdateTargetData() As Integer
 
-        ' This uses the stored camera number as a list index. The two agree only for numbers below
-        ' the GigE camera limit.
-        cmbCameraNo.SelectedIndex = get_UnitDataN("cameraNo")
+        ' This selects the stored camera by its number, as InitControl does, so a number beyond
+        ' the GigE camera limit finds the extra entry appended after the regular cameras.
+        cmbCameraNo.SelectedValue = CInt(get_UnitDataN("cameraNo"))
 
         LoadPartial()
         Dim buf() As String
