@@ -90,9 +90,9 @@ Partial Public Class NormalForm
         Me.TabPage1.Text = Me.GetText("OutputParam")
         Me.chkAreaInv.Text = Me.GetText("Areainv")
         Me.grpMessureParam.TitleText = Me.GetText("MessureCond")
-        Me.lblMinWidth.Text = Me.GetText("Area")
-        Me.lblMaxWidth.Text = Me.GetText("GravityX")
-        Me.lblAveWidth.Text = Me.GetText("GravityY")
+        Me.lblMinWidth.Text = Me.GetText("MinWidth")
+        Me.lblMaxWidth.Text = Me.GetText("MaxWidth")
+        Me.lblAveWidth.Text = Me.GetText("AveWidth")
         Me.grpJudgeCond.TitleText = Me.GetText("JudgeCond")
         Me.tabMenu5.Text = Me.GetText("MessureParam")
 
