@@ -121,4 +121,36 @@ Public Class T098_SettingComparer
         Assert.False(IO.Directory.Exists(IO.Path.Combine(dir, "scenes", "3")))
         Assert.Equal("0", HostData.Value("state.txt", "sceneNo"))
     End Sub
+
+    <Fact>
+    Public Sub SceneFileSourceThatFailsToLoadStopsTheCompare()
+        Dim dir As String = HostData.Fresh()
+        IO.File.WriteAllText(IO.Path.Combine(dir, "state.txt"), "sceneNo=0" & vbLf & "sceneCount=4" & vbLf)
+        IO.Directory.CreateDirectory(IO.Path.Combine(dir, "scenes", "0"))
+        IO.File.WriteAllText(IO.Path.Combine(dir, "scenes", "0", "scene.txt"), "sceneTitle=Live" & vbLf & "variableListEx=GAIN&:RW:gain:1" & vbLf)
+        ' Outside command-line mode a load error is shown and the program goes on.
+        SettingComparer.MessageMgr.SetLanguage("SettingComparer")
+        GetType(SettingComparer.TargetData).Assembly.GetType("SettingComparer.StatusManager").GetMethod("Initialize").Invoke(Nothing, New Object() {False})
+        ' The source is a scene file that is not there; the destination is scene 0.
+        Dim earlier As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim f As New SettingComparer.FZ_SettingCompareForm(2, 0, IO.Path.Combine(dir, "missing.scn"), 0, 1, "", 0, Nothing)
+        Dim variables As Integer = -1
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               Dim others As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot f AndAlso x.Visible AndAlso Not earlier.Contains(x)).ToList()
+                               ' The load error is answered with OK; the progress dialog closes by itself.
+                               For Each d As Form In others.Where(Function(x) TypeOf x IsNot SettingComparer.ProgressDialog)
+                                   d.BeginInvoke(New MethodInvoker(Sub() d.DialogResult = DialogResult.OK))
+                               Next
+                               If others.Count > 0 OrElse Not f.Visible Then Return
+                               t.Stop()
+                               variables = Grid(f, "dataGridViewSceneVariable").RowCount
+                               CType(f.Controls.Find("btnClose", True)(0), Button).PerformClick()
+                           End Sub
+        t.Start()
+        f.ShowDialog()
+        t.Stop()
+        ' Nothing of the failed source is compared, so no variable row is listed.
+        Assert.Equal(0, variables)
+    End Sub
 End Class

@@ -627,7 +627,10 @@ Public Class SceneData
 			End If
 		Else
 			'ファイルから読み込む
-			Me.loadFile()
+			If (Not Me.loadFile) Then
+				e.Result = DialogResult.Abort
+				Return
+			End If
 		End If
 
 		' ユニットデータに displayNoの情報を追記するためにフロー情報を読み込みなおす
