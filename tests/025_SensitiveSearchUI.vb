@@ -92,7 +92,7 @@ Public Class T025_SensitiveSearchUI
     End Sub
 
     <Fact>
-    Public Sub AModelFigureDrawnOnAKindTwoAreaIsKeptWithoutAWarning()
+    Public Sub AModelFigureDrawnOnAKindTwoAreaIsKeptWithoutAWarningUnlessTheUnitKeepsItsOwn()
         Using f As SensitiveSearch_UI.NormalForm = Open("GetAreaItemKind=2")
             Dim shown As Boolean = False
             Dim closer As New Timer With {.Interval = 200}
@@ -103,30 +103,14 @@ Public Class T025_SensitiveSearchUI
                                         dlg.Close()
                                     End Sub
             closer.Start()
-            Find(Of FZ_CustomControl.FigureSetControl)(f, "figsetSetting").SetFigureData({&H10018, 1, 10, 20, 200, 150})
-            closer.Stop()
-            Assert.False(shown)
-            Assert.Equal("0,65560,1,10,20,200,150", HostData.Value("scenes/0/unit0.txt", "f0"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub AModelFigureTheUnitDoesNotTakeOnAKindTwoAreaGivesWayToTheStoredOneWithAWarning()
-        Using f As SensitiveSearch_UI.NormalForm = Open("GetAreaItemKind=2")
-            Dim shown As Boolean = False
-            Dim closer As New Timer With {.Interval = 200}
-            AddHandler closer.Tick, Sub()
-                                        Dim dlg As Form = Application.OpenForms.OfType(Of FZ_CustomControl.MessageDialog)().FirstOrDefault()
-                                        If dlg Is Nothing Then Return
-                                        shown = True
-                                        dlg.Close()
-                                    End Sub
             Dim figset As FZ_CustomControl.FigureSetControl = Find(Of FZ_CustomControl.FigureSetControl)(f, "figsetSetting")
             figset.SetFigureData({&H10018, 1, 10, 20, 200, 150})
+            Assert.False(shown)
+            Assert.Equal("0,65560,1,10,20,200,150", HostData.Value("scenes/0/unit0.txt", "f0"))
+
             ' The unit keeps the figure it has stored instead of the one drawn, and the form hears of the change.
             Dim unitFile As String = IO.Path.Combine(HostData.Folder(), "scenes", "0", "unit0.txt")
             IO.File.WriteAllLines(unitFile, IO.File.ReadAllLines(unitFile).Select(Function(l) If(l.StartsWith("f0="), "f0=0,65560,1,30,40,120,90", l)).ToArray())
-            closer.Start()
             f.GetType().GetMethod("figsetSetting_FigureChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {figset, EventArgs.Empty})
             closer.Stop()
             Assert.True(shown)
